@@ -1,0 +1,621 @@
+Imports System.Drawing
+Imports System.Drawing.Imaging
+Imports Microsoft.Win32
+Imports System.Text
+Imports System.Threading
+
+Public Class ClassSFTool
+
+    Public Enum MyMessageBox
+        Frage = 0
+        Input = 1
+        Ok = 2
+        FrageAbbruch = 3
+        InputAbbruch = 4
+    End Enum
+
+    Public i1, i2 As Integer
+    Public i3 As Single
+    Public s1, s2, s3, s4, s5, s6, s7, s8, s9, s10, s11, s12, s13, s14 As String
+    Public bool1, bool2, bool3, bool4, bool5, bool6, bool7
+
+    Public Property ProgrammWort() As Integer
+        Get
+            Return i1
+        End Get
+        Set(ByVal Value As Integer)
+            i1 = Value
+        End Set
+    End Property
+
+    Public Property TrialTage() As Integer
+        Get
+            Return i2
+        End Get
+        Set(ByVal Value As Integer)
+            i2 = Value
+        End Set
+    End Property
+
+    Public Property preis() As Single
+        Get
+            Return i3
+        End Get
+        Set(ByVal Value As Single)
+            i3 = Value
+        End Set
+    End Property
+
+    Public Property ProgrammName() As String
+        Get
+            Return s1
+        End Get
+        Set(ByVal Value As String)
+            s1 = Value
+        End Set
+    End Property
+
+    Public Property ProgrammVersion() As String
+        Get
+            Return s2
+        End Get
+        Set(ByVal Value As String)
+            s2 = Value
+        End Set
+    End Property
+
+    Public Property ProgrammExtension() As String
+        Get
+            Return s3
+        End Get
+        Set(ByVal Value As String)
+            s3 = Value
+        End Set
+    End Property
+
+    Public Property PfadProgramm() As String
+        Get
+            Return s4
+        End Get
+        Set(ByVal Value As String)
+            s4 = Value
+        End Set
+    End Property
+
+    Public Property PfadEigeneDateien() As String
+        Get
+            Return s5
+        End Get
+        Set(ByVal Value As String)
+            s5 = Value
+        End Set
+    End Property
+
+    Public Property PfadEigeneBilder() As String
+        Get
+            Return s6
+        End Get
+        Set(ByVal Value As String)
+            s6 = Value
+        End Set
+    End Property
+
+    Public Property PfadTemp() As String
+        Get
+            Return s7
+        End Get
+        Set(ByVal Value As String)
+            s7 = Value
+        End Set
+    End Property
+
+    Public Property PfadCurrent() As String
+        Get
+            Return s8
+        End Get
+        Set(ByVal Value As String)
+            s8 = Value
+        End Set
+    End Property
+
+    Public Property PfadDaten() As String
+        Get
+            Return s9
+        End Get
+        Set(ByVal Value As String)
+            s9 = Value
+            If System.IO.Directory.Exists(s9) = False Then
+                System.IO.Directory.CreateDirectory(s9)
+            End If
+        End Set
+    End Property
+
+    Public Property PfadDatenBackup() As String
+        Get
+            Return s10
+        End Get
+        Set(ByVal Value As String)
+            s10 = Value
+            If System.IO.Directory.Exists(s10) = False Then
+                System.IO.Directory.CreateDirectory(s10)
+            End If
+        End Set
+    End Property
+
+    Public Property ProgrammRegKey() As String
+        Get
+            Return s11
+        End Get
+        Set(ByVal Value As String)
+            s11 = Value
+            If System.IO.Directory.Exists(s11) = False Then
+                System.IO.Directory.CreateDirectory(s11)
+            End If
+        End Set
+    End Property
+
+    Public Property FileSelect() As String
+        Get
+            Return s12
+        End Get
+        Set(ByVal Value As String)
+            s12 = Value
+        End Set
+    End Property
+
+    Public Property FileStandard() As String
+        Get
+            Return s13
+        End Get
+        Set(ByVal Value As String)
+            s13 = Value
+        End Set
+    End Property
+
+    Public Property trial() As Boolean
+        Get
+            Return bool1
+        End Get
+        Set(ByVal Value As Boolean)
+            bool1 = Value
+        End Set
+    End Property
+
+    Public Property trialVorbei() As Boolean
+        Get
+            Return bool2
+        End Get
+        Set(ByVal Value As Boolean)
+            bool2 = Value
+        End Set
+    End Property
+
+    Public Property vollversion() As Boolean
+        Get
+            Return bool3
+        End Get
+        Set(ByVal Value As Boolean)
+            bool3 = Value
+        End Set
+    End Property
+
+    Public Property MeinungSendenNichtAnzeigen() As Boolean
+        Get
+            Return bool4
+        End Get
+        Set(ByVal Value As Boolean)
+            bool4 = Value
+        End Set
+    End Property
+
+    Public Property deutsch() As Boolean
+        Get
+            Return bool5
+        End Get
+        Set(ByVal Value As Boolean)
+            bool5 = Value
+        End Set
+    End Property
+
+    Public Property englisch() As Boolean
+        Get
+            Return bool6
+        End Get
+        Set(ByVal Value As Boolean)
+            bool6 = Value
+        End Set
+    End Property
+
+    Public Property test() As Boolean
+        Get
+            Return bool7
+        End Get
+        Set(ByVal value As Boolean)
+            bool7 = value
+        End Set
+    End Property
+
+    Public Function MSG(ByVal titel As String, ByVal frage As String, ByVal art As MyMessageBox) As String
+        Dim x As New FrmMsg
+        With x
+            .TextTitel.Text = titel
+            .TextBox1.Text = frage
+            If art = MyMessageBox.Frage Then
+                .ButtonJa.Visible = True
+                .ButtonNein.Visible = True
+                .ButtonOk.Visible = False
+                .ButtonAbbruch.Visible = False
+                .TextBoxEingabe.Visible = False
+            ElseIf art = MyMessageBox.Input Then
+                .TextBoxEingabe.Visible = True
+                .ButtonJa.Visible = False
+                .ButtonNein.Visible = False
+                .ButtonOk.Visible = True
+                .ButtonAbbruch.Visible = False
+                .TextBoxEingabe.Focus()
+            ElseIf art = MyMessageBox.Ok Then
+                .ButtonJa.Visible = False
+                .ButtonNein.Visible = False
+                .ButtonOk.Visible = True
+                .TextBoxEingabe.Visible = False
+                .ButtonAbbruch.Visible = False
+            ElseIf art = MyMessageBox.FrageAbbruch Then
+                .ButtonJa.Visible = True
+                .ButtonNein.Visible = True
+                .ButtonOk.Visible = False
+                .TextBoxEingabe.Visible = False
+                .ButtonAbbruch.Visible = True
+            ElseIf art = MyMessageBox.InputAbbruch Then
+                .TextBoxEingabe.Visible = True
+                .ButtonJa.Visible = False
+                .ButtonNein.Visible = False
+                .ButtonOk.Visible = True
+                .ButtonAbbruch.Visible = True
+                .TextBoxEingabe.Focus()
+            End If
+            .ShowDialog()
+        End With
+        Return x.TextBoxEingabe.Text
+    End Function
+
+    Public Sub Init()
+        PfadCurrent = CurDir()
+        PfadEigeneDateien = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+        PfadTemp = Environment.GetFolderPath(Environment.SpecialFolder.Templates)
+        PfadProgramm = Application.StartupPath
+        PfadDaten = Application.StartupPath & "\Daten"
+        PfadEigeneBilder = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
+        If Left(Thread.CurrentThread.CurrentUICulture.ToString, 2) = "de" Then deutsch = True
+        If Left(Thread.CurrentThread.CurrentUICulture.ToString, 2) = "en" Then englisch = True
+
+        'Vollversion prüfen
+        Dim s1, s2, s3, s4 As String
+        Try
+            If IO.File.Exists(ModInit.sf.PfadProgramm & "\sf.ein") = True Then
+                FileOpen(1, ModInit.sf.PfadProgramm & "\sf.ein", OpenMode.Input)
+                Input(1, s1)
+                If s1 = ModInit.sf.ProgrammName Then
+                    Input(1, s1)
+                    Input(1, s2)
+                    Input(1, s3)
+                    Input(1, s4)
+                    If Lizenz(s2, s3, s4) Then
+                        vollversion = True
+                        prg.rechnungsnummer = s2
+                        prg.userRegistrierung = s4
+                    End If
+                End If
+                FileClose(1)
+            End If
+        Catch ex As Exception
+            ModInit.sf.MSG(sprache.GetString("Fehlermeldung"), ex.Message, MyMessageBox.Ok)
+        End Try
+    End Sub
+
+    Public Function RecToRecF(ByVal rec As Rectangle) As RectangleF
+        RecToRecF.X = rec.X
+        RecToRecF.Y = rec.Y
+        RecToRecF.Width = rec.Width
+        RecToRecF.Height = rec.Height
+    End Function
+
+    Public Function GetSpeicherMB() As Integer
+        Dim pc As New PerformanceCounter()
+        pc.CategoryName = "Memory"
+        pc.CounterName = "Available MBytes"
+
+        Return pc.NextValue()
+    End Function
+
+    Public Function ZollinMM(ByVal zoll As Single) As Single
+        ZollinMM = zoll * 25.4
+    End Function
+
+    Public Function MMinZoll(ByVal mm As Single) As Single
+        MMinZoll = mm / 25.4
+    End Function
+
+    Public Function recEinpassen(ByVal rec As RectangleF, ByVal size As Size) As RectangleF
+        Dim verhältnis As Single = size.Width / size.Height
+        If size.Width > rec.Width Then
+            size.Width = rec.Width
+            size.Height = size.Width / verhältnis
+        End If
+        If size.Height > rec.Height Then
+            size.Height = rec.Height
+            size.Width = size.Height * verhältnis
+        End If
+        rec.X = rec.X + (rec.Width - size.Width) / 2
+        rec.Y = rec.Y + (rec.Height - size.Height) / 2
+        rec.Width = size.Width
+        rec.Height = size.Height
+        Return rec
+    End Function
+
+    Public Function FarbeHeller(ByVal farbe As Color, ByVal stärke As Integer) As Color
+        Dim farbRot, farbGrün, farbBlau As Integer
+        farbRot = farbe.R + stärke
+        If farbRot > 255 Then
+            farbRot = 255
+            If farbRot < 0 Then farbRot = 0
+        End If
+        farbGrün = farbe.G + stärke
+        If farbGrün > 255 Then
+            farbGrün = 255
+            If farbGrün < 0 Then farbGrün = 0
+        End If
+        farbBlau = farbe.B + stärke
+        If farbBlau > 255 Then
+            farbBlau = 255
+            If farbBlau < 0 Then farbBlau = 0
+        End If
+        FarbeHeller = Color.FromArgb(farbRot, farbGrün, farbBlau)
+    End Function
+
+    Public Function RegistrySet(ByVal RegSub As String, ByVal RegKey As String, ByVal RegValue As String) As Boolean
+        Dim reg As RegistryKey = Registry.CurrentUser
+        reg = reg.OpenSubKey(RegSub, True)
+        If reg Is Nothing Then
+            reg = Registry.CurrentUser.CreateSubKey(RegSub)
+        End If
+        If Not reg Is Nothing Then
+            reg.SetValue(RegKey, RegValue)
+        Else
+            Return False
+        End If
+        reg.Close()
+        Return True
+    End Function
+
+    Public Function RegistryDelete(ByVal RegSub As String, ByVal RegKey As String, ByVal RegValue As String) As Boolean
+        Dim reg As RegistryKey = Registry.CurrentUser
+        reg = reg.OpenSubKey(RegSub, True)
+        If reg Is Nothing Then
+            Return False
+        Else
+            If Not reg Is Nothing Then
+                Try
+                    reg.DeleteValue(RegKey, RegValue)
+                Catch
+                    Return False
+                End Try
+            End If
+        End If
+    End Function
+
+    Public Function TrialOk() As Integer
+        Dim i1, i2, i3, i4 As Integer
+        Dim s1, s2, s3 As String
+        Dim d1, d2, datumHeute, datumLetzter As Date
+
+        'trialbeginn suchen
+        s1 = GetSetting(ProgrammRegKey, "Settings", ProgrammWort, "")
+        If GetSetting(ProgrammRegKey, "Settings", ProgrammWort, "") = "" Then
+            s1 = Today
+            For i1 = 1 To Len(s1)
+                Mid(s1, i1, 1) = Chr(Asc(Mid(s1, i1, 1)) + i1 + 16)
+                s3 = Chr(Asc(Mid(s1, i1, 1)) + 1)
+            Next
+            SaveSetting(ProgrammRegKey, "Settings", ProgrammWort, s1)
+            RegistrySet("Software\" & ProgrammName, "Trial", Today)
+            FileOpen(8, PfadProgramm & "\info.rtf", OpenMode.Output)
+            WriteLine(8, s1)
+            FileClose(8)
+        End If
+        s1 = GetSetting(ProgrammRegKey, "Settings", ProgrammWort, "")
+        For i1 = 1 To Len(s1)
+            Mid(s1, i1, 1) = Chr(Asc(Mid(s1, i1, 1)) - i1 - 16)
+        Next
+        d1 = s1
+        If IO.File.Exists(PfadProgramm & "\info.rtf") Then
+            FileOpen(8, PfadProgramm & "\info.rtf", OpenMode.Input)
+            Input(8, s1)
+            FileClose(8)
+            For i1 = 1 To Len(s1)
+                Mid(s1, i1, 1) = Chr(Asc(Mid(s1, i1, 1)) - i1 - 16)
+            Next
+            If s1 < d1 Then d1 = s1
+        End If
+        datumLetzter = DateAdd("d", 30, d1)
+        'StartDatum setzen
+        If d1 > Now Then Return 0
+        'trialtage suchen
+        Return 31 - Now.Subtract(d1).TotalDays
+    End Function
+
+    Public Shared Sub MailSendenOutlook(ByVal von As String, ByVal nach As String, ByVal Betreff As String, ByVal Text As String, ByVal anhang() As String)
+        Try
+            Dim obj, ns, omail, inbox 'Outlook Objekte
+            Dim i As Integer
+            'E-Mail erzstellen
+            obj = CreateObject("Outlook.Application")
+            With obj.CreateItem(0)
+                .Recipients.Add(nach) 'E-Mail-Adresse des Empfängers
+                .Subject = Betreff 'Betreff des Entwurfs
+                .Body = Text 'Text des Nachrichtenrumpfs
+                .ReadReceiptRequested = False
+                If anhang.GetUpperBound(0) >= 0 Then
+                    For i = 0 To anhang.GetUpperBound(0)
+                        If IO.File.Exists(anhang(i)) Then .Attachments.Add(anhang(i))
+                    Next
+                End If
+                .Send()
+            End With
+            obj = Nothing
+            'in den Eingangsordner übertragen
+            obj = CreateObject("Outlook.Application")
+            ns = obj.GetNameSpace("MAPI")
+            omail = obj.createitem(0)
+            inbox = ns.GetDefaultFolder(6)
+        Catch
+            ModInit.sf.MSG(sprache.GetString("Fehlermeldung"), sprache.GetString("Keine Verbindung zu Outlook möglich!"), MyMessageBox.Ok)
+        End Try
+    End Sub
+
+    Public Shared Sub MailSendenOutlook(ByVal von As String, ByVal nach As String, ByVal Betreff As String, ByVal Text As String)
+        Try
+            Dim obj, ns, omail, inbox  'Outlook Objekte
+            'E-Mail erzstellen
+            obj = CreateObject("Outlook.Application")
+            With obj.CreateItem(0)
+                .Recipients.Add(nach) 'E-Mail-Adresse des Empfängers
+                .Subject = Betreff 'Betreff des Entwurfs
+                .Body = Text 'Text des Nachrichtenrumpfs
+                .ReadReceiptRequested = False
+                .Send()
+            End With
+            obj = Nothing
+            'in den Eingangsordner übertragen
+            obj = CreateObject("Outlook.Application")
+            ns = obj.GetNameSpace("MAPI")
+            omail = obj.createitem(0)
+            inbox = ns.GetDefaultFolder(6)
+        Catch
+            ModInit.sf.MSG(sprache.GetString("Fehlermeldung"), sprache.GetString("Keine Verbindung zu Outlook möglich!"), MyMessageBox.Ok)
+        End Try
+    End Sub
+
+    Public Shared Sub MailSenden(ByVal von As String, ByVal nach As String, ByVal Betreff As String, ByVal Text As String, ByVal anhang() As String, ByVal server As String, ByVal benutzer As String, ByVal passwort As String)
+        Try
+            Dim mail As System.Web.Mail.MailMessage
+            mail = New System.Web.Mail.MailMessage()
+            System.Web.Mail.SmtpMail.SmtpServer = server
+            With mail
+                .From = von
+                .To = nach
+                .Subject = Betreff
+                .BodyFormat = System.Web.Mail.MailFormat.Text
+                .BodyEncoding = System.Text.Encoding.Default
+                .Body = Text
+                For i As Integer = 0 To anhang.GetUpperBound(0)
+                    If IO.File.Exists(anhang(i)) Then .Attachments.Add(New System.Web.Mail.MailAttachment(anhang(i)))
+                Next
+                If benutzer > "" And passwort > "" Then
+                    .Fields.Add("http://schemas.microsoft.com/cdo/configuration/smtpauthenticate", "1")
+                    .Fields.Add("http://schemas.microsoft.com/cdo/configuration/sendusername", benutzer)
+                    .Fields.Add("http://schemas.microsoft.com/cdo/configuration/sendpassword", passwort)
+                End If
+            End With
+            Try
+                System.Web.Mail.SmtpMail.Send(mail)
+                ModInit.sf.MSG(sprache.GetString("Mailversand"), sprache.GetString("Die E-Mail wurde erfolgreich versandt!"), MyMessageBox.Ok)
+            Catch ex As Exception
+                ModInit.sf.MSG(sprache.GetString("Mailversand"), sprache.GetString("Fehler beim Mailverand! Mögliche Ursachen: keine Onlineverbindung; falscher Servername; falscher Benutzername; falsches Passwort!"), MyMessageBox.Ok)
+                ModInit.sf.fehlerLog("Mailversand 003 " & ex.Message)
+            End Try
+        Catch ex As Exception
+            ModInit.sf.MSG(sprache.GetString("Mailversand"), sprache.GetString("Fehler beim Mailverand! Mögliche Ursachen: keine Onlineverbindung; falscher Servername; falscher Benutzername; falsches Passwort!"), MyMessageBox.Ok)
+            ModInit.sf.fehlerLog("Mailversand 002 " & ex.Message)
+        End Try
+    End Sub
+
+    Public Shared Sub MailSendenEasy(ByVal nach As String, ByVal Betreff As String, ByVal Text As String)
+        Try
+            Dim strhtml As String
+            strhtml = "mailto:" & nach & "?" & "subject=" & Betreff & "&" & "body=" & Text
+            Process.Start(strhtml)
+        Catch
+        End Try
+    End Sub
+
+    Public Sub fehlerLog(ByVal text As String)
+        text = Today.ToString & " " & Now.TimeOfDay.ToString & vbCr & vbLf & text
+        FileOpen(9, PfadProgramm & "\Fehler.log", OpenMode.Append)
+        WriteLine(9, text)
+        FileClose(9)
+    End Sub
+
+    Public Function Lizenz(ByVal ReNr As String, ByVal Key As String, ByVal Code As String) As Boolean
+        Dim value As Byte()
+        Dim crypto As System.Security.Cryptography.MACTripleDES
+        Dim text As Byte() = System.Text.Encoding.UTF8.GetBytes("SF" & ReNr & "Fehlermeldung: ")
+        Dim hash As Byte()
+        Dim s As String
+        Dim VersionLizenz As String = Left(ModInit.sf.ProgrammVersion, InStr(ModInit.sf.ProgrammVersion, ".") - 1)
+        If Len(VersionLizenz) < 2 Then VersionLizenz = "0" & VersionLizenz
+
+        s = ReNr & Code & ModInit.sf.ProgrammName & VersionLizenz & "omkh"
+        value = System.Text.Encoding.UTF8.GetBytes(s)
+        crypto = New System.Security.Cryptography.MACTripleDES(text)
+        hash = crypto.ComputeHash(value)
+
+        If Key = BitConverter.ToString(hash).Replace("-", "") Then
+            Return True
+        Else
+            Return False
+        End If
+    End Function
+
+    Public Function nachkommaGleichNull(ByVal zahl As Single) As Boolean
+        Dim singleNachkomma As Single
+        singleNachkomma = zahl - Int(zahl)
+        If singleNachkomma = 0 Then
+            Return True
+        Else
+            Return False
+        End If
+    End Function
+
+    Public Function bildVerkleinern(ByVal image As Bitmap, ByVal rec As RectangleF) As Bitmap
+        Dim neueHöhe As Single
+        Dim verhältnis As Single = image.Width / image.Height
+        rec.Width = rec.Width * ModInit.anzeige.Zoom
+        rec.Height = rec.Height * ModInit.anzeige.Zoom
+        rec.Height = sf.MMinZoll(rec.Height) * ModInit.anzeige.Graphics.DpiY
+        rec.Width = sf.MMinZoll(rec.Width) * ModInit.anzeige.Graphics.DpiX
+        neueHöhe = rec.Width / verhältnis
+        If neueHöhe > rec.Height Then
+            Dim bild As Bitmap = New Bitmap(rec.Width, rec.Width / verhältnis, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
+            Dim grafik As Graphics = Graphics.FromImage(bild)
+            grafik.DrawImage(image, 0, 0, bild.Width, bild.Height)
+            Return bild
+        Else
+            Dim bild As Bitmap = New Bitmap(rec.Height * verhältnis, rec.Height, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
+            Dim grafik As Graphics = Graphics.FromImage(bild)
+            grafik.DrawImage(image, 0, 0, bild.Width, bild.Height)
+            Return bild
+        End If
+    End Function
+
+    Public Function rundeAuf(ByVal zahl As Single) As Integer
+        Dim zahlInNeuerAuflösung As Integer
+        zahlInNeuerAuflösung = zahl
+        If zahl > zahlInNeuerAuflösung Then zahlInNeuerAuflösung += 1
+        Return zahlInNeuerAuflösung
+    End Function
+
+    Public Function pixelInMillimeter(ByVal pixel As Single, ByVal dpi As Single) As Double
+        Return pixel * dpi / 25.4
+    End Function
+
+    Public Function stringSave(ByVal text As String) As String
+        If text <> "" Then
+            If InStr(text, Chr(34)) > 0 Then
+                text = Replace(text, Chr(34), Chr(250), 1)
+            ElseIf InStr(text, Chr(250)) > 0 Then
+                text = Replace(text, Chr(250), Chr(34), 1)
+            End If
+        End If
+        Return text
+    End Function
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmEinstSchatten
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmOptionen
+    Inherits System.Windows.Forms.Form
+
+End Class
