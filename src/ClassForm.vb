@@ -71,6 +71,27 @@ Public Class ClassForm
     Private Shared share1 As Integer
     Private Shared share2 As Integer
 
+    ''' <summary>
+    ''' formtyp is the index of the shape in prg.path (ModInit.main builds the list). These are the
+    ''' shapes of the toolbar buttons 4 to 10: circle, triangle, horizontal and vertical line,
+    ''' arrow to the right, star and heart.
+    ''' </summary>
+    Enum MyFormentyp
+        Punkt = 27
+        Gerade = 37
+        ViereckBorder = 1
+        EllipseBorder = 2
+        Raute = 41
+        Text = 45
+        Barcode39 = 48
+    End Enum
+    Enum MyFüllungFarbart
+        Bild = 7
+    End Enum
+    Enum mybildmuster
+        eigenesBild = 0
+    End Enum
+
     Public Property id() As Integer
         Get
             Return i1

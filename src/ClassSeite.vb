@@ -165,7 +165,7 @@ Public Class ClassSeite
     ''' <summary>
     ''' nr is a stacking slot, 1 to rahmenAnzahl. feld1 must already be sized to that.
     ''' </summary>
-    Public Property GruppenId(ByVal nr) As Integer
+    Default Public Property GruppenId(ByVal nr) As Integer
 
         Get
             GruppenId = feld1(nr)

@@ -136,17 +136,17 @@ Public Class ClassTabPage
         ' When PictureBoxTabPage1 is disabled, the caption equal to text(1) is drawn once in gray
         ' without the StringFormat. It therefore sits at the top left with no shadow.
         If Not formmain.PictureBoxTabPage1.Enabled And text = Me.text(1) Then
-            gr.DrawString(text, f, Brushes.Gray, Graph.Recf(r))
+            gr.DrawString(text, f, Brushes.Gray, ModInit.sf.RecToRecF(r))
         Else
             ' Two gray passes offset by 1 and 2 pixels, then black at the last offset, give the
             ' caption a shadow.
-            gr.DrawString(text, f, Brushes.Gray, Graph.Recf(r), sf)
+            gr.DrawString(text, f, Brushes.Gray, ModInit.sf.RecToRecF(r), sf)
             r.X += 1
             r.Y += 1
-            gr.DrawString(text, f, Brushes.Gray, Graph.Recf(r), sf)
+            gr.DrawString(text, f, Brushes.Gray, ModInit.sf.RecToRecF(r), sf)
             r.X += 1
             r.Y += 1
-            gr.DrawString(text, f, Brushes.Black, Graph.Recf(r), sf)
+            gr.DrawString(text, f, Brushes.Black, ModInit.sf.RecToRecF(r), sf)
         End If
     End Sub
     Sub TabButtonPaint(ByVal gr As Graphics, ByVal größe As Size, ByVal button As Integer)
@@ -169,14 +169,14 @@ Public Class ClassTabPage
             r.X += 1
             r.Y += 1
 
-            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelSchatten), Graph.Recf(r), sf2)
+            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
             r.X += 1
             r.Y += 1
-            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelSchatten), Graph.Recf(r), sf2)
+            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
 
             ' r is not moved again, so this text covers the second shadow pass and only the
             ' one-pixel shadow shows.
-            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelText), Graph.Recf(r), sf2)
+            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelText), ModInit.sf.RecToRecF(r), sf2)
         ElseIf TabpageRechtsSelect = button Then
             Dim sf As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonSelect, design.ColorTabButtonSelect2, LinearGradientMode.BackwardDiagonal)
             sf.SetBlendTriangularShape(0.3)
@@ -187,7 +187,7 @@ Public Class ClassTabPage
             sf3.LineAlignment = 1
             sf3.Alignment = 1
 
-            gr.DrawString(Me.text(button), f, sf2, Graph.Recf(r), sf3)
+            gr.DrawString(Me.text(button), f, sf2, ModInit.sf.RecToRecF(r), sf3)
         Else
             Dim sf As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonNotSelect1, design.ColorTabButtonNotSelect2, LinearGradientMode.BackwardDiagonal)
             sf.SetBlendTriangularShape(0.3)
@@ -197,12 +197,12 @@ Public Class ClassTabPage
             Dim sf3 As New Drawing.StringFormat
             sf3.LineAlignment = 1
             sf3.Alignment = 1
-            gr.DrawString(Me.text(button), f, sf2, Graph.Recf(r), sf3)  'nicht Klickbar
+            gr.DrawString(Me.text(button), f, sf2, ModInit.sf.RecToRecF(r), sf3)  'nicht Klickbar
             ' Only the unselected branch checks this, so a selected button 1 is drawn normally
             ' even when PictureBoxTabPage1 is disabled. The LightBlue text goes over the normal
             ' text at the same place.
             If Not formmain.PictureBoxTabPage1.Enabled And button = 1 Then
-                gr.DrawString(Me.text(button), f, Brushes.LightBlue, Graph.Recf(r), sf3)     'deaktivisert
+                gr.DrawString(Me.text(button), f, Brushes.LightBlue, ModInit.sf.RecToRecF(r), sf3)     'deaktivisert
             End If
 
         End If
@@ -228,12 +228,12 @@ Public Class ClassTabPage
             r.X += 1
             r.Y += 1
 
-            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelSchatten), Graph.Recf(r), sf2)
+            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
             r.X += 1
             r.Y += 1
-            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelSchatten), Graph.Recf(r), sf2)
+            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
 
-            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelText), Graph.Recf(r), sf2)
+            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelText), ModInit.sf.RecToRecF(r), sf2)
         ElseIf TabpageLinksSelect = button Then
             Dim sf As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonSelect, design.ColorTabButtonSelect2, LinearGradientMode.BackwardDiagonal)
             sf.SetBlendTriangularShape(0.3)
@@ -243,7 +243,7 @@ Public Class ClassTabPage
             Dim sf3 As New Drawing.StringFormat
             sf3.LineAlignment = 1
             sf3.Alignment = 1
-            gr.DrawString(textLinks(button), f, sf2, Graph.Recf(r), sf3)
+            gr.DrawString(textLinks(button), f, sf2, ModInit.sf.RecToRecF(r), sf3)
         Else
             Dim sf As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonNotSelect1, design.ColorTabButtonNotSelect2, LinearGradientMode.BackwardDiagonal)
             sf.SetBlendTriangularShape(0.3)
@@ -253,7 +253,7 @@ Public Class ClassTabPage
             Dim sf3 As New Drawing.StringFormat
             sf3.LineAlignment = 1
             sf3.Alignment = 1
-            gr.DrawString(textLinks(button), f, sf2, Graph.Recf(r), sf3)    'nicht Klickbar
+            gr.DrawString(textLinks(button), f, sf2, ModInit.sf.RecToRecF(r), sf3)    'nicht Klickbar
 
 
         End If

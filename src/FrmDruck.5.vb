@@ -2,8 +2,6 @@ Imports System.Drawing.Printing
 Partial Public Class FrmDruck
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetDeviceCaps Lib "gdi32.dll" (ByVal hdc As IntPtr, ByVal nIndex As Long) As Integer
-
     Private Sub PrintDocumentHülle_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentHülle.PrintPage
 
         ' The flag is true only while this page is being rendered.
@@ -339,28 +337,28 @@ Partial Public Class FrmDruck
                     pr.DrawLine(penSchnittmarke, (seite(1).breite), (seite(1).höhe) - 3, (seite(1).breite), (seite(1).höhe) + 3)
 
                     ' Marks the first fold at 27 + 103.5 = 130.5 mm along the part.
-                    pr.DrawLine(penSchnittmarke, 27 + 103.5, -3, 27 + 103.5, 0)
-                    pr.DrawLine(penSchnittmarke, 27 + 103.5, (seite(1).höhe), 27 + 103.5, (seite(1).höhe) + 3)
+                    pr.DrawLine(penSchnittmarke, 27 + 103.5F, -3, 27 + 103.5F, 0)
+                    pr.DrawLine(penSchnittmarke, 27 + 103.5F, (seite(1).höhe), 27 + 103.5F, (seite(1).höhe) + 3)
 
                     ' The second fold is 142.5 mm for DVD-Box and 135.5 mm for DVD-Slim, so the
                     ' strip between the folds is 12 mm or 5 mm wide.
                     If dokument(1).Key = "DVD-Box" Then
-                        pr.DrawLine(penSchnittmarke, 39 + 103.5, -3, 39 + 103.5, 0)
-                        pr.DrawLine(penSchnittmarke, 39 + 103.5, (seite(1).höhe), 39 + 103.5, (seite(1).höhe) + 3)
+                        pr.DrawLine(penSchnittmarke, 39 + 103.5F, -3, 39 + 103.5F, 0)
+                        pr.DrawLine(penSchnittmarke, 39 + 103.5F, (seite(1).höhe), 39 + 103.5F, (seite(1).höhe) + 3)
                     Else
-                        pr.DrawLine(penSchnittmarke, 32 + 103.5, -3, 32 + 103.5, 0)
-                        pr.DrawLine(penSchnittmarke, 32 + 103.5, (seite(1).höhe), 32 + 103.5, (seite(1).höhe) + 3)
+                        pr.DrawLine(penSchnittmarke, 32 + 103.5F, -3, 32 + 103.5F, 0)
+                        pr.DrawLine(penSchnittmarke, 32 + 103.5F, (seite(1).höhe), 32 + 103.5F, (seite(1).höhe) + 3)
                     End If
                 End If
 
 
                 If prg.knickmarken = True Then
-                    pr.DrawLine(penKnickmarke, 27 + 103.5, 0, 27 + 103.5, (seite(1).höhe))
+                    pr.DrawLine(penKnickmarke, 27 + 103.5F, 0, 27 + 103.5F, (seite(1).höhe))
 
                     If dokument(1).Key = "DVD-Box" Then
-                        pr.DrawLine(penKnickmarke, 39 + 103.5, 0, 39 + 103.5, (seite(1).höhe))
+                        pr.DrawLine(penKnickmarke, 39 + 103.5F, 0, 39 + 103.5F, (seite(1).höhe))
                     Else
-                        pr.DrawLine(penKnickmarke, 32 + 103.5, 0, 32 + 103.5, (seite(1).höhe))
+                        pr.DrawLine(penKnickmarke, 32 + 103.5F, 0, 32 + 103.5F, (seite(1).höhe))
                     End If
                 End If
 

@@ -141,7 +141,7 @@ Partial Public Class FrmMain
                             rahmen.vergrößerbar = True
                             rahmen.raster()
                             formen(rahmen.idObj()).füllungBildmuster = 0
-                            formen(rahmen.idObj()).füllungFarbart = ClassFormen.MyFarbart.BildTextureTopLeft
+                            formen(rahmen.idObj()).füllungFarbart = ClassForm.MyFüllungFarbart.Bild
                             formen(rahmen.idObj()).füllungBildmusterFile = OpenFileDialog1.FileName
                             formen(rahmen.idObj()).stretch = True
                             formen(rahmen.idObj()).rahmenSichtbar = False
@@ -166,21 +166,21 @@ Partial Public Class FrmMain
                         If Me.ToolBarInsert.Buttons(4).Pushed = True Then 'Punkt
                             ' The shape record is found with the same id r as its frame, through
                             ' formen(0).getIndex.
-                            formen(formen(0).getIndex(r)).formtyp = ClassFormen.MyFormentyp.Punkt
+                            formen(formen(0).getIndex(r)).formtyp = ClassForm.MyFormentyp.Punkt
                         ElseIf Me.ToolBarInsert.Buttons(5).Pushed = True Then 'Linie
-                            formen(formen(0).getIndex(r)).formtyp = ClassFormen.MyFormentyp.Gerade
+                            formen(formen(0).getIndex(r)).formtyp = ClassForm.MyFormentyp.Gerade
                         ElseIf Me.ToolBarInsert.Buttons(6).Pushed = True Then 'Viereck
-                            formen(formen(0).getIndex(r)).formtyp = ClassFormen.MyFormentyp.ViereckBorder
+                            formen(formen(0).getIndex(r)).formtyp = ClassForm.MyFormentyp.ViereckBorder
                             formen(formen(0).getIndex(r)).rahmenSichtbar = True
                         ElseIf Me.ToolBarInsert.Buttons(7).Pushed = True Then 'Ellipse
-                            formen(formen(0).getIndex(r)).formtyp = ClassFormen.MyFormentyp.EllipseBorder
+                            formen(formen(0).getIndex(r)).formtyp = ClassForm.MyFormentyp.EllipseBorder
                             formen(formen(0).getIndex(r)).rahmenSichtbar = True
                         ElseIf Me.ToolBarInsert.Buttons(8).Pushed = True Then 'Rauten
-                            formen(formen(0).getIndex(r)).formtyp = ClassFormen.MyFormentyp.Raute
+                            formen(formen(0).getIndex(r)).formtyp = ClassForm.MyFormentyp.Raute
                         ElseIf Me.ToolBarInsert.Buttons(9).Pushed = True Then 'Text
-                            formen(formen(0).getIndex(r)).formtyp = ClassFormen.MyFormentyp.Text
+                            formen(formen(0).getIndex(r)).formtyp = ClassForm.MyFormentyp.Text
                         ElseIf Me.ToolBarInsert.Buttons(10).Pushed = True Then 'Barcode
-                            formen(formen(0).getIndex(r)).formtyp = ClassFormen.MyFormentyp.Barcode39
+                            formen(formen(0).getIndex(r)).formtyp = ClassForm.MyFormentyp.Barcode39
                         End If
 
                         rahmen = Nothing
@@ -433,7 +433,7 @@ Partial Public Class FrmMain
                 If rahmen(i).selektiert = True And rahmen(i).typ = ClassRahmen.MyRahmentyp.Schrift Then
                     ' drehung90 is set to kein before the undo entry is taken, and the free angle
                     ' is set afterwards.
-                    schrift(schrift(0).getIndex(rahmen(i).id)).drehung90 = ClassSchrift.Drehung90.kein
+                    schrift(schrift(0).getIndex(rahmen(i).id)).drehung90 = 0
                     prg.undoAdd(ClassProgramm.MyUndotyp.Schriftänderung, rahmen(i).id, 0, 0)
                     ' The alignment is centred only when the angle leaves 0. Later angle changes
                     ' keep whatever alignment is already set.

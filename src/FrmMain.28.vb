@@ -161,6 +161,8 @@ Partial Public Class FrmMain
         End If
     End Sub
 
+    Private adminSchritt As Integer
+
     Private Sub FrmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' The admin menu item appears only for Shift+F11 directly after Shift+F12; Shift+F12 sets
         ' adminSchritt to 1, and any other key press falls into the Else below and resets the
@@ -577,7 +579,7 @@ Partial Public Class FrmMain
         ' Walks the page's own id list, so copies come in the page's order, not the order of the
         ' rahmen array.
         For i = 1 To seite(ClassSeite.index).rahmenAnzahl
-            r = rahmen(rahmen(0).getIndex((seite(ClassSeite.index).idrahmen(i))))
+            r = rahmen(rahmen(0).getIndex((seite(ClassSeite.index).GruppenId(i))))
 
             If r.selektiert Then
                 MenuItemEinfügen.Enabled = True
@@ -585,7 +587,7 @@ Partial Public Class FrmMain
 
                 ' Each selected frame goes into the list first, then its content record, so the
                 ' content always follows its frame.
-                prg.listClipboard.Add(rahmen(0).Copy(rahmen(rahmen(0).getIndex(seite(ClassSeite.index).idrahmen(i)))))
+                prg.listClipboard.Add(rahmen(0).Copy(rahmen(rahmen(0).getIndex(seite(ClassSeite.index).GruppenId(i)))))
 
                 ' Picture frames add only the frame copy; text and shape frames add their content
                 ' found by the frame id.

@@ -62,7 +62,7 @@ Partial Public Class FrmMain
                                 .vergrößerbar = True
                                 .raster()
                                 formen(.idObj()).füllungBildmuster = ClassForm.mybildmuster.eigenesBild
-                                formen(.idObj()).füllungFarbart = ClassForm.myfüllart.bild
+                                formen(.idObj()).füllungFarbart = ClassForm.MyFüllungFarbart.Bild
                                 ' The fill refers to the picture by the path it was saved under.
                                 formen(.idObj()).füllungBildmusterFile = SaveFileDialog1.FileName
                                 formen(.idObj()).stretch = True

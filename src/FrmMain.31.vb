@@ -332,13 +332,13 @@ Partial Public Class FrmMain
         MenuItemEinfügen.Enabled = True
         For i = 1 To seite(ClassSeite.index).rahmenAnzahl
             ' The page holds frame ids, and getIndex maps each id to its position in rahmen.
-            r = rahmen(rahmen(0).getIndex(seite(ClassSeite.index).idRahmen(i)))
+            r = rahmen(rahmen(0).getIndex(seite(ClassSeite.index).GruppenId(i)))
             If r.selektiert Then
                 ' Verfügbarmachung der Einfügemöglichkeiten
                 MenuItemEinfügen.Enabled = True
                 ToolBarButtonPaste.Enabled = True
                 ' Rahmen kopieren und Rahmenobjekt in die Liste übernehmen
-                prg.listClipboard.Add(rahmen(0).copy(rahmen(rahmen(0).getIndex(seite(ClassSeite.index).idRahmen(i)))))
+                prg.listClipboard.Add(rahmen(0).copy(rahmen(rahmen(0).getIndex(seite(ClassSeite.index).GruppenId(i)))))
 
                 If r.typ = ClassRahmen.MyRahmentyp.Schrift Then
                     ' Schriftobjekt (und bei Kalendern Schriftobjekte) in die Liste übernehmen

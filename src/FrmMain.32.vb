@@ -109,7 +109,7 @@ Partial Public Class FrmMain
                         ' The undo entry is taken before the form is changed so undo restores the
                         ' previous fill.
                         prg.undoAdd(ClassProgramm.MyUndotyp.Formenänderung, rahmen(i).id, 0, 0)
-                        formen(formen(0).getIndex(rahmen(i).id)).füllungFarbart = ClassFormen.MyFüllungFarbart.Bild
+                        formen(formen(0).getIndex(rahmen(i).id)).füllungFarbart = ClassForm.MyFüllungFarbart.Bild
                         formen(formen(0).getIndex(rahmen(i).id)).füllungBildmusterFile = prg.pfadClipart + "\SFTClipart" + connectString + ".bmp"
                         formen(formen(0).getIndex(rahmen(i).id)).füllungBildmuster = 0
                         formen(formen(0).getIndex(rahmen(i).id)).stretch = True

@@ -284,7 +284,7 @@ Partial Public Class FrmMain
 		' The loop runs from 0 to ClassRahmen.count inclusive over frames on the current page
 		' whose key starts with "Data".
 		For i = 0 To ClassRahmen.count
-			rahmen = ModInit.rahmen.Item(i)
+			rahmen = ModInit.rahmen(i)
 			If rahmen.idSeite = ClassSeite.index Then
 				If rahmen.key <> "" Then
 					If Strings.Left(rahmen.key, 4) = "Data" Then
@@ -306,7 +306,7 @@ Partial Public Class FrmMain
 		Dim rahmen As ClassRahmen
 
 		For i = 0 To ClassRahmen.count
-			rahmen = ModInit.rahmen.Item(i)
+			rahmen = ModInit.rahmen(i)
 			If rahmen.idSeite = ClassSeite.index Then
 				If rahmen.key <> "" Then
 					If Strings.Left(rahmen.key, 4) = "Data" Then
@@ -331,10 +331,10 @@ Partial Public Class FrmMain
 
 		' All selections are cleared first so that afterwards only the visible data frames on this
 		' page are selected.
-		ModInit.rahmen.Item(0).selektierenAlleAus()
+		ModInit.rahmen(0).selektierenAlleAus()
 
 		For i = 0 To ClassRahmen.count
-			rahmen = ModInit.rahmen.Item(i)
+			rahmen = ModInit.rahmen(i)
 			If rahmen.idSeite = ClassSeite.index Then
 				If rahmen.key <> "" Then
 					If Strings.Left(rahmen.key, 4) = "Data" And rahmen.sichtbar Then
@@ -349,7 +349,7 @@ Partial Public Class FrmMain
 		' optionen is called only when at least one frame was selected; selektiert starts out
 		' False.
 		If selektiert Then
-			ModInit.rahmen.Item(0).optionen()
+			ModInit.rahmen(0).optionen()
 		End If
 
 		anzeige.paint()
@@ -529,12 +529,12 @@ Partial Public Class FrmMain
 			If Val(ComboBoxToolbarFontgröße.Text) > 0 Then
 				Dim i As Integer
 				For i = 1 To ClassRahmen.count
-					If rahmen.Item(i).selektiert And rahmen.Item(i).typ = ClassRahmen.MyRahmentyp.Schrift Then
-						prg.undoAdd(ClassProgramm.MyUndotyp.Schriftänderung, rahmen.Item(i).id, 0, 0)
-						schrift(schrift(0).getIndex(rahmen.Item(i).id)).size = CInt(Val(ComboBoxToolbarFontgröße.Text))
+					If rahmen(i).selektiert And rahmen(i).typ = ClassRahmen.MyRahmentyp.Schrift Then
+						prg.undoAdd(ClassProgramm.MyUndotyp.Schriftänderung, rahmen(i).id, 0, 0)
+						schrift(schrift(0).getIndex(rahmen(i).id)).size = CInt(Val(ComboBoxToolbarFontgröße.Text))
 					End If
 				Next
-				rahmen.Item(0).optionen()
+				rahmen(0).optionen()
 				anzeige.paint()
 			End If
 		End If

@@ -89,7 +89,7 @@ Partial Public Class FrmNeueVisitenkarte
     ' Every column is hidden first, and each template frame below makes only its own column
     ' visible again. This loop must therefore run before the frames are built.
     For i As Integer = 0 To prg.dataset.Tables(0).Columns.Count
-      prg.set_dataColumnVisible(i, False)
+      prg.dataColumnVisible(i) = False
     Next
     prg.menüleisenteEnable()
 
@@ -133,7 +133,7 @@ Partial Public Class FrmNeueVisitenkarte
           ' 90-wide card gives frames 76 wide.
           .breite = seite(1).breite - 14
           .höhe = 12
-          prg.set_dataColumnVisible(2, True)
+          prg.dataColumnVisible(2) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = True
@@ -154,7 +154,7 @@ Partial Public Class FrmNeueVisitenkarte
           .breite = seite(1).breite - 14
           .höhe = 7
           .dataSpalte = 5
-          prg.set_dataColumnVisible(5, True)
+          prg.dataColumnVisible(5) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = True
@@ -173,7 +173,7 @@ Partial Public Class FrmNeueVisitenkarte
           .breite = seite(1).breite - 14
           .höhe = 4
           .dataSpalte = 7
-          prg.set_dataColumnVisible(7, True)
+          prg.dataColumnVisible(7) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -191,7 +191,7 @@ Partial Public Class FrmNeueVisitenkarte
           .y = 29
           .breite = seite(1).breite - 14
           .höhe = 4
-          prg.set_dataColumnVisible(11, True)
+          prg.dataColumnVisible(11) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -209,7 +209,7 @@ Partial Public Class FrmNeueVisitenkarte
           .y = 32
           .breite = seite(1).breite - 14
           .höhe = 4
-          prg.set_dataColumnVisible(13, True)
+          prg.dataColumnVisible(13) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -227,7 +227,7 @@ Partial Public Class FrmNeueVisitenkarte
           .y = 35
           .breite = seite(1).breite - 14
           .höhe = 4
-          prg.set_dataColumnVisible(14, True)
+          prg.dataColumnVisible(14) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -245,7 +245,7 @@ Partial Public Class FrmNeueVisitenkarte
           .y = 38
           .breite = seite(1).breite - 14
           .höhe = 4
-          prg.set_dataColumnVisible(16, True)
+          prg.dataColumnVisible(16) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -263,7 +263,7 @@ Partial Public Class FrmNeueVisitenkarte
           .y = 41
           .breite = seite(1).breite - 14
           .höhe = 4
-          prg.set_dataColumnVisible(17, True)
+          prg.dataColumnVisible(17) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -287,7 +287,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite / 3
             .höhe = seite(1).höhe / 3
             .dataSpalte = 31
-            prg.set_dataColumnVisible(31, True)
+            prg.dataColumnVisible(31) = True
           End With
           With schrift(schrift(0).getIndex(index2))
             .Bold = False
@@ -312,7 +312,7 @@ Partial Public Class FrmNeueVisitenkarte
             .höhe = seite(1).höhe / 3
             .dataSpalte = 30
             .proportional = False
-            prg.set_dataColumnVisible(30, True)
+            prg.dataColumnVisible(30) = True
           End With
           With formen(formen(0).getIndex(indexForm))
             .füllungFarbart = 7
@@ -323,8 +323,8 @@ Partial Public Class FrmNeueVisitenkarte
         .addSeite("Rückseite")
 
       ElseIf sf.ProgrammName = "SF-Etikett" Then
-        prg.set_dataColumnVisible(0, True)
-        prg.set_dataColumnVisible(1, True)
+        prg.dataColumnVisible(0) = True
+        prg.dataColumnVisible(1) = True
 
         Dim index As Integer = seite(1).addRahmen(ClassRahmen.MyRahmentyp.Schrift)
         With rahmen(rahmen(0).getIndex(index))
@@ -336,7 +336,7 @@ Partial Public Class FrmNeueVisitenkarte
           .breite = seite(1).breite - 10
           .höhe = 4
           .dataSpalte = 2
-          prg.set_dataColumnVisible(2, True)
+          prg.dataColumnVisible(2) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -356,7 +356,7 @@ Partial Public Class FrmNeueVisitenkarte
           .breite = seite(1).breite - 10
           .höhe = 4
           .dataSpalte = 3
-          prg.set_dataColumnVisible(3, True)
+          prg.dataColumnVisible(3) = True
         End With
         With schrift(schrift(0).getIndex(index))
           .Bold = False
@@ -379,7 +379,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite - 10
             .höhe = 4
             .dataSpalte = 4
-            prg.set_dataColumnVisible(4, True)
+            prg.dataColumnVisible(4) = True
           End With
           With schrift(schrift(0).getIndex(index))
             .Bold = False
@@ -401,7 +401,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite - 10
             .höhe = 4
             .dataSpalte = 5
-            prg.set_dataColumnVisible(5, True)
+            prg.dataColumnVisible(5) = True
           End With
           With schrift(schrift(0).getIndex(index))
             .Bold = False
@@ -423,7 +423,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite - 10
             .höhe = 4
             .dataSpalte = 6
-            prg.set_dataColumnVisible(6, True)
+            prg.dataColumnVisible(6) = True
           End With
           With schrift(schrift(0).getIndex(index))
             .Bold = False
@@ -445,7 +445,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite - 10
             .höhe = 4
             .dataSpalte = 7
-            prg.set_dataColumnVisible(7, True)
+            prg.dataColumnVisible(7) = True
           End With
           With schrift(schrift(0).getIndex(index))
             .Bold = False
@@ -467,7 +467,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite - 10
             .höhe = 4
             .dataSpalte = 8
-            prg.set_dataColumnVisible(8, True)
+            prg.dataColumnVisible(8) = True
           End With
           With schrift(schrift(0).getIndex(index))
             .Bold = False
@@ -489,7 +489,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite - 10
             .höhe = 4
             .dataSpalte = 9
-            prg.set_dataColumnVisible(9, True)
+            prg.dataColumnVisible(9) = True
           End With
           With schrift(schrift(0).getIndex(index))
             .Bold = False
@@ -511,7 +511,7 @@ Partial Public Class FrmNeueVisitenkarte
             .breite = seite(1).breite / 3
             .höhe = seite(1).höhe / 3
             .dataSpalte = 31
-            prg.set_dataColumnVisible(31, True)
+            prg.dataColumnVisible(31) = True
           End With
           With schrift(schrift(0).getIndex(index2))
             .Bold = False
@@ -535,7 +535,7 @@ Partial Public Class FrmNeueVisitenkarte
             .höhe = seite(1).höhe / 3
             .dataSpalte = 30
             .proportional = False
-            prg.set_dataColumnVisible(30, True)
+            prg.dataColumnVisible(30) = True
           End With
           With formen(formen(0).getIndex(indexForm))
             .füllungFarbart = 7

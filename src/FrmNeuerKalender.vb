@@ -167,8 +167,8 @@ Public Class FrmNeuerKalender
                 ' die Daten löschen
                 For i = 1 To 12
                     For j = 1 To 31
-                        ClassKalender.set_termin(i, j, "")
-                        ClassKalender.set_terminFarbeHintergrund(i, j, System.Drawing.Color.Transparent)
+                        ClassKalender.termin(i, j) = ""
+                        ClassKalender.terminFarbeHintergrund(i, j) = System.Drawing.Color.Transparent
                     Next
                 Next
 
@@ -326,8 +326,8 @@ Public Class FrmNeuerKalender
             ' das löschen, um keine falschen Werte anzuzeigen
             For i = 1 To 12
                 For j = 1 To 31
-                    ClassKalender.set_termin(i, j, "")
-                    ClassKalender.set_terminFarbeHintergrund(i, j, System.Drawing.Color.Transparent)
+                    ClassKalender.termin(i, j) = ""
+                    ClassKalender.terminFarbeHintergrund(i, j) = System.Drawing.Color.Transparent
                 Next
             Next
             formmain.TextBoxZoom.Text = "Zoom " & anzeige.Zoom * 100 & "%"

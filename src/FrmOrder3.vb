@@ -27,13 +27,20 @@ Public Class FrmOrder3
     ''' or not a shop page was opened.
     ''' </summary>
     Private Sub ButtonOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOrder.Click
+        bestellen()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the shop page of this program; FrmOrder2 orders through it as well.
+    ''' </summary>
+    Public Shared Sub bestellen()
         ' sf.ProgrammName must equal one of these names exactly; any other value opens no page.
         Select Case sf.ProgrammName
             Case "SF-Visitenkarte"
                 Process.Start("http://www.shareit.com/product.html?cart=1&productid=136572")
             Case "SF-Kalender"
                 Process.Start("http://www.shareit.com/product.html?cart=1&productid=102230")
-            Case "SF-CD Hülle"
+            Case "SF-CDHülle"
                 Process.Start("http://www.shareit.com/product.html?cart=1&productid=102114")
             Case "SF-Etikett"
                 Process.Start("http://www.shareit.com/product.html?cart=1&productid=300053087")
