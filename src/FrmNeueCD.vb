@@ -92,7 +92,7 @@ Public Class FrmNeueCD
           .Key = "CD-Slim"
           .addSeite("cover")
           seite(1).breite = 121.5! : seite(1).höhe = 121.5!
-          .addSeite("Inlay")
+          .addSeite("inlay")
           seite(2).breite = 121.5! : seite(2).höhe = 121.5!
         ElseIf RadioButton2.Checked = True Then
           .breite = 124 : anzeige.Breite = 124
