@@ -858,13 +858,13 @@ Public Class ClassForm
 
                     ' image von muster laden
                     If füllungBildmuster = 0 Or füllungBildmuster > prg.countMuster Then füllungBildmuster = 1
-                    ' A value of 12 becomes "0012", and then \SF_Muster0012.jpg.
+                    ' A value of 12 becomes "0012", and then /SF_Muster0012.jpg.
                     Dim filenamePart As String = füllungBildmuster
 
                     While Len(filenamePart) < 4
                         filenamePart = "0" & filenamePart
                     End While
-                    filenamePart = "\SF_Muster" & filenamePart & ".jpg"
+                    filenamePart = "/SF_Muster" & filenamePart & ".jpg"
                     ' wenn mustered existiert
                     If IO.File.Exists(prg.pfadMuster & filenamePart) Then
                         ' wenn drucken dann normale image laden sonst mit verkleinerungs prozedure
@@ -1095,7 +1095,7 @@ Public Class ClassForm
                             While Len(filenamepart) < 4
                                 filenamepart = "0" & filenamepart
                             End While
-                            filenamepart = "\SF_Muster" & filenamepart & ".jpg"
+                            filenamepart = "/SF_Muster" & filenamepart & ".jpg"
                             ' wenn mustered existiert
                             If IO.File.Exists(prg.pfadMuster & filenamepart) Then
                                 ' wenn drucken dann normale image laden sonst mit verkleinerungs prozedure
@@ -1339,13 +1339,13 @@ Public Class ClassForm
                             If Me.füllungBildmuster = 0 Or Me.füllungBildmuster > prg.countMuster Then Me.füllungBildmuster = 1
                             ' Pattern numbers of 0 or above prg.countMuster fall back to 1. The
                             ' number is zero-padded to four digits, so 7 becomes
-                            ' \SF_Muster0007.jpg under prg.pfadMuster.
+                            ' /SF_Muster0007.jpg under prg.pfadMuster.
                             Dim filenamepart As String
                             filenamepart = Me.füllungBildmuster
                             While Len(filenamepart) < 4
                                 filenamepart = "0" & filenamepart
                             End While
-                            filenamepart = "\SF_Muster" & filenamepart & ".jpg"
+                            filenamepart = "/SF_Muster" & filenamepart & ".jpg"
                             ' wenn mustered existiert
                             If IO.File.Exists(prg.pfadMuster & filenamepart) Then
                                 ' wenn drucken dann normale image laden sonst mit verkleinerungs prozedure
@@ -1482,7 +1482,7 @@ Public Class ClassForm
                             While Len(filenamepart) < 4
                                 filenamepart = "0" & filenamepart
                             End While
-                            filenamepart = "\SF_Muster" & filenamepart & ".jpg"
+                            filenamepart = "/SF_Muster" & filenamepart & ".jpg"
                             ' wenn mustered existiert
                             If IO.File.Exists(prg.pfadMuster & filenamepart) Then
                                 ' wenn drucken dann normale image laden sonst mit verkleinerungs prozedure

@@ -1760,7 +1760,7 @@ Public Class ClassProgramm
                         ' Exactly six files, VisitenDesign1.jpg to VisitenDesign6.jpg, are
                         ' expected under Daten. Image.FromFile throws for a missing file, and
                         ' nothing in this method catches it.
-                        b = Image.FromFile(sf.PfadProgramm & "\Daten\VisitenDesign" & y & ".jpg")
+                        b = Image.FromFile(sf.PfadProgramm & "/Daten/VisitenDesign" & y & ".jpg")
                         If IsNothing(b) = False Then
                             j.DrawImage(CType(b, Image), rect.X + 4, rect.Y + 4, rect.Width - 8, rect.Height - 8)
                         End If

@@ -1157,12 +1157,12 @@ Public Class ClassSchrift
                                 If schattenBildmuster = 0 Or schattenBildmuster > prg.countMuster Then schattenBildmuster = 1
                                 Dim s2 As String
                                 ' The number is padded to four digits. For example, 7 becomes
-                                ' "\SF_Muster0007.jpg" under prg.pfadMuster.
+                                ' "/SF_Muster0007.jpg" under prg.pfadMuster.
                                 s2 = schattenBildmuster
                                 Do While Len(s2) < 4
                                     s2 = "0" & s2
                                 Loop
-                                s2 = "\SF_Muster" & s2 & ".jpg"
+                                s2 = "/SF_Muster" & s2 & ".jpg"
                                 If IO.File.Exists(prg.pfadMuster & s2) Then
                                     If prg.drucken Then
                                         imageSchatten = System.Drawing.Image.FromFile(prg.pfadMuster & s2)
@@ -1371,7 +1371,7 @@ Public Class ClassSchrift
                                 Do While Len(s3) < 4
                                     s3 = "0" & s3
                                 Loop
-                                s3 = "\SF_Muster" & s3 & ".jpg"
+                                s3 = "/SF_Muster" & s3 & ".jpg"
                                 If IO.File.Exists(prg.pfadMuster & s3) Then
                                     If prg.drucken Then
                                         image = System.Drawing.Image.FromFile(prg.pfadMuster & s3)
@@ -1486,7 +1486,7 @@ Public Class ClassSchrift
                             Do While Len(s4) < 4
                                 s4 = "0" & s4
                             Loop
-                            s4 = "\SF_Muster" & s4 & ".jpg"
+                            s4 = "/SF_Muster" & s4 & ".jpg"
                             If IO.File.Exists(prg.pfadMuster & s4) Then
                                 If prg.drucken Then
                                     imagerahmen = System.Drawing.Image.FromFile(prg.pfadMuster & s4)

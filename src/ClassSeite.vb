@@ -757,7 +757,7 @@ Public Class ClassSeite
             .raster()
             formen(formen(0).getIndex(i1)).rahmenSichtbar = False
             formen(formen(0).getIndex(i1)).füllungFarbart = 7
-            formen(formen(0).getIndex(i1)).füllungBildmusterFile = prg.pfadClipart & "\SFTClipart0001.bmp"
+            formen(formen(0).getIndex(i1)).füllungBildmusterFile = prg.pfadClipart & "/SFTClipart0001.bmp"
             formen(formen(0).getIndex(i1)).füllungBildmuster = 0
             formen(formen(0).getIndex(i1)).stretch = True
             formen(formen(0).getIndex(i1)).transparent = True

@@ -110,7 +110,7 @@ Partial Public Class FrmMain
                         ' previous fill.
                         prg.undoAdd(ClassProgramm.MyUndotyp.Formenänderung, rahmen(i).id, 0, 0)
                         formen(formen(0).getIndex(rahmen(i).id)).füllungFarbart = ClassForm.MyFüllungFarbart.Bild
-                        formen(formen(0).getIndex(rahmen(i).id)).füllungBildmusterFile = prg.pfadClipart + "\SFTClipart" + connectString + ".bmp"
+                        formen(formen(0).getIndex(rahmen(i).id)).füllungBildmusterFile = prg.pfadClipart + "/SFTClipart" + connectString + ".bmp"
                         formen(formen(0).getIndex(rahmen(i).id)).füllungBildmuster = 0
                         formen(formen(0).getIndex(rahmen(i).id)).stretch = True
                         formen(formen(0).getIndex(rahmen(i).id)).transparent = True

@@ -664,7 +664,7 @@ Partial Public Class FrmNeueVisitenkarte
         PictureBoxPreview.Height = 157
         PictureBoxPreview.Width = 112
       End If
-      Dim bild As New Bitmap(sf.PfadProgramm & "\Daten\VorschauVisitenkarte.jpg")
+      Dim bild As New Bitmap(sf.PfadProgramm & "/Daten/VorschauVisitenkarte.jpg")
       Dim g As Graphics = e.Graphics
       g.Clear(Color.WhiteSmoke)
 

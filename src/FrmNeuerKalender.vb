@@ -354,7 +354,7 @@ Public Class FrmNeuerKalender
 
     Private Sub ListBox1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ListBox1.DrawItem
         ' hier werden die Seitenweisen Daten aufgefrischt
-        Dim picKalender As System.Drawing.Image = System.Drawing.Image.FromFile(sf.PfadProgramm & "\Daten\Kalender" & CStr(e.Index + 1) & ".jpg")
+        Dim picKalender As System.Drawing.Image = System.Drawing.Image.FromFile(sf.PfadProgramm & "/Daten/Kalender" & CStr(e.Index + 1) & ".jpg")
 
         ' Drawing an item at the top of the visible area selects it, so scrolling the list also
         ' changes the chosen template.

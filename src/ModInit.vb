@@ -163,14 +163,14 @@ Module ModInit
         ' program's own subfolder. If sf.PfadProgramm ends in a backslash, GetParent returns that
         ' same folder, so the sibling folder is looked for inside the program folder.
         If Directory.Exists(Directory.GetParent(sf.PfadProgramm).ToString + "\SF-Grafikpaket\Muster") Then
-            prg.pfadMuster = Directory.GetParent(sf.PfadProgramm).ToString + "\SF-Grafikpaket\Muster"
+            prg.pfadMuster = Directory.GetParent(sf.PfadProgramm).ToString + "/SF-Grafikpaket/Muster"
         Else
-            prg.pfadMuster = sf.PfadProgramm + "\Muster"
+            prg.pfadMuster = sf.PfadProgramm + "/Muster"
         End If
         If Directory.Exists(Directory.GetParent(sf.PfadProgramm).ToString + "\SF-Grafikpaket\Cliparts") Then
-            prg.pfadClipart = Directory.GetParent(sf.PfadProgramm).ToString + "\SF-Grafikpaket\Cliparts"
+            prg.pfadClipart = Directory.GetParent(sf.PfadProgramm).ToString + "/SF-Grafikpaket/Cliparts"
         Else
-            prg.pfadClipart = sf.PfadProgramm + "\Cliparts"
+            prg.pfadClipart = sf.PfadProgramm + "/Cliparts"
         End If
         anzeige = New ClassAnzeige
         design = New ClassDesign
@@ -672,8 +672,8 @@ Module ModInit
             While Len(dateiname_Rahmen) < 4
                 dateiname_Rahmen = "0" + dateiname_Rahmen
             End While
-            ' The leading backslash is part of the name here, so pfadMuster must not end in one.
-            dateiname_Rahmen = "\SF_MusterKlein" + dateiname_Rahmen + ".jpg"
+            ' The leading slash is part of the name here, so pfadMuster must not end in one.
+            dateiname_Rahmen = "/SF_MusterKlein" + dateiname_Rahmen + ".jpg"
             If Not File.Exists(prg.pfadMuster & dateiname_Rahmen) Then Exit Do
             prg.musterAdd(prg.pfadMuster & dateiname_Rahmen)
         Loop
@@ -689,7 +689,7 @@ Module ModInit
             ' in the name.
             dateiname_Rahmen = "SFKClipart" + dateiname_Rahmen + ".jpg"
             If Not File.Exists(prg.pfadClipart & "\" & dateiname_Rahmen) Then Exit Do
-            prg.addClipart(prg.pfadClipart & "\" & dateiname_Rahmen)
+            prg.addClipart(prg.pfadClipart & "/" & dateiname_Rahmen)
         Loop
 
         If File.Exists(sf.PfadProgramm + "\Vorlagen.dat") Then
