@@ -31,7 +31,6 @@ Public Module Programmzustand
     Public Function KalenderVorbereiten() As ClassKalender
         sprache = New Schlüsselsprache
         kalender(0) = New ClassKalender
-        ClassKalender.count = 0
         ClassKalender.feiertageAn = True
         ClassKalender.feiertagAdvent1 = True
         ClassKalender.feiertagAdvent2 = True
@@ -61,7 +60,7 @@ Public Module Programmzustand
         ClassKalender.feiertagWeißerSonntag = True
         ClassKalender.feiertagRosenmontag = True
         ClassKalender.feiertagTagDerDeutschenEinheit = True
-        ClassKalender.feiertagOwn1 = False
+        ClassKalender.feiertagOwn1 = False ' the program's default; a test may have switched it on
         ClassKalender.jahr = Today.Year
         Return kalender(0)
     End Function
