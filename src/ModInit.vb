@@ -6,9 +6,6 @@ Imports Microsoft.Win32.Registry
 Imports System.Configuration
 Imports System.Drawing.Drawing2D
 
-' Lets the tests in tests/ reach the program's globals (sf, prg, kalender, sprache, ...).
-<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("CALVILIN.Tests")>
-
 Module ModInit
     Public design As New ClassDesign
     ''' <summary>
