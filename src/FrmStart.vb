@@ -63,7 +63,7 @@ Public Class FrmStart
         Dim argumente() As String
         argumente = System.Environment.GetCommandLineArgs
         Dim pfadprogramm As String
-        If argumente.Length > 1 Then pfadprogramm = argumente(0)
+        If argumente.Length > 1 Then pfadprogramm = argumente(1)
         ' Element 0 is the program's own path, so Length > 1 means a file was passed.
         If argumente.Length > 1 Then
             Dim fidatei As System.IO.FileInfo
