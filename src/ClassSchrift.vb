@@ -993,7 +993,7 @@ Public Class ClassSchrift
         Dim t5 As New Drawing2D.GraphicsPath
         Dim s1 As New StringFormat
         ' Stringformat übertragen 
-        s1 = StringFormat.GenericTypographic
+        s1 = New StringFormat(StringFormat.GenericTypographic)
         s1.Alignment = StringformatAlignment
         s1.LineAlignment = StringformatLinealignment
         ' In print, the text is cut at a character. On screen, an ellipsis shows that it was cut.
