@@ -159,7 +159,7 @@ Partial Public Class FrmMain
         ' Einfügen freigeben, wenn die Zwischenablage Bild oder Text enthält
         If Not MenuItemEinfügen.Enabled And ClassSeite.index > 0 Then
             daten = Clipboard.GetDataObject()
-            If daten.GetDataPresent(DataFormats.Bitmap) Or daten.GetDataPresent(DataFormats.UnicodeText) Then
+            If daten IsNot Nothing AndAlso (daten.GetDataPresent(DataFormats.Bitmap) Or daten.GetDataPresent(DataFormats.UnicodeText)) Then
                 MenuItemEinfügen.Enabled = True
                 ToolBarButtonPaste.Enabled = True
             End If
