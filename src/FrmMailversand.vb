@@ -40,7 +40,7 @@ Public Class FrmMailversand
                     For index = NumericUpDownSideFrom.Value To NumericUpDownSideTo.Value
                         ' Deletes any file with the same name left by an earlier send before the
                         ' page is saved.
-                        tmpFile = sf.PfadTemp & "\TmpSF" & index & ".jpg"
+                        tmpFile = IO.Path.Combine(sf.PfadTemp, "TmpSF" & index & ".jpg")
                         If System.IO.File.Exists(tmpFile) Then
                             System.IO.File.Delete(tmpFile)
                         End If
