@@ -31,10 +31,12 @@ Public Class FrmOrder3
     End Sub
 
     ''' <summary>
-    ''' Opens the shop page of this program; FrmOrder2 orders through it as well.
+    ''' Opens the shop page of this program; FrmOrder2 orders through it as well. If no browser
+    ''' can be started, the error is swallowed and nothing is shown, as for the other web links.
     ''' </summary>
     Public Shared Sub bestellen()
         ' sf.ProgrammName must equal one of these names exactly; any other value opens no page.
+        Try
         Select Case sf.ProgrammName
             Case "SF-Visitenkarte"
                 Process.Start("http://www.shareit.com/product.html?cart=1&productid=136572")
@@ -47,5 +49,7 @@ Public Class FrmOrder3
             Case "SF-Karte"
                 Process.Start("http://www.shareit.com/product.html?cart=1&productid=300053088")
         End Select
+        Catch
+        End Try
     End Sub
 End Class
