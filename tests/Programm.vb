@@ -22,9 +22,9 @@ Public Class Programm
     ''' The running program of this variant; started on first use.
     ''' </summary>
     Public Shared Function Variante(ByVal name As String) As Programm
-        If laufendName <> name Then
+        If laufendName <> name OrElse Not laufend.Läuft() Then
             If laufend IsNot Nothing Then
-                laufend.Beenden()
+                If laufend.Läuft() Then laufend.Beenden()
                 AppDomain.Unload(laufendDomäne)
                 laufend = Nothing
             End If
@@ -39,6 +39,10 @@ Public Class Programm
             laufend.Starten()
         End If
         Return laufend
+    End Function
+
+    Public Function Läuft() As Boolean
+        Return ui.IsAlive
     End Function
 
     Public Sub Starten()
@@ -65,6 +69,13 @@ Public Class Programm
             Thread.Sleep(100)
         End While
     End Sub
+
+    ''' <summary>
+    ''' Waits until the program has ended (its main window closed and ModInit.main returned).
+    ''' </summary>
+    Public Function Beendet() As Boolean
+        Return ui.Join(30000)
+    End Function
 
     ''' <summary>
     ''' Runs aktion on the program's UI thread and gives back its failure, if any, as a plain

@@ -1,0 +1,43 @@
+''' <summary>
+''' J1: closing the main window asks whether to save, then for an opinion; the settings go to
+''' config.xml and come back at the next start.
+''' </summary>
+Public Class BeendenTests
+    <Fact>
+    Public Sub BeendenFragtUndBehältDieEinstellungen()
+        Dim p = Programm.Variante("SF-Karte")
+        p.Ausführen(AddressOf KarteMitText)
+        p.Anstoßen(AddressOf Schließen)
+        Assert.Equal("", p.Titel("FrmMsg"))
+        p.Anstoßen(AddressOf NichtSpeichern)
+        Assert.Equal("Meinung", p.Titel("FrmMeinung"))
+        p.Anstoßen(AddressOf MeinungNichtMehrZeigen)
+        Assert.True(p.Beendet())
+        ' Started again, the program has read config.xml.
+        Programm.Variante("SF-Karte").Ausführen(AddressOf MeinungBleibtAus)
+    End Sub
+
+    Private Shared Sub KarteMitText()
+        Dim neu As New FrmNeueKarte
+        neu.ButtonOk.PerformClick()
+        seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.Schrift)
+    End Sub
+
+    Private Shared Sub Schließen()
+        formmain.Close()
+    End Sub
+
+    Private Shared Sub NichtSpeichern()
+        CType(Application.OpenForms("FrmMsg"), FrmMsg).ButtonNein.PerformClick()
+    End Sub
+
+    Private Shared Sub MeinungNichtMehrZeigen()
+        Dim meinung = CType(Application.OpenForms("FrmMeinung"), FrmMeinung)
+        meinung.CheckBoxNichtAnzeigen.Checked = True
+        meinung.ButtonSchließen.PerformClick()
+    End Sub
+
+    Private Shared Sub MeinungBleibtAus()
+        Assert.True(sf.MeinungSendenNichtAnzeigen)
+    End Sub
+End Class
