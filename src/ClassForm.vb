@@ -1417,6 +1417,16 @@ Public Class ClassForm
 
             ' Fal image FüllungBrush definiert
             If Me.füllungSichtbar = True And Not IsNothing(füllungBrush) Then
+                ' A picture fill is drawn with the millimetres turned into pixels by the transform
+                ' (the clip set again in the same world units): Mono's GDI+ places a TextureBrush
+                ' wrongly under PageUnit Millimeter.
+                Dim einheit As Drawing2D.GraphicsState = p_gr.Save()
+                If Me.füllungFarbart = 7 And p_gr.PageUnit = GraphicsUnit.Millimeter Then
+                    Dim bereich As Region = p_gr.Clip
+                    p_gr.PageUnit = GraphicsUnit.Pixel
+                    p_gr.ScaleTransform(p_gr.DpiX / 25.4, p_gr.DpiY / 25.4, Drawing2D.MatrixOrder.Append)
+                    p_gr.Clip = bereich
+                End If
                 ' Fallunterscheidung ob bild gesetzt ist und mittig passese verschiebung
                 If Not Me.füllungFarbart <> 7 And Me.imageCenter = True Then
                     If Me.imageCenter Then
@@ -1430,6 +1440,7 @@ Public Class ClassForm
                 Else
                     p_gr.FillPath(füllungBrush, pathRahmen)
                 End If
+                p_gr.Restore(einheit)
             ElseIf prg.drucken = False Then
                 p_gr.FillPath(Brushes.White, pathRahmen)
                 p_gr.DrawString(sprache.GetString("nicht gefunden"), New Drawing.Font("Arial", 6 * anzeige.Zoom), Brushes.Red, rectNormal)

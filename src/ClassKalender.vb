@@ -2531,12 +2531,12 @@ Public Class ClassKalender
 
 				If Not ModInit.prg.drucken Then
 					' Bitmap size is the frame size in millimetres times ModInit.anzeige.x_mm
-					' (y_mm for height) times the zoom. The page scale below uses the same zoom,
+					' (y_mm for height) times the zoom. The scale transform below uses the same zoom,
 					' so millimetre coordinates fill the bitmap.
 					kalenderBild = New Bitmap(CInt(rect.Width * ModInit.anzeige.x_mm * ModInit.anzeige.Zoom), CInt(rect.Height * ModInit.anzeige.y_mm * ModInit.anzeige.Zoom), System.Drawing.Imaging.PixelFormat.Format32bppArgb)
 					graph = Graphics.FromImage(kalenderBild)
 					graph.PageUnit = GraphicsUnit.Millimeter
-					graph.PageScale = ModInit.anzeige.Zoom()
+					graph.ScaleTransform(ModInit.anzeige.Zoom(), ModInit.anzeige.Zoom())
 				Else
 					graph = p_gr
 					' Only positive angles rotate. x2, y2 is the frame centre after rotating by

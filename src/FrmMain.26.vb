@@ -121,13 +121,14 @@ Partial Public Class FrmMain
 
                     anzeige.Graphics = e.Graphics
 
-                    ' Once the unit is millimetres and PageScale is the zoom, everything below
-                    ' draws in page millimetres, and the zoom is applied by the Graphics object.
+                    ' Once the unit is millimetres and the transform scales by the zoom, everything
+                    ' below draws in page millimetres, and the zoom is applied by the Graphics
+                    ' object (a transform, because Mono's GDI+ ignores PageScale).
                     If (anzeige.Graphics.PageUnit <> GraphicsUnit.Millimeter) Then
                         anzeige.Graphics.PageUnit = GraphicsUnit.Millimeter
                     End If
                     If (anzeige.Graphics.PageScale <> anzeige.Zoom) Then
-                        anzeige.Graphics.PageScale = anzeige.Zoom
+                        anzeige.Graphics.ScaleTransform(anzeige.Zoom, anzeige.Zoom)
                     End If
 
                     anzeige.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighQuality

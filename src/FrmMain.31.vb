@@ -312,8 +312,15 @@ Partial Public Class FrmMain
         MenuItemVerdoppeln.PerformClick()
     End Sub
 
+    ' The arrow keys on the page move the selected frames (FrmMain_KeyDown); without this Mono
+    ' moves the focus on to the next control with them.
+    Private Sub PanelSeite_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles PanelSeite.PreviewKeyDown
+        If e.KeyCode = Keys.Left Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Down Then e.IsInputKey = True
+    End Sub
+
     Private Sub PanelSeite_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelSeite.Click
         rahmen(0).selektierenAlleAus()
+        anzeige.paint()
     End Sub
 
     Private Sub PanelSeite_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PanelSeite.MouseWheel

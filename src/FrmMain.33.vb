@@ -158,8 +158,9 @@ Partial Public Class FrmMain
                     myfiles = e.Data.GetData(System.Windows.Forms.DataFormats.FileDrop, True)
                     myfile = myfiles(0)
                     If LCase(Microsoft.VisualBasic.Right(myfile, 3)) = "jpg" Or LCase(Microsoft.VisualBasic.Right(myfile, 3)) = "bmp" Then
-                        ' Only the Link effect is set here, and only for a .jpg or .bmp name.
-                        e.Effect = DragDropEffects.Link
+                        ' Only the Copy effect is set here, and only for a .jpg or .bmp name (file
+                        ' managers under X offer Copy; Mono drops nothing on a Link answer).
+                        e.Effect = DragDropEffects.Copy
                     End If
                 End If
             Next
@@ -230,6 +231,7 @@ Partial Public Class FrmMain
                             image.Dispose()
 
                         End With
+                        anzeige.paint()
                     End If
                 End If
             Next
