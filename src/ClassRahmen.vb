@@ -1857,10 +1857,10 @@ Public Class ClassRahmen
                         formSchatten.GroupBoxSchattenBildmuster.Visible = True
                         formSchatten.GroupBoxSchattenFüllmuster.Visible = False
                         formSchatten.GroupBoxSchattenFarbwahl.Visible = False
-                        If formen(rahm.idObj()).rahmenBildmuster = 0 Then
+                        If schrift(rahm.idObj()).schattenBildmuster = 0 Then
                             formSchatten.TextBoxSchattenBilddatei.Text = schrift(rahm.idObj()).schattenBildmusterFile
                         Else
-                            formColor.TextBoxBilddatei.Text = ""
+                            formSchatten.TextBoxSchattenBilddatei.Text = ""
                         End If
                     Else
                         formSchatten.GroupBoxSchattenBildmuster.Visible = False
@@ -1923,10 +1923,10 @@ Public Class ClassRahmen
                         formRahmen.GroupBoxBildmuster.Visible = True
                         formRahmen.GroupBoxFüllmuster.Visible = False
                         formRahmen.GroupBoxFarbwahl.Visible = False
-                        If formen(rahm.idObj()).rahmenBildmuster = 0 Then
-                            formColor.TextBoxBilddatei.Text = schrift(rahm.idObj()).rahmenBildmusterFile
+                        If schrift(rahm.idObj()).rahmenBildmuster = 0 Then
+                            formRahmen.TextBoxRahmenBilddatei.Text = schrift(rahm.idObj()).rahmenBildmusterFile
                         Else
-                            formColor.TextBoxBilddatei.Text = ""
+                            formRahmen.TextBoxRahmenBilddatei.Text = ""
                         End If
                     Else
                         formRahmen.GroupBoxBildmuster.Visible = False
@@ -2020,10 +2020,10 @@ Public Class ClassRahmen
                         formSchatten.GroupBoxSchattenBildmuster.Visible = True
                         formSchatten.GroupBoxSchattenFüllmuster.Visible = False
                         formSchatten.GroupBoxSchattenFarbwahl.Visible = False
-                        If formen(rahm.idObj()).rahmenBildmuster = 0 Then
+                        If formen(rahm.idObj()).schattenBildmuster = 0 Then
                             formSchatten.TextBoxSchattenBilddatei.Text = formen(rahm.idObj()).schattenBildmusterFile
                         Else
-                            formColor.TextBoxBilddatei.Text = ""
+                            formSchatten.TextBoxSchattenBilddatei.Text = ""
                         End If
                     Else
                         formSchatten.GroupBoxSchattenBildmuster.Visible = False
@@ -2097,9 +2097,9 @@ Public Class ClassRahmen
                         formRahmen.GroupBoxFüllmuster.Visible = False
                         formRahmen.GroupBoxFarbwahl.Visible = False
                         If formen(rahm.idObj()).rahmenBildmuster = 0 Then
-                            formColor.TextBoxBilddatei.Text = formen(rahm.idObj()).rahmenBildmusterFile
+                            formRahmen.TextBoxRahmenBilddatei.Text = formen(rahm.idObj()).rahmenBildmusterFile
                         Else
-                            formColor.TextBoxBilddatei.Text = ""
+                            formRahmen.TextBoxRahmenBilddatei.Text = ""
                         End If
                     Else
                         formRahmen.GroupBoxBildmuster.Visible = False
@@ -2191,8 +2191,8 @@ Public Class ClassRahmen
                             .CheckBoxHintergrund.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenHintergrund)).sichtbar
                             .CheckBoxKalender.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenKalender)).sichtbar
                             .CheckBoxMonat.Checked = rahmen(rahmen(0).getIndex(kal.IDRahmenMonat)).sichtbar
-                            .CheckBoxTag.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenTerminMontag)).sichtbar
-                            .CheckBoxTermin.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenTermin)).sichtbar
+                            .CheckBoxTag.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenTagMontag)).sichtbar
+                            .CheckBoxTermin.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenTerminMontag)).sichtbar
                             .CheckBoxTitle.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenTitel)).sichtbar
                             .CheckBoxPicture.Checked = rahmen(rahmen(0).getIndex(kal.IdRahmenBild)).sichtbar
                             .TrackBarDateWeekday.Value = kal.prozentRahmenWochentag
@@ -2221,7 +2221,7 @@ Public Class ClassRahmen
                             .TrackBarHoliday.Value = kal.prozentSchriftFeiertag
                             .TrackBarTitle.Value = kal.prozentSchriftTitel
                             .TrackBarCDate.Value = kal.ProzentSchriftAusgleichZahl
-                            .TrackBarCMonth.Value = kal.prozentRahmenMonat
+                            .TrackBarCMonth.Value = kal.ProzentSchriftAusgleichMonat
                             .TrackBarCTerm.Value = kal.ProzentSchriftAusgleichTermin
                             .TrackBarCWeekday.Value = kal.ProzentSchriftAusgleichWochentag
                             .TrackBarCWeek.Value = kal.prozentSchriftAusgleichWoche

@@ -346,13 +346,13 @@ Partial Public Class FrmEinstColor
             ' in green, all others in yellow and red.
             For i = 0 To 52
                 If rahmen_select.typ = ClassRahmen.MyRahmentyp.Form Then
-                    If formen(rahmen_select.idObj).rahmenHatchmuster = i Then
+                    If formen(rahmen_select.idObj).füllungHatchmuster = i Then
                         c1 = Color.LightGreen : c2 = Color.Green
                     Else
                         c1 = Color.Yellow : c2 = Color.Red
                     End If
                 Else
-                    If schrift(rahmen_select.idObj).rahmenHatchmuster = i Then
+                    If schrift(rahmen_select.idObj).füllungHatchmuster = i Then
                         c1 = Color.LightGreen : c2 = Color.Green
                     Else
                         c1 = Color.Yellow : c2 = Color.Red

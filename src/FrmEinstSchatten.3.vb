@@ -146,8 +146,8 @@ Partial Public Class FrmEinstSchatten
     End Sub
 
     ''' <summary>
-    ''' Draws the 53 hatch styles (0 to 52) as 16 px swatches. The style of the form at
-    ''' rahmen_select.idObj is drawn in light green and green, the rest in yellow and red.
+    ''' Draws the 53 hatch styles (0 to 52) as 16 px swatches. The style of the selected shape or
+    ''' text frame is drawn in light green and green, the rest in yellow and red.
     ''' </summary>
     Private Sub PictureBoxSchattenFüllmuster_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxSchattenFüllmuster.Paint
         Dim m As Integer = 16
@@ -159,7 +159,7 @@ Partial Public Class FrmEinstSchatten
         Dim br As New SolidBrush(Color.LightGray)
         Dim col1, col2 As Color
         For i As Integer = 0 To 52
-            If formen(rahmen_select.idObj).schattenHatchmuster = i Then
+            If If(rahmen_select.typ = ClassRahmen.MyRahmentyp.Form, formen(rahmen_select.idObj).schattenHatchmuster, schrift(rahmen_select.idObj).schattenHatchmuster) = i Then
                 col1 = Color.LightGreen
                 col2 = Color.Green
             Else

@@ -136,6 +136,8 @@ Partial Public Class FrmMain
         ' ausgewählte Farbe für die Schrift übernehmen:
         formSchrift.ComboBoxSchriftgröße.BackColor = design.ColorTextbox
         formSchrift.ComboBoxSchriftart.BackColor = design.ColorTextbox
+        ' The shadow picture link lives on formSchatten; its handler uses this form's file dialog.
+        AddHandler formSchatten.LinkLabelSchattenBilddatei.LinkClicked, AddressOf LinkLabelSchattenBilddatei_LinkClicked
 
         ToolBarButtonGrid.Pushed = prg.RasterlinienAnzeigen
         MenuItemAusrichtenLinien.Checked = prg.AusrichtenRasterlinien

@@ -572,7 +572,7 @@ Partial Public Class FrmMain
                 If rahmen(i).selektiert Then
                     ' One undo entry is added per selected frame, before that frame is changed.
                     prg.undoAdd(ClassProgramm.MyUndotyp.Rahmenänderung, rahmen(i).id, 0, 0)
-                    rahmen(i).effekteSichtbar = formColor.CheckBoxFüllung.Checked
+                    rahmen(i).effekteSichtbar = CheckBoxEffekte.Checked
                 End If
             Next
             anzeige.paint()

@@ -1,0 +1,394 @@
+Imports System.IO
+Imports System.Reflection
+
+''' <summary>
+''' J8: the right tool tabs change the selected frames through their own handlers and the page
+''' shows it; selecting a frame shows its values in the tabs (ClassRahmen.optionen). Runs in
+''' SF-Kalender, the variant with all tabs, on a new own-layout document; frames are made the way
+''' the insert path makes them.
+''' </summary>
+Public Class WerkzeugTests
+    Private Shared ReadOnly Bilddatei As String = Bild("werkzeug")
+    ' Frames and the open file dialog of the running test, kept inside the program's domain.
+    Private Shared t, t2, f, g, k As ClassRahmen
+    Private Shared dialog As FileDialog
+
+    <Fact>
+    Public Sub WerkzeugeÄndernDenGewähltenRahmen()
+        Dim p = NeuesDokument()
+        p.Ausführen(AddressOf TextUndFormÄndern)
+        p.Anstoßen(AddressOf FüllbildVerknüpfen)
+        p.Titel("DialogForm")
+        p.Ausführen(AddressOf BilddateiWählen)
+        NachDemDialog(p)
+        p.Ausführen(AddressOf FüllbildUndKalenderÄndern)
+    End Sub
+
+    Private Shared Sub TextUndFormÄndern()
+        ' Text frame: blue from the Farbe palette, then 30 pt typed into the Schrift size box.
+        t = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 5, 5, 50, 12)
+        schrift(t.idObj).text = "Werkzeug"
+        t.selektiere()
+        Register(5)
+        Auslösen(formColor.PictureBoxFüllungFarbe1, "OnClick", EventArgs.Empty)
+        Maus(formColor.PictureBoxFüllungFarbwahl, 90, 35)
+        Assert.Equal(Color.Blue.ToArgb, schrift(t.idObj).füllungColor1.ToArgb)
+        Dim blau = Punkte(Color.Blue)
+        Assert.True(blau > 0)
+        Register(2)
+        formSchrift.ComboBoxSchriftgröße.Focus()
+        Application.DoEvents()
+        formSchrift.ComboBoxSchriftgröße.Text = "30"
+        Assert.Equal(30, schrift(t.idObj).Size)
+        Assert.True(Punkte(Color.Blue) > blau)
+
+        ' Shape: hatch fill (tile 6, cell 2 + 1 * 7), then a magenta shadow to the bottom right.
+        f = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 5, 22, 30, 15)
+        f.selektiere()
+        Dim orange = Punkte(Color.DarkOrange)
+        Register(5)
+        Auslösen(formColor.PictureBoxFüllungFarbverlauf6, "OnClick", EventArgs.Empty)
+        Maus(formColor.PictureBoxFüllungFüllmuster, 40, 20)
+        Assert.Equal(6, formen(f.idObj).füllungFarbart)
+        Assert.Equal(9, formen(f.idObj).füllungHatchmuster)
+        Assert.InRange(Punkte(Color.DarkOrange), 1, orange - 1)
+        Register(6)
+        formSchatten.CheckBoxSchatten.Checked = True
+        Auslösen(formSchatten.PictureBoxSchatten1, "OnClick", EventArgs.Empty)
+        Auslösen(formSchatten.PictureBoxSchattenFarbe1, "OnClick", EventArgs.Empty)
+        Maus(formSchatten.PictureBoxSchattenFarbwahl, 100, 35)
+        Assert.True(formen(f.idObj).schattenSichtbar)
+        Assert.Equal(1, formen(f.idObj).schattenRichtung)
+        Assert.Equal(Color.Magenta.ToArgb, formen(f.idObj).schattenColor1.ToArgb)
+        Assert.True(Punkte(Color.Magenta) > 0)
+
+        ' The picture tile, whose file link FüllbildVerknüpfen follows.
+        Register(5)
+        Auslösen(formColor.PictureBoxFüllungFarbverlauf7, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub FüllbildVerknüpfen()
+        dialog = formColor.OpenFileDialog1
+        Verknüpfung(formColor.LinkLabelFüllungMusterdatei)
+    End Sub
+
+    Private Shared Sub FüllbildUndKalenderÄndern()
+        Assert.Equal(7, formen(f.idObj).füllungFarbart)
+        Assert.Equal(0, formen(f.idObj).füllungBildmuster)
+        Assert.Equal(Bilddatei, formen(f.idObj).füllungBildmusterFile)
+        Assert.Equal(Bilddatei, formColor.TextBoxBilddatei.Text)
+
+        ' Calendar frame: Monday first and May as the first month through the Kalender tab.
+        k = NeuerRahmen(ClassRahmen.MyRahmentyp.Kalender, 5, 45, 60, 45)
+        Dim kal = kalender(kalender(0).getIndex(k.id))
+        k.selektiere()
+        Register(8)
+        Dim vorher = Seitenbild()
+        formKalender.CheckBoxMontagStart.Checked = Not kal.montagStart
+        formKalender.NumericUpDownKalMonatStart.Focus()
+        Application.DoEvents()
+        formKalender.NumericUpDownKalMonatStart.Value = 5
+        Assert.Equal(formKalender.CheckBoxMontagStart.Checked, kal.montagStart)
+        Assert.Equal(5, kal.monat)
+        Dim nachher = Seitenbild()
+        Dim anders = 0
+        For x = 0 To nachher.Width - 1
+            For y = 0 To nachher.Height - 1
+                If vorher.GetPixel(x, y) <> nachher.GetPixel(x, y) Then anders += 1
+            Next
+        Next
+        Assert.True(anders > 0)
+    End Sub
+
+    <Fact>
+    Public Sub RegisterZeigenDenGewähltenRahmen()
+        NeuesDokument().Ausführen(AddressOf RegisterZeigenDenGewähltenRahmenImProgramm)
+    End Sub
+
+    Private Shared Sub RegisterZeigenDenGewähltenRahmenImProgramm()
+        ' Two text frames with their own font and picture files, a shape with picture files for
+        ' fill and border and a built-in pattern for its shadow, a calendar with its appointment
+        ' field hidden and a month balance of 20.
+        t = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 5, 5, 50, 12)
+        With schrift(t.idObj)
+            .text = "Erster" : .Size = 20 : .Bold = True
+            .füllungFarbart = 7 : .füllungBildmuster = 0 : .füllungBildmusterFile = Bild("füllung")
+            .rahmenFarbart = 7 : .rahmenBildmuster = 0 : .rahmenBildmusterFile = Bild("rand")
+        End With
+        f = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 5, 20, 30, 15)
+        With formen(f.idObj)
+            .füllungFarbart = 7 : .füllungBildmuster = 0 : .füllungBildmusterFile = Bild("formfüllung")
+            .rahmenFarbart = 7 : .rahmenBildmuster = 0 : .rahmenBildmusterFile = Bild("formrand")
+            .schattenFarbart = 7 : .schattenBildmuster = 2 : .schattenBildmusterFile = Bild("alt")
+        End With
+        t2 = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 40, 5, 50, 12)
+        With schrift(t2.idObj)
+            .text = "Zweiter" : .Size = 12 : .Bold = False
+            .schattenFarbart = 7 : .schattenBildmuster = 0 : .schattenBildmusterFile = Bild("schatten")
+        End With
+        k = NeuerRahmen(ClassRahmen.MyRahmentyp.Kalender, 5, 45, 60, 45)
+        Dim kal = kalender(kalender(0).getIndex(k.id))
+        k.selektiere()
+        Register(10)
+        formKalenderRahmen.CheckBoxTermin.Checked = False
+        kal.ProzentSchriftAusgleichMonat = 20
+
+        t.selektiere()
+        Assert.Equal(5D, formmain.NumericUpDownRahmenLinks.Value)
+        Assert.Equal("Erster", formSchrift.TextBoxText.Text)
+        Assert.Equal("20", formSchrift.ComboBoxSchriftgröße.Text)
+        Assert.True(formSchrift.CheckBoxBold.Checked)
+        Assert.Equal(Bild("füllung"), formColor.TextBoxBilddatei.Text)
+        Assert.Equal(Bild("rand"), formRahmen.TextBoxRahmenBilddatei.Text)
+        t2.selektiere()
+        Assert.Equal(40D, formmain.NumericUpDownRahmenLinks.Value)
+        Assert.Equal("Zweiter", formSchrift.TextBoxText.Text)
+        Assert.Equal("12", formSchrift.ComboBoxSchriftgröße.Text)
+        Assert.False(formSchrift.CheckBoxBold.Checked)
+        Assert.Equal(Bild("schatten"), formSchatten.TextBoxSchattenBilddatei.Text)
+        f.selektiere()
+        Assert.Equal(Bild("formfüllung"), formColor.TextBoxBilddatei.Text)
+        Assert.Equal(Bild("formrand"), formRahmen.TextBoxRahmenBilddatei.Text)
+        Assert.Equal("", formSchatten.TextBoxSchattenBilddatei.Text)
+        k.selektiere()
+        Assert.True(formKalenderRahmen.CheckBoxTag.Checked)
+        Assert.False(formKalenderRahmen.CheckBoxTermin.Checked)
+        Assert.Equal(20, formKalenderSchrift.TrackBarCMonth.Value)
+    End Sub
+
+    <Fact>
+    Public Sub MehrfachauswahlÄndertAlleGewählten()
+        NeuesDokument().Ausführen(AddressOf MehrfachauswahlÄndertAlleGewähltenImProgramm)
+    End Sub
+
+    Private Shared Sub MehrfachauswahlÄndertAlleGewähltenImProgramm()
+        ' Two text frames and a shape selected, a second shape not.
+        t = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 5, 5, 50, 12)
+        t2 = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 5, 20, 50, 12)
+        f = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 5, 35, 30, 15)
+        g = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 40, 35, 30, 15)
+        rahmen(0).selektierenAlleAus()
+        t.selektiert = True : t2.selektiert = True : f.selektiert = True
+        rahmen(0).optionen()
+
+        Register(5)
+        Auslösen(formColor.PictureBoxFüllungFarbe1, "OnClick", EventArgs.Empty)
+        Maus(formColor.PictureBoxFüllungFarbwahl, 90, 35)
+        Assert.Equal(Color.Blue.ToArgb, schrift(t.idObj).füllungColor1.ToArgb)
+        Assert.Equal(Color.Blue.ToArgb, schrift(t2.idObj).füllungColor1.ToArgb)
+        Assert.Equal(Color.Blue.ToArgb, formen(f.idObj).füllungColor1.ToArgb)
+        Assert.Equal(Color.DarkOrange.ToArgb, formen(g.idObj).füllungColor1.ToArgb)
+        Register(6)
+        formSchatten.CheckBoxSchatten.Checked = Not formSchatten.CheckBoxSchatten.Checked
+        Assert.True(schrift(t.idObj).schattenSichtbar And schrift(t2.idObj).schattenSichtbar And formen(f.idObj).schattenSichtbar)
+        Assert.False(formen(g.idObj).schattenSichtbar)
+        Register(7)
+        formmain.TrackBarTransparenz.Value = 100
+        Auslösen(formmain.TrackBarTransparenz, "OnScroll", EventArgs.Empty)
+        Register(1)
+        formmain.NumericUpDownRahmenLinks.Focus()
+        Application.DoEvents()
+        formmain.NumericUpDownRahmenLinks.Value = 20
+        For Each r In {t, t2, f}
+            Assert.Equal(100, r.transparenz)
+            Assert.Equal(20.0!, r.x)
+        Next
+        Assert.Equal(255, g.transparenz)
+        Assert.Equal(40.0!, g.x)
+    End Sub
+
+    <Fact>
+    Public Sub SchattenbildEffekteUndSchraffurraster()
+        Dim p = NeuesDokument()
+        p.Ausführen(AddressOf TextUndFormWählen)
+        p.Anstoßen(AddressOf SchattenbildVerknüpfen)
+        p.Titel("DialogForm")
+        p.Ausführen(AddressOf BilddateiWählen)
+        NachDemDialog(p)
+        p.Ausführen(AddressOf SchattenbildEffekteUndSchraffurrasterPrüfen)
+    End Sub
+
+    Private Shared Sub TextUndFormWählen()
+        t = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 5, 5, 50, 12)
+        f = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 5, 20, 30, 15)
+        rahmen(0).selektierenAlleAus()
+        t.selektiert = True : f.selektiert = True
+        rahmen(0).optionen()
+        Register(6)
+    End Sub
+
+    Private Shared Sub SchattenbildVerknüpfen()
+        ' The shadow's picture link sits on formSchatten and opens the main window's file dialog.
+        dialog = formmain.OpenFileDialog1
+        Verknüpfung(formSchatten.LinkLabelSchattenBilddatei)
+    End Sub
+
+    Private Shared Sub SchattenbildEffekteUndSchraffurrasterPrüfen()
+        Assert.Equal(Bilddatei, formSchatten.TextBoxSchattenBilddatei.Text)
+        Assert.Equal(Bilddatei, schrift(t.idObj).schattenBildmusterFile)
+        Assert.Equal(Bilddatei, formen(f.idObj).schattenBildmusterFile)
+        Assert.Equal(0, formen(f.idObj).schattenBildmuster)
+        Assert.True(schrift(t.idObj).schattenSichtbar And formen(f.idObj).schattenSichtbar)
+
+        ' The Effekte box stores its own state, whatever the fill box on the Farbe tab shows.
+        Assert.True(formColor.CheckBoxFüllung.Checked)
+        Register(7)
+        formmain.CheckBoxEffekte.Checked = False
+        Assert.False(t.effekteSichtbar Or f.effekteSichtbar)
+
+        ' The Farbe hatch grid marks the fill's hatch (9), not the border's (2).
+        f.selektiere()
+        Register(4)
+        Maus(formRahmen.PictureBoxFüllmuster, 40, 5)
+        Register(5)
+        Maus(formColor.PictureBoxFüllungFüllmuster, 40, 20)
+        Assert.Equal(2, formen(f.idObj).rahmenHatchmuster)
+        Assert.Equal(9, formen(f.idObj).füllungHatchmuster)
+        Assert.True(Markiert(formColor.PictureBoxFüllungFüllmuster, 9))
+        Assert.False(Markiert(formColor.PictureBoxFüllungFüllmuster, 2))
+
+        ' The shadow grid of a text frame whose index lies past the last shape marks its own hatch.
+        t2 = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 5, 40, 50, 12)
+        t2.selektiere()
+        Register(6)
+        Maus(formSchatten.PictureBoxSchattenFüllmuster, 72, 20)
+        Assert.Equal(11, schrift(t2.idObj).schattenHatchmuster)
+        Assert.True(Markiert(formSchatten.PictureBoxSchattenFüllmuster, 11))
+    End Sub
+
+    ' --- Helpers: document, frames, tabs, events the user raises, page pictures.
+
+    Private Shared Function NeuesDokument() As Programm
+        Dim p = Programm.Variante("SF-Kalender")
+        p.Anstoßen(AddressOf NeuKlicken)
+        p.Ausführen(AddressOf NichtSpeichern)
+        p.Titel("FrmNeuerKalender")
+        p.Ausführen(AddressOf EigenesLayout)
+        Return p
+    End Function
+
+    Private Shared Sub NeuKlicken()
+        formmain.ButtonNeu.PerformClick()
+    End Sub
+
+    Private Shared Sub NichtSpeichern()
+        For Each frage In Application.OpenForms.OfType(Of FrmMsg).ToArray()
+            If frage.Visible Then frage.ButtonNein.PerformClick()
+        Next
+    End Sub
+
+    Private Shared Sub EigenesLayout()
+        Dim assistent = Application.OpenForms.OfType(Of FrmNeuerKalender).First()
+        assistent.RadioButtonOwn.Checked = True
+        assistent.ButtonOk.PerformClick()
+    End Sub
+
+    Private Shared Function NeuerRahmen(ByVal typ As ClassRahmen.MyRahmentyp, ByVal x As Single, ByVal y As Single, ByVal breite As Single, ByVal höhe As Single) As ClassRahmen
+        ' addRahmen grows the rahmen array, so the id is taken before the array is indexed.
+        Dim id = seite(ClassSeite.index).addRahmen(typ)
+        Dim r = rahmen(rahmen(0).getIndex(id))
+        r.x = x : r.y = y : r.breite = breite : r.höhe = höhe
+        r.clip = True : r.sichtbar_rahmen = True : r.sichtbar = True : r.vergrößerbar = True
+        Return r
+    End Function
+
+    ''' <summary>
+    ''' Clicks tab button n on the right; the tab's form is embedded when its panel first paints.
+    ''' </summary>
+    Private Shared Sub Register(ByVal n As Integer)
+        Auslösen(formmain.Controls.Find("PictureBoxTabPage" & n, True)(0), "OnClick", EventArgs.Empty)
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Auslösen(ByVal steuerelement As Control, ByVal methode As String, ByVal e As EventArgs)
+        steuerelement.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(steuerelement, New Object() {e})
+    End Sub
+
+    Private Shared Sub Maus(ByVal steuerelement As Control, ByVal x As Integer, ByVal y As Integer)
+        Auslösen(steuerelement, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+    End Sub
+
+    Private Shared Sub Verknüpfung(ByVal link As LinkLabel)
+        Auslösen(link, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(link.Links(0)))
+    End Sub
+
+    ''' <summary>
+    ''' Types Bilddatei into the open file dialog (Mono's own dialog form) and presses its open
+    ''' button.
+    ''' </summary>
+    Private Shared Sub BilddateiWählen()
+        Dim feld = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialog)
+        CType(feld("fileNameComboBox"), ComboBox).Text = Bilddatei
+        CType(feld("openSaveButton"), Button).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' A small picture file in the temp folder, made on first use.
+    ''' </summary>
+    Private Shared Function Bild(ByVal name As String) As String
+        Dim datei = Path.Combine(Path.GetTempPath(), name & ".bmp")
+        If Not File.Exists(datei) Then
+            Using b As New Bitmap(20, 20)
+                b.Save(datei, Imaging.ImageFormat.Bmp)
+            End Using
+        End If
+        Return datei
+    End Function
+
+    ''' <summary>
+    ''' Waits until the link handler is past its file dialog: an Invoke can still run inside the
+    ''' dialog's modal loop right after the dialog was answered.
+    ''' </summary>
+    Private Shared Sub NachDemDialog(ByVal p As Programm)
+        For versuch = 1 To 50
+            Try
+                p.Ausführen(AddressOf DialogZu)
+                Return
+            Catch
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+    End Sub
+
+    Private Shared Sub DialogZu()
+        If New StackTrace().GetFrames().Any(Function(r) r.GetMethod().DeclaringType Is GetType(CommonDialog)) Then Throw New InvalidOperationException()
+    End Sub
+
+    Private Shared Function Bildvon(ByVal steuerelement As Control) As Bitmap
+        Dim bild As New Bitmap(steuerelement.Width, steuerelement.Height)
+        steuerelement.DrawToBitmap(bild, New Rectangle(0, 0, bild.Width, bild.Height))
+        Return bild
+    End Function
+
+    Private Shared Function Seitenbild() As Bitmap
+        Return Bildvon(formmain.PictureBoxAnzeige)
+    End Function
+
+    ''' <summary>
+    ''' The number of page pixels close to that colour (text edges are smoothed).
+    ''' </summary>
+    Private Shared Function Punkte(ByVal farbe As Color) As Integer
+        Dim bild = Seitenbild()
+        For x = 0 To bild.Width - 1
+            For y = 0 To bild.Height - 1
+                Dim c = bild.GetPixel(x, y)
+                If Math.Abs(CInt(c.R) - farbe.R) + Math.Abs(CInt(c.G) - farbe.G) + Math.Abs(CInt(c.B) - farbe.B) < 90 Then Punkte += 1
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Whether hatch cell n of a grid (16 px cells, seven to a row) is drawn in the green of the
+    ''' chosen style rather than yellow and red.
+    ''' </summary>
+    Private Shared Function Markiert(ByVal raster As PictureBox, ByVal n As Integer) As Boolean
+        Dim bild = Bildvon(raster)
+        For x = (n Mod 7) * 16 + 2 To (n Mod 7) * 16 + 13
+            For y = (n \ 7) * 16 + 2 To (n \ 7) * 16 + 13
+                Dim c = bild.GetPixel(x, y)
+                If c.G > 100 And c.R < 160 Then Return True
+            Next
+        Next
+        Return False
+    End Function
+End Class
