@@ -127,9 +127,9 @@ Partial Public Class FrmDatabase
     End Sub
 
     Private Sub DataGridDatabase_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridDatabase.CurrentCellChanged
-        ' The row number is the position in the grid's view. It can differ from the table order
-        ' once the grid is sorted.
-        prg.dataIndex = DataGridDatabase.CurrentCell.RowNumber
+        ' The row number is the position in the grid's view (sorted, or the new-row line after the
+        ' last record); dataIndex is the record's row in the table, so the new-row line keeps it.
+        If DataGridDatabase.CurrentCell.RowNumber < prg.dataset.Tables(0).Rows.Count Then prg.dataIndex = prg.dataset.Tables(0).Rows.IndexOf(DataViewDatabase(DataGridDatabase.CurrentCell.RowNumber).Row)
     End Sub
 
     Private Sub MenuItemDataCaptionEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDataCaptionEdit.Click

@@ -33,7 +33,7 @@ Public Class FrmDateImport
                 ' File number 1 is read but not opened here, so it must already be open when the
                 ' form loads.
                 Do While Not EOF(1)
-                    Input(1, s)
+                    s = LineInput(1)
                     list.Add(s)
                 Loop
             Case ".SFE", ".SFV", ".SFB"
@@ -128,6 +128,24 @@ Public Class FrmDateImport
                                 list.Add(temp)
                             End If
                         Next
+                    Else
+                        ' A document of this version (ClassDaten.speichern): after
+                        ' "Adressendatenbank" come the column count, the row count and the cells
+                        ' row by row, Id first, each record ending with a tab like those above.
+                        Do While s <> "Adressendatenbank"
+                            Input(1, s)
+                        Loop
+                        Dim spalten As Integer
+                        Input(1, spalten)
+                        Input(1, i)
+                        For j = 1 To i
+                            temp = ""
+                            For k = 1 To spalten
+                                Input(1, s)
+                                temp += sf.stringSave(s) & vbTab
+                            Next
+                            list.Add(temp)
+                        Next
                     End If
                 Catch ex As Exception
                     ' On a read error, the records read so far stay in the list and can still be
@@ -145,8 +163,10 @@ Public Class FrmDateImport
             Dim i9 As Integer
             For i9 = 0 To strings.GetUpperBound(0)
                 ListBoxImport.Items.Add(strings(i9))
-                ' By default file column n goes to table column n.
-                bind(i9) = i9
+                ' By default file column n goes to table column n; a text file has no Id column, so
+                ' its column n goes to table column n + 1. Columns beyond the table are not imported.
+                bind(i9) = If(Extension = ".TXT", i9 + 1, i9)
+                If bind(i9) >= ListBoxDatabase.Items.Count Then bind(i9) = 0
             Next
             If ListBoxImport.Items.Count > 0 Then
                 ListBoxImport.SelectedIndex = 0
