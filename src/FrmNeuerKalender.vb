@@ -145,6 +145,7 @@ Public Class FrmNeuerKalender
             dokument(1).seiteIndex = 1
         ElseIf RadioButtonQuick.Checked Then
             ' Uses the same number as the preview image, so Kalender3.jpg opens Kalender3.kal.
+            prg.kalenderNr = ListBox1.SelectedIndex + 1
             prg.ladefile = sf.PfadProgramm & "\Daten\Kalender" & CStr(ListBox1.SelectedIndex + 1) & ".kal"
             prg.optionenSetzen = True
 
@@ -355,10 +356,6 @@ Public Class FrmNeuerKalender
     Private Sub ListBox1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ListBox1.DrawItem
         ' hier werden die Seitenweisen Daten aufgefrischt
         Dim picKalender As System.Drawing.Image = System.Drawing.Image.FromFile(sf.PfadProgramm & "/Daten/Kalender" & CStr(e.Index + 1) & ".jpg")
-
-        ' Drawing an item at the top of the visible area selects it, so scrolling the list also
-        ' changes the chosen template.
-        If e.Bounds.Y = 0 Then ListBox1.SelectedIndex = e.Index
 
         If e.Index = ListBox1.SelectedIndex Then
             ' The selected item gets a vertical title gradient. The others are painted in the
