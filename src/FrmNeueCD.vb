@@ -52,7 +52,6 @@ Public Class FrmNeueCD
 
     prg.menüleisenteEnable()
     With dokument(1)
-      If prg.inch = False Then
         .randlinks = 0
         .randoben = 0
         .randrechts = 0
@@ -114,7 +113,6 @@ Public Class FrmNeueCD
           .querformat = True
         End If
         .seiteIndex = 1
-      End If
     End With
     g = Me.CreateGraphics()
     ' Pixels per millimetre from the screen DPI; at 96 dpi this is 96 / 25.4 ≈ 3.78 pixels per mm.
