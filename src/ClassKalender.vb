@@ -2636,12 +2636,12 @@ Public Class ClassKalender
 							If Me.typ = ClassKalender.MyKalendertyp.Woche Then
 								'Kalenderblatt setzen
 								iMont = monat
-								' In week mode, if ISO week 1 does not begin on 1 January, the
-								' week index is lowered by one before its Monday is looked up.
-								' Example: week 1 of 2015 begins on 29 December 2014, so index 5
-								' shows ISO week 4. In 2024 week 1 begins on 1 January, so index 5
-								' shows week 5.
-								If GetStartOfCalendarWeek(jahr, 1).Day > 1 Then iMont -= 1
+								' In week mode, if ISO week 1 begins after 1 January, index 1 is
+								' the last week of the year before, so the week index is lowered
+								' by one before its Monday is looked up. Example: week 1 of 2021
+								' begins on 4 January, so index 5 shows ISO week 4. In 2015 week 1
+								' begins on 29 December 2014, so index 5 shows week 5.
+								If GetStartOfCalendarWeek(jahr, 1) > New Date(jahr, 1, 1) Then iMont -= 1
 								If iMont > 0 Then
 									monat = GetStartOfCalendarWeek(jahr, iMont).Month
 								Else
@@ -2664,7 +2664,7 @@ Public Class ClassKalender
 				'Kalenderblatt setzen
 				If Me.typ = ClassKalender.MyKalendertyp.Woche Then
 					iMont = monat
-					If GetStartOfCalendarWeek(jahr, 1).Day > 1 Then iMont -= 1
+					If GetStartOfCalendarWeek(jahr, 1) > New Date(jahr, 1, 1) Then iMont -= 1
 
 					' Day, month and year move to the Monday of the shown week, which may lie in
 					' the previous year, so berechne refills the tables for that year.
