@@ -1850,15 +1850,16 @@ Public Class ClassSchrift
         End If
     End Sub
     Public Sub setStretchHeight(ByVal gr As Graphics, ByVal höhe As Single)
-        ' One fifth of the height is kept free. A reference font at 10 times zoom is measured with
-        ' "Tg", which covers both cap height and descender, and Size is scaled in proportion.
-        ' Example: a 20 mm frame leaves 16 mm, and if "Tg" measures 4 mm, then Size = 16 / 4 * 10
-        ' = 40.
+        ' One fifth of the height is kept free. A reference font at 10 times zoom is measured by
+        ' its line height in millimetres (GetHeight at 25.4 dpi) taken back to 100 %, and Size is
+        ' scaled in proportion (MeasureString under Mono ignores the page unit and scale).
+        ' Example: a 20 mm frame leaves 16 mm, and if the line measures 4 mm, then Size = 16 / 4 *
+        ' 10 = 40.
         höhe = höhe - höhe / 5
         ' The page unit of the caller's Graphics stays at millimetres after this returns.
         gr.PageUnit = GraphicsUnit.Millimeter
         Dim f As New Font(fontName, 10 * anzeige.Zoom)
         gr.MeasureString("f", f)
-        Me.Size = (CInt(höhe / gr.MeasureString("Tg", f).Height * 10))
+        Me.Size = (CInt(höhe / (f.GetHeight(25.4F) / anzeige.Zoom) * 10))
     End Sub
 End Class
