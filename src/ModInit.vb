@@ -225,6 +225,7 @@ Module ModInit
         ClassKalender.feiertagPfingstsonntag = True
         ClassKalender.feiertagReformationstag = True
         ClassKalender.feiertagSilvester = True
+        ClassKalender.feiertagTagDerDeutschenEinheit = True
         ClassKalender.feiertagMaifeiertag = True
         ClassKalender.feiertagValentinstag = True
         ClassKalender.feiertagWeihnachtsfeiertag1 = True
