@@ -1,6 +1,7 @@
 ''' <summary>
 ''' J10: the holidays, weekdays and calendar weeks that ClassKalender.berechne and GetCalendarWeek
-''' give the calendar pages, in the running SF-Kalender with its German holiday settings.
+''' give the calendar pages, and a page drawn by ClassKalender.paint, in the running SF-Kalender
+''' with its German holiday settings.
 ''' </summary>
 Public Class KalenderTests
     Private Shared Function FeiertagAm(ByVal jahr As Integer, ByVal monat As Integer, ByVal tag As Integer) As String
@@ -25,6 +26,7 @@ Public Class KalenderTests
         Assert.Equal("Buß- und Bettag", FeiertagAm(2025, 11, 19))
         Assert.Equal("1. Advent", FeiertagAm(2025, 11, 30))
         Assert.Equal("Neujahr", FeiertagAm(2025, 1, 1))
+        Assert.Equal("Tag der Deutschen Einheit", FeiertagAm(2025, 10, 3))
         Assert.Equal("1. Weihnachtsfeiertag", FeiertagAm(2025, 12, 25))
         Assert.Equal("", FeiertagAm(2025, 4, 17))
         ' Easter Sunday 2024 is 31 March.
@@ -89,6 +91,99 @@ Public Class KalenderTests
         Assert.Equal(28, ClassKalender.tageImMonat(2))
         Assert.Equal(31, ClassKalender.tageImMonat(12))
         Assert.Equal("Sonntag", ClassKalender.wochentag(4, 20))
+    End Sub
+
+    ''' <summary>
+    ''' A new page with one calendar frame inserted over it, as the insert tool does.
+    ''' </summary>
+    Friend Shared Function Neu(ByVal typ As ClassKalender.MyKalendertyp, ByVal jahr As Integer, ByVal blatt As Integer) As ClassKalender
+        Dim assistent As New FrmNeuerKalender
+        assistent.Show()
+        assistent.RadioButtonOwn.Checked = True
+        assistent.ComboBoxPaper.SelectedIndex = 0
+        assistent.ButtonOk.PerformClick()
+        Dim id = seite(1).addRahmen(ClassRahmen.MyRahmentyp.Kalender)
+        rahmen(rahmen(0).getIndex(id)).rect = New RectangleF(10, 10, 190, 277)
+        Dim k = kalender(kalender(0).getIndex(id))
+        k.typ = typ
+        k.monat = blatt
+        ClassKalender.jahr = jahr
+        Return k
+    End Function
+
+    ''' <summary>
+    ''' The page drawn the way the page area draws it at 100 %; the texts that ClassKalender.paint
+    ''' hands its text frames stay behind.
+    ''' </summary>
+    Friend Shared Function Gezeichnet() As Bitmap
+        anzeige.zoomsetzen(1)
+        Dim bild As New Bitmap(formmain.PictureBoxAnzeige.Width, formmain.PictureBoxAnzeige.Height)
+        formmain.PictureBoxAnzeige.DrawToBitmap(bild, New Rectangle(Point.Empty, bild.Size))
+        Return bild
+    End Function
+
+    ''' <summary>
+    ''' The pixel row inside a day of the drawn page from Neu in month mode: one day per row of
+    ''' 7.725 mm below the title and the month header (10 + 13.85 + 23.68 mm).
+    ''' </summary>
+    Friend Shared Function Zeile(ByVal tag As Integer) As Integer
+        Return CInt((47.53 + (tag - 0.6) * 7.725) * anzeige.y_mm)
+    End Function
+
+    Private Shared Function Text(ByVal id As Integer) As String
+        Return schrift(schrift(0).getIndex(id)).text
+    End Function
+
+    <Fact>
+    Public Sub KalenderblattMitFeiertagenTerminenUndWochen()
+        Programm.Variante("SF-Kalender").Ausführen(AddressOf KalenderblattMitFeiertagenTerminenUndWochenImProgramm)
+    End Sub
+
+    Private Shared Sub KalenderblattMitFeiertagenTerminenUndWochenImProgramm()
+        ' April 2025 as one day per row; an appointment on the 10th, the 11th coloured, as the
+        ' calendar panel's appointment box and colour dialog set them.
+        Dim k = Neu(ClassKalender.MyKalendertyp.Monat, 2025, 4)
+        ClassKalender.termin(4, 10) = "Zahnarzt"
+        ClassKalender.terminFarbeHintergrund(4, 11) = Color.Yellow
+        Dim bild = Gezeichnet()
+        Assert.Equal("April", Text(k.IdSchriftMonat))
+        Assert.Equal("Zahnarzt", Text(k.IdSchriftTermin))
+        ' Holidays of the month in order, the last one stays: Weißer Sonntag on the 27th; the
+        ' last Monday, the 28th, carries week 18.
+        Assert.Equal("Weißer Sonntag", Text(k.IdSchriftFeiertag))
+        Assert.Equal("18", Text(k.IdSchriftWoche))
+        ' On screen Good Friday (18th) has the holiday fill, the day before is a plain weekday,
+        ' the 11th has its appointment colour.
+        Assert.Equal(Color.LightGray.ToArgb, bild.GetPixel(CInt(12 * anzeige.x_mm), Zeile(18)).ToArgb)
+        Assert.Equal(Color.White.ToArgb, bild.GetPixel(CInt(12 * anzeige.x_mm), Zeile(17)).ToArgb)
+        Assert.Equal(Color.Yellow.ToArgb, bild.GetPixel(CInt(150 * anzeige.x_mm), Zeile(11)).ToArgb)
+        ' A stretched text takes four fifths of its frame's height (month header 23.68 mm).
+        Dim zeilenhöhe = New Font(schrift(schrift(0).getIndex(k.IdSchriftMonat)).fontName, schrift(schrift(0).getIndex(k.IdSchriftMonat)).Size).GetHeight(25.4F)
+        Assert.InRange(zeilenhöhe, 0.7 * 23.68, 0.85 * 23.68)
+    End Sub
+
+    <Fact>
+    Public Sub WochenblätterZählenAbDerWocheDesNeujahrs()
+        Programm.Variante("SF-Kalender").Ausführen(AddressOf WochenblätterZählenAbDerWocheDesNeujahrsImProgramm)
+    End Sub
+
+    Private Shared Sub WochenblätterZählenAbDerWocheDesNeujahrsImProgramm()
+        ' 2025: week 1 begins on 30 December 2024 and holds New Year, so sheet 1 is week 1 and
+        ' sheet 16 is week 16.
+        Dim k = Neu(ClassKalender.MyKalendertyp.Woche, 2025, 1)
+        Gezeichnet()
+        Assert.Equal("1", Text(k.IdSchriftWoche))
+        Assert.Equal("5", Text(k.IdSchriftDatumSonntag))
+        k.monat = 16
+        Gezeichnet()
+        Assert.Equal("16", Text(k.IdSchriftWoche))
+        ' 2021: New Year lies in week 53 of 2020, which is sheet 1.
+        k.monat = 1
+        ClassKalender.jahr = 2021
+        Gezeichnet()
+        Assert.Equal("53", Text(k.IdSchriftWoche))
+        Assert.Equal("3", Text(k.IdSchriftDatumSonntag))
+        Assert.Equal(2021, ClassKalender.jahr)
     End Sub
 
     <Fact>
