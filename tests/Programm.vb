@@ -27,7 +27,16 @@ Public Class Programm
                 laufend.Beenden()
                 AppDomain.Unload(laufendDomäne)
                 laufend = Nothing
+            Else
+                ' At the end of the run the last variant is closed the same way, before Mono's
+                ' shutdown aborts its UI thread into the save question, which then waits forever.
+                AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() laufend.Beenden()
             End If
+            ' Mono's WinForms, in a later AppDomain of the same process, loses the main window
+            ' (NullReferenceException in SetMenu, disposed FrmMain) when the variant starts with the
+            ' window size an earlier run wrote to config.xml; so each start gets the default size.
+            Dim einstellungen = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "SF Software", name, "config.xml")
+            If File.Exists(einstellungen) Then File.WriteAllText(einstellungen, Regex.Replace(File.ReadAllText(einstellungen), "<Fenster\w*>[^<]*</Fenster\w*>", ""))
             Dim ordner = Path.GetDirectoryName(GetType(Programm).Assembly.Location)
             Dim config = File.ReadAllText(Path.Combine(ordner, "CALVILIN.exe.config"))
             config = Regex.Replace(config, "key=""Programmname"" value=""[^""]*""", "key=""Programmname"" value=""" & name & """")
