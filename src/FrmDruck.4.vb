@@ -67,9 +67,14 @@ Partial Public Class FrmDruck
         PrintDocumentJustification.DefaultPageSettings.Margins.Top = 0
 
         Dim hdc As IntPtr = e.Graphics.GetHdc()
-        offsetX = GetDeviceCaps(hdc, 112)
-        offsetY = GetDeviceCaps(hdc, 113)
-        e.Graphics.ReleaseHdc(hdc)
+        Try
+            offsetX = GetDeviceCaps(hdc, 112)
+            offsetY = GetDeviceCaps(hdc, 113)
+        Catch ex As Exception
+            sf.fehlerLog("getdc - " & ex.Message)
+        Finally
+            e.Graphics.ReleaseHdc(hdc)
+        End Try
 
         PrintDocumentKarte.DefaultPageSettings.Landscape = False
 
@@ -352,9 +357,12 @@ Partial Public Class FrmDruck
         If Not vorschau Then
             Try
                 Dim hdc As IntPtr = e.Graphics.GetHdc()
-                offsetX = GetDeviceCaps(hdc, 112)
-                offsetY = GetDeviceCaps(hdc, 113)
-                e.Graphics.ReleaseHdc(hdc)
+                Try
+                    offsetX = GetDeviceCaps(hdc, 112)
+                    offsetY = GetDeviceCaps(hdc, 113)
+                Finally
+                    e.Graphics.ReleaseHdc(hdc)
+                End Try
                 e.Graphics.TranslateTransform(-offsetX / (e.Graphics.DpiX / 25.4), -offsetY / (e.Graphics.DpiY / 25.4))
             Catch ex As Exception
                 Call sf.fehlerLog("getdc - " & ex.Message)
@@ -489,9 +497,12 @@ Partial Public Class FrmDruck
         If Not vorschau Then
             Try
                 Dim hdc As IntPtr = e.Graphics.GetHdc()
-                offsetX = GetDeviceCaps(hdc, 112)
-                offsetY = GetDeviceCaps(hdc, 113)
-                e.Graphics.ReleaseHdc(hdc)
+                Try
+                    offsetX = GetDeviceCaps(hdc, 112)
+                    offsetY = GetDeviceCaps(hdc, 113)
+                Finally
+                    e.Graphics.ReleaseHdc(hdc)
+                End Try
                 e.Graphics.TranslateTransform(-offsetX / (e.Graphics.DpiX / 25.4), -offsetY / (e.Graphics.DpiY / 25.4))
             Catch ex As Exception
                 Call sf.fehlerLog("getdc - " & ex.Message)
@@ -538,6 +549,86 @@ Partial Public Class FrmDruck
             e.HasMorePages = False
             ' Resets to page 1 so the next job starts from the beginning.
             seiteDrucken = 1
+        End If
+
+        g.ResetTransform()
+        prg.drucken = False
+    End Sub
+
+    ''' <summary>
+    ''' One SF-Karte card per sheet at its real size: the front (seite 1) in the first pass, the
+    ''' back (seite 2) in the second, with the device offset, scaling and calibration of a real
+    ''' print and the marks of the first pass.
+    ''' </summary>
+    Private Sub PrintDocumentKarte_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentKarte.PrintPage
+        Dim g As Graphics = e.Graphics
+        Dim s_black As New Pen(Color.Black, 0.1)
+        Dim s_dash_black As New Pen(Color.Black, 0.1)
+        Dim offsetY, offsetX As Integer
+        prg.drucken = True
+        s_dash_black.DashStyle = Drawing2D.DashStyle.DashDot
+
+        g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
+        g.PageUnit = GraphicsUnit.Millimeter
+        g.ResetTransform()
+
+        If Not vorschau Then
+            Try
+                Dim hdc As IntPtr = e.Graphics.GetHdc()
+                Try
+                    offsetX = GetDeviceCaps(hdc, 112)
+                    offsetY = GetDeviceCaps(hdc, 113)
+                Finally
+                    e.Graphics.ReleaseHdc(hdc)
+                End Try
+                e.Graphics.TranslateTransform(-offsetX / (e.Graphics.DpiX / 25.4), -offsetY / (e.Graphics.DpiY / 25.4))
+            Catch ex As Exception
+                Call sf.fehlerLog("getdc - " & ex.Message)
+            End Try
+
+            If (prg.DruckProzentX <> 1) Or (prg.DruckProzentY <> 1) Then
+                g.ScaleTransform(prg.DruckProzentX, prg.DruckProzentY)
+            End If
+            If prg.DruckKalibrierungX <> 0 Or prg.DruckKalibrierungY <> 0 Then
+                g.TranslateTransform(prg.DruckKalibrierungX, prg.DruckKalibrierungY)
+            End If
+        End If
+
+        ' A landscape card is turned onto portrait paper as the calendar is.
+        If dokument(1).querformat Then
+            g.TranslateTransform(dokument(1).höhe, 0)
+            g.RotateTransform(90)
+        End If
+
+        If durchlauf = 1 Then
+            seite(1).paint(g)
+            g.ResetClip()
+            ' Cut marks as on the card sheets; a folding card gets its fold line in the middle.
+            If prg.schnittmarken Then
+                g.DrawLine(s_dash_black, -3, 0, 3, 0)
+                g.DrawLine(s_dash_black, 0, -3, 0, 3)
+                g.DrawLine(s_dash_black, seite(1).breite - 3, 0, seite(1).breite + 3, 0)
+                g.DrawLine(s_dash_black, seite(1).breite, -3, seite(1).breite, 3)
+                g.DrawLine(s_dash_black, -3, seite(1).höhe, 3, seite(1).höhe)
+                g.DrawLine(s_dash_black, 0, seite(1).höhe - 3, 0, seite(1).höhe + 3)
+                g.DrawLine(s_dash_black, seite(1).breite - 3, seite(1).höhe, seite(1).breite + 3, seite(1).höhe)
+                g.DrawLine(s_dash_black, seite(1).breite, seite(1).höhe - 3, seite(1).breite, seite(1).höhe + 3)
+            End If
+            If prg.knickmarken And dokument(1).Key <> "Postkarte" Then
+                g.DrawLine(s_black, seite(1).breite / 2, 0, seite(1).breite / 2, seite(1).höhe)
+            End If
+        ElseIf durchlauf = 2 Then
+            seite(2).paint(g)
+        End If
+
+        ' One card per sheet; when all are out and the back has frames, the count is restored for
+        ' the second pass, as for the card sheets.
+        nochzudrucken -= 1
+        If nochzudrucken > 0 Then
+            setDataIndex()
+            e.HasMorePages = True
+        ElseIf ClassSeite.count > 1 Then
+            If seite(2).rahmenAnzahl > 0 Then nochzudrucken = gesamtDruckAnzahl
         End If
 
         g.ResetTransform()

@@ -53,9 +53,12 @@ Partial Public Class FrmDruck
                 ' While the HDC is held, the Graphics object must not be drawn on, so it is
                 ' released before the transform is applied.
                 hdc = e.Graphics.GetHdc
-                imageablePhysicalOffsetX = GetDeviceCaps(hdc, 112) '' PHYSICALOFFSETX = 112
-                imageablePhysicalOffsetY = GetDeviceCaps(hdc, 113) '' PHYSICALOFFSETY = 113
-                e.Graphics.ReleaseHdc(hdc)
+                Try
+                    imageablePhysicalOffsetX = GetDeviceCaps(hdc, 112) '' PHYSICALOFFSETX = 112
+                    imageablePhysicalOffsetY = GetDeviceCaps(hdc, 113) '' PHYSICALOFFSETY = 113
+                Finally
+                    e.Graphics.ReleaseHdc(hdc)
+                End Try
                 ' Converts device pixels to millimetres by dividing by dots per mm. For example,
                 ' 100 px at 600 dpi is 100 / (600 / 25.4) ≈ 4.23 mm. Shifting back by this amount
                 ' makes page coordinates measure from the physical paper edge rather than the

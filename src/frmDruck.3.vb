@@ -474,6 +474,8 @@ Partial Public Class FrmDruck
         PrintPreviewDialog1.Document = PrintDocumentKalender
     End Select
     PrintPreviewDialog1.ShowDialog()
+    ' Mono's preview leaves its own print controller on the document; Drucken would print into it.
+    PrintPreviewDialog1.Document.PrintController = New Printing.StandardPrintController
     ' After the preview, the same shared state is reset as after printing.
     prg.dataIndex = 0
     prg.seriennummer = 0
