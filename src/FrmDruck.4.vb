@@ -53,10 +53,11 @@ Partial Public Class FrmDruck
     End Sub
 
     Private Sub PrintDocumentJustification_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocumentJustification.PrintPage
-        ' Bounds are in hundredths of an inch, and multiplying by 0.254 gives millimetres, so 827
-        ' becomes 210 mm. The sheet size is taken from PrintDocumentKarte.
-        Dim hoehe As Single = PrintDocumentKarte.DefaultPageSettings.Bounds.Height * 0.254
-        Dim breite As Single = PrintDocumentKarte.DefaultPageSettings.Bounds.Width * 0.254
+        ' The paper size is in hundredths of an inch, and multiplying by 0.254 gives millimetres,
+        ' so 827 becomes 210 mm. The sheet size is taken from PrintDocumentKarte (its Bounds leave
+        ' out the margins under Mono).
+        Dim hoehe As Single = PrintDocumentKarte.DefaultPageSettings.PaperSize.Height * 0.254
+        Dim breite As Single = PrintDocumentKarte.DefaultPageSettings.PaperSize.Width * 0.254
         Dim g As Graphics = e.Graphics
         Dim s_black As Pen = New Pen(Color.Black, 0.1)
         Dim offsetY, offsetX As Integer

@@ -271,9 +271,11 @@ Partial Public Class FrmDruck
                     ' Narrowed by 1 mm so the right-aligned text does not touch the tab border.
                     tabRectangle.Width = tabRectangle.Width - 1
 
-                    ' The font size is in points, so it is not affected by the millimetre page
-                    ' unit.
-                    pr.DrawString(prg.tabText, New Drawing.Font("Arial", 10), Drawing.Brushes.Black, tabRectangle, format)
+                    ' libgdiplus (Mono) draws no string into a layout rectangle under the
+                    ' millimetre page unit, so the outline of the 10 pt text is filled.
+                    Dim tabSchrift As New Drawing2D.GraphicsPath
+                    tabSchrift.AddString(prg.tabText, New Drawing.FontFamily("Arial"), 0, sf.ZollinMM(10 / 72), tabRectangle, format)
+                    pr.FillPath(Drawing.Brushes.Black, tabSchrift)
 
                 End If
 
