@@ -53,9 +53,12 @@ Partial Public Class FrmDruck
                 ' While the HDC is held, the Graphics object must not be drawn on, so it is
                 ' released before the transform is applied.
                 hdc = e.Graphics.GetHdc
-                imageablePhysicalOffsetX = GetDeviceCaps(hdc, 112) '' PHYSICALOFFSETX = 112
-                imageablePhysicalOffsetY = GetDeviceCaps(hdc, 113) '' PHYSICALOFFSETY = 113
-                e.Graphics.ReleaseHdc(hdc)
+                Try
+                    imageablePhysicalOffsetX = GetDeviceCaps(hdc, 112) '' PHYSICALOFFSETX = 112
+                    imageablePhysicalOffsetY = GetDeviceCaps(hdc, 113) '' PHYSICALOFFSETY = 113
+                Finally
+                    e.Graphics.ReleaseHdc(hdc)
+                End Try
                 ' Converts device pixels to millimetres by dividing by dots per mm. For example,
                 ' 100 px at 600 dpi is 100 / (600 / 25.4) ≈ 4.23 mm. Shifting back by this amount
                 ' makes page coordinates measure from the physical paper edge rather than the
@@ -268,9 +271,11 @@ Partial Public Class FrmDruck
                     ' Narrowed by 1 mm so the right-aligned text does not touch the tab border.
                     tabRectangle.Width = tabRectangle.Width - 1
 
-                    ' The font size is in points, so it is not affected by the millimetre page
-                    ' unit.
-                    pr.DrawString(prg.tabText, New Drawing.Font("Arial", 10), Drawing.Brushes.Black, tabRectangle, format)
+                    ' libgdiplus (Mono) draws no string into a layout rectangle under the
+                    ' millimetre page unit, so the outline of the 10 pt text is filled.
+                    Dim tabSchrift As New Drawing2D.GraphicsPath
+                    tabSchrift.AddString(prg.tabText, New Drawing.FontFamily("Arial"), 0, sf.ZollinMM(10 / 72), tabRectangle, format)
+                    pr.FillPath(Drawing.Brushes.Black, tabSchrift)
 
                 End If
 
