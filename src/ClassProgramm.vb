@@ -1555,7 +1555,8 @@ Public Class ClassProgramm
     Public Sub createImages()
         ' Draws the thumbnail strips for all template catalogues. Each strip is one column of
         ' 48-pixel cells. Each cell gets a light grey shadow 8 pixels in and a white 40 by 40
-        ' field 4 pixels in, so 4 pixels of shadow show at the right and bottom.
+        ' field 4 pixels in, so 4 pixels of shadow show at the right and bottom. The strips are
+        ' 32-bit ARGB bitmaps: a PictureBox under Mono draws no 24-bit image.
         Dim pen4 As SolidBrush
         Dim rect As Rectangle
         Dim zw, y As Integer
@@ -1572,7 +1573,7 @@ Public Class ClassProgramm
                 'Hintergrund erstellen
                 .PictureBoxBackground.Height = countHintergründe * 48 + 3
                 .PictureBoxBackground.Width = 51
-                imageBackground = New Bitmap(.PictureBoxBackground.Width, .PictureBoxBackground.Height, PixelFormat.Format24bppRgb)
+                imageBackground = New Bitmap(.PictureBoxBackground.Width, .PictureBoxBackground.Height, PixelFormat.Format32bppArgb)
                 g = Graphics.FromImage(imageBackground)
                 g.Clear(Color.WhiteSmoke)
                 rect.X = 0
@@ -1604,7 +1605,7 @@ Public Class ClassProgramm
                 'Script erstellen
                 .PictureBoxFrame.Height = countFrames * 48 + 3
                 .PictureBoxFrame.Width = 51
-                imageFrame = New Bitmap(.PictureBoxFrame.Width, .PictureBoxFrame.Height, PixelFormat.Format24bppRgb)
+                imageFrame = New Bitmap(.PictureBoxFrame.Width, .PictureBoxFrame.Height, PixelFormat.Format32bppArgb)
                 g = Graphics.FromImage(imageFrame)
                 g.Clear(Color.WhiteSmoke)
                 rect.X = 0
@@ -1632,7 +1633,7 @@ Public Class ClassProgramm
                 'Font erstellen
                 .PictureBoxFont.Height = countFonts * 48 + 3
                 .PictureBoxFont.Width = 51
-                imageFont = New Bitmap(.PictureBoxFont.Width, .PictureBoxFont.Height, PixelFormat.Format24bppRgb)
+                imageFont = New Bitmap(.PictureBoxFont.Width, .PictureBoxFont.Height, PixelFormat.Format32bppArgb)
                 g = Graphics.FromImage(imageFont)
                 g.Clear(Color.WhiteSmoke)
                 rect.X = 0
@@ -1665,7 +1666,7 @@ Public Class ClassProgramm
                 'Design erstellen
                 .PictureBoxDesign.Height = countDesign * 48 + 3
                 .PictureBoxDesign.Width = 51
-                imageDesign = New Bitmap(.PictureBoxDesign.Width, .PictureBoxDesign.Height, PixelFormat.Format24bppRgb)
+                imageDesign = New Bitmap(.PictureBoxDesign.Width, .PictureBoxDesign.Height, PixelFormat.Format32bppArgb)
                 g = Graphics.FromImage(imageDesign)
                 g.Clear(Color.WhiteSmoke)
                 rect.X = 0
@@ -1721,7 +1722,7 @@ Public Class ClassProgramm
                 'Clipart erstellen
                 .PictureBoxCliparts.Height = countCliparts * zw + 3
                 .PictureBoxCliparts.Width = zw + 3
-                imageClipart = New Bitmap(.PictureBoxCliparts.Width, .PictureBoxCliparts.Height, PixelFormat.Format24bppRgb)
+                imageClipart = New Bitmap(.PictureBoxCliparts.Width, .PictureBoxCliparts.Height, PixelFormat.Format32bppArgb)
                 j = Graphics.FromImage(imageClipart)
                 j.Clear(Color.WhiteSmoke)
                 rect.X = 0
@@ -1747,7 +1748,7 @@ Public Class ClassProgramm
                     zw = 48
                     .PictureBoxTextDesign.Height = 6 * zw + 3
                     .PictureBoxTextDesign.Width = zw + 3
-                    imageTextDesign = New Bitmap(.PictureBoxTextDesign.Width, .PictureBoxTextDesign.Height, PixelFormat.Format24bppRgb)
+                    imageTextDesign = New Bitmap(.PictureBoxTextDesign.Width, .PictureBoxTextDesign.Height, PixelFormat.Format32bppArgb)
                     j = Graphics.FromImage(imageTextDesign)
                     j.Clear(Color.WhiteSmoke)
                     rect.X = 0

@@ -97,10 +97,10 @@ Public Class ClassRTF
         Dim onefloat As Single
         Dim onecolor As Color
         onefloat = 0
-        ' Count comes first so load can restore it. The rest is a fixed block of defaults, written
-        ' once and not per element.
+        ' Count comes first so load can restore it, then the id that ties this element to its
+        ' frame. The rest is a fixed block of defaults.
         FileSystem.WriteLine(1, count())
-        FileSystem.WriteLine(1, "")           ' id
+        FileSystem.WriteLine(1, id)           ' id
         FileSystem.WriteLine(1, "")        ' winkel
         FileSystem.WriteLine(1, "")      ' x
         FileSystem.WriteLine(1, "")      ' y
@@ -145,11 +145,11 @@ Public Class ClassRTF
         Dim onefloat As Single
         Dim onestr As String
 
-        ' Reads back in exactly the order and types save writes: one Integer, ten strings, ten
-        ' Singles, ten Booleans, three colours. Changing either list alone shifts every later
-        ' field.
+        ' Reads back in exactly the order and types save writes: one Integer, the id, nine
+        ' strings, ten Singles, ten Booleans, three colours. Changing either list alone shifts
+        ' every later field.
         FileSystem.Input(1, count())
-        FileSystem.Input(1, onestr)
+        FileSystem.Input(1, id)
         FileSystem.Input(1, onestr)
         FileSystem.Input(1, onestr)
         FileSystem.Input(1, onestr)

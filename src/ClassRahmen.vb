@@ -1388,7 +1388,7 @@ Public Class ClassRahmen
 
     ''' <summary>
     ''' Deletes all frames and their sub-objects. Slot 0 gets a new spare instance, so calls through
-    ''' rahmen(0) keep working.
+    ''' rahmen(0) keep working; it is also the current frame, so nothing points at a deleted one.
     ''' </summary>
     Sub clear()
         schrift(0).clear()
@@ -1398,6 +1398,8 @@ Public Class ClassRahmen
         count = 0
         ReDim rahmen(count)
         rahmen(count) = New ClassRahmen
+        index = 0
+        rahmen_select = rahmen(0)
     End Sub
 
 #End Region

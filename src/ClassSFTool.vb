@@ -163,12 +163,13 @@ Public Class ClassSFTool
         End Set
     End Property
 
+    ' The default file opened at the start: the one config.xml keeps as prg.DateiDefault.
     Public Property FileStandard() As String
         Get
-            Return s13
+            Return prg.DateiDefault
         End Get
         Set(ByVal Value As String)
-            s13 = Value
+            prg.DateiDefault = Value
         End Set
     End Property
 

@@ -165,11 +165,11 @@ Partial Public Class FrmMain
 
     Private Sub FrmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' The admin menu item appears only for Shift+F11 directly after Shift+F12; Shift+F12 sets
-        ' adminSchritt to 1, and any other key press falls into the Else below and resets the
-        ' sequence.
+        ' adminSchritt to 1, and any other key press except Shift itself (pressed again for F11)
+        ' falls into the Else below and resets the sequence.
         If e.KeyCode = Windows.Forms.Keys.F11 And e.Shift And adminSchritt = 1 Then
             MenuItemAdmin.Visible = True
-        Else
+        ElseIf e.KeyCode <> Windows.Forms.Keys.ShiftKey Then
             adminSchritt = 0
         End If
         ' Every key below except F11 is ignored while text is being typed into a frame, so Delete
@@ -589,12 +589,13 @@ Partial Public Class FrmMain
                 ' content always follows its frame.
                 prg.listClipboard.Add(rahmen(0).Copy(rahmen(rahmen(0).getIndex(seite(ClassSeite.index).GruppenId(i)))))
 
-                ' Picture frames add only the frame copy; text and shape frames add their content
-                ' found by the frame id.
+                ' Text, shape and RTF frames add their content found by the frame id.
                 If r.typ = ClassRahmen.MyRahmentyp.Schrift Then
                     prg.listClipboard.Add(schrift(0).copy(schrift(schrift(0).getIndex(r.id))))
                 ElseIf r.typ = ClassRahmen.MyRahmentyp.Form Then
                     prg.listClipboard.Add(formen(0).Copy(formen(formen(0).GetIndex(r.id))))
+                ElseIf r.typ = ClassRahmen.MyRahmentyp.RTF Then
+                    prg.listClipboard.Add(rtf(0).copy(rtf(rtf(0).getIndex(r.id))))
                 ElseIf r.typ = ClassRahmen.MyRahmentyp.Kalender Then
                     ' A calendar is made of many linked frames, shapes and text records, all found
                     ' through the ids stored in the calendar object. All of them are copied with

@@ -83,15 +83,15 @@ Partial Public Class FrmMain
                     ' Clears the selection before the pasted frames are marked selected.
                     rahmen(0).selektierenAlleAus()
                     i = 0
-                    ' Layout of prg.listClipboard: a Form or Schrift frame is followed by its form
-                    ' or text object, 2 entries in all. A Kalender frame is followed by 53
+                    ' Layout of prg.listClipboard: a Form, Schrift or RTF frame is followed by its
+                    ' form, text or RTF object, 2 entries in all. A Kalender frame is followed by 53
                     ' entries, 54 in all. Stopping at Count - 1 keeps at least two entries ahead
                     ' of i. For example, one Form frame and one Schrift frame give Count 4, so i
                     ' runs 0, then 2, and stops at 4.
                     Do Until i >= prg.listClipboard.Count - 1
-                        ' The entry at i must be a ClassRahmen of type Form, Schrift or Kalender.
-                        ' Only these three branches advance i, and DirectCast throws for any other
-                        ' class.
+                        ' The entry at i must be a ClassRahmen of type Form, Schrift, RTF or
+                        ' Kalender. Only these four branches advance i, and DirectCast throws for
+                        ' any other class.
                         If DirectCast(prg.listClipboard(i), ClassRahmen).typ = ClassRahmen.MyRahmentyp.Form Then ' Rahmen ist vom Typ Form
                             'Rahmen einfügen
                             Dim rahmenindex As Integer = seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.Form)
@@ -117,8 +117,9 @@ Partial Public Class FrmMain
                             rahmen(j).idSeite = seite(ClassSeite.index).id
                             formen(objektIndex) = formen(0).copy(prg.listClipboard(i + 1))
                             formen(objektIndex).id = rahmenindex
-                            ' One undo entry for each pasted top-level frame, under its new id.
-                            prg.undoAdd(ClassProgramm.MyUndotyp.Einfügen, rahmen(j).id, 0, 0)
+                            ' One undo entry for each pasted top-level frame, under its new id and
+                            ' its page, where redo puts it back.
+                            prg.undoAdd(ClassProgramm.MyUndotyp.Einfügen, rahmen(j).id, ClassSeite.index, 0)
                             ' Skips past the frame and its object.
                             i += 2
                         ElseIf DirectCast(prg.listClipboard(i), ClassRahmen).typ = ClassRahmen.MyRahmentyp.Schrift Then 'Rahmen ist vom Typ Schrift
@@ -140,8 +141,28 @@ Partial Public Class FrmMain
                             schrift(objektIndex).id = rahmenindex
                             prg.undoAdd(ClassProgramm.MyUndotyp.Einfügen, rahmen(j).id, ClassSeite.index, 0)
                             i += 2
+                        ElseIf DirectCast(prg.listClipboard(i), ClassRahmen).typ = ClassRahmen.MyRahmentyp.RTF Then 'Rahmen ist vom Typ RTF
+                            Dim rahmenindex As Integer = seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.RTF)
+                            j = rahmen(0).getIndex(rahmenindex)
+                            Dim objektIndex As Integer = rtf(0).getIndex(rahmenindex)
+                            rahmen(j) = rahmen(0).copy(prg.listClipboard(i))
+                            rahmen(j).id = rahmenindex
+                            rahmen(j).selektiert = True
+                            rahmen(j).key = ""
+                            If rahmen(j).idSeite = seite(ClassSeite.index).id Then
+                                rahmen(j).x += 10
+                                rahmen(j).y += 10
+                            End If
+                            rahmen(j).idSeite = seite(ClassSeite.index).id
+                            rtf(objektIndex) = rtf(0).copy(prg.listClipboard(i + 1))
+                            rtf(objektIndex).id = rahmenindex
+                            prg.undoAdd(ClassProgramm.MyUndotyp.Einfügen, rahmen(j).id, ClassSeite.index, 0)
+                            i += 2
                         ElseIf DirectCast(prg.listClipboard(i), ClassRahmen).typ = ClassRahmen.MyRahmentyp.Kalender Then 'Rahmen ist vom Typ Kalender
-                            Dim rahmenindex As Integer = seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.Kalender)
+                            ' Made as a group frame, which gets no sub-frames, and given its calendar
+                            ' entry by hand: .addRahmen below makes the calendar's sub-frames once.
+                            Dim rahmenindex As Integer = seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.Gruppe)
+                            kalender(0).neu(rahmenindex)
                             j = rahmen(0).getIndex(rahmenindex)
                             Dim objektIndex As Integer
                             rahmen(j) = rahmen(0).copy(prg.listClipboard(i))

@@ -327,82 +327,12 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Fills prg.listClipboard with copies of the selected frames on the current page, then deletes
-    ''' those frames. Each frame copy is followed directly by copies of its own text, form or
-    ''' calendar objects.
+    ''' Cutting is a copy followed by deleting the selected frames, so prg.listClipboard and the
+    ''' "SF-Rahmen" marker are filled the way paste reads them.
     ''' </summary>
     Private Sub MenuItemAusschneiden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemAusschneiden.Click
-        Dim i As Integer
-        Dim r As ClassRahmen
-        ' Liste für Zwischenspeicher leeren
-        prg.listClipboard.Clear()
-        MenuItemEinfügen.Enabled = True
-        For i = 1 To seite(ClassSeite.index).rahmenAnzahl
-            ' The page holds frame ids, and getIndex maps each id to its position in rahmen.
-            r = rahmen(rahmen(0).getIndex(seite(ClassSeite.index).GruppenId(i)))
-            If r.selektiert Then
-                ' Verfügbarmachung der Einfügemöglichkeiten
-                MenuItemEinfügen.Enabled = True
-                ToolBarButtonPaste.Enabled = True
-                ' Rahmen kopieren und Rahmenobjekt in die Liste übernehmen
-                prg.listClipboard.Add(rahmen(0).copy(rahmen(rahmen(0).getIndex(seite(ClassSeite.index).GruppenId(i)))))
-
-                If r.typ = ClassRahmen.MyRahmentyp.Schrift Then
-                    ' Schriftobjekt (und bei Kalendern Schriftobjekte) in die Liste übernehmen
-                    prg.listClipboard.Add(schrift(0).copy(schrift(schrift(0).getIndex(r.id))))
-
-
-                ElseIf r.typ = ClassRahmen.MyRahmentyp.Form Then
-                    ' Formobjekt mit in die Liste übernehmen
-                    prg.listClipboard.Add(formen(0).copy(formen(formen(0).getIndex(r.id))))
-
-                ElseIf r.typ = ClassRahmen.MyRahmentyp.Kalender Then
-
-                    ' A calendar frame adds 15 form copies and then 18 text copies after its frame
-                    ' copy.
-                    Dim k As ClassKalender
-                    k = kalender(kalender(0).getIndex(r.id))
-
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenDatumMontag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenDatumSamstag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenDatumSonntag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenHintergrund)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenKalender)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IDRahmenMonat)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTagMontag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTagSamstag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTagSonntag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTermin)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTerminMontag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTerminSamstag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTerminSonntag)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenTitel)))
-                    prg.listClipboard.Add(formen(0).copy(formen(k.IdRahmenBild)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftTitel)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftDatumMontag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftDatumSamstag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftDatumSonntag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftFeiertag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftMonat)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftTermin)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftWoche)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftDatumMontag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftDatumSamstag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftDatumSonntag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftFeiertag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftMonat)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftTermin)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftWoche)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftWochentagMontag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftWochentagSamstag)))
-                    prg.listClipboard.Add(schrift(0).copy(schrift(k.IdSchriftWochentagSonntag)))
-                    k = Nothing
-                End If
-
-            End If
-            r = Nothing
-        Next
-
+        ' Rahmen kopieren
+        MenuItemKopieren.PerformClick()
 
         ' selektierte rahmen löschen
         rahmen(0).deleteSelect()

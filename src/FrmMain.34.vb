@@ -35,6 +35,9 @@ Partial Public Class FrmMain
 		' AddNew appends the new record at the end, so the position is then moved to Count - 1 to
 		' show it.
 		TextBoxData1.DataBindings.Item(0).BindingManagerBase.AddNew()
+		' The new record joins the table only when its edit ends; before that the card reads a
+		' row that does not exist.
+		TextBoxData1.DataBindings.Item(0).BindingManagerBase.EndCurrentEdit()
 		TextBoxData1.DataBindings.Item(0).BindingManagerBase.Position = TextBoxData1.DataBindings.Item(0).BindingManagerBase.Count - 1
 		TextBoxDataPos.Text = CStr(TextBoxData1.DataBindings.Item(0).BindingManagerBase.Position + 1)
 		prg.dataIndex = TextBoxData1.DataBindings.Item(0).BindingManagerBase.Position

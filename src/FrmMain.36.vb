@@ -316,6 +316,8 @@ Partial Public Class FrmMain
     Private Sub TextBoxMonat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxMonat.TextChanged
         If Not prg.optionenSetzen Then
             pictureMonat(ListBoxPictures.SelectedIndex + 1) = TextBoxMonat.Text
+            ' The calendars keep a cached picture; it is rebuilt only when flagged.
+            kalender(0).imageNeuzeichnen()
             prg.Texteingabesteuerung = 1
         End If
     End Sub
