@@ -19,6 +19,7 @@ Public Class BeendenTests
 
     Private Shared Sub KarteMitText()
         Dim neu As New FrmNeueKarte
+        neu.Show()
         neu.ButtonOk.PerformClick()
         seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.Schrift)
     End Sub

@@ -159,6 +159,11 @@ Public Class DatenbankTests
         CType(Application.OpenForms.Cast(Of Form).Last(Function(f) TypeOf f Is FrmMsg), FrmMsg).ButtonJa.PerformClick()
     End Sub
 
+    Private Shared Function ImportGeladen() As Boolean
+        Dim f = Application.OpenForms.OfType(Of FrmDateImport).LastOrDefault()
+        Return f IsNot Nothing AndAlso f.ButtonOk.Enabled
+    End Function
+
     Private Shared Function Import() As FrmDateImport
         Return CType(Application.OpenForms.Cast(Of Form).Last(Function(f) TypeOf f Is FrmDateImport), FrmDateImport)
     End Function
@@ -234,10 +239,10 @@ Public Class DatenbankTests
         Dim p = NeuesDokument()
         p.Ausführen(AddressOf TextdateienSchreiben)
         Menü(p, AddressOf ImportKlicken, "DialogForm", AddressOf DateiWählen)
-        p.Titel("FrmDateImport")
+        p.Warten(AddressOf ImportGeladen)
         p.Ausführen(AddressOf OhneKopfzeileImportieren)
         Menü(p, AddressOf ImportKlicken, "DialogForm", AddressOf DateiWählen)
-        p.Titel("FrmDateImport")
+        p.Warten(AddressOf ImportGeladen)
         p.Ausführen(AddressOf MitKopfzeileImportieren)
         Danach(p, AddressOf MitKopfzeileImportiert)
     End Sub
@@ -308,7 +313,7 @@ Public Class DatenbankTests
         p.Ausführen(AddressOf DokumentSpeichern)
         Menü(p, AddressOf LeerenKlicken, "FrmMsg", AddressOf JaKlicken)
         Menü(p, AddressOf ImportKlicken, "DialogForm", AddressOf DateiWählen)
-        p.Titel("FrmDateImport")
+        p.Warten(AddressOf ImportGeladen)
         p.Ausführen(AddressOf DokumentImportieren)
         Danach(p, AddressOf DokumentImportiert)
     End Sub

@@ -103,6 +103,18 @@ Public Class Programm
     End Sub
 
     ''' <summary>
+    ''' Waits until bedingung, asked on the UI thread, holds (a dialog whose Load lets messages
+    ''' through with DoEvents is shown before its Load has ended).
+    ''' </summary>
+    Public Sub Warten(ByVal bedingung As Func(Of Boolean))
+        Dim bis = Date.Now.AddSeconds(30)
+        Do Until CBool(formmain.Invoke(bedingung))
+            If Date.Now > bis Then Throw New TimeoutException(bedingung.Method.Name)
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    ''' <summary>
     ''' Starts aktion on the UI thread without waiting, for commands that open a modal dialog.
     ''' </summary>
     Public Sub Anstoßen(ByVal aktion As CrossAppDomainDelegate)
