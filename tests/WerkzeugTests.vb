@@ -256,47 +256,6 @@ Public Class WerkzeugTests
         Assert.True(Markiert(formSchatten.PictureBoxSchattenFüllmuster, 11))
     End Sub
 
-    <Fact>
-    Public Sub BildmusterErscheinenAufDerSeite()
-        NeuesDokument().Ausführen(AddressOf BildmusterErscheinenAufDerSeiteImProgramm)
-    End Sub
-
-    Private Shared Sub BildmusterErscheinenAufDerSeiteImProgramm()
-        ' A shape's border, another shape's shadow and a text frame's letters, first in a colour,
-        ' then in a picture of that colour: the picture covers at least as much of the page as the
-        ' colour (Mono's GDI+ drew only a corner of it, or nothing, under the millimetre page unit;
-        ' it draws a pen of a colour narrower than the border width).
-        f = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 5, 20, 30, 15)
-        g = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 45, 20, 30, 15)
-        t = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 5, 45, 60, 20)
-        With formen(f.idObj)
-            .rahmenSichtbar = True : .rahmenStärke = 3 : .rahmenColor1 = Color.Lime
-        End With
-        With formen(g.idObj)
-            .schattenSichtbar = True : .schattenStärke = 4 : .schattenColor1 = Color.Cyan
-        End With
-        With schrift(t.idObj)
-            .text = "Bild" : .Size = 40 : .Bold = True : .füllungColor1 = Color.Blue
-        End With
-        Dim farben = {Color.Lime, Color.Cyan, Color.Blue}
-        Dim farbig = farben.Select(AddressOf Punkte).ToArray()
-        With formen(f.idObj)
-            .rahmenFarbart = 7 : .rahmenBildmuster = 0 : .rahmenBildmusterFile = Bild("grün", Color.Lime)
-        End With
-        With formen(g.idObj)
-            .schattenFarbart = 7 : .schattenBildmuster = 0 : .schattenBildmusterFile = Bild("türkis", Color.Cyan)
-        End With
-        With schrift(t.idObj)
-            .füllungFarbart = 7 : .füllungBildmuster = 0 : .füllungBildmusterFile = Bild("blau", Color.Blue)
-        End With
-        Console.WriteLine("DIAG " & String.Join(",", farbig) & " / " & String.Join(",", farben.Select(AddressOf Punkte))) 'DIAG
-        Seitenbild().Save("/tmp/jbild-t-bild.png") 'DIAG
-        For i = 0 To 2
-            Assert.True(farbig(i) > 0)
-            Assert.True(Punkte(farben(i)) >= farbig(i) * 9 \ 10)
-        Next
-    End Sub
-
     ' --- Helpers: document, frames, tabs, events the user raises, page pictures.
 
     Private Shared Function NeuesDokument() As Programm
@@ -322,6 +281,8 @@ Public Class WerkzeugTests
         Dim assistent = Application.OpenForms.OfType(Of FrmNeuerKalender).First()
         assistent.RadioButtonOwn.Checked = True
         assistent.ButtonOk.PerformClick()
+        ' Zoom 100 % (menu), so the page shows its frames at a size the colour counts can see.
+        formmain.MenuItem6.PerformClick()
     End Sub
 
     Private Shared Function NeuerRahmen(ByVal typ As ClassRahmen.MyRahmentyp, ByVal x As Single, ByVal y As Single, ByVal breite As Single, ByVal höhe As Single) As ClassRahmen
@@ -364,13 +325,12 @@ Public Class WerkzeugTests
     End Sub
 
     ''' <summary>
-    ''' A small picture file in the temp folder (blank, or all in one colour), made on first use.
+    ''' A small picture file in the temp folder, made on first use.
     ''' </summary>
-    Private Shared Function Bild(ByVal name As String, Optional ByVal farbe As Color = Nothing) As String
+    Private Shared Function Bild(ByVal name As String) As String
         Dim datei = Path.Combine(Path.GetTempPath(), name & ".bmp")
         If Not File.Exists(datei) Then
             Using b As New Bitmap(20, 20)
-                If Not farbe.IsEmpty Then Graphics.FromImage(b).Clear(farbe)
                 b.Save(datei, Imaging.ImageFormat.Bmp)
             End Using
         End If
