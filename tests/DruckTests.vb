@@ -651,6 +651,7 @@ Public Class DruckTests
         p.Anstoßen(AddressOf DreiKopienVorschau)
         p.Titel("PrintPreviewDialog")
         p.Ausführen(AddressOf DruckdialogvorschauPrüfen)
+        p.Warten(AddressOf VorschauBeendet)
         p.Anstoßen(AddressOf DruckenKlicken)
         p.Titel("DialogForm")
         p.Ausführen(AddressOf DialogBestätigen)
@@ -685,6 +686,14 @@ Public Class DruckTests
         Assert.Equal(3, Vorschauseiten().Length)
         Offen("PrintPreviewDialog").Close()
     End Sub
+
+    ''' <summary>
+    ''' The preview's ShowDialog has returned and FrmDruck has set its print controller back (until
+    ''' then a click on Drucken, which a user cannot make while the preview is open, prints into it).
+    ''' </summary>
+    Private Shared Function VorschauBeendet() As Boolean
+        Return Not TypeOf Druck().PrintDocumentKarte.PrintController Is Printing.PreviewPrintController
+    End Function
 
     Private Shared Sub NachDerVorschauGedrucktPrüfen()
         Assert.Equal({3, 3}, LetztePdfs(2).Select(Function(d) Seitenzahl(d)).ToArray())

@@ -60,8 +60,16 @@ Public Class Programm
         ui.IsBackground = True
         ui.Start()
         Dim start = CType(Fenster("FrmStart"), FrmStart)
+        ' FrmStart is shown from FrmMain's Load, where the main window already counts as visible;
+        ' it is ready (and may be closed) only once Load has ended and it is shown.
+        Dim gezeigt As Boolean
+        start.Invoke(New MethodInvoker(Sub() AddHandler formmain.Shown, Sub() gezeigt = True))
         start.Invoke(New MethodInvoker(AddressOf start.Button3.PerformClick))
-        Fenster("FrmMain")
+        Dim bis = Date.Now.AddSeconds(30)
+        Do Until gezeigt
+            If Date.Now > bis Then Throw New TimeoutException("FrmMain erscheint nicht")
+            Thread.Sleep(100)
+        Loop
     End Sub
 
     ''' <summary>
