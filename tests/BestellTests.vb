@@ -14,6 +14,7 @@ Public Class BestellTests
         Dim p = Programm.Variante("SF-Karte")
         p.Anstoßen(AddressOf BestellenKlicken)
         p.Ausführen(AddressOf PreisZeigenUndWeiter)
+        p.Titel("FrmOrder2")
         ' The shop link: no browser opens, the program runs on.
         p.Ausführen(AddressOf OnlineBestellen)
     End Sub

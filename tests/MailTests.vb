@@ -21,6 +21,7 @@ Public Class MailTests
             p.Anstoßen(AddressOf MailDialogÖffnen)
             p.Ausführen(AddressOf PerSmtpAbschicken)
             p.Ausführen(AddressOf MeldungSchließen)
+            p.Warten(AddressOf DialogGeschlossen)
         Finally
             server.Kill()
             server.WaitForExit()
@@ -69,6 +70,7 @@ Public Class MailTests
         ' Nothing listens on the server's port: the failure is shown and logged, the dialog closes.
         p.Ausführen(AddressOf AnNiemandenAbschicken)
         p.Ausführen(AddressOf MeldungSchließen)
+        p.Warten(AddressOf DialogGeschlossen)
         p.Ausführen(AddressOf FehlerGemeldet)
     End Sub
 
@@ -79,6 +81,7 @@ Public Class MailTests
         Dim p = Programm.Variante("SF-Karte")
         p.Anstoßen(AddressOf NeuKlicken)
         p.Ausführen(AddressOf NichtSpeichern)
+        p.Titel("FrmNeueKarte")
         p.Ausführen(AddressOf KarteAnlegen)
         Return p
     End Function
@@ -188,6 +191,13 @@ Public Class MailTests
         KeineMeldung()
         Assert.NotNull(Offen(Of FrmMailversand)())
     End Sub
+
+    ''' <summary>
+    ''' The send has ended: after its message box the dialog logs, deletes the attachments and closes.
+    ''' </summary>
+    Private Shared Function DialogGeschlossen() As Boolean
+        Return Offen(Of FrmMailversand)() Is Nothing
+    End Function
 
     Private Shared Sub VersandGemeldetUndAnhängeGelöscht()
         Assert.Equal({sprache.GetString("Die E-Mail wurde erfolgreich versandt!")}, meldungen)
