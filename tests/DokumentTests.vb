@@ -225,7 +225,6 @@ Public Class DokumentTests
     End Sub
 
     Private Shared Sub EinfügenJederRahmenartImProgramm()
-        Console.WriteLine("K0 " & Now.ToString("HH:mm:ss.fff"))
         NeuerKalender()
         Dim f = seite(1).addRahmen(ClassRahmen.MyRahmentyp.Form)
         formen(formen(0).getIndex(f)).füllungColor1 = Color.Red
@@ -237,9 +236,7 @@ Public Class DokumentTests
         NurAuswählen(f)
         rahmen(rahmen(0).getIndex(r)).selektiert = True
         rahmen(rahmen(0).getIndex(k)).selektiert = True
-        Console.WriteLine("K1 " & Now.ToString("HH:mm:ss.fff"))
         formmain.MenuItemKopieren.PerformClick()
-        Console.WriteLine("K2 " & Now.ToString("HH:mm:ss.fff"))
         Dim alle = {ClassRahmen.count, ClassForm.count, ClassSchrift.count}
         formmain.MenuItemEinfügen.PerformClick()
         Assert.Equal({f, r, k, seite(1)(4), seite(1)(5), seite(1)(6)}, Liste())
