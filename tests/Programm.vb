@@ -111,12 +111,14 @@ Public Class Programm
     End Sub
 
     ''' <summary>
-    ''' Waits until bedingung, asked on the UI thread, holds (a dialog whose Load lets messages
-    ''' through with DoEvents is shown before its Load has ended).
+    ''' Waits until bedingung holds (a dialog whose Load lets messages through with DoEvents is
+    ''' shown before its Load has ended). It is asked on this thread, not through Invoke: under Mono an
+    ''' Invoke that DoEvents runs makes its GetMessage wait for the next real message, so asking
+    ''' again and again would keep the program inside DoEvents.
     ''' </summary>
     Public Sub Warten(ByVal bedingung As Func(Of Boolean))
         Dim bis = Date.Now.AddSeconds(30)
-        Do Until CBool(formmain.Invoke(bedingung))
+        Do Until bedingung()
             If Date.Now > bis Then Throw New TimeoutException(bedingung.Method.Name)
             Thread.Sleep(100)
         Loop
