@@ -111,19 +111,13 @@ Public Class Programm
     End Sub
 
     ''' <summary>
-    ''' Waits until bedingung holds (a dialog whose Load lets messages through with DoEvents is
-    ''' shown before its Load has ended). Under Mono, DoEvents whose GetMessage meets only internal
-    ''' events (an Invoke among them) waits for the next real message, which on a desktop the user's
-    ''' mouse soon gives; so the condition is asked on this thread, not through Invoke, and the mouse
-    ''' pointer moves a pixel over the main window while it does not hold.
+    ''' Waits until bedingung, asked on the UI thread, holds (a dialog whose Load lets messages
+    ''' through with DoEvents is shown before its Load has ended).
     ''' </summary>
     Public Sub Warten(ByVal bedingung As Func(Of Boolean))
         Dim bis = Date.Now.AddSeconds(30)
-        Dim schritt = 0
-        Do Until bedingung()
+        Do Until CBool(formmain.Invoke(bedingung))
             If Date.Now > bis Then Throw New TimeoutException(bedingung.Method.Name)
-            schritt = 1 - schritt
-            Cursor.Position = New Point(formmain.Left + formmain.Width \ 2 + schritt, formmain.Top + formmain.Height \ 2)
             Thread.Sleep(100)
         Loop
     End Sub
