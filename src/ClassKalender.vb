@@ -2500,7 +2500,9 @@ Public Class ClassKalender
 			tag = 1
 
 			' Printing always drops the cached bitmap, so the next screen paint after a print
-			' rebuilds it.
+			' rebuilds it. So does a frame resized since the bitmap was made.
+			rect = rahmen(rahmen(0).getIndex(Me.id)).rect
+			If Not IsNothing(Me.kalenderBild) AndAlso Not Me.kalenderBild.Size.Equals(New Size(CInt(rect.Width * ModInit.anzeige.x_mm * ModInit.anzeige.Zoom), CInt(rect.Height * ModInit.anzeige.y_mm * ModInit.anzeige.Zoom))) Then Me.neuaufbau = True
 			If (ModInit.prg.drucken Or Me.neuaufbau = True) Then
 				Me.neuaufbau = False
 				If Not IsNothing(Me.kalenderBild) Then Me.kalenderBild.Dispose()

@@ -1409,6 +1409,8 @@ Public Class ClassProgramm
                         ElseIf CType(prg.listUndo.Item(prg.listUndo.Count - 2), ClassRahmen).typ = ClassRahmen.MyRahmentyp.RTF Then
                             rtf(rtf(0).getIndex(newindex)) = rtf(0).copy(prg.listUndo.Item(prg.listUndo.Count - 1))
                         End If
+                        ' addRahmen made the discarded new frame the current one.
+                        rahmen_select = rahmen(rahmen(0).getIndex(p1))
                         ' This puts the recreated frame back at its old stacking position p3.
                         seite(p2).rahmenBringToPos(p1, p3)
                     Case 6
@@ -1527,6 +1529,7 @@ Public Class ClassProgramm
                         ElseIf myrahmen.typ = ClassRahmen.MyRahmentyp.RTF Then
                             rtf(rtf(0).getIndex(newindex)) = myrtf
                         End If
+                        rahmen_select = rahmen(rahmen(0).getIndex(p1))
                         seite(p2).rahmenBringToFront(p1)
                         ' This is recorded after the frame exists, because undoAdd copies frame
                         ' p1.

@@ -323,6 +323,8 @@ Public Class ClassRahmen
         End Get
         Set(ByVal Value As Boolean)
             bool1 = Value
+            ' A calendar draws its parts into its cached picture, so showing or hiding one rebuilds it.
+            If Not IsNothing(kalender(0)) Then kalender(0).imageNeuzeichnen()
         End Set
     End Property
 

@@ -360,7 +360,9 @@ Public Class ClassTabPage
                         .MenuItemDiaPositioin.Enabled = False
                     Case MyTabpage.Startinfo
                         Me.text(0) = sprache.GetString("Programminfo")
-                        TabpageRechtsSelect = 0
+                        ' All tool panels are hidden, not only covered: with nothing selected their
+                        ' tiles have no frame to paint, and Mono paints covered controls too.
+                        selectButtonRechts(0)
                         .MenuItemDiaForm.Enabled = False
                         .MenuItemDiaFüllung.Enabled = False
                         .MenuItemDiaRand.Enabled = False

@@ -318,7 +318,7 @@ Partial Public Class FrmMain
         ' Any movement clears the flag, so it holds only for a press that was not followed by a
         ' mouse move.
         prg.clickNeuerRahmen = False
-        If e.Button = System.Windows.Forms.MouseButtons.Left And ClassRahmen.count > 0 Then
+        If e.Button = System.Windows.Forms.MouseButtons.Left And (ClassRahmen.count > 0 Or prg.einfügen) Then
             If Not prg.einfügen Then
                 If steuerung_rahmen > 0 And rahmen(rubberRahmen).verschiebbar Then
                     If Not rect_rubber.IsEmpty Then

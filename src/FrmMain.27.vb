@@ -79,10 +79,8 @@ Partial Public Class FrmMain
                     ' verschiebeRahmen.
                     x = (e.X / anzeige.Zoom / anzeige.x_mm)
                     y = (e.Y / anzeige.Zoom / anzeige.y_mm)
-                    ' Or does not short-circuit, so rahmen(rubberRahmen) is read even when x alone
-                    ' has changed. A y-only move is applied only when that frame has verschiebbar
-                    ' set.
-                    If x <> steuerung_x Or (y <> steuerung_y And rahmen(rubberRahmen).verschiebbar = True) Then
+                    ' A frame whose position is fixed (verschiebbar not set) is not moved.
+                    If (x <> steuerung_x Or y <> steuerung_y) And rahmen(rubberRahmen).verschiebbar = True Then
                         rahmen(0).verschiebeRahmen((x - steuerung_x), (y - steuerung_y), steuerung_rahmen)
                         anzeige.paint()
                     End If

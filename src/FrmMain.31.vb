@@ -336,6 +336,7 @@ Partial Public Class FrmMain
 
         ' selektierte rahmen löschen
         rahmen(0).deleteSelect()
+        anzeige.paint()
 
     End Sub
 

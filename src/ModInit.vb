@@ -787,6 +787,7 @@ Module ModInit
         tab.add(sprache.GetString("Kalenderrahmen"))
         tab.add(sprache.GetString("RTF"))
         tab(0) = sprache.GetString("Programminfo")
+        Application.AddMessageFilter(New ClassZahlenfeldFokus)
         ' Blocks until the main window closes.
         Application.Run(formmain)
         ' Keeps the mutex reachable until Application.Run returns. Without this the garbage

@@ -284,6 +284,107 @@ Public Class BearbeitenTests
         Assert.Equal(90, s.drehung90)
     End Sub
 
+    <Fact>
+    Public Sub ErsterRahmenAufLeererSeite()
+        Dim p = NeueVisitenkarte()
+        p.Ausführen(AddressOf ErsterRahmen)
+    End Sub
+
+    Private Shared Sub ErsterRahmen()
+        ' With no frame left in the document, a rectangle dragged from 20.5/10.5 to 61/26 mm takes
+        ' the dragged size, as every later one does.
+        While ClassRahmen.count > 0
+            rahmen(0).delete(rahmen(ClassRahmen.count).id)
+        End While
+        Knopf(3)
+        Ziehen(20.5, 10.5, 61, 26)
+        Assert.Equal(New RectangleF(20, 10, 40, 15), rahmen(ClassRahmen.count).rect)
+    End Sub
+
+    <Fact>
+    Public Sub NichtsGewähltUnterEinemDialog()
+        Dim p = NeueVisitenkarte()
+        p.Ausführen(AddressOf NichtsGewählt)
+    End Sub
+
+    Private Shared Sub NichtsGewählt()
+        ' A shape drawn (its tool tabs show), then a click beside the page selects nothing. While a
+        ' dialog (save, open, print, options) is open, Mono repaints every visible control of the
+        ' main window: each must paint with no frame selected.
+        Knopf(3)
+        Ziehen(10.5, 10.5, 30.5, 20.5)
+        Aufrufen(formmain.PanelSeite, "OnClick", EventArgs.Empty)
+        Assert.Null(rahmen_select)
+        Dim sichtbar As New List(Of Control) From {formmain}
+        Dim i = 0
+        While i < sichtbar.Count
+            sichtbar.AddRange(sichtbar(i).Controls.Cast(Of Control).Where(Function(c) c.Visible And c.Width > 0 And c.Height > 0))
+            i += 1
+        End While
+        For Each c In sichtbar.OfType(Of PictureBox)()
+            Using b As New Bitmap(c.Width, c.Height)
+                c.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AusschneidenNimmtDenRahmenVomBildschirm()
+        Dim p = NeueVisitenkarte()
+        p.Ausführen(AddressOf Ausschneiden)
+    End Sub
+
+    Private Shared Sub Ausschneiden()
+        ' The screen shows the cut shape no longer.
+        Dim r = RahmenVon(Form(10, 10, 20, 10))
+        Dim farbe = formen(formen(0).getIndex(r.id)).füllungColor1.ToArgb()
+        Assert.Equal(farbe, Bildschirm(20, 15))
+        Auswählen(r)
+        formmain.MenuItemAusschneiden.PerformClick()
+        Clipboard.Clear()
+        Assert.NotEqual(farbe, Bildschirm(20, 15))
+    End Sub
+
+    <Fact>
+    Public Sub FixierterRahmenBleibtStehen()
+        Dim p = NeueVisitenkarte()
+        p.Ausführen(AddressOf Fixiert)
+    End Sub
+
+    Private Shared Sub Fixiert()
+        ' "Position fixieren" on an unselected shape: a drag across it moves it neither sideways
+        ' nor down.
+        Dim r = RahmenVon(Form(10, 10, 20, 10))
+        Auswählen(r)
+        formmain.CheckBoxVerschiebbar.Checked = True
+        rahmen(0).selektierenAlleAus()
+        Ziehen(15.5, 15.5, 30.5, 15.5)
+        Ziehen(15.5, 15.5, 15.5, 30.5)
+        Assert.Equal(New PointF(10, 10), r.rect.Location)
+    End Sub
+
+    <Fact>
+    Public Sub DrehknopfEinesZahlenfelds()
+        Dim p = NeueVisitenkarte()
+        p.Ausführen(AddressOf AufDenDrehknopf)
+        p.Warten(AddressOf Breiter)
+    End Sub
+
+    Private Shared Sub AufDenDrehknopf()
+        ' A real click (X server) on the up button of the Position tab's width field widens the
+        ' selected shape by 1 mm, as the field's Enter does.
+        Auswählen(RahmenVon(Form(10, 10, 20, 10)))
+        rahmen(0).optionen()
+        tab.selectButtonRechts(1)
+        Dim knopf = formmain.NumericUpDownRahmenBreite.Controls.Cast(Of Control).First(Function(c) Not TypeOf c Is TextBox)
+        Dim punkt = knopf.PointToScreen(New Point(knopf.Width \ 2, knopf.Height \ 4))
+        Process.Start("xdotool", String.Format("mousemove {0} {1} sleep 0.3 click 1", punkt.X, punkt.Y))
+    End Sub
+
+    Private Shared Function Breiter() As Boolean
+        Return rahmen_select.breite = 21
+    End Function
+
 #Region "Helfer"
     ''' <summary>
     ''' A new business card from File > New and the wizard's OK, not saving the one before.
@@ -386,6 +487,15 @@ Public Class BearbeitenTests
     Private Shared Sub Aufrufen(ByVal control As Object, ByVal methode As String, ByVal e As Object)
         control.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, New Type() {e.GetType()}, Nothing).Invoke(control, New Object() {e})
     End Sub
+
+    ''' <summary>The colour the screen shows at x, y mm of the page.</summary>
+    Private Shared Function Bildschirm(ByVal x As Single, ByVal y As Single) As Integer
+        Dim punkt = formmain.PictureBoxAnzeige.PointToScreen(New Point(CInt(x * anzeige.Zoom * anzeige.x_mm), CInt(y * anzeige.Zoom * anzeige.y_mm)))
+        Using b As New Bitmap(1, 1), g = Graphics.FromImage(b)
+            g.CopyFromScreen(punkt, Point.Empty, b.Size)
+            Return b.GetPixel(0, 0).ToArgb()
+        End Using
+    End Function
 
     ''' <summary>The colour of the page at x, y mm, painted by the page's paint handler at that zoom.</summary>
     Private Shared Function Pixel(ByVal zoom As Single, ByVal x As Single, ByVal y As Single) As Integer

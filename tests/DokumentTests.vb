@@ -317,12 +317,15 @@ Public Class DokumentTests
         Assert.Equal({a, b}, Liste())
         formmain.MenuItemWiederholen.PerformClick()
         Assert.Equal({a, b, c}, Liste())
+        ' The frame brought back is the current one.
+        Assert.Same(rahmen(rahmen(0).getIndex(c)), rahmen_select)
         ' A deleted frame comes back at its place in the stacking order.
         NurAuswählen(a)
         formmain.MenuItemLöschen.PerformClick()
         Assert.Equal({b, c}, Liste())
         formmain.MenuItemRückgängig.PerformClick()
         Assert.Equal({a, b, c}, Liste())
+        Assert.Same(rahmen(rahmen(0).getIndex(a)), rahmen_select)
         Assert.True(formmain.MenuItemWiederholen.Enabled)
         ' A new change drops the steps that could be redone.
         NurAuswählen(b)

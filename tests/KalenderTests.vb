@@ -117,6 +117,11 @@ Public Class KalenderTests
     ''' </summary>
     Friend Shared Function Gezeichnet() As Bitmap
         anzeige.zoomsetzen(1)
+        Return Seitenbild()
+    End Function
+
+    ''' <summary>The page as the page area paints it now, at the zoom it has.</summary>
+    Private Shared Function Seitenbild() As Bitmap
         Dim bild As New Bitmap(formmain.PictureBoxAnzeige.Width, formmain.PictureBoxAnzeige.Height)
         formmain.PictureBoxAnzeige.DrawToBitmap(bild, New Rectangle(Point.Empty, bild.Size))
         Return bild
@@ -161,6 +166,40 @@ Public Class KalenderTests
         Dim zeilenhöhe = New Font(schrift(schrift(0).getIndex(k.IdSchriftMonat)).fontName, schrift(schrift(0).getIndex(k.IdSchriftMonat)).Size).GetHeight(25.4F)
         Assert.InRange(zeilenhöhe, 0.7 * 23.68, 0.85 * 23.68)
     End Sub
+
+    <Fact>
+    Public Sub KalenderbildFolgtGrößeUndSchriften()
+        Programm.Variante("SF-Kalender").Ausführen(AddressOf KalenderbildFolgtGrößeUndSchriftenImProgramm)
+    End Sub
+
+    Private Shared Sub KalenderbildFolgtGrößeUndSchriftenImProgramm()
+        ' April 2025 drawn; then its frame made narrower (as a drag or the Position field does it)
+        ' and its weekday names hidden by their check box: the next paint at the same zoom shows
+        ' what a calendar drawn anew shows.
+        Dim k = Neu(ClassKalender.MyKalendertyp.Monat, 2025, 4)
+        Gezeichnet()
+        Dim r = rahmen(rahmen(0).getIndex(k.id))
+        r.breite = 120
+        Dim bild = Png(Seitenbild())
+        kalender(0).imageNeuzeichnen()
+        Assert.Equal(Png(Seitenbild()), bild)
+        rahmen(0).selektierenAlleAus()
+        r.selektiert = True
+        rahmen(0).optionen()
+        Assert.True(formKalenderSchrift.CheckBoxWochentag.Checked)
+        formKalenderSchrift.CheckBoxWochentag.Checked = False
+        Dim ohne = Png(Seitenbild())
+        Assert.NotEqual(bild, ohne)
+        kalender(0).imageNeuzeichnen()
+        Assert.Equal(Png(Seitenbild()), ohne)
+    End Sub
+
+    Private Shared Function Png(ByVal bild As Bitmap) As Byte()
+        Using m As New IO.MemoryStream
+            bild.Save(m, Imaging.ImageFormat.Png)
+            Return m.ToArray()
+        End Using
+    End Function
 
     <Fact>
     Public Sub WochenblätterZählenAbDerWocheDesNeujahrs()
