@@ -1187,7 +1187,9 @@ Public Class ClassForm
                             ' The clip is moved by the shadow offset only for this fill and then
                             ' moved back. Both calls must stay paired, or the hole is in the wrong
                             ' place for the shape itself.
+                            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, schattenBrush)
                             p_gr.FillPath(schattenBrush, pathSchatten)
+                            p_gr.Restore(einheit)
                             If .clipProzente > 0 Then p_gr.TranslateClip(rectNormal.X - rectSchatten.X, rectNormal.Y - rectSchatten.Y)
                         ElseIf Me.rahmenSichtbar = True Then
 
@@ -1199,7 +1201,9 @@ Public Class ClassForm
                             stift_schatten.DashStyle = CType(Me.rahmenLinienart, Drawing2D.DashStyle)
                             ' Wenn Clipping bei Rahmen anzahl ProzenteszeigtrahmenSichtbar
                             If .clipProzente > 0 Then p_gr.TranslateClip(rectSchatten.X - rectNormal.X, rectSchatten.Y - rectNormal.Y)
+                            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten)
                             p_gr.DrawPath(stift_schatten, pathSchatten)
+                            p_gr.Restore(einheit)
                             If .clipProzente > 0 Then p_gr.TranslateClip(rectNormal.X - rectSchatten.X, rectNormal.Y - rectSchatten.Y)
 
                         End If
@@ -1417,16 +1421,7 @@ Public Class ClassForm
 
             ' Fal image FüllungBrush definiert
             If Me.füllungSichtbar = True And Not IsNothing(füllungBrush) Then
-                ' A picture fill is drawn with the millimetres turned into pixels by the transform
-                ' (the clip set again in the same world units): Mono's GDI+ places a TextureBrush
-                ' wrongly under PageUnit Millimeter.
-                Dim einheit As Drawing2D.GraphicsState = p_gr.Save()
-                If Me.füllungFarbart = 7 And p_gr.PageUnit = GraphicsUnit.Millimeter Then
-                    Dim bereich As Region = p_gr.Clip
-                    p_gr.PageUnit = GraphicsUnit.Pixel
-                    p_gr.ScaleTransform(p_gr.DpiX / 25.4, p_gr.DpiY / 25.4, Drawing2D.MatrixOrder.Append)
-                    p_gr.Clip = bereich
-                End If
+                Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, füllungBrush)
                 ' Fallunterscheidung ob bild gesetzt ist und mittig passese verschiebung
                 If Not Me.füllungFarbart <> 7 And Me.imageCenter = True Then
                     If Me.imageCenter Then
@@ -1572,7 +1567,9 @@ Public Class ClassForm
             rahmenBrush.Alignment = PenAlignment.Inset
             rahmenBrush.Width = Me.rahmenStärke
             rahmenBrush.DashStyle = CType(Me.rahmenLinienart, Drawing2D.DashStyle)
+            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, rahmenBrush)
             If Me.rahmenSichtbar = True Then p_gr.DrawPath(rahmenBrush, pathRahmen)
+            p_gr.Restore(einheit)
         End If
         ' This undoes the rotation before the translations, the reverse of the setup. It uses the
         ' rahmen rect because rectNormal.X and Y were set to 0 when rotating.

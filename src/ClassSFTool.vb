@@ -598,6 +598,36 @@ Public Class ClassSFTool
         End If
     End Function
 
+    ''' <summary>
+    ''' Before a fill or outline with a gradient, path gradient or picture brush (or a pen made of
+    ''' one), the graphics changes from PageUnit Millimeter to Pixel, with the millimetres turned
+    ''' into pixels by the transform and the clip set again in the same world units: libgdiplus
+    ''' lays these brushes out in device pixels under PageUnit Millimeter (a 40 mm gradient repeats
+    ''' every 40 px, a picture brush lies off its shape). Give the returned state to Restore after
+    ''' the drawing.
+    ''' </summary>
+    Public Function pinselInPixeln(ByVal gr As Graphics, ByVal pinsel As Object) As Drawing2D.GraphicsState
+        Dim zustand As Drawing2D.GraphicsState = gr.Save()
+        Dim art As Drawing2D.PenType = Drawing2D.PenType.SolidColor
+        ' A pen tells its brush by PenType (Mono's Pen.Brush gives back a SolidBrush).
+        If TypeOf pinsel Is Pen Then
+            art = CType(pinsel, Pen).PenType
+        ElseIf TypeOf pinsel Is Drawing2D.LinearGradientBrush Then
+            art = Drawing2D.PenType.LinearGradient
+        ElseIf TypeOf pinsel Is Drawing2D.PathGradientBrush Then
+            art = Drawing2D.PenType.PathGradient
+        ElseIf TypeOf pinsel Is TextureBrush Then
+            art = Drawing2D.PenType.TextureFill
+        End If
+        If gr.PageUnit = GraphicsUnit.Millimeter And (art = Drawing2D.PenType.LinearGradient Or art = Drawing2D.PenType.PathGradient Or art = Drawing2D.PenType.TextureFill) Then
+            Dim bereich As Region = gr.Clip
+            gr.PageUnit = GraphicsUnit.Pixel
+            gr.ScaleTransform(gr.DpiX / 25.4, gr.DpiY / 25.4, Drawing2D.MatrixOrder.Append)
+            gr.Clip = bereich
+        End If
+        Return zustand
+    End Function
+
     Public Function rundeAuf(ByVal zahl As Single) As Integer
         Dim zahlInNeuerAuflösung As Integer
         zahlInNeuerAuflösung = zahl

@@ -133,6 +133,12 @@ Public Class ClassSchrift
         End Get
         Set(ByVal Value As Integer)
             i11 = Value
+            ' Changing the border pattern drops the cached border image, as for fill and shadow.
+            If Not IsNothing(imagerahmen) Then
+                imagerahmen.Dispose()
+
+            End If
+            imagerahmen = Nothing
         End Set
     End Property
     Public Property rahmenBildmusterGamma() As Single
@@ -204,6 +210,12 @@ Public Class ClassSchrift
         End Get
         Set(ByVal Value As String)
             s1 = Value
+            ' A new border pattern file likewise drops the cached border image.
+            If Not IsNothing(imagerahmen) Then
+                imagerahmen.Dispose()
+
+            End If
+            imagerahmen = Nothing
         End Set
     End Property
     Public Property füllungBildmusterFile() As String
@@ -1259,7 +1271,9 @@ Public Class ClassSchrift
                         ' the shadow is a stack of shifted copies, and the offset at 1029 is
                         ' skipped.
                         If Not schattenVerlauf Then
+                            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, b1)
                             p_gr.FillPath(b1, schatten)
+                            p_gr.Restore(einheit)
                         Else
                             ' Any colour type above 2 is stored back as 2 for good, so a blended
                             ' shadow only ever uses the solid or the two-colour blend.
@@ -1439,8 +1453,9 @@ Public Class ClassSchrift
                         p_gr.FillPath(System.Drawing.Brushes.LightGray, t5)
                     Else
 
-
+                        Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, b5)
                         p_gr.FillPath(b5, t5)
+                        p_gr.Restore(einheit)
                     End If
 
                 End If
@@ -1547,7 +1562,9 @@ Public Class ClassSchrift
             p1.Width = rahmenStärke
             ' rahmenLinienart is cast directly to DashStyle, where 0 is Solid.
             p1.DashStyle = CType(rahmenLinienart, Drawing2D.DashStyle)
+            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, p1)
             If rahmenSichtbar Then p_gr.DrawPath(p1, t5)
+            p_gr.Restore(einheit)
 
 
         End If

@@ -8,6 +8,7 @@ Imports System.Reflection
 ''' the insert path makes them.
 ''' </summary>
 Public Class WerkzeugTests
+    Private Shared ReadOnly Bildfarbe As Color = Color.FromArgb(0, 128, 1)
     Private Shared ReadOnly Bilddatei As String = Bild("werkzeug")
     ' Frames and the open file dialog of the running test, kept inside the program's domain.
     Private Shared t, t2, f, g, k As ClassRahmen
@@ -98,6 +99,55 @@ Public Class WerkzeugTests
             Next
         Next
         Assert.True(anders > 0)
+    End Sub
+
+    <Fact>
+    Public Sub VerlaufUndBildrahmenAufDerSeite()
+        Dim p = NeuesDokument()
+        p.Ausführen(AddressOf VerlaufUndBildrahmenWählen)
+        p.Anstoßen(AddressOf RahmenbildVerknüpfen)
+        p.Titel("DialogForm")
+        p.Ausführen(AddressOf BilddateiWählen)
+        NachDemDialog(p)
+        p.Ausführen(AddressOf VerlaufUndBildrahmenPrüfen)
+    End Sub
+
+    Private Shared Sub VerlaufUndBildrahmenWählen()
+        ' A text frame and a shape selected: the horizontal gradient tile of the Farbe tab, then
+        ' the picture tile of the Rahmen tab, 1.5 mm wide, whose file link follows.
+        TextUndFormWählen()
+        Register(5)
+        Auslösen(formColor.PictureBoxFüllungFarbverlauf2, "OnClick", EventArgs.Empty)
+        Register(4)
+        Auslösen(formRahmen.PictureBoxFarbverlauf7, "OnClick", EventArgs.Empty)
+        formRahmen.NumericUpDownFormRahmenStärke.Focus()
+        Application.DoEvents()
+        formRahmen.NumericUpDownFormRahmenStärke.Value = 1.5D
+    End Sub
+
+    Private Shared Sub RahmenbildVerknüpfen()
+        dialog = formmain.OpenFileDialog1
+        Verknüpfung(formRahmen.LinkLabel1)
+    End Sub
+
+    Private Shared Sub VerlaufUndBildrahmenPrüfen()
+        Assert.Equal(2, formen(f.idObj).füllungFarbart)
+        Assert.Equal(Bilddatei, schrift(t.idObj).rahmenBildmusterFile)
+        ' A row of the shape inside its border (clear of the selection handles) runs once from
+        ' orange (blue 0) to white (blue 255): blue rises and never falls back.
+        Dim bild = Seitenbild()
+        Dim blau As New List(Of Integer)
+        For x = Pixel(f.x + 2) To Pixel(f.x + f.breite - 2)
+            blau.Add(bild.GetPixel(x, Pixel(f.y + f.höhe / 4)).B)
+        Next
+        Assert.InRange(blau.First, 0, 60)
+        Assert.InRange(blau.Last, 195, 255)
+        For i = 1 To blau.Count - 1
+            Assert.True(blau(i) >= blau(i - 1) - 8, String.Join(" ", blau))
+        Next
+        ' The picture's colour lies along the shape's edge and the text.
+        Assert.True(Punkte(Bildfarbe, f) > 0)
+        Assert.True(Punkte(Bildfarbe, t) > 0)
     End Sub
 
     <Fact>
@@ -220,6 +270,7 @@ Public Class WerkzeugTests
     Private Shared Sub SchattenbildVerknüpfen()
         ' The shadow's picture link sits on formSchatten and opens the main window's file dialog.
         dialog = formmain.OpenFileDialog1
+        Auslösen(formSchatten.PictureBoxSchattenFarbverlauf7, "OnClick", EventArgs.Empty)
         Verknüpfung(formSchatten.LinkLabelSchattenBilddatei)
     End Sub
 
@@ -229,6 +280,9 @@ Public Class WerkzeugTests
         Assert.Equal(Bilddatei, formen(f.idObj).schattenBildmusterFile)
         Assert.Equal(0, formen(f.idObj).schattenBildmuster)
         Assert.True(schrift(t.idObj).schattenSichtbar And formen(f.idObj).schattenSichtbar)
+        ' The picture's colour lies in the shadow 1 mm right of the shape and in the text's.
+        Assert.True(Nah(Farbe(f.x + f.breite + 0.5, f.y + f.höhe / 4), Bildfarbe))
+        Assert.True(Punkte(Bildfarbe, t) > 0)
 
         ' The Effekte box stores its own state, whatever the fill box on the Farbe tab shows.
         Assert.True(formColor.CheckBoxFüllung.Checked)
@@ -325,15 +379,14 @@ Public Class WerkzeugTests
     End Sub
 
     ''' <summary>
-    ''' A small picture file in the temp folder, made on first use.
+    ''' A small picture file in Bildfarbe in the temp folder.
     ''' </summary>
     Private Shared Function Bild(ByVal name As String) As String
         Dim datei = Path.Combine(Path.GetTempPath(), name & ".bmp")
-        If Not File.Exists(datei) Then
-            Using b As New Bitmap(20, 20)
-                b.Save(datei, Imaging.ImageFormat.Bmp)
-            End Using
-        End If
+        Using b As New Bitmap(20, 20, Imaging.PixelFormat.Format24bppRgb), g = Graphics.FromImage(b)
+            g.Clear(Bildfarbe)
+            b.Save(datei, Imaging.ImageFormat.Bmp)
+        End Using
         Return datei
     End Function
 
@@ -367,16 +420,33 @@ Public Class WerkzeugTests
     End Function
 
     ''' <summary>
-    ''' The number of page pixels close to that colour (text edges are smoothed).
+    ''' The number of page pixels close to that colour (text edges are smoothed), on the whole page
+    ''' or within 1.5 mm of a frame.
     ''' </summary>
-    Private Shared Function Punkte(ByVal farbe As Color) As Integer
+    Private Shared Function Punkte(ByVal farbe As Color, Optional ByVal r As ClassRahmen = Nothing) As Integer
         Dim bild = Seitenbild()
-        For x = 0 To bild.Width - 1
-            For y = 0 To bild.Height - 1
-                Dim c = bild.GetPixel(x, y)
-                If Math.Abs(CInt(c.R) - farbe.R) + Math.Abs(CInt(c.G) - farbe.G) + Math.Abs(CInt(c.B) - farbe.B) < 90 Then Punkte += 1
+        Dim bereich As New Rectangle(0, 0, bild.Width, bild.Height)
+        If r IsNot Nothing Then bereich.Intersect(Rectangle.FromLTRB(Pixel(r.x - 1.5), Pixel(r.y - 1.5), Pixel(r.x + r.breite + 1.5), Pixel(r.y + r.höhe + 1.5)))
+        For x = bereich.Left To bereich.Right - 1
+            For y = bereich.Top To bereich.Bottom - 1
+                If Nah(bild.GetPixel(x, y), farbe) Then Punkte += 1
             Next
         Next
+    End Function
+
+    Private Shared Function Nah(ByVal c As Color, ByVal farbe As Color) As Boolean
+        Return Math.Abs(CInt(c.R) - farbe.R) + Math.Abs(CInt(c.G) - farbe.G) + Math.Abs(CInt(c.B) - farbe.B) < 90
+    End Function
+
+    ''' <summary>
+    ''' The page picture's pixel for a page position in millimetres, and its colour.
+    ''' </summary>
+    Private Shared Function Pixel(ByVal mm As Single) As Integer
+        Return CInt(mm * anzeige.Zoom * anzeige.x_mm)
+    End Function
+
+    Private Shared Function Farbe(ByVal x As Single, ByVal y As Single) As Color
+        Return Seitenbild().GetPixel(Pixel(x), Pixel(y))
     End Function
 
     ''' <summary>
