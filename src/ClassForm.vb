@@ -1136,7 +1136,7 @@ Public Class ClassForm
                             attributes.SetColorMatrix(colorMatrix)
                         End If
 
-                        schattenBrush = New TextureBrush(imageSchatten, New Rectangle(0, 0, imageSchatten.Width, imageSchatten.Height), attributes)
+                        schattenBrush = sf.bildPinsel(imageSchatten, attributes)
                         ' grad is the larger of the two axis ratios, so the image covers the whole
                         ' rect without distortion. Example: a 100 x 50 rect with a 200 x 200 image
                         ' gives 0.5 and 0.25, so grad is 0.5.
@@ -1386,7 +1386,7 @@ Public Class ClassForm
                             attributes.SetColorMatrix(colorMatrix)
                         End If
 
-                        füllungBrush = New TextureBrush(image, New Rectangle(0, 0, image.Width, image.Height), attributes)
+                        füllungBrush = sf.bildPinsel(image, attributes)
 
                         ' The texture is placed at the rect origin so the image starts at the
                         ' shape's top-left corner.
@@ -1524,7 +1524,7 @@ Public Class ClassForm
                             attributes.SetColorMatrix(colorMatrix)
                         End If
 
-                        Dim rahmenx As TextureBrush = New TextureBrush(imagerahmen, New Rectangle(0, 0, imagerahmen.Width, imagerahmen.Height), attributes)
+                        Dim rahmenx As TextureBrush = sf.bildPinsel(imagerahmen, attributes)
                         Dim grad As Decimal = New Decimal(rectNormal.Width / imagerahmen.Width)
 
                         If grad < rectNormal.Height / imagerahmen.Height Then

@@ -628,6 +628,20 @@ Public Class ClassSFTool
         Return zustand
     End Function
 
+    ''' <summary>
+    ''' A picture brush of the whole image with the attributes (gamma, transparent colour, alpha)
+    ''' applied: Mono's TextureBrush ignores the ImageAttributes it is given, Graphics.DrawImage
+    ''' honours them, so the image is drawn through them once into a new bitmap.
+    ''' </summary>
+    Public Function bildPinsel(ByVal image As Image, ByVal attribute As ImageAttributes) As TextureBrush
+        Using bild As New Bitmap(image.Width, image.Height)
+            Using grafik As Graphics = Graphics.FromImage(bild)
+                grafik.DrawImage(image, New Rectangle(0, 0, bild.Width, bild.Height), 0, 0, image.Width, image.Height, GraphicsUnit.Pixel, attribute)
+            End Using
+            Return New TextureBrush(bild)
+        End Using
+    End Function
+
     Public Function rundeAuf(ByVal zahl As Single) As Integer
         Dim zahlInNeuerAuflösung As Integer
         zahlInNeuerAuflösung = zahl

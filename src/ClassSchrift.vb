@@ -1208,7 +1208,7 @@ Public Class ClassSchrift
                         ' as the fill image.
                         Dim i1 As Imaging.ImageAttributes = e1
 
-                        Dim b2 As Object = New TextureBrush(imageSchatten, New Rectangle(0, 0, imageSchatten.Width, imageSchatten.Height), i1)
+                        Dim b2 As Object = sf.bildPinsel(imageSchatten, i1)
                         ' The larger of the width and height ratios is used, so the image covers
                         ' the whole text area. Example: bounds of 60 by 10 and an image of 30 by
                         ' 30 give ratios of 2 and 0.33, so the scale is 2.
@@ -1414,7 +1414,7 @@ Public Class ClassSchrift
                                 g2.SetColorMatrix(cm)
                             End If
 
-                            Dim b7 As Object = New TextureBrush(image, New Rectangle(0, 0, image.Width, image.Height), g2)
+                            Dim b7 As Object = sf.bildPinsel(image, g2)
                             Dim z2 As Decimal = New Decimal(t5.GetBounds.Width / image.Width)
                             If CSng(z2) < t5.GetBounds.Height / image.Height Then
                                 z2 = New Decimal(t5.GetBounds.Height / image.Height)
@@ -1535,7 +1535,7 @@ Public Class ClassSchrift
                         z = New Decimal(t5.GetBounds.Height / imagerahmen.Height)
                     End If
                     m.Translate(t5.GetBounds.X, t5.GetBounds.Y)
-                    Dim b3 As New TextureBrush(imagerahmen, New Rectangle(0, 0, imagerahmen.Width, imagerahmen.Height), g1)
+                    Dim b3 As TextureBrush = sf.bildPinsel(imagerahmen, g1)
                     If rahmenStretch Then
 
                         m.Scale(r4.Width / imagerahmen.Width, r4.Height / imagerahmen.Height)

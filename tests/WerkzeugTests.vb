@@ -79,6 +79,15 @@ Public Class WerkzeugTests
         Assert.Equal(Bilddatei, formen(f.idObj).füllungBildmusterFile)
         Assert.Equal(Bilddatei, formColor.TextBoxBilddatei.Text)
 
+        ' Helligkeit: the fill's gamma, from the slider, changes the picture's pixels on the page.
+        Dim helligkeit = formColor.TrackBarFüllungBildmusterhelligkeit
+        helligkeit.Value = 1
+        Auslösen(helligkeit, "OnScroll", EventArgs.Empty)
+        Dim dunkel = Farbe(20, 29.5)
+        helligkeit.Value = 20
+        Auslösen(helligkeit, "OnScroll", EventArgs.Empty)
+        Assert.NotEqual(dunkel, Farbe(20, 29.5))
+
         ' Calendar frame: Monday first and May as the first month through the Kalender tab.
         k = NeuerRahmen(ClassRahmen.MyRahmentyp.Kalender, 5, 45, 60, 45)
         Dim kal = kalender(kalender(0).getIndex(k.id))
