@@ -18,10 +18,7 @@ Public Class WerkzeugTests
     Public Sub WerkzeugeÄndernDenGewähltenRahmen()
         Dim p = NeuesDokument()
         p.Ausführen(AddressOf TextUndFormÄndern)
-        p.Anstoßen(AddressOf FüllbildVerknüpfen)
-        p.Titel("DialogForm")
-        p.Ausführen(AddressOf BilddateiWählen)
-        NachDemDialog(p)
+        BildVerknüpfen(p, AddressOf FüllbildVerknüpfen)
         p.Ausführen(AddressOf FüllbildUndKalenderÄndern)
     End Sub
 
@@ -114,10 +111,7 @@ Public Class WerkzeugTests
     Public Sub VerlaufUndBildrahmenAufDerSeite()
         Dim p = NeuesDokument()
         p.Ausführen(AddressOf VerlaufUndBildrahmenWählen)
-        p.Anstoßen(AddressOf RahmenbildVerknüpfen)
-        p.Titel("DialogForm")
-        p.Ausführen(AddressOf BilddateiWählen)
-        NachDemDialog(p)
+        BildVerknüpfen(p, AddressOf RahmenbildVerknüpfen)
         p.Ausführen(AddressOf VerlaufUndBildrahmenPrüfen)
     End Sub
 
@@ -260,10 +254,7 @@ Public Class WerkzeugTests
     Public Sub SchattenbildEffekteUndSchraffurraster()
         Dim p = NeuesDokument()
         p.Ausführen(AddressOf TextUndFormWählen)
-        p.Anstoßen(AddressOf SchattenbildVerknüpfen)
-        p.Titel("DialogForm")
-        p.Ausführen(AddressOf BilddateiWählen)
-        NachDemDialog(p)
+        BildVerknüpfen(p, AddressOf SchattenbildVerknüpfen)
         p.Ausführen(AddressOf SchattenbildEffekteUndSchraffurrasterPrüfen)
     End Sub
 
@@ -398,6 +389,17 @@ Public Class WerkzeugTests
         End Using
         Return datei
     End Function
+
+    ''' <summary>
+    ''' A picture link clicked, its file dialog answered with the test picture, and the link
+    ''' handler past the dialog.
+    ''' </summary>
+    Private Shared Sub BildVerknüpfen(ByVal p As Programm, ByVal verknüpfen As CrossAppDomainDelegate)
+        p.Anstoßen(verknüpfen)
+        p.Titel("DialogForm")
+        p.Ausführen(AddressOf BilddateiWählen)
+        NachDemDialog(p)
+    End Sub
 
     ''' <summary>
     ''' Waits until the link handler is past its file dialog: an Invoke can still run inside the
