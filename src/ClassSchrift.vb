@@ -136,7 +136,6 @@ Public Class ClassSchrift
             ' Changing the border pattern drops the cached border image, as for fill and shadow.
             If Not IsNothing(imagerahmen) Then
                 imagerahmen.Dispose()
-
             End If
             imagerahmen = Nothing
         End Set
@@ -213,7 +212,6 @@ Public Class ClassSchrift
             ' A new border pattern file likewise drops the cached border image.
             If Not IsNothing(imagerahmen) Then
                 imagerahmen.Dispose()
-
             End If
             imagerahmen = Nothing
         End Set
