@@ -344,8 +344,7 @@ Partial Public Class FrmMain
         Dim b As Integer
 
         ' Buttons are dispatched by their ImageIndex, not by the button object. Reordering the
-        ' toolbar image list changes which menu command a button runs. Indexes 3 and 9 trigger
-        ' nothing.
+        ' toolbar image list changes which menu command a button runs. Index 9 triggers nothing.
         Select Case e.Button.ImageIndex
             Case 0
                 MenuItemNeu.PerformClick()
@@ -357,6 +356,7 @@ Partial Public Class FrmMain
                 MenuItemSpeichern.PerformClick()
 
             Case 3
+                MenuItemOption.PerformClick()
 
             Case 4
                 MenuItemDrucken.PerformClick()

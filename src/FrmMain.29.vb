@@ -11,8 +11,9 @@ Partial Public Class FrmMain
     Private Sub MenuItemEinfügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEinfügen.Click
         Dim Daten As IDataObject = Clipboard.GetDataObject()
         Dim i, j As Integer
-        ' Nothing is pasted unless the first document has at least one page.
-        If dokument(1).seiteAnzahl > 0 Then
+        ' Nothing is pasted unless the first document has at least one page and the clipboard has
+        ' an owner (Mono gives Nothing otherwise).
+        If dokument(1).seiteAnzahl > 0 And Daten IsNot Nothing Then
 
             'Bild einfügen, wenn in der Zwischenablage ein Bild ist
             If Daten.GetDataPresent(DataFormats.Bitmap) Then

@@ -372,10 +372,12 @@ Partial Public Class FrmMain
                     ' the export writes after "-1".
                     Input(1, zeichenfolge)
                     ' The last field is the background colour as a signed ARGB integer. An empty
-                    ' field leaves the day's current colour unchanged.
+                    ' field leaves the day's current colour unchanged; alpha 0, as the export
+                    ' writes a day without a colour, is Color.Transparent again.
                     Input(1, zeichenfolge)
                     If Not zeichenfolge = "" Then terminFarbeHintergrund(iMonat, iTag) = _
                     Color.FromArgb(CType(zeichenfolge, Integer))
+                    If terminFarbeHintergrund(iMonat, iTag).A = 0 Then terminFarbeHintergrund(iMonat, iTag) = Color.Transparent
                 Next
             Next
             FileClose(1)

@@ -265,7 +265,12 @@ Public Class AssistenzleisteTests
         Assert.Equal(prg.alleKalender, formmain.MenuItemAlleKalender.Checked)
     End Sub
 
+    Private Shared vorExport As Byte()
+
     Private Shared Sub TermineExportieren()
+        ' The appointment gets a colour; the page (weekends greyed) is kept to compare after import.
+        ClassKalender.terminFarbeHintergrund(1, 2) = Color.Orange
+        vorExport = KalenderTests.Png(KalenderTests.Gezeichnet())
         dateidialog = formmain.SaveFileDialog1
         formmain.MenuItemTermExport.PerformClick()
     End Sub
@@ -287,6 +292,7 @@ Public Class AssistenzleisteTests
 
     Private Shared Sub TerminIstZurück()
         Assert.Equal("Omas Geburtstag", ClassKalender.termin(1, 2))
+        Assert.Equal(vorExport, KalenderTests.Png(KalenderTests.Gezeichnet()))
         Assert.Equal("2.1" & vbTab & "Omas Geburtstag", formmain.ListBoxTerminDatum.Items(1))
     End Sub
 

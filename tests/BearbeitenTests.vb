@@ -385,6 +385,21 @@ Public Class BearbeitenTests
         Return rahmen_select.breite = 21
     End Function
 
+    <Fact>
+    Public Sub EinfügenOhneZwischenablage()
+        Dim p = NeueVisitenkarte()
+        p.Ausführen(AddressOf OhneZwischenablage)
+    End Sub
+
+    Private Shared Sub OhneZwischenablage()
+        ' With no owner of the clipboard (Mono's GetDataObject gives Nothing), Einfügen pastes
+        ' nothing and the program goes on.
+        Clipboard.Clear()
+        Dim anzahl = ClassRahmen.count
+        formmain.MenuItemEinfügen.PerformClick()
+        Assert.Equal(anzahl, ClassRahmen.count)
+    End Sub
+
 #Region "Helfer"
     ''' <summary>
     ''' A new business card from File > New and the wizard's OK, not saving the one before.

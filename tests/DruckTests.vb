@@ -133,7 +133,7 @@ Public Class DruckTests
     Private Shared Sub NeuePdfs(ByVal anzahl As Integer)
         Dim bis = Date.Now.AddSeconds(60)
         Do
-            Dim neu = Directory.GetFiles(PdfOrdner()).Where(Function(d) Not vorher.Contains(d)).ToArray()
+            Dim neu = If(Directory.Exists(PdfOrdner()), Directory.GetFiles(PdfOrdner()), {}).Where(Function(d) Not vorher.Contains(d)).ToArray()
             If neu.Length >= anzahl AndAlso neu.All(Function(d) PdfFertig(d)) Then
                 Assert.Equal(anzahl, neu.Length)
                 vorher.UnionWith(neu)

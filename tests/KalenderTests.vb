@@ -194,7 +194,7 @@ Public Class KalenderTests
         Assert.Equal(Png(Seitenbild()), ohne)
     End Sub
 
-    Private Shared Function Png(ByVal bild As Bitmap) As Byte()
+    Friend Shared Function Png(ByVal bild As Bitmap) As Byte()
         Using m As New IO.MemoryStream
             bild.Save(m, Imaging.ImageFormat.Png)
             Return m.ToArray()

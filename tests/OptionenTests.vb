@@ -7,8 +7,9 @@ Imports System.Reflection
 ''' config.xml carries to the next start.
 ''' </summary>
 Public Class OptionenTests
+    ''' <summary>Opens the options through the toolbar's Optionen button, as Extras > Optionen does.</summary>
     Private Shared Function Optionen() As FrmOptionen
-        formmain.MenuItemOption.PerformClick()
+        GetType(ToolBar).GetMethod("OnButtonClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(formmain.ToolBar1, New Object() {New ToolBarButtonClickEventArgs(formmain.ToolBarButtonOptionen)})
         Return Application.OpenForms.OfType(Of FrmOptionen).Last()
     End Function
 
