@@ -1265,7 +1265,9 @@ Public Class ClassForm
                                 stift_schatten.DashStyle = CType(Me.rahmenLinienart, Drawing2D.DashStyle)
                                 ' Wenn Clipping bei Rahmen anzahl ProzenteszeigtrahmenSichtbar
                                 If .clipProzente > 0 Then p_gr.TranslateClip(rectSchatten.X - rectNormal.X, rectSchatten.Y - rectNormal.Y)
+                                Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten)
                                 p_gr.DrawPath(stift_schatten, pathSchatten)
+                                p_gr.Restore(einheit)
                                 If .clipProzente > 0 Then p_gr.TranslateClip(rectNormal.X - rectSchatten.X, rectNormal.Y - rectSchatten.Y)
 
                             End If

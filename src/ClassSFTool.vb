@@ -599,30 +599,25 @@ Public Class ClassSFTool
     End Function
 
     ''' <summary>
-    ''' Before a fill or outline with a gradient, path gradient or picture brush (or a pen made of
-    ''' one), the graphics changes from PageUnit Millimeter to Pixel, with the millimetres turned
-    ''' into pixels by the transform and the clip set again in the same world units: libgdiplus
-    ''' lays these brushes out in device pixels under PageUnit Millimeter (a 40 mm gradient repeats
-    ''' every 40 px, a picture brush lies off its shape). Give the returned state to Restore after
-    ''' the drawing.
+    ''' Before an outline (any pen) or a fill with a gradient, path gradient or picture brush, the
+    ''' graphics changes from PageUnit Millimeter to the unit libgdiplus lays these out in, with the
+    ''' millimetres turned into that unit by the transform and the clip set again in the same world
+    ''' units: under PageUnit Millimeter, libgdiplus takes a pen's width and these brushes in device
+    ''' units (a 1 mm border is 1 px wide, a 40 mm gradient repeats every 40 px). The device unit is
+    ''' the pixel, except on its printer surface (the one without bounds), which counts in points
+    ''' whatever DpiX says. Give the returned state to Restore after the drawing.
     ''' </summary>
     Public Function pinselInPixeln(ByVal gr As Graphics, ByVal pinsel As Object) As Drawing2D.GraphicsState
         Dim zustand As Drawing2D.GraphicsState = gr.Save()
-        Dim art As Drawing2D.PenType = Drawing2D.PenType.SolidColor
-        ' A pen tells its brush by PenType (Mono's Pen.Brush gives back a SolidBrush).
-        If TypeOf pinsel Is Pen Then
-            art = CType(pinsel, Pen).PenType
-        ElseIf TypeOf pinsel Is Drawing2D.LinearGradientBrush Then
-            art = Drawing2D.PenType.LinearGradient
-        ElseIf TypeOf pinsel Is Drawing2D.PathGradientBrush Then
-            art = Drawing2D.PenType.PathGradient
-        ElseIf TypeOf pinsel Is TextureBrush Then
-            art = Drawing2D.PenType.TextureFill
-        End If
-        If gr.PageUnit = GraphicsUnit.Millimeter And (art = Drawing2D.PenType.LinearGradient Or art = Drawing2D.PenType.PathGradient Or art = Drawing2D.PenType.TextureFill) Then
+        If gr.PageUnit = GraphicsUnit.Millimeter And (TypeOf pinsel Is Pen Or TypeOf pinsel Is Drawing2D.LinearGradientBrush Or TypeOf pinsel Is Drawing2D.PathGradientBrush Or TypeOf pinsel Is TextureBrush) Then
             Dim bereich As Region = gr.Clip
-            gr.PageUnit = GraphicsUnit.Pixel
-            gr.ScaleTransform(gr.DpiX / 25.4, gr.DpiY / 25.4, Drawing2D.MatrixOrder.Append)
+            If gr.VisibleClipBounds.IsEmpty Then
+                gr.PageUnit = GraphicsUnit.Point
+                gr.ScaleTransform(72 / 25.4, 72 / 25.4, Drawing2D.MatrixOrder.Append)
+            Else
+                gr.PageUnit = GraphicsUnit.Pixel
+                gr.ScaleTransform(gr.DpiX / 25.4, gr.DpiY / 25.4, Drawing2D.MatrixOrder.Append)
+            End If
             gr.Clip = bereich
         End If
         Return zustand
@@ -631,12 +626,13 @@ Public Class ClassSFTool
     ''' <summary>
     ''' A picture brush of the whole image with the attributes (gamma, transparent colour, alpha)
     ''' applied: Mono's TextureBrush ignores the ImageAttributes it is given, Graphics.DrawImage
-    ''' honours them, so the image is drawn through them once into a new bitmap.
+    ''' honours them, so the image is drawn through them once into a new bitmap. It is drawn from a
+    ''' 32-bit copy, as libgdiplus keys no colour out of a picture without alpha.
     ''' </summary>
     Public Function bildPinsel(ByVal image As Image, ByVal attribute As ImageAttributes) As TextureBrush
-        Using bild As New Bitmap(image.Width, image.Height)
+        Using quelle As New Bitmap(image), bild As New Bitmap(image.Width, image.Height)
             Using grafik As Graphics = Graphics.FromImage(bild)
-                grafik.DrawImage(image, New Rectangle(0, 0, bild.Width, bild.Height), 0, 0, image.Width, image.Height, GraphicsUnit.Pixel, attribute)
+                grafik.DrawImage(quelle, New Rectangle(0, 0, bild.Width, bild.Height), 0, 0, image.Width, image.Height, GraphicsUnit.Pixel, attribute)
             End Using
             Return New TextureBrush(bild)
         End Using

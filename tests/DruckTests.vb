@@ -213,13 +213,14 @@ Public Class DruckTests
     ''' <summary>
     ''' A filled square frame on page seitenNr at x, y mm, 20 mm wide.
     ''' </summary>
-    Private Shared Sub Quadrat(ByVal seitenNr As Integer, ByVal x As Single, ByVal y As Single, ByVal farbe As Color)
+    Private Shared Function Quadrat(ByVal seitenNr As Integer, ByVal x As Single, ByVal y As Single, ByVal farbe As Color) As ClassForm
         Dim id = seite(seitenNr).addRahmen(ClassRahmen.MyRahmentyp.Form)
         With rahmen(rahmen(0).getIndex(id))
             .x = x : .y = y : .breite = 20 : .höhe = 20
         End With
         formen(formen(0).getIndex(id)).füllungColor1 = farbe
-    End Sub
+        Return formen(formen(0).getIndex(id))
+    End Function
 #End Region
 
 #Region " SF-Visitenkarte "
@@ -415,6 +416,22 @@ Public Class DruckTests
         For i = 1 To 4
             Quadrat(i, 10, 40 * i, Color.Red)
         Next
+        ' Below the first square (and the demo print's line) a horizontal gradient from red to blue, and a picture of four
+        ' quadrants (red, green over blue, white) stretched over its frame.
+        With Quadrat(1, 60, 100, Color.Red)
+            .füllungFarbart = 2 : .füllungColor2 = Color.Blue
+        End With
+        Dim viertel = Path.Combine(Path.GetTempPath(), "DruckTests-Viertel.png")
+        Using b As New Bitmap(40, 40), g = Graphics.FromImage(b)
+            g.Clear(Color.White)
+            g.FillRectangle(Brushes.Red, 0, 0, 20, 20)
+            g.FillRectangle(Brushes.Lime, 20, 0, 20, 20)
+            g.FillRectangle(Brushes.Blue, 0, 20, 20, 20)
+            b.Save(viertel, Imaging.ImageFormat.Png)
+        End Using
+        With Quadrat(1, 100, 100, Color.Red)
+            .füllungFarbart = 7 : .füllungBildmuster = 0 : .füllungBildmusterFile = viertel : .stretch = True
+        End With
     End Sub
 
     ''' <summary>
@@ -461,6 +478,15 @@ Public Class DruckTests
 
     Private Shared Sub MitRückseitenPrüfen()
         Assert.Equal({"1", "23", "4"}, LetztePdfs(3).Select(Function(d) Kalenderseiten(d)).ToArray())
+        ' On paper as on the screen: the gradient runs once from red to blue across its frame (red
+        ' falls, blue rises), the picture's quadrants lie in their places.
+        Dim bild = Seitenbild(LetztePdfs(3)(0), 1)
+        Dim punkte = Enumerable.Range(4 * 61, 4 * 18).Select(Function(x) bild.GetPixel(x, 4 * 110)).ToArray()
+        Assert.True(punkte.First().R > 200 And punkte.First().B < 60 And punkte.Last().R < 60 And punkte.Last().B > 200, String.Join(" ", punkte.Select(Function(c) c.R & "/" & c.B)))
+        For i = 1 To punkte.Length - 1
+            Assert.True(punkte(i).R <= punkte(i - 1).R + 8 And punkte(i).B >= punkte(i - 1).B - 8, String.Join(" ", punkte.Select(Function(c) c.R & "/" & c.B)))
+        Next
+        Assert.Equal("rgbw", String.Concat(Farbe(bild, 105, 105), Farbe(bild, 115, 105), Farbe(bild, 105, 115), Farbe(bild, 115, 115)))
     End Sub
 #End Region
 

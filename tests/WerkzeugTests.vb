@@ -85,6 +85,17 @@ Public Class WerkzeugTests
         Auslösen(helligkeit, "OnScroll", EventArgs.Empty)
         Assert.NotEqual(dunkel, Farbe(20, 29.5))
 
+        ' Transparent, the slider in the middle: the picture's own colour (its top-left pixel's)
+        ' lets a shape placed beneath show (left of the shadow, clear of the selection handles).
+        helligkeit.Value = 10
+        Auslösen(helligkeit, "OnScroll", EventArgs.Empty)
+        NeuerRahmen(ClassRahmen.MyRahmentyp.Form, f.x, f.y, f.breite, f.höhe).selektiere()
+        formmain.MenuItemPosHintergrund.PerformClick()
+        f.selektiere()
+        Register(5)
+        formColor.CheckBoxTransparent.Checked = True
+        Assert.True(Nah(Farbe(5.6, 26), Color.DarkOrange))
+
         ' Calendar frame: Monday first and May as the first month through the Kalender tab.
         k = NeuerRahmen(ClassRahmen.MyRahmentyp.Kalender, 5, 45, 60, 45)
         Dim kal = kalender(kalender(0).getIndex(k.id))
@@ -151,6 +162,13 @@ Public Class WerkzeugTests
         ' The picture's colour lies along the shape's edge and the text.
         Assert.True(Punkte(Bildfarbe, f) > 0)
         Assert.True(Punkte(Bildfarbe, t) > 0)
+        ' The solid border tile: the shape's 1.5 mm border is as wide on the page.
+        f.selektiere()
+        Register(4)
+        Auslösen(formRahmen.PictureBoxFarbverlauf1, "OnClick", EventArgs.Empty)
+        bild = Seitenbild()
+        Dim breite = Enumerable.Range(Pixel(f.x - 2), Pixel(4)).Sum(Function(x) 255 - bild.GetPixel(x, Pixel(f.y + f.höhe / 4)).R) / 255
+        Assert.InRange(breite, Pixel(1.5) - 1, Pixel(1.5) + 1)
     End Sub
 
     <Fact>
