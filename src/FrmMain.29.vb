@@ -9,10 +9,15 @@ Partial Public Class FrmMain
     ''' new text frame.
     ''' </summary>
     Private Sub MenuItemEinfügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemEinfügen.Click
-        Dim Daten As IDataObject = Clipboard.GetDataObject()
+        Dim Daten As IDataObject = Nothing
+        Try
+            Daten = Clipboard.GetDataObject()
+        Catch ex As ExecutionEngineException
+        End Try
         Dim i, j As Integer
         ' Nothing is pasted unless the first document has at least one page and the clipboard has
-        ' an owner (Mono gives Nothing otherwise).
+        ' an owner whose data Mono can read (it gives Nothing without one and throws on a picture
+        ' that another program holds).
         If dokument(1).seiteAnzahl > 0 And Daten IsNot Nothing Then
 
             'Bild einfügen, wenn in der Zwischenablage ein Bild ist

@@ -158,7 +158,11 @@ Partial Public Class FrmMain
         End If
         ' Einfügen freigeben, wenn die Zwischenablage Bild oder Text enthält
         If Not MenuItemEinfügen.Enabled And ClassSeite.index > 0 Then
-            daten = Clipboard.GetDataObject()
+            ' Mono throws on a picture that another program holds: nothing to paste.
+            Try
+                daten = Clipboard.GetDataObject()
+            Catch ex As ExecutionEngineException
+            End Try
             If daten IsNot Nothing AndAlso (daten.GetDataPresent(DataFormats.Bitmap) Or daten.GetDataPresent(DataFormats.UnicodeText)) Then
                 MenuItemEinfügen.Enabled = True
                 ToolBarButtonPaste.Enabled = True

@@ -389,12 +389,30 @@ Public Class BearbeitenTests
     Public Sub EinfügenOhneZwischenablage()
         Dim p = NeueVisitenkarte()
         p.Ausführen(AddressOf OhneZwischenablage)
+        ' A picture that another program holds (Mono throws reading it) is nothing to paste either:
+        ' neither the timer that enables Einfügen nor Einfügen itself ends the program.
+        Dim bild = Path.Combine(Path.GetTempPath(), "Zwischenablage.png")
+        Using b As New Bitmap(4, 4)
+            b.Save(bild, Imaging.ImageFormat.Png)
+        End Using
+        Process.Start("xclip", "-selection clipboard -t image/png -i " & bild).WaitForExit()
+        Threading.Thread.Sleep(3000)
+        Assert.True(p.Läuft())
+        p.Ausführen(AddressOf NichtsEingefügt)
+        ' Taking the clipboard back ends xclip.
+        p.Ausführen(AddressOf Clipboard.Clear)
     End Sub
 
     Private Shared Sub OhneZwischenablage()
         ' With no owner of the clipboard (Mono's GetDataObject gives Nothing), Einfügen pastes
         ' nothing and the program goes on.
         Clipboard.Clear()
+        NichtsEingefügt()
+        ' Off, as before anything is copied, so the timer asks the clipboard whether to enable it.
+        formmain.MenuItemEinfügen.Enabled = False
+    End Sub
+
+    Private Shared Sub NichtsEingefügt()
         Dim anzahl = ClassRahmen.count
         formmain.MenuItemEinfügen.PerformClick()
         Assert.Equal(anzahl, ClassRahmen.count)
