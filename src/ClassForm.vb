@@ -1201,7 +1201,7 @@ Public Class ClassForm
                             stift_schatten.DashStyle = CType(Me.rahmenLinienart, Drawing2D.DashStyle)
                             ' Wenn Clipping bei Rahmen anzahl ProzenteszeigtrahmenSichtbar
                             If .clipProzente > 0 Then p_gr.TranslateClip(rectSchatten.X - rectNormal.X, rectSchatten.Y - rectNormal.Y)
-                            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten)
+                            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten, pathSchatten)
                             p_gr.DrawPath(stift_schatten, pathSchatten)
                             p_gr.Restore(einheit)
                             If .clipProzente > 0 Then p_gr.TranslateClip(rectNormal.X - rectSchatten.X, rectNormal.Y - rectSchatten.Y)
@@ -1265,7 +1265,7 @@ Public Class ClassForm
                                 stift_schatten.DashStyle = CType(Me.rahmenLinienart, Drawing2D.DashStyle)
                                 ' Wenn Clipping bei Rahmen anzahl ProzenteszeigtrahmenSichtbar
                                 If .clipProzente > 0 Then p_gr.TranslateClip(rectSchatten.X - rectNormal.X, rectSchatten.Y - rectNormal.Y)
-                                Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten)
+                                Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten, pathSchatten)
                                 p_gr.DrawPath(stift_schatten, pathSchatten)
                                 p_gr.Restore(einheit)
                                 If .clipProzente > 0 Then p_gr.TranslateClip(rectNormal.X - rectSchatten.X, rectNormal.Y - rectSchatten.Y)
@@ -1569,7 +1569,7 @@ Public Class ClassForm
             rahmenBrush.Alignment = PenAlignment.Inset
             rahmenBrush.Width = Me.rahmenStärke
             rahmenBrush.DashStyle = CType(Me.rahmenLinienart, Drawing2D.DashStyle)
-            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, rahmenBrush)
+            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, rahmenBrush, pathRahmen)
             If Me.rahmenSichtbar = True Then p_gr.DrawPath(rahmenBrush, pathRahmen)
             p_gr.Restore(einheit)
         End If

@@ -605,13 +605,20 @@ Public Class ClassSFTool
     ''' units: under PageUnit Millimeter, libgdiplus takes a pen's width and these brushes in device
     ''' units (a 1 mm border is 1 px wide, a 40 mm gradient repeats every 40 px). The device unit is
     ''' the pixel, except on its printer surface (the one without bounds), which counts in points
-    ''' whatever DpiX says. Give the returned state to Restore after the drawing.
+    ''' whatever DpiX says. A pen with a hatch brush keeps PageUnit Millimeter and gets its width
+    ''' in device units instead, as libgdiplus scales a hatch by the transform: so the hatch of a
+    ''' border has the spacing of the same hatch as a fill. With umriss, the outline of a pen with
+    ''' PenAlignment.Inset, which libgdiplus ignores (it strokes centred on the outline): a closed
+    ''' umriss clips a stroke of twice the width, with dashes of half the length, so the stroke
+    ''' lies inside it at its width. Give the returned state to Restore after the drawing.
     ''' </summary>
-    Public Function pinselInPixeln(ByVal gr As Graphics, ByVal pinsel As Object) As Drawing2D.GraphicsState
+    Public Function pinselInPixeln(ByVal gr As Graphics, ByVal pinsel As Object, Optional ByVal umriss As Drawing2D.GraphicsPath = Nothing) As Drawing2D.GraphicsState
         Dim zustand As Drawing2D.GraphicsState = gr.Save()
         If gr.PageUnit = GraphicsUnit.Millimeter And (TypeOf pinsel Is Pen Or TypeOf pinsel Is Drawing2D.LinearGradientBrush Or TypeOf pinsel Is Drawing2D.PathGradientBrush Or TypeOf pinsel Is TextureBrush) Then
             Dim bereich As Region = gr.Clip
-            If gr.VisibleClipBounds.IsEmpty Then
+            If TypeOf pinsel Is Pen AndAlso pinsel.PenType = Drawing2D.PenType.HatchFill Then
+                pinsel.Width *= If(gr.VisibleClipBounds.IsEmpty, 72, gr.DpiX) / 25.4
+            ElseIf gr.VisibleClipBounds.IsEmpty Then
                 gr.PageUnit = GraphicsUnit.Point
                 gr.ScaleTransform(72 / 25.4, 72 / 25.4, Drawing2D.MatrixOrder.Append)
             Else
@@ -619,6 +626,16 @@ Public Class ClassSFTool
                 gr.ScaleTransform(gr.DpiX / 25.4, gr.DpiY / 25.4, Drawing2D.MatrixOrder.Append)
             End If
             gr.Clip = bereich
+        End If
+        If umriss IsNot Nothing AndAlso umriss.PointCount > 0 AndAlso (umriss.PathTypes(umriss.PointCount - 1) And Drawing2D.PathPointType.CloseSubpath) <> 0 Then
+            ' Where the clip holds the whole outline, the outline replaces it: libgdiplus keeps a
+            ' path alone as a smooth clip, but turns its intersection with another region into a
+            ' mask of whole world units (millimetre steps).
+            Dim außerhalb As New Region(umriss.GetBounds())
+            außerhalb.Exclude(gr.Clip)
+            gr.SetClip(umriss, If(außerhalb.IsEmpty(gr), Drawing2D.CombineMode.Replace, Drawing2D.CombineMode.Intersect))
+            pinsel.Width *= 2
+            If pinsel.DashStyle <> Drawing2D.DashStyle.Solid Then pinsel.DashPattern = Array.ConvertAll(Of Single, Single)(pinsel.DashPattern, Function(länge) länge / 2)
         End If
         Return zustand
     End Function

@@ -1560,7 +1560,7 @@ Public Class ClassSchrift
             p1.Width = rahmenStärke
             ' rahmenLinienart is cast directly to DashStyle, where 0 is Solid.
             p1.DashStyle = CType(rahmenLinienart, Drawing2D.DashStyle)
-            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, p1)
+            Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, p1, t5)
             If rahmenSichtbar Then p_gr.DrawPath(p1, t5)
             p_gr.Restore(einheit)
 

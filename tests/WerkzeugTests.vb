@@ -162,13 +162,27 @@ Public Class WerkzeugTests
         ' The picture's colour lies along the shape's edge and the text.
         Assert.True(Punkte(Bildfarbe, f) > 0)
         Assert.True(Punkte(Bildfarbe, t) > 0)
-        ' The solid border tile: the shape's 1.5 mm border is as wide on the page.
+        ' The solid border tile: the shape's 1.5 mm border is as wide on the page, all of it inside
+        ' the shape's edge (Inset).
         f.selektiere()
         Register(4)
         Auslösen(formRahmen.PictureBoxFarbverlauf1, "OnClick", EventArgs.Empty)
         bild = Seitenbild()
-        Dim breite = Enumerable.Range(Pixel(f.x - 2), Pixel(4)).Sum(Function(x) 255 - bild.GetPixel(x, Pixel(f.y + f.höhe / 4)).R) / 255
-        Assert.InRange(breite, Pixel(1.5) - 1, Pixel(1.5) + 1)
+        Dim breite = Function(von As Single) Enumerable.Range(Pixel(von), Pixel(f.x + 2) - Pixel(von)).Sum(Function(x) 255 - bild.GetPixel(x, Pixel(f.y + f.höhe / 4)).R) / 255
+        Assert.InRange(breite(f.x - 2), Pixel(1.5) - 1, Pixel(1.5) + 1)
+        Assert.InRange(breite(f.x), Pixel(1.5) - 1, Pixel(1.5) + 1)
+        ' The hatch tiles of border and fill, both vertical: as many hatch lines along the top
+        ' border as along a row of the fill.
+        Auslösen(formRahmen.PictureBoxFarbverlauf6, "OnClick", EventArgs.Empty)
+        Register(5)
+        Auslösen(formColor.PictureBoxFüllungFarbverlauf6, "OnClick", EventArgs.Empty)
+        formen(f.idObj).rahmenHatchmuster = Drawing2D.HatchStyle.Vertical
+        formen(f.idObj).füllungHatchmuster = Drawing2D.HatchStyle.Vertical
+        anzeige.paint()
+        bild = Seitenbild()
+        Dim linien = Function(y As Single) Enumerable.Range(Pixel(f.x + 2), Pixel(11)).Count(Function(x) bild.GetPixel(x, Pixel(y)).GetBrightness() < 0.6 And bild.GetPixel(x - 1, Pixel(y)).GetBrightness() >= 0.6)
+        Assert.InRange(linien(f.y + f.höhe / 4), 4, 99)
+        Assert.InRange(linien(f.y + 0.75), linien(f.y + f.höhe / 4) - 1, linien(f.y + f.höhe / 4) + 1)
     End Sub
 
     <Fact>
