@@ -181,8 +181,9 @@ Public Class WerkzeugTests
         anzeige.paint()
         bild = Seitenbild()
         Dim linien = Function(y As Single) Enumerable.Range(Pixel(f.x + 2), Pixel(11)).Count(Function(x) bild.GetPixel(x, Pixel(y)).GetBrightness() < 0.6 And bild.GetPixel(x - 1, Pixel(y)).GetBrightness() >= 0.6)
-        Assert.InRange(linien(f.y + f.höhe / 4), 4, 99)
-        Assert.InRange(linien(f.y + 0.75), linien(f.y + f.höhe / 4) - 1, linien(f.y + f.höhe / 4) + 1)
+        Dim füllung = linien(f.y + f.höhe / 4)
+        Assert.InRange(füllung, 4, 99)
+        Assert.InRange(linien(f.y + 0.75), füllung - 1, füllung + 1)
     End Sub
 
     <Fact>
