@@ -1015,6 +1015,9 @@ Public Class ClassSchrift
         End If
         ' 2 ^ 14 is 16384. Assigning it replaces every flag of the format.
         If Not gefüllt And Not stretchHeight Then s1.FormatFlags = 2 ^ 14
+        ' libgdiplus lays a path's line out in whole units (millimetres here): under LineLimit a
+        ' stretched line of 4.05 mm counts as 5 mm and is dropped from a lower frame.
+        If stretchHeight Then s1.FormatFlags = s1.FormatFlags And Not StringFormatFlags.LineLimit
         If gefüllt Then
             Dim r10 As New RectangleF
             r10.Location = r1.Location

@@ -194,6 +194,29 @@ Public Class KalenderTests
         Assert.Equal(Png(Seitenbild()), ohne)
     End Sub
 
+    <Fact>
+    Public Sub TagestexteInJederRahmengröße()
+        Programm.Variante("SF-Kalender").Ausführen(AddressOf TagestexteInJederRahmengrößeImProgramm)
+    End Sub
+
+    Private Shared Sub TagestexteInJederRahmengrößeImProgramm()
+        ' January 2026 in a 152 x 114 mm frame: day rows of 3.38 mm. Saturday the 31st, the last
+        ' date drawn, shows its red text in the date cell its frame was last placed at.
+        Dim k = Neu(ClassKalender.MyKalendertyp.Monat, 2026, 1)
+        Dim r = rahmen(rahmen(0).getIndex(k.id))
+        r.breite = 152 : r.höhe = 114
+        Dim bild = Gezeichnet()
+        Dim d = rahmen(rahmen(0).getIndex(k.IdRahmenDatumSamstag))
+        Dim rot = 0
+        For x = CInt((r.x + d.x) * anzeige.x_mm) To CInt((r.x + d.x + d.breite) * anzeige.x_mm)
+            For y = CInt((r.y + d.y) * anzeige.y_mm) To CInt((r.y + d.y + d.höhe) * anzeige.y_mm)
+                Dim c = bild.GetPixel(x, y)
+                If c.R > 150 And c.G < 100 And c.B < 100 Then rot += 1
+            Next
+        Next
+        Assert.True(rot > 0)
+    End Sub
+
     Friend Shared Function Png(ByVal bild As Bitmap) As Byte()
         Using m As New IO.MemoryStream
             bild.Save(m, Imaging.ImageFormat.Png)
