@@ -610,7 +610,9 @@ Public Class ClassSFTool
     ''' border has the spacing of the same hatch as a fill. With umriss, the outline of a pen with
     ''' PenAlignment.Inset, which libgdiplus ignores (it strokes centred on the outline): a closed
     ''' umriss clips a stroke of twice the width, with dashes of half the length, so the stroke
-    ''' lies inside it at its width. Give the returned state to Restore after the drawing.
+    ''' lies inside it at its width. On a picture, a pen under one pixel gets one pixel, the least
+    ''' libgdiplus draws; without smoothing it stays centred and unclipped, as a clipped half pixel
+    ''' misses every other pixel row. Give the returned state to Restore after the drawing.
     ''' </summary>
     Public Function pinselInPixeln(ByVal gr As Graphics, ByVal pinsel As Object, Optional ByVal umriss As Drawing2D.GraphicsPath = Nothing) As Drawing2D.GraphicsState
         Dim zustand As Drawing2D.GraphicsState = gr.Save()
@@ -627,7 +629,17 @@ Public Class ClassSFTool
             End If
             gr.Clip = bereich
         End If
-        If umriss IsNot Nothing AndAlso umriss.PointCount > 0 AndAlso (umriss.PathTypes(umriss.PointCount - 1) And Drawing2D.PathPointType.CloseSubpath) <> 0 Then
+        Dim innen As Boolean = umriss IsNot Nothing AndAlso umriss.PointCount > 0 AndAlso (umriss.PathTypes(umriss.PointCount - 1) And Drawing2D.PathPointType.CloseSubpath) <> 0
+        If innen And Not gr.VisibleClipBounds.IsEmpty Then
+            Dim breite() As PointF = {New PointF(pinsel.Width, 0)}
+            If pinsel.PenType <> Drawing2D.PenType.HatchFill Then gr.Transform.TransformVectors(breite)
+            Dim pixel As Double = Math.Sqrt(breite(0).X ^ 2 + breite(0).Y ^ 2)
+            If pixel < 1 Then
+                pinsel.Width /= pixel
+                innen = gr.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias Or gr.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
+            End If
+        End If
+        If innen Then
             ' Where the clip holds the whole outline, the outline replaces it: libgdiplus keeps a
             ' path alone as a smooth clip, but turns its intersection with another region into a
             ' mask of whole world units (millimetre steps).

@@ -184,6 +184,13 @@ Public Class WerkzeugTests
         Dim füllung = linien(f.y + f.höhe / 4)
         Assert.InRange(füllung, 4, 99)
         Assert.InRange(linien(f.y + 0.75), füllung - 1, füllung + 1)
+        ' A calendar's day cells, 0.2 mm borders drawn without smoothing, at 50 %, where they are
+        ' under one pixel: a column clear of text crosses a line between every two of its rows.
+        k = NeuerRahmen(ClassRahmen.MyRahmentyp.Kalender, 40, 20, 100, 120)
+        anzeige.zoomsetzen(0.5)
+        bild = Seitenbild()
+        Dim spalte = Enumerable.Range(Pixel(k.y), Pixel(k.höhe)).Select(Function(y) bild.GetPixel(Pixel(k.x + 0.6 * k.breite), y).GetBrightness() < 0.5).ToList()
+        Assert.InRange(Enumerable.Range(1, spalte.Count - 1).Count(Function(y) spalte(y) And Not spalte(y - 1)), 32, 99)
     End Sub
 
     <Fact>
