@@ -616,11 +616,12 @@ Public Class ClassSFTool
     ''' </summary>
     Public Function pinselInPixeln(ByVal gr As Graphics, ByVal pinsel As Object, Optional ByVal umriss As Drawing2D.GraphicsPath = Nothing) As Drawing2D.GraphicsState
         Dim zustand As Drawing2D.GraphicsState = gr.Save()
+        Dim papier As Boolean = gr.VisibleClipBounds.IsEmpty
         If gr.PageUnit = GraphicsUnit.Millimeter And (TypeOf pinsel Is Pen Or TypeOf pinsel Is Drawing2D.LinearGradientBrush Or TypeOf pinsel Is Drawing2D.PathGradientBrush Or TypeOf pinsel Is TextureBrush) Then
             Dim bereich As Region = gr.Clip
             If TypeOf pinsel Is Pen AndAlso pinsel.PenType = Drawing2D.PenType.HatchFill Then
-                pinsel.Width *= If(gr.VisibleClipBounds.IsEmpty, 72, gr.DpiX) / 25.4
-            ElseIf gr.VisibleClipBounds.IsEmpty Then
+                pinsel.Width *= If(papier, 72, gr.DpiX) / 25.4
+            ElseIf papier Then
                 gr.PageUnit = GraphicsUnit.Point
                 gr.ScaleTransform(72 / 25.4, 72 / 25.4, Drawing2D.MatrixOrder.Append)
             Else
@@ -630,7 +631,7 @@ Public Class ClassSFTool
             gr.Clip = bereich
         End If
         Dim innen As Boolean = umriss IsNot Nothing AndAlso umriss.PointCount > 0 AndAlso (umriss.PathTypes(umriss.PointCount - 1) And Drawing2D.PathPointType.CloseSubpath) <> 0
-        If innen And Not gr.VisibleClipBounds.IsEmpty Then
+        If innen And Not papier Then
             Dim breite() As PointF = {New PointF(pinsel.Width, 0)}
             If pinsel.PenType <> Drawing2D.PenType.HatchFill Then gr.Transform.TransformVectors(breite)
             Dim pixel As Double = Math.Sqrt(breite(0).X ^ 2 + breite(0).Y ^ 2)
