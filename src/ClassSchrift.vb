@@ -713,6 +713,7 @@ Public Class ClassSchrift
             .text = schrift.text
             .Underline = schrift.Underline
             .winkel = schrift.winkel
+            .drehung90 = schrift.drehung90
             .gefüllt = schrift.gefüllt
             .transparent = schrift.transparent
             .stretch = schrift.stretch

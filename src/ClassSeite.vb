@@ -922,7 +922,8 @@ Public Class ClassSeite
 
         Else
             If ClassRahmen.count > 0 Then
-                For l = 1 To ClassRahmen.count
+                ' From the last frame down: delete moves the later frames down one slot and shrinks the array.
+                For l = ClassRahmen.count To 1 Step -1
                     If rahmen(l).idSeite = index And _
                     rahmen(l).key = "Data" & indexData Then
                         rahmen(l).delete(rahmen(l).id)

@@ -119,6 +119,12 @@ Public Class AssistenzleisteTests
         formmain.CheckedListBoxData.SetItemChecked(3, True)
         Assert.NotNull(RahmenMit("Data3"))
         Assert.True(prg.dataColumnVisible(3))
+        ' Unticking a field whose frame has others after it takes just that frame off; ticking adds it back.
+        formmain.CheckedListBoxData.SetItemChecked(2, False)
+        Assert.Null(RahmenMit("Data2"))
+        Assert.NotNull(RahmenMit("Data3"))
+        formmain.CheckedListBoxData.SetItemChecked(2, True)
+        Assert.NotNull(RahmenMit("Data2"))
         formmain.CheckedListBoxData.SetItemChecked(3, False)
         Assert.Null(RahmenMit("Data3"))
 

@@ -282,6 +282,10 @@ Public Class BearbeitenTests
         Assert.Equal(90, f.drehung90)
         Assert.Equal(90, f.winkel)
         Assert.Equal(90, s.drehung90)
+        ' Deleting a text frame before it moves the turned text down a slot by a copy: it keeps its turn.
+        Auswählen(rahmen.Skip(1).First(Function(r) r.typ = ClassRahmen.MyRahmentyp.Schrift))
+        formmain.MenuItemLöschen.PerformClick()
+        Assert.Equal(90, schrift(schrift(0).getIndex(t)).drehung90)
     End Sub
 
     <Fact>
