@@ -336,6 +336,17 @@ Public Class ClassSFTool
         MMinZoll = mm / 25.4
     End Function
 
+    ''' <summary>
+    ''' A text as a path in millimetres. libgdiplus lays a path's glyphs out on whole units of the
+    ''' path, which misshapes letters a few millimetres high and gives them the wrong size, so the
+    ''' text is built at 100 times its size and scaled back. A layout of zero size sets no limit.
+    ''' </summary>
+    Public Function textPfad(ByVal s As String, ByVal familie As FontFamily, ByVal stil As Integer, ByVal emSize As Single, ByVal layout As RectangleF, ByVal format As StringFormat) As Drawing2D.GraphicsPath
+        textPfad = New Drawing2D.GraphicsPath
+        textPfad.AddString(s, familie, stil, emSize * 100, New RectangleF(layout.X * 100, layout.Y * 100, layout.Width * 100, layout.Height * 100), format)
+        textPfad.Transform(New Drawing2D.Matrix(0.01, 0, 0, 0.01, 0, 0))
+    End Function
+
     Public Function recEinpassen(ByVal rec As RectangleF, ByVal size As Size) As RectangleF
         Dim verhältnis As Single = size.Width / size.Height
         If size.Width > rec.Width Then

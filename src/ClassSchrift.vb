@@ -1016,8 +1016,8 @@ Public Class ClassSchrift
         End If
         ' 2 ^ 14 is 16384. Assigning it replaces every flag of the format.
         If Not gefüllt And Not stretchHeight Then s1.FormatFlags = 2 ^ 14
-        ' libgdiplus lays a path's line out in whole units (millimetres here): under LineLimit a
-        ' stretched line of 4.05 mm counts as 5 mm and is dropped from a lower frame.
+        ' libgdiplus lays a path's line out in whole units of the path: under LineLimit a stretched
+        ' line that rounds up to more than its frame's height is dropped.
         If stretchHeight Then s1.FormatFlags = s1.FormatFlags And Not StringFormatFlags.LineLimit
         If gefüllt Then
             Dim r10 As New RectangleF
@@ -1025,16 +1025,16 @@ Public Class ClassSchrift
             r10.Size = p_gr.MeasureString(s, f)
             ' The size is divided by anzeige.Zoom again, which cancels the zoom used when building
             ' f.
-            t5.AddString(s, f.FontFamily, CInt(f.Style), sf.ZollinMM(f.Size / 72) / anzeige.Zoom, r10, s1)
+            t5 = sf.textPfad(s, f.FontFamily, CInt(f.Style), sf.ZollinMM(f.Size / 72) / anzeige.Zoom, r10, s1)
         Else
-            t5.AddString(s, f.FontFamily, CInt(f.Style), sf.ZollinMM(f.Size / 72) / anzeige.Zoom, r1, s1)
+            t5 = sf.textPfad(s, f.FontFamily, CInt(f.Style), sf.ZollinMM(f.Size / 72) / anzeige.Zoom, r1, s1)
 
         End If
 
         If s > "" Then
 
             If kreisförmig Then
-                t4.AddString(s, f.FontFamily, CInt(f.Style), sf.ZollinMM(f.Size / 72) / anzeige.Zoom, New PointF(0, 0), New StringFormat)
+                t4 = sf.textPfad(s, f.FontFamily, CInt(f.Style), sf.ZollinMM(f.Size / 72) / anzeige.Zoom, New RectangleF, New StringFormat)
 
                 ' These assignments change the stored alignment to Near for good, so later paints,
                 ' copy and save all see Near.

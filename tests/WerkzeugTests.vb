@@ -36,6 +36,16 @@ Public Class WerkzeugTests
         Register(2)
         formSchrift.ComboBoxSchriftgröße.Focus()
         Application.DoEvents()
+        ' At 10 pt the text is as high as the font draws it in pixels (not on a millimetre grid).
+        formSchrift.ComboBoxSchriftgröße.Text = "10"
+        Dim zoom = anzeige.Zoom
+        anzeige.zoomsetzen(3)
+        Using muster As New Bitmap(400, 200), gr = Graphics.FromImage(muster), schriftart As New Font(schrift(t.idObj).fontName, CSng(sf.ZollinMM(10 / 72) * 3 * anzeige.x_mm), GraphicsUnit.Pixel)
+            gr.Clear(Color.White)
+            gr.DrawString("Werkzeug", schriftart, Brushes.Black, 10, 10, StringFormat.GenericTypographic)
+            Assert.InRange(Höhe(Seitenbild(), Color.Blue), Höhe(muster, Color.Black) - 3, Höhe(muster, Color.Black) + 3)
+        End Using
+        anzeige.zoomsetzen(zoom)
         formSchrift.ComboBoxSchriftgröße.Text = "30"
         Assert.Equal(30, schrift(t.idObj).Size)
         Assert.True(Punkte(Color.Blue) > blau)
@@ -483,6 +493,12 @@ Public Class WerkzeugTests
                 If Nah(bild.GetPixel(x, y), farbe) Then Punkte += 1
             Next
         Next
+    End Function
+
+    ''' <summary>The height in pixels of the rows that hold that colour.</summary>
+    Private Shared Function Höhe(ByVal bild As Bitmap, ByVal farbe As Color) As Integer
+        Dim zeilen = Enumerable.Range(0, bild.Height).Where(Function(y) Enumerable.Range(0, bild.Width).Any(Function(x) Nah(bild.GetPixel(x, y), farbe))).ToList()
+        Return zeilen.Last() - zeilen.First() + 1
     End Function
 
     Private Shared Function Nah(ByVal c As Color, ByVal farbe As Color) As Boolean
