@@ -620,10 +620,12 @@ Public Class ClassSFTool
     ''' in device units instead, as libgdiplus scales a hatch by the transform: so the hatch of a
     ''' border has the spacing of the same hatch as a fill. With umriss, the outline of a pen with
     ''' PenAlignment.Inset, which libgdiplus ignores (it strokes centred on the outline): a closed
-    ''' umriss clips a stroke of twice the width, with dashes of half the length, so the stroke
-    ''' lies inside it at its width. On a picture, a pen under one pixel gets one pixel, the least
-    ''' libgdiplus draws; without smoothing it stays centred and unclipped, as a clipped half pixel
-    ''' misses every other pixel row. Give the returned state to Restore after the drawing.
+    ''' umriss that the clip holds whole clips a stroke of twice the width, with dashes of half the
+    ''' length, so the stroke lies inside it at its width; any other stays centred within the clip.
+    ''' On a picture, a pen under one pixel gets one pixel, the least libgdiplus draws, so its
+    ''' inner half always holds a pixel's centre. On paper, a pen under one point without smoothing
+    ''' stays centred, as libgdiplus snaps such a clip to whole points; it prints at 1 point, the
+    ''' least there. Give the returned state to Restore after the drawing.
     ''' </summary>
     Public Function pinselInPixeln(ByVal gr As Graphics, ByVal pinsel As Object, Optional ByVal umriss As Drawing2D.GraphicsPath = Nothing) As Drawing2D.GraphicsState
         Dim zustand As Drawing2D.GraphicsState = gr.Save()
@@ -642,22 +644,26 @@ Public Class ClassSFTool
             gr.Clip = bereich
         End If
         Dim innen As Boolean = umriss IsNot Nothing AndAlso umriss.PointCount > 0 AndAlso (umriss.PathTypes(umriss.PointCount - 1) And Drawing2D.PathPointType.CloseSubpath) <> 0
-        If innen And Not papier Then
+        If innen Then
+            ' Only where the clip holds the whole outline: libgdiplus keeps a path alone as a
+            ' smooth clip, but turns its intersection with another region into a mask of whole
+            ' world units (millimetre steps).
+            Dim außerhalb As New Region(umriss.GetBounds())
+            außerhalb.Exclude(gr.Clip)
+            innen = außerhalb.IsEmpty(gr)
+        End If
+        If innen Then
             Dim breite() As PointF = {New PointF(pinsel.Width, 0)}
             If pinsel.PenType <> Drawing2D.PenType.HatchFill Then gr.Transform.TransformVectors(breite)
             Dim pixel As Double = Math.Sqrt(breite(0).X ^ 2 + breite(0).Y ^ 2)
-            If pixel < 1 Then
-                pinsel.Width /= pixel
+            If pixel < 1 And papier Then
                 innen = gr.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias Or gr.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
+            ElseIf pixel < 1 Then
+                pinsel.Width /= pixel
             End If
         End If
         If innen Then
-            ' Where the clip holds the whole outline, the outline replaces it: libgdiplus keeps a
-            ' path alone as a smooth clip, but turns its intersection with another region into a
-            ' mask of whole world units (millimetre steps).
-            Dim außerhalb As New Region(umriss.GetBounds())
-            außerhalb.Exclude(gr.Clip)
-            gr.SetClip(umriss, If(außerhalb.IsEmpty(gr), Drawing2D.CombineMode.Replace, Drawing2D.CombineMode.Intersect))
+            gr.SetClip(umriss, Drawing2D.CombineMode.Replace)
             pinsel.Width *= 2
             If pinsel.DashStyle <> Drawing2D.DashStyle.Solid Then pinsel.DashPattern = Array.ConvertAll(Of Single, Single)(pinsel.DashPattern, Function(länge) länge / 2)
         End If

@@ -201,6 +201,10 @@ Public Class WerkzeugTests
         bild = Seitenbild()
         Dim spalte = Enumerable.Range(Pixel(k.y), Pixel(k.höhe)).Select(Function(y) bild.GetPixel(Pixel(k.x + 0.6 * k.breite), y).GetBrightness() < 0.5).ToList()
         Assert.InRange(Enumerable.Range(1, spalte.Count - 1).Count(Function(y) spalte(y) And Not spalte(y - 1)), 32, 99)
+        ' Its outer lines too, on the edges of the calendar's own picture: left, right and bottom.
+        Dim rand = Function(x As Integer, y As Integer, dx As Integer, dy As Integer) Math.Min(bild.GetPixel(x, y).GetBrightness(), bild.GetPixel(x + dx, y + dy).GetBrightness()) < 0.45
+        Dim zeile = Pixel(k.y + 0.8F * k.höhe)
+        Assert.True(rand(Pixel(k.x), zeile, 1, 0) And rand(Pixel(k.x + k.breite) - 2, zeile, 1, 0) And rand(Pixel(k.x + 0.6F * k.breite), Pixel(k.y + k.höhe) - 2, 0, 1))
     End Sub
 
     <Fact>
