@@ -998,10 +998,10 @@ Public Class ClassSchrift
         If s = "" And Not prg.drucken Then s = "?"
 
         Dim t3 As New Drawing2D.GraphicsPath
-        Dim t4 As New Drawing2D.GraphicsPath
+        Dim t4 As Drawing2D.GraphicsPath
 
         t3.AddRectangle(r1)
-        Dim t5 As New Drawing2D.GraphicsPath
+        Dim t5 As Drawing2D.GraphicsPath
         Dim s1 As New StringFormat
         ' Stringformat übertragen 
         s1 = New StringFormat(StringFormat.GenericTypographic)
