@@ -347,6 +347,26 @@ Public Class ClassSFTool
         textPfad.Transform(New Drawing2D.Matrix(0.01, 0, 0, 0.01, 0, 0))
     End Function
 
+    ''' <summary>
+    ''' Fills a text path. Where the world transform does not scale (100 % on the screen and on
+    ''' paper), libgdiplus also strokes a fill's edge with a line one device unit wide, one pixel
+    ''' on the screen and one point on paper, which makes small text bold; so a solid brush fills
+    ''' a copy at 100 times the size under a transform scaled by 0.01. Other brushes are laid out
+    ''' by the transform and fill the path as it is.
+    ''' </summary>
+    Public Sub textFüllen(ByVal gr As Graphics, ByVal pinsel As Brush, ByVal pfad As Drawing2D.GraphicsPath)
+        If TypeOf pinsel Is SolidBrush Then
+            Dim zustand As Drawing2D.GraphicsState = gr.Save()
+            Dim groß As Drawing2D.GraphicsPath = pfad.Clone
+            groß.Transform(New Drawing2D.Matrix(100, 0, 0, 100, 0, 0))
+            gr.ScaleTransform(0.01, 0.01)
+            gr.FillPath(pinsel, groß)
+            gr.Restore(zustand)
+        Else
+            gr.FillPath(pinsel, pfad)
+        End If
+    End Sub
+
     Public Function recEinpassen(ByVal rec As RectangleF, ByVal size As Size) As RectangleF
         Dim verhältnis As Single = size.Width / size.Height
         If size.Width > rec.Width Then

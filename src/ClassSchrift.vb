@@ -1057,9 +1057,9 @@ Public Class ClassSchrift
                     ts(i).X = mx + (teiler - ts(i).Y) * (Math.Cos(alpha))
                     ts(i).Y = my + (teiler - ts(i).Y) * (Math.Sin(alpha))
                 Next
-                ' The bent points from t4 are paired with the point types of t5. This needs t4 and
-                ' t5 to hold the same number of points in the same order.
-                Dim t6 As New Drawing2D.GraphicsPath(ts, t5.PathTypes)
+                ' The bent points from t4 keep t4's own point types. t5, laid out in the frame, can
+                ' hold more points, as a word wider than the frame is broken with a hyphen.
+                Dim t6 As New Drawing2D.GraphicsPath(ts, t4.PathTypes)
                 Dim m06 As New Drawing2D.Matrix
                 m06.Translate(r1.X, r1.Y)
                 ' The 2 * teiler square is scaled onto the frame, so a frame that is not square
@@ -1274,7 +1274,7 @@ Public Class ClassSchrift
                         ' skipped.
                         If Not schattenVerlauf Then
                             Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, b1)
-                            p_gr.FillPath(b1, schatten)
+                            sf.textFüllen(p_gr, b1, schatten)
                             p_gr.Restore(einheit)
                         Else
                             ' Any colour type above 2 is stored back as 2 for good, so a blended
@@ -1333,7 +1333,7 @@ Public Class ClassSchrift
                                     Dim vd As Object = New SolidBrush(Color.FromArgb(255, r33, g33, b33))
                                     b1 = vd
                                 End If
-                                p_gr.FillPath(b1, schatten)
+                                sf.textFüllen(p_gr, b1, schatten)
 
                             Next i3
                         End If
@@ -1452,11 +1452,11 @@ Public Class ClassSchrift
                     ' An unresolved data placeholder is filled grey on screen, whatever fill is
                     ' chosen.
                     If dataBind > 0 And Not prg.drucken And Left(s, 5) = "#Data" Then
-                        p_gr.FillPath(System.Drawing.Brushes.LightGray, t5)
+                        sf.textFüllen(p_gr, System.Drawing.Brushes.LightGray, t5)
                     Else
 
                         Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, b5)
-                        p_gr.FillPath(b5, t5)
+                        sf.textFüllen(p_gr, b5, t5)
                         p_gr.Restore(einheit)
                     End If
 

@@ -274,7 +274,7 @@ Partial Public Class FrmDruck
                     ' libgdiplus (Mono) draws no string into a layout rectangle under the
                     ' millimetre page unit, so the outline of the 10 pt text is filled.
                     Dim tabSchrift As Drawing2D.GraphicsPath = sf.textPfad(prg.tabText, New Drawing.FontFamily("Arial"), 0, sf.ZollinMM(10 / 72), tabRectangle, format)
-                    pr.FillPath(Drawing.Brushes.Black, tabSchrift)
+                    sf.textFüllen(pr, Drawing.Brushes.Black, tabSchrift)
 
                 End If
 

@@ -36,19 +36,30 @@ Public Class WerkzeugTests
         Register(2)
         formSchrift.ComboBoxSchriftgröße.Focus()
         Application.DoEvents()
-        ' At 10 pt the text is as high as the font draws it in pixels (not on a millimetre grid).
+        ' At 10 pt the text is as high and as bold as the font draws it in pixels (not on a
+        ' millimetre grid, not thickened at the page's own scale).
         formSchrift.ComboBoxSchriftgröße.Text = "10"
         Dim zoom = anzeige.Zoom
-        anzeige.zoomsetzen(3)
-        Using muster As New Bitmap(400, 200), gr = Graphics.FromImage(muster), schriftart As New Font(schrift(t.idObj).fontName, CSng(sf.ZollinMM(10 / 72) * 3 * anzeige.x_mm), GraphicsUnit.Pixel)
-            gr.Clear(Color.White)
-            gr.DrawString("Werkzeug", schriftart, Brushes.Black, 10, 10, StringFormat.GenericTypographic)
-            Assert.InRange(Höhe(Seitenbild(), Color.Blue), Höhe(muster, Color.Black) - 3, Höhe(muster, Color.Black) + 3)
-        End Using
+        For Each stufe In {3, 1}
+            anzeige.zoomsetzen(stufe)
+            Using muster As New Bitmap(400, 200), gr = Graphics.FromImage(muster), schriftart As New Font(schrift(t.idObj).fontName, CSng(sf.ZollinMM(10 / 72) * stufe * anzeige.x_mm), GraphicsUnit.Pixel)
+                gr.Clear(Color.White)
+                gr.DrawString("Werkzeug", schriftart, Brushes.Black, 10, 10, StringFormat.GenericTypographic)
+                Dim tinte = Enumerable.Range(0, 400 * 200).Count(Function(i) Nah(muster.GetPixel(i Mod 400, i \ 400), Color.Black))
+                Assert.InRange(Höhe(Seitenbild(), Color.Blue), Höhe(muster, Color.Black) - 3, Höhe(muster, Color.Black) + 3)
+                Assert.InRange(Punkte(Color.Blue), tinte * 0.75, tinte * 1.25)
+            End Using
+        Next
         anzeige.zoomsetzen(zoom)
         formSchrift.ComboBoxSchriftgröße.Text = "30"
         Assert.Equal(30, schrift(t.idObj).Size)
         Assert.True(Punkte(Color.Blue) > blau)
+        ' A ring text with a word wider than its frame still bends onto its ring.
+        t2 = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 60, 5, 40, 40)
+        schrift(t2.idObj).text = "Kreisförmig" : schrift(t2.idObj).Size = 24
+        t2.selektiere()
+        formSchrift.CheckBoxKreisförmig.Checked = True
+        Assert.True(Punkte(Color.Black, t2) > 0)
 
         ' Shape: hatch fill (tile 6, cell 2 + 1 * 7), then a magenta shadow to the bottom right.
         f = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 5, 22, 30, 15)
