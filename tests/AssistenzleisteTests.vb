@@ -102,6 +102,10 @@ Public Class AssistenzleisteTests
         formmain.ButtonNew.PerformClick()
         formmain.TextBoxData2.Text = "Beispiel AG"
         formmain.TextBoxData2.DataBindings(0).WriteValue()
+        ' Tab goes from the first data field to the next visible one below it.
+        Dim felder = formmain.PanelDatenfelder.Controls.OfType(Of TextBox)().Where(Function(f) f.Visible And f.TabStop).OrderBy(Function(f) f.Top).ToArray()
+        formmain.SelectNextControl(felder(0), True, True, True, True)
+        Assert.Same(felder(1), formmain.ActiveControl)
 
         ' Navigation moves the record the card shows.
         formmain.ButtonDataPos1.PerformClick()
