@@ -351,15 +351,17 @@ Public Class ClassSFTool
     ''' Fills a text path. Where the world transform does not scale (100 % on the screen and on
     ''' paper), libgdiplus also strokes a fill's edge with a line one device unit wide, one pixel
     ''' on the screen and one point on paper, which makes small text bold; so a solid brush fills
-    ''' a copy at 100 times the size under a transform scaled by 0.01. Other brushes are laid out
-    ''' by the transform and fill the path as it is.
+    ''' a copy at twice the size under a transform scaled by 0.5. The factor stays small because
+    ''' libgdiplus keeps a turned or cut-out clip as a mask in world units, and a mask over its
+    ''' size limit draws nothing. Other brushes are laid out by the transform and fill the path
+    ''' as it is.
     ''' </summary>
     Public Sub textFüllen(ByVal gr As Graphics, ByVal pinsel As Brush, ByVal pfad As Drawing2D.GraphicsPath)
         If TypeOf pinsel Is SolidBrush Then
             Dim zustand As Drawing2D.GraphicsState = gr.Save()
             Dim groß As Drawing2D.GraphicsPath = pfad.Clone
-            groß.Transform(New Drawing2D.Matrix(100, 0, 0, 100, 0, 0))
-            gr.ScaleTransform(0.01, 0.01)
+            groß.Transform(New Drawing2D.Matrix(2, 0, 0, 2, 0, 0))
+            gr.ScaleTransform(0.5, 0.5)
             gr.FillPath(pinsel, groß)
             gr.Restore(zustand)
         Else

@@ -984,7 +984,8 @@ Public Class ClassSchrift
                 ' above.
                 m51.Scale(.breite / 100 / 100 * .clipProzente, .höhe / 100 / 100 * .clipProzente)
                 t2.Transform(m51)
-                Dim rg As New Region
+                ' Within the frame: libgdiplus cannot complement an endless region cut by a path.
+                Dim rg As New Region(r1)
                 rg.Exclude(t2)
                 rg.Complement(r1)
                 ' The clip shape is cut out of the drawing area, so text under it stays hidden.

@@ -54,6 +54,12 @@ Public Class WerkzeugTests
         formSchrift.ComboBoxSchriftgröße.Text = "30"
         Assert.Equal(30, schrift(t.idObj).Size)
         Assert.True(Punkte(Color.Blue) > blau)
+        ' Under an Effekte clip shape at 50 %, the text still shows around the shape.
+        Register(7)
+        Maus(formmain.PictureBoxClipping, 20, 20)
+        formmain.TrackBarClipping.Value = 50
+        Auslösen(formmain.TrackBarClipping, "OnScroll", EventArgs.Empty)
+        Assert.True(Punkte(Color.Blue, t) > 0)
         ' A ring text with a word wider than its frame still bends onto its ring.
         t2 = NeuerRahmen(ClassRahmen.MyRahmentyp.Schrift, 60, 5, 40, 40)
         schrift(t2.idObj).text = "Kreisförmig" : schrift(t2.idObj).Size = 24
