@@ -1328,9 +1328,9 @@ Public Class ClassSchrift
                                     ' to schattenColor1 at the step under the text. Example: R
                                     ' values of 40 and 200 with i4 = 4 give 200, 160, 120, 80 and
                                     ' 40. Each step is drawn fully opaque, whatever f2 is.
-                                    Dim r33 As Integer = CInt(schattenColor1.R + (schattenColor2.R - schattenColor1.R) / i4 * (i4 - i3))
-                                    Dim g33 As Integer = CInt(schattenColor1.G + (schattenColor2.G - schattenColor1.G) / i4 * (i4 - i3))
-                                    Dim b33 As Integer = CInt(schattenColor1.B + (schattenColor2.B - schattenColor1.B) / i4 * (i4 - i3))
+                                    Dim r33 As Integer = CInt(schattenColor1.R + (CInt(schattenColor2.R) - CInt(schattenColor1.R)) / i4 * (i4 - i3))
+                                    Dim g33 As Integer = CInt(schattenColor1.G + (CInt(schattenColor2.G) - CInt(schattenColor1.G)) / i4 * (i4 - i3))
+                                    Dim b33 As Integer = CInt(schattenColor1.B + (CInt(schattenColor2.B) - CInt(schattenColor1.B)) / i4 * (i4 - i3))
                                     Dim vd As Object = New SolidBrush(Color.FromArgb(255, r33, g33, b33))
                                     b1 = vd
                                 End If

@@ -76,9 +76,8 @@ Partial Public Class FrmMain
                     Case ClassRahmen.MyRahmentyp.Form
                         index = formen(0).getIndex(rahmen(i).id)
                         formen(index).drehung90 += 90
-                        ' Only values above 360 wrap. So 270 + 90 = 360 stays 360, while 360 + 90
-                        ' = 450 becomes 90.
-                        If formen(formen(0).getIndex(rahmen(i).id)).drehung90 > 360 Then
+                        ' 360 wraps to 0, as a left turn from 0 gives 270.
+                        If formen(formen(0).getIndex(rahmen(i).id)).drehung90 >= 360 Then
                             index = formen(0).getIndex(rahmen(i).id)
                             formen(index).drehung90 -= 360
                         End If
@@ -86,7 +85,7 @@ Partial Public Class FrmMain
                     Case ClassRahmen.MyRahmentyp.Schrift
                         index = schrift(0).getIndex(rahmen(i).id)
                         schrift(index).drehung90 += 90
-                        If schrift(schrift(0).getIndex(rahmen(i).id)).drehung90 > 360 Then
+                        If schrift(schrift(0).getIndex(rahmen(i).id)).drehung90 >= 360 Then
                             index = schrift(0).getIndex(rahmen(i).id)
                             schrift(index).drehung90 -= 360
                         End If
@@ -95,7 +94,7 @@ Partial Public Class FrmMain
                     Case ClassRahmen.MyRahmentyp.Kalender
                         index = kalender(0).getIndex(rahmen(i).id)
                         kalender(index).drehung90 += 90
-                        If kalender(kalender(0).getIndex(rahmen(i).id)).drehung90 > 360 Then
+                        If kalender(kalender(0).getIndex(rahmen(i).id)).drehung90 >= 360 Then
                             index = kalender(0).getIndex(rahmen(i).id)
                             kalender(index).drehung90 -= 360
                         End If

@@ -286,6 +286,12 @@ Public Class BearbeitenTests
         Auswählen(rahmen.Skip(1).First(Function(r) r.typ = ClassRahmen.MyRahmentyp.Schrift))
         formmain.MenuItemLöschen.PerformClick()
         Assert.Equal(90, schrift(schrift(0).getIndex(t)).drehung90)
+        ' Three more right turns come back to 0, which the Drehwinkel box holds.
+        Auswählen(rahmen(rahmen(0).getIndex(t)))
+        For i = 1 To 3
+            formmain.MenuItemRotateRight.PerformClick()
+        Next
+        Assert.Equal(0, schrift(schrift(0).getIndex(t)).drehung90)
     End Sub
 
     <Fact>

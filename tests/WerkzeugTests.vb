@@ -66,6 +66,12 @@ Public Class WerkzeugTests
         t2.selektiere()
         formSchrift.CheckBoxKreisförmig.Checked = True
         Assert.True(Punkte(Color.Black, t2) > 0)
+        ' A blended shadow from light grey to black still draws its frame.
+        With schrift(t2.idObj)
+            .schattenSichtbar = True : .schattenVerlauf = True : .schattenFarbart = 2
+            .schattenColor1 = Color.LightGray : .schattenColor2 = Color.Black
+        End With
+        Assert.True(Punkte(Color.Black, t2) > 0)
 
         ' Shape: hatch fill (tile 6, cell 2 + 1 * 7), then a magenta shadow to the bottom right.
         f = NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 5, 22, 30, 15)
