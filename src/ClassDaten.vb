@@ -121,13 +121,13 @@ Public Class ClassDaten
                     End If
                 End If
             End If
+            prg.änderungVorhanden = False
         Catch ex As Exception
             sf.MSG(sprache.GetString("Fehlermeldung"), sprache.GetString("Fehler beim Speichern der Datei!") & vbCr & vbLf & ex.Message, ClassSFTool.MyMessageBox.Ok)
             ' The file number is closed so a later FileOpen(1) can use it again.
             FileClose(1)
         End Try
         Cursor.Current = Cursors.Default
-        prg.änderungVorhanden = False
     End Sub
     '************************************************************************************************
     '   Datei laden
@@ -152,6 +152,8 @@ Public Class ClassDaten
                 Else
                     sf.MSG(sprache.GetString("Fehlermeldung"), sprache.GetString("Die Datei ist nicht kompatibel zu dem Programm!"), ClassSFTool.MyMessageBox.Ok)
                     FileClose(1)
+                    Cursor.Current = Cursors.Default
+                    prg.optionenSetzen = False
                     Exit Sub
                 End If
                 ' The version line is read and not checked.
@@ -263,7 +265,7 @@ Public Class ClassDaten
         ' backup is overwritten.
         Dim backupName As String = Path.GetFileNameWithoutExtension(oldfilename) & ".bak"
         Dim backupPath As String = Path.Combine(backupdir, backupName)
-        If Not File.Exists(backupName) Then
+        If File.Exists(oldfilename) Then
             Try
                 ' Copy errors are swallowed so a failed backup does not stop the save.
                 File.Copy(oldfilename, backupPath, True)
