@@ -291,12 +291,10 @@ Public Class ClassDokument
 
         ReDim Preserve dokument(count)
 
-        ' This sets id on the instance the call is made on. dokument(id) below therefore addresses
-        ' the new element only because id equals count here.
-        id = count
-
+        ' The new element is addressed through count, and its own id is set to match.
         dokument(count) = New ClassDokument
-        With dokument(id)
+        With dokument(count)
+            .id = count
             .seiteAnzahl = 0
             ' Goes through the seiteIndex setter, so frames are deselected and the display may be
             ' re-initialised for seite(0)'s size.
@@ -315,7 +313,7 @@ Public Class ClassDokument
 
     Public Function addSeite()
 
-        addSeite("")
+        Return addSeite("")
 
     End Function
 
