@@ -181,7 +181,7 @@ Public Class ClassGruppe
         ' The count is raised on Me but read back through gruppe(id), so Me must be the object
         ' stored at gruppe(id). The array keeps one spare slot past the new count.
         ReDim Preserve gruppe(id).feld1(gruppe(id).rahmenAnzahl + 1)
-        i = rahmen(0).add(CInt(p_rahmentyp), id, id) ' Ids = Seiten Id, Gruppen Id
+        i = rahmen(0).add(CInt(p_rahmentyp), seiteNr, id) ' Ids = Seiten Id, Gruppen Id
         gruppe(id).rahmenId(gruppe(id).rahmenAnzahl) = i
 
         addRahmen = i
