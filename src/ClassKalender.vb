@@ -1441,7 +1441,7 @@ Public Class ClassKalender
 		Dim kall As ClassKalender
 		i1 = getIndex(p_id)
 		kall = kalender(i1)
-		kall.kalenderBild.Dispose()
+		If Not IsNothing(kall.kalenderBild) Then kall.kalenderBild.Dispose()
 		kall.kalenderBild = Nothing
 		rahmen(0).deleteUnterrahmen(kall.IdRahmenDatumMontag)
 		rahmen(0).deleteUnterrahmen(kall.IdRahmenDatumSamstag)
@@ -1477,6 +1477,7 @@ Public Class ClassKalender
 		If i1 < count Then
 			For i = i1 To count - 1
 				kalender(i) = copy(kalender(i + 1))
+				If Not IsNothing(kalender(i + 1).kalenderBild) Then kalender(i + 1).kalenderBild.Dispose()
 			Next
 		End If
 		count = count - 1
@@ -2468,6 +2469,26 @@ Public Class ClassKalender
 				d = Me.feiertagOwn5Date
 				feiertag(d.Month, d.Day) = Me.feiertagOwn5Text
 			End If
+			If Me.feiertagOwn6 Then
+				d = Me.feiertagOwn6Date
+				feiertag(d.Month, d.Day) = Me.feiertagOwn6Text
+			End If
+			If Me.feiertagOwn7 Then
+				d = Me.feiertagOwn7Date
+				feiertag(d.Month, d.Day) = Me.feiertagOwn7Text
+			End If
+			If Me.feiertagOwn8 Then
+				d = Me.feiertagOwn8Date
+				feiertag(d.Month, d.Day) = Me.feiertagOwn8Text
+			End If
+			If Me.feiertagOwn9 Then
+				d = Me.feiertagOwn9Date
+				feiertag(d.Month, d.Day) = Me.feiertagOwn9Text
+			End If
+			If Me.feiertagOwn10 Then
+				d = Me.feiertagOwn10Date
+				feiertag(d.Month, d.Day) = Me.feiertagOwn10Text
+			End If
 		End If
 
 	End Sub
@@ -2489,7 +2510,6 @@ Public Class ClassKalender
 			Dim x1, x2, y1, y2 As Single
 			Dim spalte, zeile As Single
 			Dim iMont, startTag As Integer
-			Dim stift As Pen
 			Dim c As Color
 
 			' monat and the shared jahr are overwritten while the grid is drawn, and restored from
@@ -2913,7 +2933,7 @@ Public Class ClassKalender
 											If tag > 0 And tag <= tageImMonat(monat) Then
 												Dim c2 As Color = terminFarbeHintergrund(monat, tag)
 												'Termin handelt
-												If c2.ToKnownColor <> KnownColor.Transparent Then
+												If c2.A <> 0 Then
 													formen(formen(0).getIndex(.id)).füllungColor1 = terminFarbeHintergrund(monat, tag)
 													.paint(graph)
 												Else
@@ -3159,7 +3179,6 @@ Public Class ClassKalender
 														schrift(schrift(0).getIndex(.id)).text = termin(monat, tag)
 														graph.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
 														.paint(graph)
-														stift = New Pen(Color.Red)
 													End If
 												End With
 											End If
@@ -3233,6 +3252,7 @@ Public Class ClassKalender
 					graph.TranslateTransform(0 - rahmen(rahmen(0).getIndex(id)).rect.X, 0 - rahmen(rahmen(0).getIndex(id)).rect.Y)
 					graph.TranslateTransform(0 - differenzX, 0 - differenzY)
 				End If
+				If Not ModInit.prg.drucken Then graph.Dispose()
 
 			End If
 
