@@ -1046,12 +1046,13 @@ Public Class ClassProgramm
     ''' <remarks></remarks>
     Public Sub parameterLaden()
         Dim pfad As String
+        Dim textReader As XmlTextReader = Nothing
         Try
             ' This must be the same path that parameterSpeichern writes. A missing file is not an
             ' error; every property then keeps its current value.
             pfad = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\SF Software\" & sf.ProgrammName & "\config.xml"
             If File.Exists(pfad) Then
-                Dim textReader As XmlTextReader = New XmlTextReader(pfad)
+                textReader = New XmlTextReader(pfad)
                 ' With no resolver, references in the file to external DTDs or entities are not
                 ' fetched.
                 textReader.XmlResolver = Nothing
@@ -1207,6 +1208,8 @@ Public Class ClassProgramm
             End If
         Catch ex As Exception
             sf.fehlerLog("ParameterLesen - " + ex.Message)
+        Finally
+            If textReader IsNot Nothing Then textReader.Close()
         End Try
     End Sub
     ''' <summary>
@@ -1222,6 +1225,7 @@ Public Class ClassProgramm
             If File.Exists(sf.PfadDaten & "\Etikett.ini") Then
                 ' Uses file number 1, the same number saveVorlagen uses.
                 FileOpen(1, sf.PfadDaten & "\Etikett.ini", OpenMode.Input)
+                Try
                 ' Each entry is a name followed by ten numbers, read as comma-separated fields.
                 ' The file must end with the line ende in lower case; without it, Input reads past
                 ' the end and throws. More than 1000 entries run past the array bounds.
@@ -1235,13 +1239,16 @@ Public Class ClassProgramm
                     Input(1, etiketten(nr, 7)) : Input(1, etiketten(nr, 8))
                     Input(1, etiketten(nr, 9)) : Input(1, etiketten(nr, 10))
                 Loop
-                FileClose(1)
+                Finally
+                    FileClose(1)
+                End Try
             End If
         Else
             ' Same format as above. Visiten.ini is read for every program name except the one
             ' tested above.
             If File.Exists(sf.PfadDaten & "\Visiten.ini") Then
                 FileOpen(1, sf.PfadDaten & "\Visiten.ini", OpenMode.Input)
+                Try
                 Do
                     Input(1, name)
                     If name = "ende" Then Exit Do
@@ -1252,7 +1259,9 @@ Public Class ClassProgramm
                     Input(1, etiketten(nr, 7)) : Input(1, etiketten(nr, 8))
                     Input(1, etiketten(nr, 9)) : Input(1, etiketten(nr, 10))
                 Loop
-                FileClose(1)
+                Finally
+                    FileClose(1)
+                End Try
             End If
 
         End If
@@ -1767,6 +1776,7 @@ Public Class ClassProgramm
                         b = Image.FromFile(sf.PfadProgramm & "/Daten/VisitenDesign" & y & ".jpg")
                         If IsNothing(b) = False Then
                             j.DrawImage(CType(b, Image), rect.X + 4, rect.Y + 4, rect.Width - 8, rect.Height - 8)
+                            b.Dispose()
                         End If
                         rect.Y = rect.Y + zw
                     Next y
