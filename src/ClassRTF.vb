@@ -57,6 +57,7 @@ Public Class ClassRTF
         Dim index As Integer
         Dim k As Integer
         index = getIndex(p_id)
+        If index = -1 Then Exit Sub
         If index < count() Then
             ' Each later element moves down one slot to close the gap. An element already in the
             ' last slot needs no shift.
@@ -65,7 +66,7 @@ Public Class ClassRTF
             Next
         End If
         count() = count() - 1
-        ReDim Preserve formen(count())
+        ReDim Preserve rtf(count())
     End Sub
 
     Public Function copy(ByVal form As ClassRTF) As ClassRTF
@@ -86,8 +87,8 @@ Public Class ClassRTF
     Public Sub clear()
         ' One fresh entry stays in slot 0, because count is an index.
         count() = 0
-        ReDim formen(count())
-        formen(count()) = New ClassForm
+        ReDim rtf(count())
+        rtf(count()) = New ClassRTF
     End Sub
     ''' <summary>
     ''' File number 1 must already be open for sequential output; the caller owns opening and
