@@ -593,6 +593,7 @@ Public Class ClassRahmen
             .höhe = 20
             .proportion = 1
             .idSeite = idSeite
+            .idGruppenRahmen = idGruppenRahmen
             .verschiebbar = True
             .proportional = False 'True Von False geändert
             .löschbar = True '14.04.2009 (True) geändert
@@ -642,9 +643,10 @@ Public Class ClassRahmen
 
         End With
 
-        ' Gruppe has no case here, so a group frame gets no sub-object and its typ keeps the
-        ' default of 0.
+        ' A group frame gets no sub-object, only its typ.
         Select Case p_rahmentyp
+            Case MyRahmentyp.Gruppe
+                rahmen(count).typ = MyRahmentyp.Gruppe
             Case MyRahmentyp.Form
                 formen(0).neu(rahmen(count).id)
                 rahmen(count).typ = MyRahmentyp.Form
@@ -660,8 +662,8 @@ Public Class ClassRahmen
         End Select
 
         ' Snapping runs on the new frame before it becomes current. The default 20 by 20 size may
-        ' change here to fit the grid.
-        raster()
+        ' change here to fit the grid. Calendar sub-frames come with page -1 and are not snapped.
+        If idSeite >= 0 Then rahmen(count).raster()
         ' Uses the shared index setter, which also sets rahmen_select and the sub-object index.
         index = count
 
@@ -835,6 +837,10 @@ Public Class ClassRahmen
         r2.key = r.key
         r2.seleketierbar = r.seleketierbar
         r2.dataTabelle = r.dataTabelle
+        r2.dataDatenbankfile = r.dataDatenbankfile
+        r2.dataZeile = r.dataZeile
+        r2.dataSpalte = r.dataSpalte
+        r2.gezeichnet = r.gezeichnet
         r2.clipPath = r.clipPath
         r2.clipPosition = r.clipPosition
         r2.clipProzente = r.clipProzente
@@ -871,6 +877,8 @@ Public Class ClassRahmen
                     gr.AddEllipse(rect1)
                     reg = New Region
                     p_gr.SetClip(gr)
+                    reg.Dispose()
+                    gr.Dispose()
                 Else
                     p_gr.SetClip(rect1)
                 End If
@@ -955,6 +963,7 @@ Public Class ClassRahmen
                 If seite(anzeige.Seiten_id).randunten > 0 Then
                     p_gr.DrawLine(rasterStift, 0, seite(anzeige.Seiten_id).höhe - seite(anzeige.Seiten_id).randunten, seite(anzeige.Seiten_id).breite, seite(anzeige.Seiten_id).höhe - seite(anzeige.Seiten_id).randunten)
                 End If
+                rasterStift.Dispose()
             End If
 
             ' The fill, outline and handles go onto anzeige.Graphics, not p_gr. They appear only
@@ -963,11 +972,13 @@ Public Class ClassRahmen
                 If color_back.IsEmpty = False Then
                     Dim bb As New SolidBrush(color_back)
                     anzeige.Graphics.FillRectangle(bb, x, y, breite, höhe)
+                    bb.Dispose()
                 End If
                 If selektiert = True Or prg.RahmenAlleAnzeigen = True Then
                     Dim collar As New Pen(design.Ziehrahmen_farbe)
                     collar.Width = design.Ziehrahmen_breite
                     anzeige.Graphics.DrawRectangle(collar, x, y, breite, höhe)
+                    collar.Dispose()
                 End If
                 If selektiert = True And vergrößerbar = True Then
                     Dim balken As New SolidBrush(design.Ziehpunkt_farbe)
@@ -988,6 +999,7 @@ Public Class ClassRahmen
                         anzeige.Graphics.FillRectangle(balken, x + breite / 2 - s / 2, y, s, s)
                         anzeige.Graphics.FillRectangle(balken, x + breite / 2 - s / 2, y + höhe - s, s, s)
                     End If
+                    balken.Dispose()
                 End If
             End If
         End If
