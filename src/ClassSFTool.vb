@@ -148,9 +148,6 @@ Public Class ClassSFTool
         End Get
         Set(ByVal Value As String)
             s11 = Value
-            If System.IO.Directory.Exists(s11) = False Then
-                System.IO.Directory.CreateDirectory(s11)
-            End If
         End Set
     End Property
 
@@ -276,13 +273,15 @@ Public Class ClassSFTool
             End If
             .ShowDialog()
         End With
-        Return x.TextBoxEingabe.Text
+        Dim eingabe As String = x.TextBoxEingabe.Text
+        x.Dispose()
+        Return eingabe
     End Function
 
     Public Sub Init()
         PfadCurrent = CurDir()
         PfadEigeneDateien = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
-        PfadTemp = Environment.GetFolderPath(Environment.SpecialFolder.Templates)
+        PfadTemp = IO.Path.GetTempPath()
         PfadProgramm = Application.StartupPath
         PfadDaten = Application.StartupPath & "\Daten"
         PfadEigeneBilder = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
@@ -321,11 +320,12 @@ Public Class ClassSFTool
     End Function
 
     Public Function GetSpeicherMB() As Integer
-        Dim pc As New PerformanceCounter()
-        pc.CategoryName = "Memory"
-        pc.CounterName = "Available MBytes"
+        Using pc As New PerformanceCounter()
+            pc.CategoryName = "Memory"
+            pc.CounterName = "Available MBytes"
 
-        Return pc.NextValue()
+            Return pc.NextValue()
+        End Using
     End Function
 
     Public Function ZollinMM(ByVal zoll As Single) As Single
@@ -391,18 +391,18 @@ Public Class ClassSFTool
         farbRot = farbe.R + stärke
         If farbRot > 255 Then
             farbRot = 255
-            If farbRot < 0 Then farbRot = 0
         End If
+        If farbRot < 0 Then farbRot = 0
         farbGrün = farbe.G + stärke
         If farbGrün > 255 Then
             farbGrün = 255
-            If farbGrün < 0 Then farbGrün = 0
         End If
+        If farbGrün < 0 Then farbGrün = 0
         farbBlau = farbe.B + stärke
         If farbBlau > 255 Then
             farbBlau = 255
-            If farbBlau < 0 Then farbBlau = 0
         End If
+        If farbBlau < 0 Then farbBlau = 0
         FarbeHeller = Color.FromArgb(farbRot, farbGrün, farbBlau)
     End Function
 
@@ -432,9 +432,12 @@ Public Class ClassSFTool
                     reg.DeleteValue(RegKey, RegValue)
                 Catch
                     Return False
+                Finally
+                    reg.Close()
                 End Try
             End If
         End If
+        Return True
     End Function
 
     Public Function TrialOk() As Integer
@@ -566,7 +569,7 @@ Public Class ClassSFTool
     Public Shared Sub MailSendenEasy(ByVal nach As String, ByVal Betreff As String, ByVal Text As String)
         Try
             Dim strhtml As String
-            strhtml = "mailto:" & nach & "?" & "subject=" & Betreff & "&" & "body=" & Text
+            strhtml = "mailto:" & nach & "?" & "subject=" & Uri.EscapeDataString(Betreff) & "&" & "body=" & Uri.EscapeDataString(Text)
             Process.Start(strhtml)
         Catch
         End Try
@@ -620,13 +623,15 @@ Public Class ClassSFTool
         neueHöhe = rec.Width / verhältnis
         If neueHöhe > rec.Height Then
             Dim bild As Bitmap = New Bitmap(rec.Width, rec.Width / verhältnis, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
-            Dim grafik As Graphics = Graphics.FromImage(bild)
-            grafik.DrawImage(image, 0, 0, bild.Width, bild.Height)
+            Using grafik As Graphics = Graphics.FromImage(bild)
+                grafik.DrawImage(image, 0, 0, bild.Width, bild.Height)
+            End Using
             Return bild
         Else
             Dim bild As Bitmap = New Bitmap(rec.Height * verhältnis, rec.Height, System.Drawing.Imaging.PixelFormat.Format24bppRgb)
-            Dim grafik As Graphics = Graphics.FromImage(bild)
-            grafik.DrawImage(image, 0, 0, bild.Width, bild.Height)
+            Using grafik As Graphics = Graphics.FromImage(bild)
+                grafik.DrawImage(image, 0, 0, bild.Width, bild.Height)
+            End Using
             Return bild
         End If
     End Function
@@ -715,7 +720,7 @@ Public Class ClassSFTool
     End Function
 
     Public Function pixelInMillimeter(ByVal pixel As Single, ByVal dpi As Single) As Double
-        Return pixel * dpi / 25.4
+        Return pixel / dpi * 25.4
     End Function
 
     Public Function stringSave(ByVal text As String) As String
