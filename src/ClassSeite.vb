@@ -197,17 +197,17 @@ Public Class ClassSeite
         seite(count) = New ClassSeite
         cl1 = seite(count)
         cl1.id = count
-        ' The size is set before the margins because each margin setter refits frames against
-        ' breite and höhe.
+        ' The margins go straight into the fields, since the new page has no frames for the
+        ' margin setters to refit yet.
         cl1.breite = dokument(p_dokument).breite
         cl1.höhe = dokument(p_dokument).höhe
         cl1.dokumentNr = p_dokument
         cl1.querformat = False
         cl1.key = ""
-        cl1.randlinks = dokument(p_dokument).randlinks
-        cl1.randoben = dokument(p_dokument).randoben
-        cl1.randrechts = dokument(p_dokument).randrechts
-        cl1.randunten = dokument(p_dokument).randunten
+        cl1.i5 = dokument(p_dokument).randlinks
+        cl1.i6 = dokument(p_dokument).randoben
+        cl1.i7 = dokument(p_dokument).randrechts
+        cl1.i8 = dokument(p_dokument).randunten
         cl1.bezeichnung = p_bezeichnung
         cl1 = Nothing
 
@@ -233,7 +233,9 @@ Public Class ClassSeite
         ' If the frame that was on top before is a "Frame", the new one steps back one slot so the
         ' Frame stays on top.
         If rahmen(rahmen(0).getIndex(feld1(rahmenAnzahl - 1))).key = "Frame" Then
-            rahmenBringBackward(rahmen(0).getIndex(ret))
+            ' Swapped here, as rahmenBringBackward would record an undo step inside the insert.
+            feld1(rahmenAnzahl) = feld1(rahmenAnzahl - 1)
+            feld1(rahmenAnzahl - 1) = ret
         End If
         ' Calendar frames also need their own entry in the kalender list.
         If rahmen(rahmen(0).getIndex(ret)).typ = ClassRahmen.MyRahmentyp.Kalender Then
@@ -287,13 +289,17 @@ Public Class ClassSeite
             rec.Width = breite
             rec.height = höhe
             Dim path As GraphicsPath = New GraphicsPath
-            gr.FillRectangle(New SolidBrush(formmain.panelseite.BackColor), rec)
+            Dim br As New SolidBrush(formmain.panelseite.BackColor)
+            gr.FillRectangle(br, rec)
+            br.Dispose()
             path.AddEllipse(rec)
             Dim reg As Region = New Region()
             gr.SetClip(path)
             gr.FillPath(Brushes.White, path)
 
             gr.ResetClip()
+            path.Dispose()
+            reg.Dispose()
         Else
             gr.ResetClip()
             Dim rec As RectangleF
@@ -354,6 +360,7 @@ Public Class ClassSeite
             pn.dashstyle = 1
             gr.DrawLine(pn, 6, 0, 6, höhe)
             gr.DrawLine(pn, breite - 6, 0, breite - 6, höhe)
+            pn.Dispose()
         ElseIf prg.drucken = False And key = "DVD-Box" Then
             Dim pn As Pen
             pn = New Pen(Color.Black)
@@ -361,6 +368,7 @@ Public Class ClassSeite
             pn.dashstyle = 1
             gr.DrawLine(pn, 130.5F, 0, 130.5F, höhe)
             gr.DrawLine(pn, 142.5F, 0, 142.5F, höhe)
+            pn.Dispose()
         ElseIf prg.drucken = False And key = "DVD-Slim" Then
             Dim pn As Pen
             pn = New Pen(Color.Black)
@@ -368,6 +376,7 @@ Public Class ClassSeite
             pn.dashstyle = 1
             gr.DrawLine(pn, 130.5F, 0, 130.5F, höhe)
             gr.DrawLine(pn, 135.5F, 0, 135.5F, höhe)
+            pn.Dispose()
         End If
 
 
