@@ -42,8 +42,15 @@ Partial Public Class FrmDatabase
             If OpenFileDialog1.ShowDialog() = DialogResult.OK And File.Exists(OpenFileDialog1.FileName) Then
                 ' ReadXml adds rows to the existing tables, so clearing first makes loading
                 ' replace the records instead of merging them.
-                prg.dataset.Tables(0).Clear()
-                prg.dataset.ReadXml(OpenFileDialog1.FileName)
+                Dim sicherung As System.Data.DataTable = prg.dataset.Tables(0).Copy()
+                Try
+                    prg.dataset.Tables(0).Clear()
+                    prg.dataset.ReadXml(OpenFileDialog1.FileName)
+                Catch
+                    prg.dataset.Tables(0).Clear()
+                    prg.dataset.Tables(0).Merge(sicherung)
+                    Throw
+                End Try
             End If
         Catch ex As Exception
             sf.MSG(sprache.GetString("Fehlermeldung"), ex.Message, ClassSFTool.MyMessageBox.Ok)
@@ -84,11 +91,14 @@ Partial Public Class FrmDatabase
                 ' File number 1 stays open while the import dialog is shown and is closed only
                 ' after that dialog returns.
                 FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
-                ' The path is set before the import dialog is created, so that dialog can read it.
-                prg.importFile = OpenFileDialog1.FileName
-                Dim FrmImp As FrmDateImport = New FrmDateImport
-                FrmImp.ShowDialog()
-                FileClose(1)
+                Try
+                    ' The path is set before the import dialog is created, so that dialog can read it.
+                    prg.importFile = OpenFileDialog1.FileName
+                    Dim FrmImp As FrmDateImport = New FrmDateImport
+                    FrmImp.ShowDialog()
+                Finally
+                    FileClose(1)
+                End Try
             End If
         Catch ex As Exception
             sf.MSG(sprache.GetString("Fehlermeldung"), ex.Message, ClassSFTool.MyMessageBox.Ok)
