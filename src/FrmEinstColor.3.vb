@@ -341,7 +341,9 @@ Partial Public Class FrmEinstColor
             farbe = Color.Red
         End If
         ' The full tile is covered, so its look is only the green or red state.
-        e.Graphics.FillRectangle(New SolidBrush(farbe), 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        Using br As New SolidBrush(farbe)
+            e.Graphics.FillRectangle(br, 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        End Using
 
     End Sub
 
@@ -372,6 +374,7 @@ Partial Public Class FrmEinstColor
         ' through the gaps between lines.
         Dim hBrush As New System.Drawing.Drawing2D.HatchBrush(Drawing2D.HatchStyle.ForwardDiagonal, color1, color2)
         e.Graphics.FillRectangle(hBrush, 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        hBrush.Dispose()
     End Sub
 
     ''' <summary>
@@ -432,6 +435,8 @@ Partial Public Class FrmEinstColor
         ' A single surround colour is used for every corner of the rectangle path.
         pthGrBrush.SurroundColors = New Color() {color2}
         e.Graphics.FillRectangle(pthGrBrush, 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        pthGrBrush.Dispose()
+        gPath.Dispose()
 
     End Sub
 
@@ -463,6 +468,7 @@ Partial Public Class FrmEinstColor
         ' Horizontal runs yellow at the left edge to green or red at the right edge.
         Dim lg As New Drawing2D.LinearGradientBrush(rec, color1, color2, Drawing2D.LinearGradientMode.Horizontal)
         e.Graphics.FillRectangle(lg, 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        lg.Dispose()
     End Sub
 
     Private Sub PictureBoxFüllungFarbverlauf3_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxFüllungFarbverlauf3.Paint
@@ -489,6 +495,7 @@ Partial Public Class FrmEinstColor
         ' Vertical runs yellow at the top to green or red at the bottom.
         Dim lg As New Drawing2D.LinearGradientBrush(rec, color1, color2, Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(lg, 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        lg.Dispose()
     End Sub
 
     Private Sub PictureBoxFüllungFarbverlauf4_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxFüllungFarbverlauf4.Paint
@@ -516,6 +523,7 @@ Partial Public Class FrmEinstColor
         ' corner.
         Dim lg As New Drawing2D.LinearGradientBrush(rec, color1, color2, Drawing2D.LinearGradientMode.ForwardDiagonal)
         e.Graphics.FillRectangle(lg, 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        lg.Dispose()
     End Sub
 
 End Class
