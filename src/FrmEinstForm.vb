@@ -37,7 +37,7 @@ Partial Public Class FrmEinstForm
             brush = New Drawing2D.LinearGradientBrush(r, color1, color2, Drawing2D.LinearGradientMode.Vertical)
             pen = New Pen(System.Drawing.Color.Black)
             pen.Width = 2
-            pen.Brush = New Drawing2D.LinearGradientBrush(r, color1, color2, Drawing2D.LinearGradientMode.Vertical)
+            pen.Brush = brush
 
             gp = prg.path(nr).Clone
 
@@ -48,6 +48,7 @@ Partial Public Class FrmEinstForm
             gp.Transform(matrix)
             e.Graphics.FillPath(cB, gp)
             e.Graphics.DrawPath(cP, gp)
+            gp.Dispose()
 
             ' Transform changes the path itself, so a fresh clone is needed for the outline drawn
             ' 2 pixels above the shadow.
@@ -63,6 +64,8 @@ Partial Public Class FrmEinstForm
             e.Graphics.DrawPath(pen, gp)
 
             brush.Dispose()
+            pen.Dispose()
+            gp.Dispose()
             r.X = r.X + size
             ' After the fourth icon X reaches 160, so rows wrap after four columns, matching the
             ' click mapping.
@@ -71,6 +74,10 @@ Partial Public Class FrmEinstForm
                 r.Y = r.Y + size
             End If
         Next
+        matrix.Dispose()
+        cP.Dispose()
+        cB.Dispose()
+        hlgb.Dispose()
     End Sub
 
     Private Sub PictureBoxFormen_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxFormen.MouseDown
