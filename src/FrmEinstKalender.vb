@@ -159,7 +159,7 @@ Public Class FrmEinstKalender
 
             Dim i As Integer
             For i = 1 To ClassRahmen.count
-                If (rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender Then
+                If RadioButton1.Checked And (rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender Then
                     prg.undoAdd(ClassProgramm.MyUndotyp.Kalenderänderung, rahmen(i).id, 0, 0)
                     ' Each frame stored as month type gets its start value limited below to at
                     ' most 12.
