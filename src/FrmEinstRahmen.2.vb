@@ -48,6 +48,7 @@ Partial Public Class FrmEinstRahmen
         ' The picker is modal. The lines below run only after it closes, however it was closed,
         ' and then rahmen(0).optionen() and the redraw follow.
         FrmRahmLinienarten.ShowDialog()
+        FrmRahmLinienarten.Dispose()
 
         rahmen(0).optionen()
         anzeige.paint()
@@ -67,6 +68,7 @@ Partial Public Class FrmEinstRahmen
         ' This draws a 3-pixel sample line at y = 10 with a 10-pixel margin on each side. A
         ' 120-pixel-wide box gets a line from x = 10 to x = 110.
         e.Graphics.DrawLine(Pen, 10, 10, formRahmen.PictureBoxLinienart.Width - 10, 10)
+        Pen.Dispose()
     End Sub
 
     ' Ändert die Rahmendicke
@@ -428,7 +430,9 @@ Partial Public Class FrmEinstRahmen
             End If
         End If
 
-        e.Graphics.FillRectangle(New SolidBrush(Farbe1), 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+        Using br As New SolidBrush(Farbe1)
+            e.Graphics.FillRectangle(br, 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+        End Using
     End Sub
     Private Sub PictureBoxFarbverlauf2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxFarbverlauf2.Paint
         Dim b As Drawing2D.LinearGradientBrush
@@ -465,6 +469,7 @@ Partial Public Class FrmEinstRahmen
         b = New Drawing2D.LinearGradientBrush(rec, Farbe1, Farbe2, Drawing2D.LinearGradientMode.Horizontal)
 
         e.Graphics.FillRectangle(b, 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+        b.Dispose()
     End Sub
     Private Sub PictureBoxFarbverlauf3_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxFarbverlauf3.Paint
         Dim b As Drawing2D.LinearGradientBrush
@@ -499,6 +504,7 @@ Partial Public Class FrmEinstRahmen
         b = New Drawing2D.LinearGradientBrush(rec, Farbe1, Farbe2, Drawing2D.LinearGradientMode.Vertical)
 
         e.Graphics.FillRectangle(b, 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+        b.Dispose()
     End Sub
     Private Sub PictureBoxFarbverlauf4_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxFarbverlauf4.Paint
         Dim b As Drawing2D.LinearGradientBrush
@@ -533,6 +539,7 @@ Partial Public Class FrmEinstRahmen
         b = New Drawing2D.LinearGradientBrush(rec, Farbe1, Farbe2, Drawing2D.LinearGradientMode.ForwardDiagonal)
 
         e.Graphics.FillRectangle(b, 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+        b.Dispose()
     End Sub
     Private Sub PictureBoxFarbverlauf5_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxFarbverlauf5.Paint
         Dim b As Drawing2D.LinearGradientBrush
@@ -567,5 +574,6 @@ Partial Public Class FrmEinstRahmen
         b = New Drawing2D.LinearGradientBrush(rec, Farbe1, Farbe2, Drawing2D.LinearGradientMode.BackwardDiagonal)
 
         e.Graphics.FillRectangle(b, 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+        b.Dispose()
     End Sub
 End Class
