@@ -67,6 +67,8 @@ Partial Public Class FrmEinstRahmen
 
 
             e.Graphics.FillRectangle(myPathGradientBrush, 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+            myPathGradientBrush.Dispose()
+            DrawingPath.Dispose()
 
     End Sub
 
@@ -109,6 +111,7 @@ Partial Public Class FrmEinstRahmen
             Dim myPathGradientBrush As New HatchBrush(HatchStyle.ForwardDiagonal, LinearColor2, LinearColor3)
 
             e.Graphics.FillRectangle(myPathGradientBrush, 0, 0, PictureBoxFarbverlauf1.Width, PictureBoxFarbverlauf1.Height)
+            myPathGradientBrush.Dispose()
 
     End Sub
 
@@ -242,6 +245,7 @@ Partial Public Class FrmEinstRahmen
                             PictureBoxRahmenFarbe2.BackColor = schrift(schrift(0).getIndex(rahmen(for_schleife).id)).rahmenColor2
                         End If
                     End If
+                    rahmen(for_schleife).rahmenEinschalten()
                 End If
             Next for_schleife
             anzeige.paint()
@@ -263,7 +267,7 @@ Partial Public Class FrmEinstRahmen
             farbcode = CInt(e.X) \ 48 + CInt((e.Y) \ 48) * 2 + 1
         End If
         ' prg.countMuster is the highest pattern number accepted.
-        If farbcode >= 0 And farbcode <= prg.countMuster Then
+        If farbcode >= 1 And farbcode <= prg.countMuster Then
             For for_schleife As Integer = 1 To ClassRahmen.count
                 If rahmen(for_schleife).selektiert = True Then
                     If rahmen(for_schleife).typ = ClassRahmen.MyRahmentyp.Form Then
@@ -349,6 +353,7 @@ Partial Public Class FrmEinstRahmen
             ' Each cell creates its own brush, so it is disposed before the next one.
             myHatchBrush.Dispose()
         Next
+        SolidBrush2.Dispose()
     End Sub
 
     ''' <summary>
@@ -356,7 +361,7 @@ Partial Public Class FrmEinstRahmen
     ''' </summary>
     Private Sub PictureBoxFüllmuster_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxFüllmuster.MouseDown
 
-        Dim hatchmuster As Integer
+        Dim hatchmuster As Integer = -1
         '---- hatchmuster selektieren...
 
         If e.X < 160 And e.X > 0 And e.Y > 0 Then
@@ -364,7 +369,7 @@ Partial Public Class FrmEinstRahmen
             ' plus 20 \ 16 * 7 = 7, so style 9.
             hatchmuster = CInt(e.X) \ 16 + CInt((e.Y) \ 16) * 7
         End If
-        If hatchmuster >= 0 And hatchmuster <= 53 Then
+        If hatchmuster >= 0 And hatchmuster <= 52 Then
             For for_schleife As Integer = 1 To ClassRahmen.count
                 If rahmen(for_schleife).selektiert = True Then
                     If rahmen(for_schleife).typ = ClassRahmen.MyRahmentyp.Form Then
