@@ -30,6 +30,7 @@ Partial Public Class FrmEinstSchatten
         ' as background.
         Dim brush As New HatchBrush(HatchStyle.ForwardDiagonal, farbe1, farbe2)
         e.Graphics.FillRectangle(brush, 0, 0, formRahmen.PictureBoxFarbverlauf1.Width, formRahmen.PictureBoxFarbverlauf1.Height)
+        brush.Dispose()
     End Sub
 
     'Schattenfarbverlauf 7
@@ -162,6 +163,8 @@ Partial Public Class FrmEinstSchatten
         ' surround colour is used for every boundary point.
         brush.SurroundColors = New Color() {farbe2}
         e.Graphics.FillRectangle(brush, 0, 0, formColor.PictureBoxFüllungFarbverlauf1.Width, formColor.PictureBoxFüllungFarbverlauf1.Height)
+        brush.Dispose()
+        path.Dispose()
     End Sub
 
     'Schattenfarbverlauf 2
@@ -223,6 +226,7 @@ Partial Public Class FrmEinstSchatten
         ' Horizontal mode puts yellow at the left edge.
         Dim brush As New LinearGradientBrush(rec, farbe1, farbe2, LinearGradientMode.Horizontal)
         e.Graphics.FillRectangle(brush, 0, 0, formRahmen.PictureBoxFarbverlauf1.Width, formRahmen.PictureBoxFarbverlauf1.Height)
+        brush.Dispose()
     End Sub
 
 
@@ -280,6 +284,7 @@ Partial Public Class FrmEinstSchatten
         ' Same sizing rule, taken from formColor's boxes. Vertical mode puts yellow at the top.
         Dim brush As New LinearGradientBrush(rec, farbe1, farbe2, LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(brush, 0, 0, formColor.PictureBoxFüllungFarbverlauf1.Width, formColor.PictureBoxFüllungFarbverlauf1.Height)
+        brush.Dispose()
     End Sub
 
     'Schattenfarbverlauf 4
@@ -337,6 +342,7 @@ Partial Public Class FrmEinstSchatten
         ' right.
         Dim brush As New LinearGradientBrush(rec, farbe1, farbe2, LinearGradientMode.ForwardDiagonal)
         e.Graphics.FillRectangle(brush, 0, 0, formRahmen.PictureBoxFarbverlauf1.Width, formRahmen.PictureBoxFarbverlauf1.Height)
+        brush.Dispose()
     End Sub
 
     'Schattenfarbverlauf 5
@@ -394,6 +400,7 @@ Partial Public Class FrmEinstSchatten
         ' left.
         Dim brush As New LinearGradientBrush(rec, farbe1, farbe2, LinearGradientMode.BackwardDiagonal)
         e.Graphics.FillRectangle(brush, 0, 0, formRahmen.PictureBoxFarbverlauf1.Width, formRahmen.PictureBoxFarbverlauf1.Height)
+        brush.Dispose()
     End Sub
 
 
