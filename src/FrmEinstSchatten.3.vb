@@ -179,6 +179,7 @@ Partial Public Class FrmEinstSchatten
             End If
             myBrush.Dispose()
         Next
+        br.Dispose()
     End Sub
 
     Private Sub PictureBoxSchattenFüllmuster_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSchattenFüllmuster.MouseDown
@@ -188,7 +189,7 @@ Partial Public Class FrmEinstSchatten
             ' the grid leaves nummer at 0, which is written as style 0.
             nummer = (e.X \ 16) + ((e.Y \ 16) * 7)
         End If
-        If nummer >= 0 And nummer <= 53 Then
+        If nummer >= 0 And nummer <= 52 Then
             For i As Integer = 1 To ClassRahmen.count
                 If rahmen(i).selektiert Then
                     If rahmen(i).typ = ClassRahmen.MyRahmentyp.Form Then 'Brushid setzen
