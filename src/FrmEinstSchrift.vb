@@ -47,9 +47,9 @@ Public Class FrmEinstSchrift
         size = CInt(Val(ComboBoxSchriftgröße.Text))
         If size < 1 Then
             size = 1
-            If size > 999 Then
-                size = 999
-            End If
+        End If
+        If size > 999 Then
+            size = 999
         End If
         ' TextChanged fires on every keystroke, so typing "14" first applies size 1 and then 14,
         ' each with its own undo entry.
@@ -61,7 +61,7 @@ Public Class FrmEinstSchrift
                 For i = 1 To ClassRahmen.count
                     If rahmen(i).selektiert And (rahmen(i).typ = ClassRahmen.MyRahmentyp.Schrift) Then
                         prg.undoAdd(ClassProgramm.MyUndotyp.Schriftänderung, rahmen(i).id, 0, 0)
-                        schrift(schrift(0).getIndex(rahmen(i).id)).Size = CInt(Val(ComboBoxSchriftgröße.Text))
+                        schrift(schrift(0).getIndex(rahmen(i).id)).Size = size
                     End If
                 Next i
                 anzeige.paint()
