@@ -10,7 +10,8 @@ Public Class FrmExport
 
     Private Sub FrmExport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Raised to the spinner's Minimum of 10, since assigning a lower Value throws.
-        NumericUpDownDPI.Value = Math.Max(10, prg.DpiExport)
+        prg.DpiExport = Math.Max(10, prg.DpiExport)
+        NumericUpDownDPI.Value = prg.DpiExport
     End Sub
 
     Private Sub NumericUpDownDPI_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownDPI.ValueChanged
