@@ -8,11 +8,12 @@ Public Class FrmLinienarten
             stift.DashStyle = i
             e.Graphics.DrawLine(stift, 10, 20 * i + 10, Me.Width - 10, 20 * i + 10)
         Next
+        stift.Dispose()
     End Sub
 
     Private Sub FrmLinienarten_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         ' Rows are 20 pixels apart, matching Paint, so a click at Y 47 gives 2, DashDot.
-        Dim b As Integer = e.Y \ 20
+        Dim b As Integer = Math.Min(e.Y \ 20, 4)
         For i As Integer = 1 To ClassRahmen.count
             If rahmen(i).selektiert Then
                 If rahmen(i).typ = ClassRahmen.MyRahmentyp.Form Then
