@@ -47,7 +47,7 @@ Public Class FrmMailversand
 
                         ' The product reduces to the value times DpiMail. For example, 8 × 150
                         ' gives 1200 pixels.
-                        img = New Bitmap(CInt(sf.MMinZoll(seite(ClassSeite.index).breite) * 96 * (prg.DpiMail / 96)), CInt(sf.MMinZoll(seite(ClassSeite.index).höhe) * 96 * (prg.DpiMail / 96)), System.Drawing.Imaging.PixelFormat.Format24bppRgb)
+                        img = New Bitmap(CInt(sf.MMinZoll(seite(index).breite) * 96 * (prg.DpiMail / 96)), CInt(sf.MMinZoll(seite(index).höhe) * 96 * (prg.DpiMail / 96)), System.Drawing.Imaging.PixelFormat.Format24bppRgb)
                         g = Graphics.FromImage(img)
                         g.Clear(Color.White)
                         g.PageUnit = GraphicsUnit.Millimeter
@@ -63,6 +63,8 @@ Public Class FrmMailversand
                         prg.drucken = False
 
                         img.Save(tmpFile, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        g.Dispose()
+                        img.Dispose()
 
                         Attachment(index - CInt(NumericUpDownSideFrom.Value) + 1) = tmpFile
                     Next
