@@ -259,6 +259,7 @@ Partial Public Class FrmMain
         anzeige.x_mm = raufc.DpiX / 25.4
 
         anzeige.y_mm = raufc.DpiY / 25.4
+        raufc.Dispose()
 
         'Startfenster nur für die Shareware anzeigen:
         If startfenster = True And sf.vollversion = False Then
@@ -467,6 +468,7 @@ Partial Public Class FrmMain
 
             ElseIf br = "abbruch" Then
                 e.Cancel = True
+                Exit Sub
             End If
         End If
 
@@ -687,6 +689,10 @@ Partial Public Class FrmMain
 
             Next
         End If
+
+        pena.Dispose()
+        pen2.Dispose()
+        fontr.Dispose()
 
     End Sub
 
