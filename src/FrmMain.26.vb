@@ -67,6 +67,9 @@ Partial Public Class FrmMain
                 g.DrawLine(p, 0, CInt(j * anzeige.Zoom * anzeige.y_mm) + y_float, xl_int, CInt(j * anzeige.Zoom * anzeige.y_mm) + y_float)
             Next
         End If
+        f.Dispose()
+        p.Dispose()
+        sFormat.Dispose()
     End Sub
 
 
@@ -177,6 +180,7 @@ Partial Public Class FrmMain
                     e.Graphics.DrawLine(p, 0, seite(anzeige.Seiten_id).höhe - seite(anzeige.Seiten_id).randunten, seite(anzeige.Seiten_id).breite, seite(anzeige.Seiten_id).höhe - seite(anzeige.Seiten_id).randunten)
 
                     seite(anzeige.Seiten_id).paint(e.Graphics)
+                    p.Dispose()
 
 
                 End If
@@ -235,10 +239,10 @@ Partial Public Class FrmMain
                         O_Point.X = rahmen(rubberRahmen).x * anzeige.Zoom * anzeige.x_mm
                         O_Point.Y = rahmen(rubberRahmen).y * anzeige.Zoom * anzeige.y_mm
 
-                        StatusBarPanel2.Text = "x = " & (O_Point.X / anzeige.Zoom / anzeige.x_mm * prg.InchWert).ToString("f")
-                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (O_Point.Y / anzeige.Zoom / anzeige.x_mm * prg.InchWert).ToString("f")
-                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  " & sprache.GetString("Breite") & " = " & (rahmen(rubberRahmen).breite * prg.InchWert).ToString("f")
-                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  " & sprache.GetString("Höhe") & " = " & (rahmen(rubberRahmen).höhe * prg.InchWert).ToString("f")
+                        StatusBarPanel2.Text = "x = " & (O_Point.X / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
+                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (O_Point.Y / anzeige.Zoom / anzeige.y_mm / prg.InchWert).ToString("f")
+                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  " & sprache.GetString("Breite") & " = " & (rahmen(rubberRahmen).breite / prg.InchWert).ToString("f")
+                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  " & sprache.GetString("Höhe") & " = " & (rahmen(rubberRahmen).höhe / prg.InchWert).ToString("f")
                         ' rect_rubber holds screen coordinates, because reversible frames are
                         ' drawn on the screen and not in the picture box.
                         O_Point = PictureBoxAnzeige.PointToScreen(O_Point)
@@ -428,7 +432,7 @@ Partial Public Class FrmMain
             End If
         ElseIf e.Button = Windows.Forms.MouseButtons.None Then
             StatusBarPanel2.Text = "x = " & (e.X / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
-            StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (e.Y / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
+            StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (e.Y / anzeige.Zoom / anzeige.y_mm / prg.InchWert).ToString("f")
             ' With no button held, the handle from the last press is cleared, so the next drag
             ' does not reuse it.
             steuerung_rahmen = 0
