@@ -96,7 +96,10 @@ Partial Public Class FrmMain
             rahmen(0).selektierenAlleAus()
             anzeige.paint()
 
-            If ToolBarInsert.Buttons(0).Pushed Then
+            ToolBarInsert.Buttons(1).Pushed = False
+            ToolBarInsert.Buttons(3).Pushed = False
+            ToolBarInsert.Buttons(4).Pushed = False
+            If Not ToolBarInsert.Buttons(2).Pushed Then
                 ToolBarInsert.Buttons(2).Pushed = True
             End If
 
@@ -358,7 +361,7 @@ Partial Public Class FrmMain
                     ' A frame inside a group goes to the bottom of its group frame's height
                     ' instead of the page's bottom margin.
                     If rahmen(i).idGruppenRahmen > 0 Then
-                        rahmen(i).y2 = rahmen(rahmen(i).idGruppenRahmen).höhe
+                        rahmen(i).y2 = rahmen(rahmen(0).getIndex(rahmen(i).idGruppenRahmen)).höhe
                     Else
                         rahmen(i).y2 = seite(rahmen(i).idSeite).höhe - seite(rahmen(i).idSeite).randunten
                     End If
@@ -380,7 +383,7 @@ Partial Public Class FrmMain
                     ' A grouped frame is centred within its group frame's height, any other frame
                     ' within the full page height, ignoring margins.
                     If rahmen(i).idGruppenRahmen > 0 Then
-                        b = rahmen(rahmen(i).idGruppenRahmen).höhe
+                        b = rahmen(rahmen(0).getIndex(rahmen(i).idGruppenRahmen)).höhe
                     Else
                         b = seite(rahmen(i).idSeite).höhe
                     End If
@@ -403,7 +406,7 @@ Partial Public Class FrmMain
                     prg.undoAdd(ClassProgramm.MyUndotyp.Rahmenänderung, rahmen(i).id, 0, 0)
 
                     If rahmen(i).idGruppenRahmen > 0 Then
-                        b = rahmen(rahmen(i).idGruppenRahmen).breite
+                        b = rahmen(rahmen(0).getIndex(rahmen(i).idGruppenRahmen)).breite
                     Else
                         b = seite(rahmen(i).idSeite).breite
                     End If
