@@ -48,7 +48,7 @@ Partial Public Class FrmMain
                         ' The frame is made only when a file was written, since the picture is
                         ' read back from that file.
                         If s = "jpg" Or s = "bmp" Then
-                            Dim bitmap1 As System.Drawing.Image = System.Drawing.Image.FromFile(SaveFileDialog1.FileName)
+                            Using bitmap1 As System.Drawing.Image = System.Drawing.Image.FromFile(SaveFileDialog1.FileName)
                             ' addRahmen returns the new frame's id, and rahmen(0).getIndex maps
                             ' that id to its slot in rahmen.
                             Dim ri As Integer = seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.Form)
@@ -74,6 +74,7 @@ Partial Public Class FrmMain
                                 formen(.idObj()).stretch = True
                                 formen(.idObj()).rahmenSichtbar = False
                             End With
+                            End Using
                         End If
                     End If
                 Catch ex As Exception
@@ -371,7 +372,6 @@ Partial Public Class FrmMain
                             i += 54
                         End If
                     Loop
-                    rahmen(0).selektierenAlleAus()
                     anzeige.paint()
                 ElseIf ClassRahmen.selektiertRahmen And rahmen(ClassRahmen.index).typ = ClassRahmen.MyRahmentyp.Schrift Then 'Text in Schriftrahmen einfügen
                     ' When the text box is disabled, pasting text does nothing here.
