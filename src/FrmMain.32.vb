@@ -192,7 +192,7 @@ Partial Public Class FrmMain
             Dim brushL = New LinearGradientBrush(rectF, color1, color2, LinearGradientMode.ForwardDiagonal)
             Dim penFild As New System.Drawing.Pen(Color.Black)
             penFild.Width = 2
-            penFild.Brush = New LinearGradientBrush(rectF, color1, color2, LinearGradientMode.ForwardDiagonal)
+            penFild.Brush = brushL
 
             ' Schatten
             path = CType((prg.pathClip(i)).Clone, GraphicsPath)
@@ -206,6 +206,7 @@ Partial Public Class FrmMain
             path.Transform(mtx)
             e.Graphics.FillPath(brushGray, path)
             e.Graphics.DrawPath(penLine, path)
+            path.Dispose()
 
             ' Frame
             path = CType((prg.pathClip(i)).Clone, GraphicsPath)
@@ -215,13 +216,18 @@ Partial Public Class FrmMain
             path.Transform(mtx)
             e.Graphics.FillPath(brushL, path)
             e.Graphics.DrawPath(penFild, path)
+            path.Dispose()
 
             brushL.Dispose()
+            penFild.Dispose()
 
             ' There is one cell per clip path, stacked 48 pixels apart like the rows the MouseDown
             ' handler reads.
             rectF.Y += 48
         Next
+        mtx.Dispose()
+        brushGray.Dispose()
+        penLine.Dispose()
     End Sub
 
     Private Sub TrackBarClipping_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarClipping.Scroll
@@ -264,8 +270,9 @@ Partial Public Class FrmMain
     End Sub
     Private Sub PictureBoxClipPosition_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBoxClipPosition.Paint
 
-        Dim brushHG As New LinearGradientBrush(formFormen.PictureBoxFormen.DisplayRectangle, design.OptionenColor1, design.OptionenColor2, LinearGradientMode.Horizontal)
-        e.Graphics.FillRectangle(brushHG, formFormen.PictureBoxFormen.DisplayRectangle)
+        Dim brushHG As New LinearGradientBrush(PictureBoxClipPosition.DisplayRectangle, design.OptionenColor1, design.OptionenColor2, LinearGradientMode.Horizontal)
+        e.Graphics.FillRectangle(brushHG, PictureBoxClipPosition.DisplayRectangle)
+        brushHG.Dispose()
 
         ' Zoomfaktor
         Const index As Integer = 12
@@ -298,7 +305,7 @@ Partial Public Class FrmMain
             Dim brushL = New LinearGradientBrush(rectF, color1, color2, LinearGradientMode.ForwardDiagonal)
             Dim penFild As New System.Drawing.Pen(Color.Black)
             penFild.Width = 2
-            penFild.Brush = New LinearGradientBrush(rectF, color1, color2, LinearGradientMode.ForwardDiagonal)
+            penFild.Brush = brushL
 
             ' Schatten
             path = CType((prg.path(21)).Clone, GraphicsPath)
@@ -310,6 +317,7 @@ Partial Public Class FrmMain
             path.Transform(mtx)
             e.Graphics.FillPath(brushGray, path)
             e.Graphics.DrawPath(penLine, path)
+            path.Dispose()
 
             ' Frame
             path = CType((prg.path(21)).Clone, GraphicsPath)
@@ -319,7 +327,9 @@ Partial Public Class FrmMain
             path.Transform(mtx)
             e.Graphics.FillPath(brushL, path)
             e.Graphics.DrawPath(penFild, path)
+            path.Dispose()
             brushL.Dispose()
+            penFild.Dispose()
 
             rectF.X += 12
             ' After three cells (X = 0, 12, 24) X reaches 36 and wraps to the next row, giving a 3
@@ -329,6 +339,9 @@ Partial Public Class FrmMain
                 rectF.Y += 12
             End If
         Next
+        mtx.Dispose()
+        brushGray.Dispose()
+        penLine.Dispose()
     End Sub
     Private Sub PictureBoxClipPosition_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxClipPosition.MouseDown
         Dim index, iv As Integer
