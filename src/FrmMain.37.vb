@@ -135,9 +135,8 @@ Partial Public Class FrmMain
             Next
             frmTool.ShowDialog()
             For i = 1 To ClassRahmen.count
-                ' Afterwards the title items are deselected again. This happens for calendars
-                ' whose own frame is selected, or for all calendars when prg.alleKalender is set.
-                If ((rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
+                ' Afterwards the title items of all calendars are deselected again.
+                If (rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
                     rahmen(rahmen(0).getIndex(kalender(kalender(0).getIndex(rahmen(i).id)).IdSchriftTitel)).selektiert = False
                 End If
             Next
