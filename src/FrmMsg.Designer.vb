@@ -204,7 +204,7 @@ Partial Class FrmMsg
         Me.ButtonAbbruch.Anchor = CType(resources.GetObject("ButtonAbbruch.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.ButtonAbbruch.BackColor = System.Drawing.SystemColors.Control
         Me.ButtonAbbruch.BackgroundImage = CType(resources.GetObject("ButtonAbbruch.BackgroundImage"), System.Drawing.Image)
-        Me.ButtonAbbruch.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ButtonAbbruch.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.ButtonAbbruch.Dock = CType(resources.GetObject("ButtonAbbruch.Dock"), System.Windows.Forms.DockStyle)
         Me.ButtonAbbruch.Enabled = CType(resources.GetObject("ButtonAbbruch.Enabled"), Boolean)
         Me.ButtonAbbruch.FlatStyle = CType(resources.GetObject("ButtonAbbruch.FlatStyle"), System.Windows.Forms.FlatStyle)

@@ -43,8 +43,7 @@ Public Class FrmMsg
     End Sub
 
     ''' <summary>
-    ''' Handles ButtonAbbruch; like Ja, it returns DialogResult.OK, so only this text tells the two
-    ''' apart.
+    ''' Handles ButtonAbbruch; it returns DialogResult.Cancel, and callers read this text.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbbruch.Click
         Me.TextBoxEingabe.Text = "abbruch"
