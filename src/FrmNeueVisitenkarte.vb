@@ -560,6 +560,7 @@ Partial Public Class FrmNeueVisitenkarte
     ' DpiX / 25.4 gives pixels per millimetre; 96 dpi gives about 3.78.
     anzeige.x_mm = g.DpiX / 25.4F
     anzeige.y_mm = g.DpiY / 25.4F
+    g.Dispose()
     anzeige.Zoom = 1.0F
     formmain.TextBoxZoom.Text = "Zoom " & anzeige.Zoom * 100 & "%"
     anzeige.Seiten_id = dokument(1).seiteIndex
@@ -630,22 +631,22 @@ Partial Public Class FrmNeueVisitenkarte
   End Sub
 
   Private Sub NumericUpDownLeftBound_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownLeftBound.LostFocus
-    prg.KarteRandLinks = CSng(NumericUpDownLeftBound.Value)
+    prg.KarteRandLinks = CSng(NumericUpDownLeftBound.Value) * prg.InchWert
     PictureBoxPreview.Refresh()
   End Sub
 
   Private Sub NumericUpDownTopbound_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownTopbound.LostFocus
-    prg.KarteRandOben = CSng(NumericUpDownTopbound.Value)
+    prg.KarteRandOben = CSng(NumericUpDownTopbound.Value) * prg.InchWert
     PictureBoxPreview.Refresh()
   End Sub
 
   Private Sub NumericUpDownSpaceX_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownSpaceX.LostFocus
-    prg.KarteAbstandX = CSng(NumericUpDownSpaceX.Value)
+    prg.KarteAbstandX = CSng(NumericUpDownSpaceX.Value) * prg.InchWert
     PictureBoxPreview.Refresh()
   End Sub
 
   Private Sub NumericUpDownSpaceY_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownSpaceY.LostFocus
-    prg.KarteAbstandY = CSng(NumericUpDownSpaceY.Value)
+    prg.KarteAbstandY = CSng(NumericUpDownSpaceY.Value) * prg.InchWert
     PictureBoxPreview.Refresh()
 
   End Sub
@@ -688,10 +689,11 @@ Partial Public Class FrmNeueVisitenkarte
             g.DrawImage(bild, r)
           End If
           ' A card 60 high with spacing 0 moves the next row down by 30.
-          r.Y += (prg.KarteHöhe) / 2 + prg.KarteAbstandY
+          r.Y += (prg.KarteHöhe) / 2 + prg.KarteAbstandY / 2
         Next
-        r.X += (prg.KarteBreite) / 2 + prg.KarteAbstandX
+        r.X += (prg.KarteBreite) / 2 + prg.KarteAbstandX / 2
       Next
+      bild.Dispose()
     End If
 
   End Sub
