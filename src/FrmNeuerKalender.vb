@@ -320,6 +320,7 @@ Public Class FrmNeuerKalender
         ' Converts dpi to pixels per mm. For example, 96 / 25.4 gives about 3.78.
         anzeige.x_mm = graph.DpiX / 25.4F
         anzeige.y_mm = graph.DpiY / 25.4F
+        graph.Dispose()
 
         ' prg.ladefile was reset after loading, so this block runs after a template load as well
         ' as for a blank document.
@@ -363,8 +364,11 @@ Public Class FrmNeuerKalender
             Dim bg As New System.Drawing.Drawing2D.LinearGradientBrush(e.Bounds, design.ColorTitel1, design.ColorTitel2, System.Drawing.Drawing2D.LinearGradientMode.Vertical)
             bg.SetBlendTriangularShape(0.3)
             e.Graphics.FillRectangle(bg, e.Bounds)
+            bg.Dispose()
         Else
-            e.Graphics.FillRectangle(New System.Drawing.SolidBrush(BackColor), e.Bounds)
+            Dim sb As New System.Drawing.SolidBrush(BackColor)
+            e.Graphics.FillRectangle(sb, e.Bounds)
+            sb.Dispose()
         End If
         ' Centres the preview in the item bounds using integer division. An image larger than the
         ' item overlaps its edges equally.
@@ -374,8 +378,12 @@ Public Class FrmNeuerKalender
         f.Alignment = System.Drawing.StringAlignment.Far
         ' A gray copy one pixel lower and one pixel further right is drawn first, so the black
         ' text on top gets a shadow.
-        e.Graphics.DrawString("Nr. " & CStr(e.Index + 1), New System.Drawing.Font("Arial", 12, System.Drawing.FontStyle.Bold), System.Drawing.Brushes.Gray, New System.Drawing.RectangleF(e.Bounds.X, e.Bounds.Y + 11, e.Bounds.Width - 4, e.Bounds.Height), f)
-        e.Graphics.DrawString("Nr. " & CStr(e.Index + 1), New System.Drawing.Font("Arial", 12, System.Drawing.FontStyle.Bold), System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.Bounds.X, e.Bounds.Y + 10, e.Bounds.Width - 5, e.Bounds.Height), f)
+        Dim fnt As New System.Drawing.Font("Arial", 12, System.Drawing.FontStyle.Bold)
+        e.Graphics.DrawString("Nr. " & CStr(e.Index + 1), fnt, System.Drawing.Brushes.Gray, New System.Drawing.RectangleF(e.Bounds.X, e.Bounds.Y + 11, e.Bounds.Width - 4, e.Bounds.Height), f)
+        e.Graphics.DrawString("Nr. " & CStr(e.Index + 1), fnt, System.Drawing.Brushes.Black, New System.Drawing.RectangleF(e.Bounds.X, e.Bounds.Y + 10, e.Bounds.Width - 5, e.Bounds.Height), f)
+        fnt.Dispose()
+        f.Dispose()
+        picKalender.Dispose()
 
     End Sub
 
