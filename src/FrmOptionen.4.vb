@@ -234,7 +234,7 @@ Partial Public Class FrmOptionen
 		Me.DateTimePicker1.Anchor = CType(resources.GetObject("DateTimePicker1.Anchor"), System.Windows.Forms.AnchorStyles)
 		Me.DateTimePicker1.BackgroundImage = CType(resources.GetObject("DateTimePicker1.BackgroundImage"), System.Drawing.Image)
 		Me.DateTimePicker1.CalendarFont = CType(resources.GetObject("DateTimePicker1.CalendarFont"), System.Drawing.Font)
-		Me.DateTimePicker1.CustomFormat = "MM.dd"
+		Me.DateTimePicker1.CustomFormat = "dd.MM"
 		Me.DateTimePicker1.Dock = CType(resources.GetObject("DateTimePicker1.Dock"), System.Windows.Forms.DockStyle)
 		Me.DateTimePicker1.DropDownAlign = CType(resources.GetObject("DateTimePicker1.DropDownAlign"), System.Windows.Forms.LeftRightAlignment)
 		Me.DateTimePicker1.Enabled = CType(resources.GetObject("DateTimePicker1.Enabled"), Boolean)
