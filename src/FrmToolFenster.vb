@@ -60,10 +60,10 @@ Partial Public Class FrmToolFenster
                 buttonSelect = 2
             Else
                 PanelRahmen.Visible = True
-                Me.buttonSelect = 3
+                Me.buttonSelect = 4
             End If
-            ' When ColorOff is set, tab 3 is hidden and the colour panel is not shown.
-            Me.PictureBoxTabPage3.Visible = False
+            ' When ColorOff is set, tab 4 is hidden and the colour panel is not shown.
+            Me.PictureBoxTabPage4.Visible = False
         Else
             PanelColor.Visible = True
             Me.buttonSelect = 5
@@ -106,6 +106,9 @@ Partial Public Class FrmToolFenster
             strFormat.LineAlignment = StringAlignment.Center
             strFormat.Alignment = StringAlignment.Center
             gr.DrawString(tab(1), font, schr, sf.RecToRecF(r), strFormat)
+            strFormat.Dispose()
+            schr.Dispose()
+            Backgr.Dispose()
         Else
             If Me.buttonSelect = button Then 'wenn button selected
                 Dim Backgr As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonSelect, design.ColorTabButtonSelect2, 90)
@@ -117,6 +120,9 @@ Partial Public Class FrmToolFenster
                 strFormat.LineAlignment = StringAlignment.Center
                 strFormat.Alignment = StringAlignment.Center
                 gr.DrawString(tab(button), font, schr, sf.RecToRecF(r), strFormat)
+                strFormat.Dispose()
+                schr.Dispose()
+                Backgr.Dispose()
             Else 'wenn button nicht selected
                 Dim Backgr As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonNotSelect1, design.ColorTabButtonNotSelect2, 90)
                 Backgr.SetBlendTriangularShape(0.3)
@@ -130,8 +136,12 @@ Partial Public Class FrmToolFenster
                 If formmain.PictureBoxTabPage1.Enabled = False And button = 1 Then
                     gr.DrawString(tab(button), font, Brushes.LightBlue, sf.RecToRecF(r), strFormat)
                 End If
+                strFormat.Dispose()
+                schr.Dispose()
+                Backgr.Dispose()
             End If
         End If
+        font.Dispose()
 
     End Sub
 
