@@ -9,7 +9,7 @@ Partial Public Class FrmDruck
     ''' passed as hdc. The handle must stay a live device context for the whole call.
     ''' </summary>
     Private Declare Function GetDeviceCaps Lib "gdi32.dll" ( _
-            ByVal hdc As IntPtr, ByVal nIndex As Long) As Integer
+            ByVal hdc As IntPtr, ByVal nIndex As Integer) As Integer
 
     ''' <summary>
     ''' These public fields have no initializer, so every new form starts with them at 0 or
