@@ -737,6 +737,7 @@ Module ModInit
                 End While
                 FileClose(1)
             Catch ex As Exception
+                FileClose(1)
                 sf.fehlerLog("Vorlagen " + ex.Message)
             End Try
         End If
