@@ -199,6 +199,7 @@ Partial Public Class FrmDruck
           frmData = New FrmDataPrint
           frmData.DataGrid1.DataSource = DataViewDatabase
           frmData.ShowDialog()
+          frmData.Dispose()
 
           DataViewDatabase.AllowDelete = True
           ID = 0
@@ -226,7 +227,7 @@ Partial Public Class FrmDruck
         ElseIf RadioButtonDataFromTo.Checked Then
           ' Raising "to" up to "from" keeps the range at least one record long.
           If NumericUpDownDataTo.Value < NumericUpDownDataFrom.Value Then NumericUpDownDataTo.Value = NumericUpDownDataFrom.Value
-          If NumericUpDownDataTo.Value = prg.dataset.Tables(0).Rows.Count Then NumericUpDownDataTo.Value = prg.dataset.Tables(0).Rows.Count
+          If NumericUpDownDataTo.Value > prg.dataset.Tables(0).Rows.Count Then NumericUpDownDataTo.Value = prg.dataset.Tables(0).Rows.Count
           ' The range controls count from 1, while dataIndex counts from 0.
           prg.dataIndex = NumericUpDownDataFrom.Value - 1
           ' For example, from 3 to 7 gives 5 records, and with 2 copies that is 10 cards.
@@ -439,7 +440,7 @@ Partial Public Class FrmDruck
         ' Bereich
       ElseIf RadioButtonDataFromTo.Checked Then
         If NumericUpDownDataTo.Value < NumericUpDownDataFrom.Value Then NumericUpDownDataTo.Value = NumericUpDownDataFrom.Value
-        If NumericUpDownDataTo.Value = prg.dataset.Tables(0).Rows.Count Then NumericUpDownDataTo.Value = prg.dataset.Tables(0).Rows.Count
+        If NumericUpDownDataTo.Value > prg.dataset.Tables(0).Rows.Count Then NumericUpDownDataTo.Value = prg.dataset.Tables(0).Rows.Count
         prg.dataIndex = NumericUpDownDataFrom.Value - 1
         gesamtDruckAnzahl = Kopien * (NumericUpDownDataTo.Value - NumericUpDownDataFrom.Value + 1)
         ' Alle
