@@ -133,6 +133,7 @@ Partial Public Class FrmEinstSchatten
 
         e.Graphics.FillRectangle(Brushes.Black, 6, 6, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
 
     End Sub
 
@@ -179,6 +180,7 @@ Partial Public Class FrmEinstSchatten
 
         e.Graphics.FillRectangle(Brushes.Black, 2, 6, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
     End Sub
 
     Private Sub PictureBoxSchatten3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxSchatten3.Click
@@ -224,6 +226,7 @@ Partial Public Class FrmEinstSchatten
         End If
         e.Graphics.FillRectangle(Brushes.Black, 2, 2, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
 
     End Sub
 
@@ -269,6 +272,7 @@ Partial Public Class FrmEinstSchatten
         End If
         e.Graphics.FillRectangle(Brushes.Black, 6, 2, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
 
     End Sub
 
@@ -315,6 +319,7 @@ Partial Public Class FrmEinstSchatten
         End If
         e.Graphics.FillRectangle(Brushes.Black, 6, 4, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
 
     End Sub
 
@@ -361,6 +366,7 @@ Partial Public Class FrmEinstSchatten
         End If
         e.Graphics.FillRectangle(Brushes.Black, 4, 6, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
 
     End Sub
 
@@ -407,6 +413,7 @@ Partial Public Class FrmEinstSchatten
         End If
         e.Graphics.FillRectangle(Brushes.Black, 2, 4, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
 
     End Sub
 
@@ -453,6 +460,7 @@ Partial Public Class FrmEinstSchatten
         End If
         e.Graphics.FillRectangle(Brushes.Black, 4, 2, 12, 12)
         e.Graphics.FillRectangle(backgroundbrush, 4, 4, 12, 12)
+        backgroundbrush.Dispose()
 
     End Sub
 
@@ -539,7 +547,9 @@ Partial Public Class FrmEinstSchatten
         Else
             c = Color.Red
         End If
-        e.Graphics.FillRectangle(New SolidBrush(c), 0, 0, formRahmen.PictureBoxFarbverlauf1.Width, formRahmen.PictureBoxFarbverlauf1.Height)
+        Using b As New SolidBrush(c)
+            e.Graphics.FillRectangle(b, 0, 0, formRahmen.PictureBoxFarbverlauf1.Width, formRahmen.PictureBoxFarbverlauf1.Height)
+        End Using
     End Sub
 
     ''' <summary>
