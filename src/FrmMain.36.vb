@@ -578,7 +578,7 @@ Partial Public Class FrmMain
             Next
             formToolFenster.ShowDialog()
             For indexElement = 1 To ClassRahmen.count
-                If (rahmen(indexElement).selektiert Or prg.alleKalender) And rahmen(indexElement).typ = ClassRahmen.MyRahmentyp.Kalender Then
+                If rahmen(indexElement).typ = ClassRahmen.MyRahmentyp.Kalender Then
                     rahmen(rahmen(0).getIndex(kalender(kalender(0).getIndex(rahmen(indexElement).id)).IdSchriftTitel)).selektiert = False
                 End If
 

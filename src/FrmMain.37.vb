@@ -161,7 +161,7 @@ Partial Public Class FrmMain
             Next
             frmTool.ShowDialog()
             For i = 1 To ClassRahmen.count
-                If ((rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
+                If (rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
                     rahmen(rahmen(0).getIndex(kalender(kalender(0).getIndex(rahmen(i).id)).IdRahmenTitel)).selektiert = False
                 End If
             Next
@@ -185,7 +185,7 @@ Partial Public Class FrmMain
             Next
             frmTool.ShowDialog()
             For i = 1 To ClassRahmen.count
-                If ((rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
+                If (rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
                     rahmen(rahmen(0).getIndex(kalender(kalender(0).getIndex(rahmen(i).id)).IdSchriftMonat)).selektiert = False
                 End If
             Next
@@ -210,7 +210,7 @@ Partial Public Class FrmMain
             Next
             frmTool.ShowDialog()
             For i = 1 To ClassRahmen.count
-                If ((rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
+                If (rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
                     rahmen(rahmen(0).getIndex(kalender(kalender(0).getIndex(rahmen(i).id)).IDRahmenMonat)).selektiert = False
                 End If
             Next
@@ -234,7 +234,7 @@ Partial Public Class FrmMain
             Next
             frmTool.ShowDialog()
             For i = 1 To ClassRahmen.count
-                If ((rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
+                If (rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
                     rahmen(rahmen(0).getIndex(kalender(kalender(0).getIndex(rahmen(i).id)).IdSchriftTermin)).selektiert = False
                 End If
             Next
@@ -258,7 +258,7 @@ Partial Public Class FrmMain
             Next
             frmTool.ShowDialog()
             For i = 1 To ClassRahmen.count
-                If ((rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
+                If (rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender) Then
                     rahmen(rahmen(0).getIndex(kalender(kalender(0).getIndex(rahmen(i).id)).IdSchriftFeiertag)).selektiert = False
                 End If
             Next
