@@ -43,9 +43,9 @@ Partial Public Class FrmEinstColor
             c1 = Int(e.X \ 48) + Int(e.Y \ 48) * 2 + 1
         End If
 
-        ' Outside the two-column area c1 keeps 0, which passes this check. Pattern 0 is also what
+        ' Outside the two-column area c1 keeps 0, which this check refuses. Pattern 0 is what
         ' choosing a pattern file stores.
-        If (c1 >= 0) And (c1 <= prg.countMuster) Then
+        If (c1 >= 1) And (c1 <= prg.countMuster) Then
             Dim i As Integer
             ' rahmen is indexed from 1 to ClassRahmen.count. Only selected frames are changed.
             For i = 1 To ClassRahmen.count
@@ -301,13 +301,12 @@ Partial Public Class FrmEinstColor
         ''' example, a click at (40, 20) gives 2 + 1*7 = 9.
         ''' </summary>
         Private Sub PictureBoxFüllungFüllmuster_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxFüllungFüllmuster.MouseDown
-            Dim f5 As Integer
+            Dim f5 As Integer = -1
             If (e.X < 160) And (e.X > 0) And (e.Y > 0) Then
                 f5 = Int(e.X \ 16) + Int(e.Y \ 16) * 7
             End If
-            ' A click outside the area keeps f5 at 0, which passes this range check and is applied
-            ' as hatch 0.
-            If (f5 >= 0) And (f5 <= 53) Then
+            ' Styles 0 to 52 are drawn; a click outside the area keeps f5 at -1.
+            If (f5 >= 0) And (f5 <= 52) Then
                 Dim i As Integer
                 For i = 1 To ClassRahmen.count
                     If rahmen(i).selektiert Then

@@ -43,6 +43,7 @@ Partial Public Class FrmEinstSchatten
                             PictureBoxSchattenFarbe2.BackColor = schrift(schrift(0).getIndex(rahmen(i).id)).schattenColor2
                         End If
                     End If
+                    rahmen(i).schattenEinschalten()
                 End If
             Next
             ' The page is redrawn once, after all selected frames are updated.
@@ -53,12 +54,11 @@ Partial Public Class FrmEinstSchatten
     Private Sub PictureBoxSchattenBildmuster_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSchattenBildmuster.MouseDown
         Dim nummer As Integer
         ' Image patterns sit in 48 px cells, two per row, numbered from 1: X=60, Y=100 gives 1 +
-        ' 2*2 + 1 = 6. A click outside the grid leaves nummer at 0, which passes the range check
-        ' below and is written like any other number.
+        ' 2*2 + 1 = 6. A click outside the grid leaves nummer at 0, which the range check refuses.
         If e.X < 96 And e.X > 0 And e.Y > 0 Then
             nummer = (e.X \ 48) + ((e.Y \ 48) * 2) + 1
         End If
-        If nummer >= 0 And nummer <= prg.countMuster Then
+        If nummer >= 1 And nummer <= prg.countMuster Then
             For i As Integer = 1 To ClassRahmen.count
                 If rahmen(i).selektiert Then
                     If rahmen(i).typ = ClassRahmen.MyRahmentyp.Form Then 'Brushid setzen
@@ -183,10 +183,9 @@ Partial Public Class FrmEinstSchatten
     End Sub
 
     Private Sub PictureBoxSchattenFüllmuster_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBoxSchattenFüllmuster.MouseDown
-        Dim nummer As Integer
+        Dim nummer As Integer = -1
         If e.X < 160 And e.X > 0 And e.Y > 0 Then
-            ' Hatch cells are 16 px, seven per row: X=40, Y=20 gives 2 + 7 = 9. A click outside
-            ' the grid leaves nummer at 0, which is written as style 0.
+            ' Hatch cells are 16 px, seven per row: X=40, Y=20 gives 2 + 7 = 9.
             nummer = (e.X \ 16) + ((e.Y \ 16) * 7)
         End If
         If nummer >= 0 And nummer <= 52 Then
