@@ -179,7 +179,7 @@ Public Class FrmEinstKalender
         If Not prg.optionenSetzen Then
             Dim i As Integer
             For i = 1 To ClassRahmen.count
-                If (rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender Then
+                If RadioButton2.Checked And (rahmen(i).selektiert Or prg.alleKalender) And rahmen(i).typ = ClassRahmen.MyRahmentyp.Kalender Then
                     prg.undoAdd(ClassProgramm.MyUndotyp.Kalenderänderung, rahmen(i).id, 0, 0)
                     ' The start value is kept as it is here. In week mode the start control allows
                     ' values up to 54.
