@@ -520,9 +520,9 @@ Partial Public Class FrmMain
 		fontsize = CInt(Val(ComboBoxToolbarFontgröße.Text))
 		If fontsize < 1 Then
 			fontsize = 1
-			If fontsize > 999 Then
-				fontsize = 999
-			End If
+		End If
+		If fontsize > 999 Then
+			fontsize = 999
 		End If
 
 		If ComboBoxToolbarFontgröße.Focused Then
@@ -534,7 +534,7 @@ Partial Public Class FrmMain
 				For i = 1 To ClassRahmen.count
 					If rahmen(i).selektiert And rahmen(i).typ = ClassRahmen.MyRahmentyp.Schrift Then
 						prg.undoAdd(ClassProgramm.MyUndotyp.Schriftänderung, rahmen(i).id, 0, 0)
-						schrift(schrift(0).getIndex(rahmen(i).id)).size = CInt(Val(ComboBoxToolbarFontgröße.Text))
+						schrift(schrift(0).getIndex(rahmen(i).id)).size = fontsize
 					End If
 				Next
 				rahmen(0).optionen()
