@@ -24,12 +24,12 @@ Partial Public Class FrmMain
 
             anzeige.paint()
 
-            ' Button 0 is checked twice on purpose: the mode button is pressed only while button 0
-            ' is still down, and button 0 is released after that. Swapping the two blocks would
-            ' leave no toolbar button pressed.
-            If ToolBarInsert.Buttons(0).Pushed Then
-                ToolBarInsert.Buttons(1).Pushed = True
-            End If
+            ' The mode button is pressed and the other mode buttons released before button 0 is
+            ' released, so switching from another mode leaves only this one pressed.
+            ToolBarInsert.Buttons(2).Pushed = False
+            ToolBarInsert.Buttons(3).Pushed = False
+            ToolBarInsert.Buttons(4).Pushed = False
+            ToolBarInsert.Buttons(1).Pushed = True
 
             If ToolBarInsert.Buttons(0).Pushed Then
                 ToolBarInsert.Buttons(0).Pushed = False
@@ -49,9 +49,10 @@ Partial Public Class FrmMain
             MenuItemSchriftEinfügen.Checked = False
 
             ' Same order as in the text handler: press the mode button before releasing button 0.
-            If ToolBarInsert.Buttons(0).Pushed Then
-                ToolBarInsert.Buttons(3).Pushed = True
-            End If
+            ToolBarInsert.Buttons(1).Pushed = False
+            ToolBarInsert.Buttons(2).Pushed = False
+            ToolBarInsert.Buttons(4).Pushed = False
+            ToolBarInsert.Buttons(3).Pushed = True
 
             If ToolBarInsert.Buttons(0).Pushed Then
                 ToolBarInsert.Buttons(0).Pushed = False
@@ -125,9 +126,10 @@ Partial Public Class FrmMain
             rahmen(0).selektierenAlleAus()
             anzeige.paint()
 
-            If ToolBarInsert.Buttons(0).Pushed Then
-                ToolBarInsert.Buttons(3).Pushed = True
-            End If
+            ToolBarInsert.Buttons(1).Pushed = False
+            ToolBarInsert.Buttons(2).Pushed = False
+            ToolBarInsert.Buttons(4).Pushed = False
+            ToolBarInsert.Buttons(3).Pushed = True
 
             If ToolBarInsert.Buttons(0).Pushed Then
                 ToolBarInsert.Buttons(0).Pushed = False
@@ -150,9 +152,10 @@ Partial Public Class FrmMain
             prg.einfügen = True
             rahmen(0).selektierenAlleAus()
             anzeige.paint()
-            If ToolBarInsert.Buttons(0).Pushed Then
-                ToolBarInsert.Buttons(4).Pushed = True
-            End If
+            ToolBarInsert.Buttons(1).Pushed = False
+            ToolBarInsert.Buttons(2).Pushed = False
+            ToolBarInsert.Buttons(3).Pushed = False
+            ToolBarInsert.Buttons(4).Pushed = True
             If ToolBarInsert.Buttons(0).Pushed Then
                 ToolBarInsert.Buttons(0).Pushed = False
             End If
