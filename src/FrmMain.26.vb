@@ -381,7 +381,7 @@ Partial Public Class FrmMain
                         End Select
 
                         StatusBarPanel2.Text = "x = " & (O_PointN.X / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
-                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (O_PointN.Y / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
+                        StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (O_PointN.Y / anzeige.Zoom / anzeige.y_mm / prg.InchWert).ToString("f")
                         ' While moving, the frame's stored size is shown. While resizing, the
                         ' outline size is converted back to page units.
                         If steuerung_rahmen = 9 Then 'beim verschieben zeigt er die maße vom Rahmen im Statusbar an
@@ -401,7 +401,7 @@ Partial Public Class FrmMain
                     End If
                 ElseIf steuerung_rahmen = -1 Then
                     StatusBarPanel2.Text = "x = " & (e.X / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
-                    StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (e.Y / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
+                    StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (e.Y / anzeige.Zoom / anzeige.y_mm / prg.InchWert).ToString("f")
                     O_PointN.X = e.X
                     O_PointN.Y = e.Y
                     O_PointN = PictureBoxAnzeige.PointToScreen(O_PointN)
@@ -419,7 +419,7 @@ Partial Public Class FrmMain
                 End If
             Else
                 StatusBarPanel2.Text = "x = " & (e.X / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
-                StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (e.Y / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f")
+                StatusBarPanel2.Text = StatusBarPanel2.Text & "  y = " & (e.Y / anzeige.Zoom / anzeige.y_mm / prg.InchWert).ToString("f")
                 O_PointN.X = e.X
                 O_PointN.Y = e.Y
                 O_PointN = PictureBoxAnzeige.PointToScreen(O_PointN)

@@ -44,10 +44,10 @@ Partial Public Class FrmMain
                             rect_rubber.Height = rahmen(rubberRahmen).höhe * anzeige.Zoom * anzeige.y_mm
                             p.X = rahmen(rubberRahmen).x * anzeige.Zoom * anzeige.x_mm
                             p.Y = rahmen(rubberRahmen).y * anzeige.Zoom * anzeige.y_mm
-                            StatusBarPanel2.Text = "x = " & (p.X / anzeige.Zoom / anzeige.x_mm * prg.InchWert).ToString("f") & _
-                            "  y = " & (p.Y / anzeige.Zoom / anzeige.x_mm * prg.InchWert).ToString("f") & _
-                            "  " & sprache.GetString("Breite") & " = " & (rahmen(rubberRahmen).breite * prg.InchWert).ToString("f") & _
-                            "  " & sprache.GetString("Höhe") & " = " & (rahmen(rubberRahmen).höhe * prg.InchWert).ToString("f")
+                            StatusBarPanel2.Text = "x = " & (p.X / anzeige.Zoom / anzeige.x_mm / prg.InchWert).ToString("f") & _
+                            "  y = " & (p.Y / anzeige.Zoom / anzeige.y_mm / prg.InchWert).ToString("f") & _
+                            "  " & sprache.GetString("Breite") & " = " & (rahmen(rubberRahmen).breite / prg.InchWert).ToString("f") & _
+                            "  " & sprache.GetString("Höhe") & " = " & (rahmen(rubberRahmen).höhe / prg.InchWert).ToString("f")
 
                             ' DrawReversibleFrame works in screen coordinates. Width and height
                             ' are set first while p is still in client pixels. Only the corner is
