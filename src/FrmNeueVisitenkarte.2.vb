@@ -28,28 +28,28 @@ Partial Public Class FrmNeueVisitenkarte
 
     Private Sub NumericUpDownLeftBound_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownLeftBound.ValueChanged
         If NumericUpDownLeftBound.Focused = True Then
-            prg.KarteRandLinks = NumericUpDownLeftBound.Value
+            prg.KarteRandLinks = NumericUpDownLeftBound.Value * prg.InchWert
             PictureBoxPreview.Refresh()
         End If
     End Sub
 
     Private Sub NumericUpDownTopbound_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownTopbound.ValueChanged
         If NumericUpDownTopbound.Focused = True Then
-            prg.KarteRandOben = NumericUpDownTopbound.Value
+            prg.KarteRandOben = NumericUpDownTopbound.Value * prg.InchWert
             PictureBoxPreview.Refresh()
         End If
     End Sub
 
     Private Sub NumericUpDownSpaceX_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSpaceX.ValueChanged
         If NumericUpDownSpaceX.Focused = True Then
-            prg.KarteAbstandX = NumericUpDownSpaceX.Value
+            prg.KarteAbstandX = NumericUpDownSpaceX.Value * prg.InchWert
             PictureBoxPreview.Refresh()
         End If
     End Sub
 
     Private Sub NumericUpDownSpaceY_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownSpaceY.ValueChanged
         If NumericUpDownSpaceY.Focused = True Then
-            prg.KarteAbstandY = NumericUpDownSpaceY.Value
+            prg.KarteAbstandY = NumericUpDownSpaceY.Value * prg.InchWert
             PictureBoxPreview.Refresh()
         End If
     End Sub
