@@ -385,7 +385,7 @@ Partial Public Class FrmOptionen
         Me.DateTimePicker5.Anchor = CType(resources.GetObject("DateTimePicker5.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.DateTimePicker5.BackgroundImage = CType(resources.GetObject("DateTimePicker5.BackgroundImage"), System.Drawing.Image)
         Me.DateTimePicker5.CalendarFont = CType(resources.GetObject("DateTimePicker5.CalendarFont"), System.Drawing.Font)
-        Me.DateTimePicker5.CustomFormat = "MM.dd"
+        Me.DateTimePicker5.CustomFormat = "dd.MM"
         Me.DateTimePicker5.Dock = CType(resources.GetObject("DateTimePicker5.Dock"), System.Windows.Forms.DockStyle)
         Me.DateTimePicker5.DropDownAlign = CType(resources.GetObject("DateTimePicker5.DropDownAlign"), System.Windows.Forms.LeftRightAlignment)
         Me.DateTimePicker5.Enabled = CType(resources.GetObject("DateTimePicker5.Enabled"), Boolean)
@@ -406,7 +406,7 @@ Partial Public Class FrmOptionen
         Me.DateTimePicker4.Anchor = CType(resources.GetObject("DateTimePicker4.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.DateTimePicker4.BackgroundImage = CType(resources.GetObject("DateTimePicker4.BackgroundImage"), System.Drawing.Image)
         Me.DateTimePicker4.CalendarFont = CType(resources.GetObject("DateTimePicker4.CalendarFont"), System.Drawing.Font)
-        Me.DateTimePicker4.CustomFormat = "MM.dd"
+        Me.DateTimePicker4.CustomFormat = "dd.MM"
         Me.DateTimePicker4.Dock = CType(resources.GetObject("DateTimePicker4.Dock"), System.Windows.Forms.DockStyle)
         Me.DateTimePicker4.DropDownAlign = CType(resources.GetObject("DateTimePicker4.DropDownAlign"), System.Windows.Forms.LeftRightAlignment)
         Me.DateTimePicker4.Enabled = CType(resources.GetObject("DateTimePicker4.Enabled"), Boolean)
@@ -427,7 +427,7 @@ Partial Public Class FrmOptionen
         Me.DateTimePicker3.Anchor = CType(resources.GetObject("DateTimePicker3.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.DateTimePicker3.BackgroundImage = CType(resources.GetObject("DateTimePicker3.BackgroundImage"), System.Drawing.Image)
         Me.DateTimePicker3.CalendarFont = CType(resources.GetObject("DateTimePicker3.CalendarFont"), System.Drawing.Font)
-        Me.DateTimePicker3.CustomFormat = "MM.dd"
+        Me.DateTimePicker3.CustomFormat = "dd.MM"
         Me.DateTimePicker3.Dock = CType(resources.GetObject("DateTimePicker3.Dock"), System.Windows.Forms.DockStyle)
         Me.DateTimePicker3.DropDownAlign = CType(resources.GetObject("DateTimePicker3.DropDownAlign"), System.Windows.Forms.LeftRightAlignment)
         Me.DateTimePicker3.Enabled = CType(resources.GetObject("DateTimePicker3.Enabled"), Boolean)
@@ -448,7 +448,7 @@ Partial Public Class FrmOptionen
         Me.DateTimePicker2.Anchor = CType(resources.GetObject("DateTimePicker2.Anchor"), System.Windows.Forms.AnchorStyles)
         Me.DateTimePicker2.BackgroundImage = CType(resources.GetObject("DateTimePicker2.BackgroundImage"), System.Drawing.Image)
         Me.DateTimePicker2.CalendarFont = CType(resources.GetObject("DateTimePicker2.CalendarFont"), System.Drawing.Font)
-        Me.DateTimePicker2.CustomFormat = "MM.dd"
+        Me.DateTimePicker2.CustomFormat = "dd.MM"
         Me.DateTimePicker2.Dock = CType(resources.GetObject("DateTimePicker2.Dock"), System.Windows.Forms.DockStyle)
         Me.DateTimePicker2.DropDownAlign = CType(resources.GetObject("DateTimePicker2.DropDownAlign"), System.Windows.Forms.LeftRightAlignment)
         Me.DateTimePicker2.Enabled = CType(resources.GetObject("DateTimePicker2.Enabled"), Boolean)
