@@ -109,7 +109,8 @@ Public Class FrmMailversand
             TextBoxBenutzer.Enabled = False
         End If
         ' Values below the control's Minimum of 10 would throw when assigned.
-        NumericUpDownDPI.Value = Math.Max(10, prg.DpiMail)
+        prg.DpiMail = Math.Max(10, prg.DpiMail)
+        NumericUpDownDPI.Value = prg.DpiMail
         NumericUpDownSideTo.Value = dokument(1).seiteAnzahl
     End Sub
 

@@ -289,6 +289,8 @@ Partial Public Class FrmMain
                         End If
                     End If
                 End If
+                graphic.Dispose()
+                bmp.Dispose()
                 Cursor.Current = Cursors.Default
             End If
         Catch ex As Exception

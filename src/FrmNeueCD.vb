@@ -118,6 +118,7 @@ Public Class FrmNeueCD
     ' Pixels per millimetre from the screen DPI; at 96 dpi this is 96 / 25.4 ≈ 3.78 pixels per mm.
     anzeige.x_mm = g.DpiX / 25.4!
     anzeige.y_mm = g.DpiY / 25.4!
+    g.Dispose()
     anzeige.Zoom = 1 : formmain.TextBoxZoom.Text = "Zoom " & anzeige.Zoom * 100 & "%"
     anzeige.Seiten_id = dokument(1).seiteIndex
     anzeige.Breite = seite(dokument(1).seiteIndex).breite

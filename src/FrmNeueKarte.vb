@@ -96,6 +96,7 @@ Public Class FrmNeueKarte
         g = Me.CreateGraphics()
         anzeige.x_mm = g.DpiX / 25.4!
         anzeige.y_mm = g.DpiY / 25.4!
+        g.Dispose()
         anzeige.Zoom = 1 : formmain.TextBoxZoom.Text = "Zoom " & anzeige.Zoom * 100 & "%"
         anzeige.Seiten_id = dokument(1).seiteIndex
         anzeige.Breite = seite(dokument(1).seiteIndex).breite

@@ -418,6 +418,7 @@ Partial Public Class FrmDruck
         frmData = New FrmDataPrint
         frmData.DataGrid1.DataSource = DataViewDatabase
         frmData.ShowDialog()
+        frmData.Dispose()
 
         DataViewDatabase.AllowDelete = True
         ID = 0
