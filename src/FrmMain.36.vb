@@ -353,6 +353,7 @@ Partial Public Class FrmMain
         Dim iMonat, iTag As Integer
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             FileOpen(1, OpenFileDialog1.FileName, OpenMode.Input)
+            Try
             For iMonat = 1 To 12
                 For iTag = 1 To 31
                     ' The first field of a day record is the start of the appointment text.
@@ -380,7 +381,9 @@ Partial Public Class FrmMain
                     If terminFarbeHintergrund(iMonat, iTag).A = 0 Then terminFarbeHintergrund(iMonat, iTag) = Color.Transparent
                 Next
             Next
-            FileClose(1)
+            Finally
+                FileClose(1)
+            End Try
             kalender(0).terminrefreshListbox()
             anzeige.paint()
         End If
@@ -418,6 +421,7 @@ Partial Public Class FrmMain
                 Next
                 FileClose(1)
             Catch ex As Exception
+                FileClose(1)
             End Try
         End If
     End Sub
