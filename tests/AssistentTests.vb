@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' J2: the new-document wizards of each variant, driven through their own controls and OK
 ''' handlers the way File > Neu opens them, create their documents with the expected pages.
@@ -84,6 +86,18 @@ Public Class AssistentTests
         Assert.Equal(8, seite(1).rahmenAnzahl)
         Assert.Equal("Data2", rahmen(rahmen(0).getIndex(seite(1).GruppenId(1))).key)
         Assert.Equal(0, seite(2).rahmenAnzahl)
+        ' A margin typed in inch mode is stored times the inch factor, as the width is.
+        Dim zoll As New FrmNeueVisitenkarte
+        zoll.Show()
+        Try
+            zoll.RadioButtonInch.Checked = True
+            zoll.NumericUpDownLeftBound.Value = 1
+            GetType(Control).GetMethod("OnLostFocus", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(zoll.NumericUpDownLeftBound, New Object() {EventArgs.Empty})
+            Assert.Equal(prg.InchWert, prg.KarteRandLinks, 3)
+        Finally
+            prg.inch = False
+            zoll.Close()
+        End Try
     End Sub
 
     <Fact>

@@ -7,6 +7,11 @@ Public Class BeendenTests
     Public Sub BeendenFragtUndBehältDieEinstellungen()
         Dim p = Programm.Variante("SF-Karte")
         p.Ausführen(AddressOf KarteMitText)
+        ' Abbrechen keeps the window open and asks for no opinion.
+        p.Anstoßen(AddressOf Schließen)
+        p.Titel("FrmMsg")
+        p.Ausführen(AddressOf Abbrechen)
+        p.Ausführen(AddressOf BleibtOffen)
         p.Anstoßen(AddressOf Schließen)
         Assert.Equal("", p.Titel("FrmMsg"))
         p.Anstoßen(AddressOf NichtSpeichern)
@@ -26,6 +31,15 @@ Public Class BeendenTests
 
     Private Shared Sub Schließen()
         formmain.Close()
+    End Sub
+
+    Private Shared Sub Abbrechen()
+        CType(Application.OpenForms("FrmMsg"), FrmMsg).ButtonAbbruch.PerformClick()
+    End Sub
+
+    Private Shared Sub BleibtOffen()
+        Assert.True(formmain.Visible)
+        Assert.Null(Application.OpenForms("FrmMeinung"))
     End Sub
 
     Private Shared Sub NichtSpeichern()

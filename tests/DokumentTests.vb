@@ -122,6 +122,8 @@ Public Class DokumentTests
     Private Shared Sub UnverändertPrüfen()
         Assert.Equal(gespeichert, Inhalt())
         Assert.NotEqual(datei, sf.FileSelect)
+        ' The refused file leaves the page repainting.
+        Assert.False(prg.optionenSetzen)
     End Sub
 
     <Fact>
@@ -187,6 +189,7 @@ Public Class DokumentTests
         formmain.MenuItemEinfügen.PerformClick()
         Assert.Equal(2, seite(1).rahmenAnzahl)
         Dim kopie = seite(1)(2)
+        Assert.True(rahmen(rahmen(0).getIndex(kopie)).selektiert)
         Assert.Equal("Hallo", schrift(schrift(0).getIndex(kopie)).text)
         Assert.Equal(rahmen(rahmen(0).getIndex(t)).x + 10, rahmen(rahmen(0).getIndex(kopie)).x)
         ' Cut and paste: the frame goes and comes back.
@@ -206,6 +209,12 @@ Public Class DokumentTests
         Assert.Equal("Hallo", schrift(schrift(0).getIndex(kopie)).text)
         formmain.MenuItemWiederholen.PerformClick()
         Assert.Equal(1, seite(1).rahmenAnzahl)
+        ' A frame behind a deleted one keeps its data field.
+        Dim feld = seite(1).addRahmen(ClassRahmen.MyRahmentyp.Schrift)
+        rahmen(rahmen(0).getIndex(feld)).dataSpalte = 4
+        NurAuswählen(t)
+        formmain.MenuItemLöschen.PerformClick()
+        Assert.Equal(4, rahmen(rahmen(0).getIndex(feld)).dataSpalte)
         ClipboardFreigeben()
     End Sub
 
@@ -266,6 +275,10 @@ Public Class DokumentTests
         formmain.MenuItemEinfügen.PerformClick()
         Assert.Equal("Urlaub", schrift(schrift(0).getIndex(seite(1)(8))).text)
         ClipboardFreigeben()
+        ' A calendar not painted yet is deleted with its parts.
+        Dim anzahl = ClassRahmen.count
+        rahmen(0).delete(seite(1).addRahmen(ClassRahmen.MyRahmentyp.Kalender))
+        Assert.Equal(anzahl, ClassRahmen.count)
     End Sub
 
     Private Shared Sub KalenderUndFormLöschen()

@@ -51,6 +51,9 @@ Public Class WerkzeugTests
             End Using
         Next
         anzeige.zoomsetzen(zoom)
+        ' A size below 1 point is stored as 1.
+        formSchrift.ComboBoxSchriftgröße.Text = "0.4"
+        Assert.Equal(1, schrift(t.idObj).Size)
         formSchrift.ComboBoxSchriftgröße.Text = "30"
         Assert.Equal(30, schrift(t.idObj).Size)
         Assert.True(Punkte(Color.Blue) > blau)
@@ -371,6 +374,8 @@ Public Class WerkzeugTests
         f.selektiere()
         Register(4)
         Maus(formRahmen.PictureBoxFüllmuster, 40, 5)
+        ' The empty cell after the last style (52) changes nothing.
+        Maus(formRahmen.PictureBoxFüllmuster, 72, 116)
         Register(5)
         Maus(formColor.PictureBoxFüllungFüllmuster, 40, 20)
         Assert.Equal(2, formen(f.idObj).rahmenHatchmuster)
