@@ -872,7 +872,9 @@ Public Class ClassForm
                         If prg.drucken Then
                             image = Image.FromFile(prg.pfadMuster & filenamePart)
                         Else
-                            image = sf.bildVerkleinern(Image.FromFile(prg.pfadMuster & filenamePart), rectNormal)
+                            Dim original As Image = Image.FromFile(prg.pfadMuster & filenamePart)
+                            image = sf.bildVerkleinern(original, rectNormal)
+                            original.Dispose()
                         End If
                     End If
 
@@ -1084,7 +1086,9 @@ Public Class ClassForm
                             If prg.drucken Then
                                 imageSchatten = Image.FromFile(Me.schattenBildmusterFile)
                             Else
-                                imageSchatten = sf.bildVerkleinern(Image.FromFile(Me.schattenBildmusterFile), rectNormal)
+                                Dim original As Image = Image.FromFile(Me.schattenBildmusterFile)
+                                imageSchatten = sf.bildVerkleinern(original, rectNormal)
+                                original.Dispose()
                             End If
                         ElseIf IsNothing(imageSchatten) Then
 
@@ -1102,7 +1106,9 @@ Public Class ClassForm
                                 If prg.drucken Then
                                     imageSchatten = Image.FromFile(prg.pfadMuster & filenamepart)
                                 Else
-                                    imageSchatten = sf.bildVerkleinern(Image.FromFile(prg.pfadMuster & filenamepart), rectNormal)
+                                    Dim original As Image = Image.FromFile(prg.pfadMuster & filenamepart)
+                                    imageSchatten = sf.bildVerkleinern(original, rectNormal)
+                                    original.Dispose()
                                 End If
                             End If
 
@@ -1203,6 +1209,7 @@ Public Class ClassForm
                             If .clipProzente > 0 Then p_gr.TranslateClip(rectSchatten.X - rectNormal.X, rectSchatten.Y - rectNormal.Y)
                             Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten, pathSchatten)
                             p_gr.DrawPath(stift_schatten, pathSchatten)
+                            stift_schatten.Dispose()
                             p_gr.Restore(einheit)
                             If .clipProzente > 0 Then p_gr.TranslateClip(rectNormal.X - rectSchatten.X, rectNormal.Y - rectSchatten.Y)
 
@@ -1238,6 +1245,7 @@ Public Class ClassForm
                                 ' These brushes are always opaque, so the alpha from transparenz
                                 ' does not apply to a faded shadow.
                                 Dim br As New SolidBrush(Color.FromArgb(255, red, green, blue))
+                                schattenBrush.Dispose()
                                 schattenBrush = br
                             End If
 
@@ -1267,6 +1275,7 @@ Public Class ClassForm
                                 If .clipProzente > 0 Then p_gr.TranslateClip(rectSchatten.X - rectNormal.X, rectSchatten.Y - rectNormal.Y)
                                 Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, stift_schatten, pathSchatten)
                                 p_gr.DrawPath(stift_schatten, pathSchatten)
+                                stift_schatten.Dispose()
                                 p_gr.Restore(einheit)
                                 If .clipProzente > 0 Then p_gr.TranslateClip(rectNormal.X - rectSchatten.X, rectNormal.Y - rectSchatten.Y)
 
@@ -1276,6 +1285,7 @@ Public Class ClassForm
 
 
                     End If
+                    schattenBrush.Dispose()
                 End If
             End With
 
@@ -1358,7 +1368,9 @@ Public Class ClassForm
                                 If prg.drucken Then
                                     image = Image.FromFile(prg.pfadMuster & filenamepart)
                                 Else
-                                    image = sf.bildVerkleinern(Image.FromFile(prg.pfadMuster & filenamepart), rectNormal)
+                                    Dim original As Image = Image.FromFile(prg.pfadMuster & filenamepart)
+                                    image = sf.bildVerkleinern(original, rectNormal)
+                                    original.Dispose()
                                 End If
                             End If
                         End If
@@ -1437,6 +1449,7 @@ Public Class ClassForm
                 Else
                     p_gr.FillPath(füllungBrush, pathRahmen)
                 End If
+                füllungBrush.Dispose()
                 p_gr.Restore(einheit)
             ElseIf prg.drucken = False Then
                 p_gr.FillPath(Brushes.White, pathRahmen)
@@ -1479,7 +1492,9 @@ Public Class ClassForm
                             If prg.drucken Then
                                 imagerahmen = Image.FromFile(Me.rahmenBildmusterFile)
                             Else
-                                imagerahmen = sf.bildVerkleinern(Image.FromFile(Me.rahmenBildmusterFile), rectNormal)
+                                Dim original As Image = Image.FromFile(Me.rahmenBildmusterFile)
+                                imagerahmen = sf.bildVerkleinern(original, rectNormal)
+                                original.Dispose()
                             End If
                         ElseIf IsNothing(imagerahmen) Then
 
@@ -1497,7 +1512,9 @@ Public Class ClassForm
                                 If prg.drucken Then
                                     imagerahmen = Image.FromFile(prg.pfadMuster & filenamepart)
                                 Else
-                                    imagerahmen = sf.bildVerkleinern(Image.FromFile(prg.pfadMuster & filenamepart), rectNormal)
+                                    Dim original As Image = Image.FromFile(prg.pfadMuster & filenamepart)
+                                    imagerahmen = sf.bildVerkleinern(original, rectNormal)
+                                    original.Dispose()
                                 End If
                             End If
                         End If
@@ -1571,6 +1588,7 @@ Public Class ClassForm
             rahmenBrush.DashStyle = CType(Me.rahmenLinienart, Drawing2D.DashStyle)
             Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, rahmenBrush, pathRahmen)
             If Me.rahmenSichtbar = True Then p_gr.DrawPath(rahmenBrush, pathRahmen)
+            rahmenBrush.Dispose()
             p_gr.Restore(einheit)
         End If
         ' This undoes the rotation before the translations, the reverse of the setup. It uses the

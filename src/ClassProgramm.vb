@@ -888,13 +888,14 @@ Public Class ClassProgramm
     ''' </summary>
     ''' <remarks></remarks>
     Public Sub parameterSpeichern()
+        Dim textWriter As XmlTextWriter = Nothing
         Try
             ' The file lies under the user's application data folder, and its folder is created if
             ' it is missing. parameterLaden builds the same path.
             Dim pfad As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\SF Software\" & sf.ProgrammName & "\config.xml"
             Dim ini As DirectoryInfo = Directory.GetParent(pfad)
             If Not ini.Exists Then ini.Create()
-            Dim textWriter As XmlTextWriter = New XmlTextWriter(pfad, Encoding.Default)
+            textWriter = New XmlTextWriter(pfad, Encoding.Default)
             textWriter.WriteStartDocument()
             textWriter.WriteStartElement("SFKonfigurationsdatei")
             textWriter.WriteStartElement("Programminfo")
@@ -1038,6 +1039,8 @@ Public Class ClassProgramm
             textWriter.Close()
         Catch ex As Exception
             sf.fehlerLog("SpeichernXML - " + ex.Message)
+        Finally
+            If textWriter IsNot Nothing Then textWriter.Close()
         End Try
     End Sub
     ''' <summary>
@@ -1609,6 +1612,7 @@ Public Class ClassProgramm
                     rahmen(0).paint(g)
                     rect.Y = rect.Y + zw
                 Next y
+                g.Dispose()
                 .PictureBoxBackground.Image = imageBackground
             End If
 
@@ -1638,6 +1642,7 @@ Public Class ClassProgramm
                     rahmen(0).paint(g)
                     rect.Y = rect.Y + zw
                 Next y
+                g.Dispose()
                 .PictureBoxFrame.Image = imageFrame
             End If
             If countFonts > 0 Then
@@ -1670,6 +1675,7 @@ Public Class ClassProgramm
                     rahmen(0).paint(g)
                     rect.Y = rect.Y + zw
                 Next y
+                g.Dispose()
                 .PictureBoxFont.Image = imageFont
             End If
 
@@ -1727,6 +1733,7 @@ Public Class ClassProgramm
                     rahmen(0).paint(g)
                     rect.Y = rect.Y + zw
                 Next y
+                g.Dispose()
                 .PictureBoxDesign.Image = imageDesign
             End If
             If countCliparts > 0 Then
@@ -1751,6 +1758,7 @@ Public Class ClassProgramm
                     End If
                     rect.Y = rect.Y + zw
                 Next y
+                j.Dispose()
                 .PictureBoxCliparts.Image = imageClipart
             End If
 
@@ -1780,6 +1788,7 @@ Public Class ClassProgramm
                         End If
                         rect.Y = rect.Y + zw
                     Next y
+                    j.Dispose()
                     .PictureBoxTextDesign.Image = imageTextDesign
                 Case Else
             End Select
@@ -1815,6 +1824,7 @@ Public Class ClassProgramm
                         rect.Y = rect.Y + zw
                     End If
                 Next y
+                g.Dispose()
                 ' The same bitmap is shown in all three pattern boxes, so they always match.
                 formColor.PictureBoxFüllungBildmuster.Image = imageClipart
                 formRahmen.PictureBoxBildmuster.Image = imageClipart
@@ -1845,6 +1855,7 @@ Public Class ClassProgramm
                         rect.Y = rect.Y + zw
                     End If
                 Next b1
+                g.Dispose()
                 formColor.PictureBoxFüllungFarbwahl.Image = imageFarbwahl
                 formSchatten.PictureBoxSchattenFarbwahl.Image = imageFarbwahl
                 formRahmen.PictureBox1.Image = imageFarbwahl

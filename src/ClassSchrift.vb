@@ -1338,6 +1338,7 @@ Public Class ClassSchrift
 
                             Next i3
                         End If
+                        b1.Dispose()
                         ' The clip is reset to the plain frame. The shifted clip and the
                         ' clip-shape cut-out no longer apply to the fill and outline drawn after
                         ' this.
@@ -1460,6 +1461,7 @@ Public Class ClassSchrift
                         sf.textFüllen(p_gr, b5, t5)
                         p_gr.Restore(einheit)
                     End If
+                    b5.Dispose()
 
                 End If
 
@@ -1567,6 +1569,7 @@ Public Class ClassSchrift
             p1.DashStyle = CType(rahmenLinienart, Drawing2D.DashStyle)
             Dim einheit As Drawing2D.GraphicsState = sf.pinselInPixeln(p_gr, p1, t5)
             If rahmenSichtbar Then p_gr.DrawPath(p1, t5)
+            p1.Dispose()
             p_gr.Restore(einheit)
 
 

@@ -169,14 +169,18 @@ Public Class ClassTabPage
             r.X += 1
             r.Y += 1
 
-            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
+            Dim schattenPinsel As New SolidBrush(design.ColorTitelSchatten)
+            gr.DrawString(Me.text(button), f, schattenPinsel, ModInit.sf.RecToRecF(r), sf2)
             r.X += 1
             r.Y += 1
-            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
+            gr.DrawString(Me.text(button), f, schattenPinsel, ModInit.sf.RecToRecF(r), sf2)
+            schattenPinsel.Dispose()
 
             ' r is not moved again, so this text covers the second shadow pass and only the
             ' one-pixel shadow shows.
-            gr.DrawString(Me.text(button), f, New SolidBrush(design.ColorTitelText), ModInit.sf.RecToRecF(r), sf2)
+            Dim textPinsel As New SolidBrush(design.ColorTitelText)
+            gr.DrawString(Me.text(button), f, textPinsel, ModInit.sf.RecToRecF(r), sf2)
+            textPinsel.Dispose()
         ElseIf TabpageRechtsSelect = button Then
             Dim sf As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonSelect, design.ColorTabButtonSelect2, LinearGradientMode.BackwardDiagonal)
             sf.SetBlendTriangularShape(0.3)
@@ -228,12 +232,16 @@ Public Class ClassTabPage
             r.X += 1
             r.Y += 1
 
-            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
+            Dim schattenPinsel As New SolidBrush(design.ColorTitelSchatten)
+            gr.DrawString(textLinks(button), f, schattenPinsel, ModInit.sf.RecToRecF(r), sf2)
             r.X += 1
             r.Y += 1
-            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelSchatten), ModInit.sf.RecToRecF(r), sf2)
+            gr.DrawString(textLinks(button), f, schattenPinsel, ModInit.sf.RecToRecF(r), sf2)
+            schattenPinsel.Dispose()
 
-            gr.DrawString(textLinks(button), f, New SolidBrush(design.ColorTitelText), ModInit.sf.RecToRecF(r), sf2)
+            Dim textPinsel As New SolidBrush(design.ColorTitelText)
+            gr.DrawString(textLinks(button), f, textPinsel, ModInit.sf.RecToRecF(r), sf2)
+            textPinsel.Dispose()
         ElseIf TabpageLinksSelect = button Then
             Dim sf As New Drawing2D.LinearGradientBrush(r, design.ColorTabButtonSelect, design.ColorTabButtonSelect2, LinearGradientMode.BackwardDiagonal)
             sf.SetBlendTriangularShape(0.3)

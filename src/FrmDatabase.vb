@@ -96,6 +96,7 @@ Partial Public Class FrmDatabase
                     prg.importFile = OpenFileDialog1.FileName
                     Dim FrmImp As FrmDateImport = New FrmDateImport
                     FrmImp.ShowDialog()
+                    FrmImp.Dispose()
                 Finally
                     FileClose(1)
                 End Try
@@ -145,5 +146,6 @@ Partial Public Class FrmDatabase
     Private Sub MenuItemDataCaptionEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemDataCaptionEdit.Click
         Dim FrmOpt As FrmOptionen = New FrmOptionen()
         FrmOpt.ShowDialog()
+        FrmOpt.Dispose()
     End Sub
 End Class

@@ -31,6 +31,7 @@ Partial Public Class FrmEinstColor
         Dim hgb As Drawing2D.LinearGradientBrush
         hgb = New Drawing2D.LinearGradientBrush(grect, vonColor, nachColor, LinearGradientMode.BackwardDiagonal)
         e.Graphics.FillRectangle(hgb, 0, 0, PictureBoxFüllungFarbverlauf1.Width, PictureBoxFüllungFarbverlauf1.Height)
+        hgb.Dispose()
     End Sub
 
     ''' <summary>
@@ -372,6 +373,7 @@ Partial Public Class FrmEinstColor
                 End If
                 hgb.Dispose()
             Next
+            sbGrau.Dispose()
         End Sub
 
         Private Sub CheckBoxStretch_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxStretch.CheckedChanged

@@ -130,6 +130,7 @@ Partial Public Class FrmMain
                             ' / on two Integers yields a floating result, so an 800 × 600 picture
                             ' gives 1.333 rather than 1.
                             rahmen.proportion = bild.Width / bild.Height
+                            bild.Dispose()
                             rahmen.breite = rect_einfügen.Width
                             rahmen.höhe = rect_einfügen.Height
                             rahmen.clip = True

@@ -250,6 +250,7 @@ Partial Public Class FrmMain
             prg.DpiExport = prg.DpiExport
             Dim form As New FrmExport
             Dim reflection As DialogResult = form.ShowDialog
+            form.Dispose()
             If reflection = DialogResult.OK Then
                 Cursor.Current = Cursors.WaitCursor
                 ' Neue Bitmap erstellen
