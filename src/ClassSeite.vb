@@ -4,55 +4,55 @@ Imports System.Drawing.Drawing2D
 
 
 ''' <summary>
-''' One page of a document. Its stacking order is a 1-based list of frame ids in feld1, painted from
+''' One page of a document. Its stacking order is a 1-based list of frame ids in m_GruppenId, painted from
 ''' slot 1 upward, so the last slot is on top. Slot 0 is unused.
 ''' </summary>
 Public Class ClassSeite
 
     
-    Private i1 As Single
-    Private i2 As Single
+    Private m_breite As Single
+    Private m_höhe As Single
     Private i3 As Single
     Private i4 As Single
-    Private i5 As Single
-    Private i6 As Single
-    Private i7 As Single
-    Private i8 As Single
+    Private m_randlinks As Single
+    Private m_randoben As Single
+    Private m_randrechts As Single
+    Private m_randunten As Single
     Private i9 As Integer
     Private i10 As Integer
-    Private i11 As Integer
+    Private m_dokumentNr As Integer
 
     Private i12 As Single
 
-    Private Shared i13 As Integer
-    Private Shared i14 As Integer
+    Private Shared m_index As Integer
+    Private Shared m_count As Integer
 
     Private i15 As Integer
-    Private i16 As Integer
-    Private i17 As Integer
+    Private m_rahmenAnzahl As Integer
+    Private m_id As Integer
     Private i18 As Integer
     Private i19 As Single
     Private i20 As Single
-    Private s1 As String
-    Private s2 As String
+    Private m_key As String
+    Private m_bezeichnung As String
     Private col1 As Color
-    Private bool1 As Boolean
+    Private m_querformat As Boolean
 
     Public Property breite() As Single
         Get
-            breite = i1
+            breite = m_breite
         End Get
         Set(ByVal Value As Single)
-            i1 = Value
+            m_breite = Value
         End Set
     End Property
 
     Public Property höhe() As Single
         Get
-            höhe = i2
+            höhe = m_höhe
         End Get
         Set(ByVal Value As Single)
-            i2 = Value
+            m_höhe = Value
         End Set
     End Property
 
@@ -62,47 +62,47 @@ Public Class ClassSeite
     ''' </summary>
     Public Property randlinks() As Single
         Get
-            randlinks = i5
+            randlinks = m_randlinks
         End Get
         Set(ByVal Value As Single)
-            i5 = Value
+            m_randlinks = Value
             hintergrundsetzen()
         End Set
     End Property
     Public Property randoben() As Single
         Get
-            randoben = i6
+            randoben = m_randoben
         End Get
         Set(ByVal Value As Single)
-            i6 = Value
+            m_randoben = Value
             hintergrundsetzen()
         End Set
     End Property
     Public Property randrechts() As Single
         Get
-            randrechts = i7
+            randrechts = m_randrechts
         End Get
         Set(ByVal Value As Single)
-            i7 = Value
+            m_randrechts = Value
             hintergrundsetzen()
         End Set
     End Property
     Public Property randunten() As Single
         Get
-            randunten = i8
+            randunten = m_randunten
         End Get
         Set(ByVal Value As Single)
-            i8 = Value
+            m_randunten = Value
             hintergrundsetzen()
         End Set
     End Property
 
     Public Property dokumentNr() As Integer
         Get
-            dokumentNr = i11
+            dokumentNr = m_dokumentNr
         End Get
         Set(ByVal Value As Integer)
-            i11 = Value
+            m_dokumentNr = Value
         End Set
     End Property
 
@@ -111,77 +111,77 @@ Public Class ClassSeite
     ''' </summary>
     Public Shared Property index() As Integer
         Get
-            index = i13
+            index = m_index
         End Get
         Set(ByVal Value As Integer)
-            i13 = Value
+            m_index = Value
             ModInit.anzeige.Seiten_id = index
         End Set
     End Property
     Public Shared Property count() As Integer
         Get
-            count = i14
+            count = m_count
         End Get
         Set(ByVal Value As Integer)
-            i14 = Value
+            m_count = Value
         End Set
     End Property
     Public Property rahmenAnzahl() As Integer
         Get
-            rahmenAnzahl = i16
+            rahmenAnzahl = m_rahmenAnzahl
         End Get
         Set(ByVal Value As Integer)
-            i16 = Value
+            m_rahmenAnzahl = Value
         End Set
     End Property
     Public Property id() As Integer
         Get
-            id = i17
+            id = m_id
         End Get
         Set(ByVal Value As Integer)
-            i17 = Value
+            m_id = Value
         End Set
     End Property
     Public Property key() As String
         Get
-            key = s1
+            key = m_key
         End Get
         Set(ByVal Value As String)
-            s1 = Value
+            m_key = Value
         End Set
     End Property
 
     Public Property bezeichnung() As String
         Get
-            bezeichnung = s2
+            bezeichnung = m_bezeichnung
         End Get
         Set(ByVal Value As String)
-            s2 = Value
+            m_bezeichnung = Value
         End Set
     End Property
 
 
-    Private feld1(0) As Integer
+    Private m_GruppenId(0) As Integer
     ''' <summary>
-    ''' nr is a stacking slot, 1 to rahmenAnzahl. feld1 must already be sized to that.
+    ''' nr is a stacking slot, 1 to rahmenAnzahl. m_GruppenId must already be sized to that.
     ''' </summary>
     Default Public Property GruppenId(ByVal nr) As Integer
 
         Get
-            GruppenId = feld1(nr)
+            GruppenId = m_GruppenId(nr)
         End Get
         Set(ByVal Value As Integer)
-            feld1(nr) = Value
+            m_GruppenId(nr) = Value
         End Set
     End Property
 
 
     Public Property querformat() As Boolean
         Get
-            querformat = bool1
+            querformat = m_querformat
         End Get
         Set(ByVal Value As Boolean)
-            bool1 = Value
+            m_querformat = Value
         End Set
     End Property
 
@@ -204,10 +204,10 @@ Public Class ClassSeite
         cl1.dokumentNr = p_dokument
         cl1.querformat = False
         cl1.key = ""
-        cl1.i5 = dokument(p_dokument).randlinks
-        cl1.i6 = dokument(p_dokument).randoben
-        cl1.i7 = dokument(p_dokument).randrechts
-        cl1.i8 = dokument(p_dokument).randunten
+        cl1.m_randlinks = dokument(p_dokument).randlinks
+        cl1.m_randoben = dokument(p_dokument).randoben
+        cl1.m_randrechts = dokument(p_dokument).randrechts
+        cl1.m_randunten = dokument(p_dokument).randunten
         cl1.bezeichnung = p_bezeichnung
         cl1 = Nothing
 
@@ -221,21 +221,21 @@ Public Class ClassSeite
 
     ''' <summary>
     ''' Appends the new frame at the top of this page's stack. This expects seite(id) to be this
-    ''' same object, because the count is raised on seite(id) but feld1 and rahmenAnzahl of Me are
+    ''' same object, because the count is raised on seite(id) but m_GruppenId and rahmenAnzahl of Me are
     ''' used.
     ''' </summary>
     Function addRahmen(ByVal p_rahmentyp As ClassRahmen.MyRahmentyp) As Integer
         Dim ret As Integer
         seite(id).rahmenAnzahl = seite(id).rahmenAnzahl + 1
-        ReDim Preserve feld1(seite(id).rahmenAnzahl)
+        ReDim Preserve m_GruppenId(seite(id).rahmenAnzahl)
         ret = rahmen(0).add(p_rahmentyp, id)
         GruppenId(seite(id).rahmenAnzahl) = ret
         ' If the frame that was on top before is a "Frame", the new one steps back one slot so the
         ' Frame stays on top.
-        If rahmen(rahmen(0).getIndex(feld1(rahmenAnzahl - 1))).key = "Frame" Then
+        If rahmen(rahmen(0).getIndex(m_GruppenId(rahmenAnzahl - 1))).key = "Frame" Then
             ' Swapped here, as rahmenBringBackward would record an undo step inside the insert.
-            feld1(rahmenAnzahl) = feld1(rahmenAnzahl - 1)
-            feld1(rahmenAnzahl - 1) = ret
+            m_GruppenId(rahmenAnzahl) = m_GruppenId(rahmenAnzahl - 1)
+            m_GruppenId(rahmenAnzahl - 1) = ret
         End If
         ' Calendar frames also need their own entry in the kalender list.
         If rahmen(rahmen(0).getIndex(ret)).typ = ClassRahmen.MyRahmentyp.Kalender Then
@@ -262,7 +262,7 @@ Public Class ClassSeite
             End If
         Next
         rahmenAnzahl = rahmenAnzahl - 1
-        ReDim Preserve feld1(seite(id).rahmenAnzahl)
+        ReDim Preserve m_GruppenId(seite(id).rahmenAnzahl)
     End Sub
 
     ''' <summary>
@@ -391,7 +391,7 @@ Public Class ClassSeite
         Dim oldpos As Integer
         Dim i As Integer
         For i = 1 To rahmenAnzahl
-            If feld1(i) = rahmenId Then
+            If m_GruppenId(i) = rahmenId Then
                 oldpos = i
                 Exit For
             End If
@@ -400,23 +400,23 @@ Public Class ClassSeite
         ' A "Frame" frame keeps the top slot, so the highest a frame can go is one below it.
         ' Example: with 5 frames and a Frame on top, the frame at slot 2 moves to slot 4. Slots 3
         ' and 4 shift down to 2 and 3.
-        If rahmen(rahmen(0).getIndex(feld1(rahmenAnzahl))).key = "Frame" Then
+        If rahmen(rahmen(0).getIndex(m_GruppenId(rahmenAnzahl))).key = "Frame" Then
             If oldpos < rahmenAnzahl - 1 Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
                 Dim j As Integer
                 For j = oldpos To rahmenAnzahl - 2
-                    feld1(j) = feld1(j + 1)
+                    m_GruppenId(j) = m_GruppenId(j + 1)
                 Next
-                feld1(rahmenAnzahl - 1) = rahmenId
+                m_GruppenId(rahmenAnzahl - 1) = rahmenId
             End If
         Else
             If oldpos < rahmenAnzahl Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
                 Dim j As Integer
                 For j = oldpos To rahmenAnzahl - 1
-                    feld1(j) = feld1(j + 1)
+                    m_GruppenId(j) = m_GruppenId(j + 1)
                 Next
-                feld1(rahmenAnzahl) = rahmenId
+                m_GruppenId(rahmenAnzahl) = rahmenId
             End If
 
         End If
@@ -426,7 +426,7 @@ Public Class ClassSeite
         Dim oldpos As Integer
         Dim i As Integer
         For i = 1 To rahmenAnzahl
-            If feld1(i) = rahmenId Then
+            If m_GruppenId(i) = rahmenId Then
                 oldpos = i
                 Exit For
             End If
@@ -434,23 +434,23 @@ Public Class ClassSeite
 
 
         ' A "Hintergrund" frame keeps slot 1, so the lowest a frame can go is slot 2.
-        If rahmen(rahmen(0).getIndex(feld1(1))).key = "Hintergrund" Then
+        If rahmen(rahmen(0).getIndex(m_GruppenId(1))).key = "Hintergrund" Then
             If oldpos > 2 Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
                 Dim j As Integer
                 For j = oldpos To 3 Step -1
-                    feld1(j) = feld1(j - 1)
+                    m_GruppenId(j) = m_GruppenId(j - 1)
                 Next
-                feld1(2) = rahmenId
+                m_GruppenId(2) = rahmenId
             End If
         Else
             If oldpos > 1 Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
                 Dim j As Integer
                 For j = oldpos To 2 Step -1
-                    feld1(j) = feld1(j - 1)
+                    m_GruppenId(j) = m_GruppenId(j - 1)
                 Next
-                feld1(1) = rahmenId
+                m_GruppenId(1) = rahmenId
             End If
 
         End If
@@ -461,23 +461,23 @@ Public Class ClassSeite
         Dim oldPos As Integer
         Dim i As Integer
         For i = 1 To rahmenAnzahl
-            If feld1(i) = rahmenId Then
+            If m_GruppenId(i) = rahmenId Then
                 oldPos = i
                 Exit For
             End If
         Next
         ' The same rule applies here: a "Frame" frame at the top slot is never swapped away.
-        If rahmen(rahmen(0).getIndex(feld1(rahmenAnzahl))).key = "Frame" Then
+        If rahmen(rahmen(0).getIndex(m_GruppenId(rahmenAnzahl))).key = "Frame" Then
             If oldpos < rahmenAnzahl - 1 Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
-                feld1(oldpos) = feld1(i + 1)
-                feld1(oldpos + 1) = rahmenId
+                m_GruppenId(oldpos) = m_GruppenId(i + 1)
+                m_GruppenId(oldpos + 1) = rahmenId
             End If
         Else
             If oldpos < rahmenAnzahl Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
-                feld1(oldpos) = feld1(i + 1)
-                feld1(oldpos + 1) = rahmenId
+                m_GruppenId(oldpos) = m_GruppenId(i + 1)
+                m_GruppenId(oldpos + 1) = rahmenId
             End If
 
         End If
@@ -488,24 +488,24 @@ Public Class ClassSeite
         Dim oldPos As Integer
         Dim i As Integer
         For i = 1 To rahmenAnzahl
-            If feld1(i) = rahmenId Then
+            If m_GruppenId(i) = rahmenId Then
                 oldPos = i
                 Exit For
             End If
         Next
 
         ' The same rule applies here: a "Hintergrund" frame in slot 1 is never swapped away.
-        If rahmen(rahmen(0).getIndex(feld1(1))).key = "Hintergrund" Then
+        If rahmen(rahmen(0).getIndex(m_GruppenId(1))).key = "Hintergrund" Then
             If oldpos > 2 Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
-                feld1(oldpos) = feld1(i - 1)
-                feld1(oldpos - 1) = rahmenId
+                m_GruppenId(oldpos) = m_GruppenId(i - 1)
+                m_GruppenId(oldpos - 1) = rahmenId
             End If
         Else
             If oldpos > 1 Then
                 prg.undoAdd(ClassProgramm.MyUndotyp.Position, rahmenId, index, oldPos)
-                feld1(oldpos) = feld1(i - 1)
-                feld1(oldpos - 1) = rahmenId
+                m_GruppenId(oldpos) = m_GruppenId(i - 1)
+                m_GruppenId(oldpos - 1) = rahmenId
             End If
 
         End If
@@ -520,21 +520,21 @@ Public Class ClassSeite
         Dim oldPos
         Dim i As Integer
         For i = 1 To rahmenAnzahl
-            If feld1(i) = rahmenId Then
+            If m_GruppenId(i) = rahmenId Then
                 oldPos = i
                 Exit For
             End If
         Next
         If oldPos > posNeu Then
             For i = oldPos To posNeu + 1 Step -1
-                feld1(i) = feld1(i - 1)
+                m_GruppenId(i) = m_GruppenId(i - 1)
             Next
-            feld1(posNeu) = rahmenId
+            m_GruppenId(posNeu) = rahmenId
         ElseIf oldPos < posNeu Then
             For i = oldPos To posNeu - 1
-                feld1(i) = feld1(i + 1)
+                m_GruppenId(i) = m_GruppenId(i + 1)
             Next
-            feld1(posNeu) = rahmenId
+            m_GruppenId(posNeu) = rahmenId
         End If
     End Sub
     ''' <summary>
@@ -668,8 +668,8 @@ Public Class ClassSeite
         Input(1, lba)
         Input(1, lba)
 
-        ' feld1 is resized before the ids are read, because GruppenId indexes it.
-        ReDim feld1(rahmenAnzahl)
+        ' m_GruppenId is resized before the ids are read, because GruppenId indexes it.
+        ReDim m_GruppenId(rahmenAnzahl)
         For i = 1 To rahmenAnzahl
             Input(1, GruppenId(i))
         Next
