@@ -4,16 +4,16 @@ Option Explicit On
 ''' rubber-band rectangle. Pixel sizes are computed as size * Zoom * x_mm (or y_mm).
 ''' </summary>
 Public Class ClassAnzeige
-    Private i1 As Single    ' --> Breite
-    Private i2 As Single    ' --> Höhe
-    Private i3 As Single    ' --> Zoom
-    Private i4 As Integer    ' --> Lineal_breite
-    Private i5 As Integer    ' --> Seiten_id
-    Private i6 As Single    ' --> offsetX
-    Private i7 As Single    ' --> offsetY
-    Private i8 As Integer    ' --> rubber_typ
-    Private i9 As Single    ' --> rasterX
-    Private i10 As Single    ' --> rasterY
+    Private m_Breite As Single    ' --> Breite
+    Private m_Höhe As Single    ' --> Höhe
+    Private m_Zoom As Single    ' --> Zoom
+    Private m_Lineal_breite As Integer    ' --> Lineal_breite
+    Private m_Seiten_id As Integer    ' --> Seiten_id
+    Private m_offsetX As Single    ' --> offsetX
+    Private m_offsetY As Single    ' --> offsetY
+    Private m_rubber_typ As Integer    ' --> rubber_typ
+    Private m_rasterX As Single    ' --> rasterX
+    Private m_rasterY As Single    ' --> rasterY
     Private i11 As Integer
     Private i12 As Integer
     Private i13 As Integer
@@ -22,42 +22,42 @@ Public Class ClassAnzeige
     ''' Shared, so every ClassAnzeige instance uses the same scale factors. Changing them on one
     ''' instance changes all.
     ''' </summary>
-    Private Shared i21 As Double    ' --> x_mm
-    Private Shared i22 As Double    ' --> y_mm
+    Private Shared m_x_mm As Double    ' --> x_mm
+    Private Shared m_y_mm As Double    ' --> y_mm
     Private Shared i23 As Double
     Private Shared i24 As Double
     Private Shared i25
-    Private col1 As Color       ' --> Color
-    Private col2 As Color       ' --> Lineal_Color
-    Private rect1 As Rectangle       ' --> rubber_rec
-    Private rect2 As Rectangle       ' --> rubber_recalt
-    Private gr1 As Graphics     ' --> Graphics
-    Private bool1 As Boolean    ' --> MaßeinheitZoll
+    Private m_Color As Color       ' --> Color
+    Private m_Lineal_Color As Color       ' --> Lineal_Color
+    Private m_rubber_rec As Rectangle       ' --> rubber_rec
+    Private m_rubber_recalt As Rectangle       ' --> rubber_recalt
+    Private m_Graphics As Graphics     ' --> Graphics
+    Private m_MaßeinheitZoll As Boolean    ' --> MaßeinheitZoll
     '***********************************************************************************************
     Public Property Breite() As Single
         Get
-            Breite = i1
+            Breite = m_Breite
         End Get
         Set(ByVal Value As Single)
-            i1 = Value
+            m_Breite = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property Höhe() As Single
         Get
-            Höhe = i2
+            Höhe = m_Höhe
         End Get
         Set(ByVal Value As Single)
-            i2 = Value
+            m_Höhe = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property Zoom() As Single
         Get
-            Zoom = i3
+            Zoom = m_Zoom
         End Get
         Set(ByVal Value As Single)
-            i3 = Value
+            m_Zoom = Value
             ' Setting Zoom redraws the calendar image whenever a calendar exists, so every
             ' assignment to Zoom has that cost.
             If Not IsNothing(kalender(0)) Then kalender(0).imageNeuzeichnen()
@@ -66,19 +66,19 @@ Public Class ClassAnzeige
     '***********************************************************************************************
     Public Property Lineal_breite() As Integer
         Get
-            Lineal_breite = i4
+            Lineal_breite = m_Lineal_breite
         End Get
         Set(ByVal Value As Integer)
-            i4 = Value
+            m_Lineal_breite = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property Seiten_id() As Integer
         Get
-            Seiten_id = i5
+            Seiten_id = m_Seiten_id
         End Get
         Set(ByVal Value As Integer)
-            i5 = Value
+            m_Seiten_id = Value
         End Set
     End Property
     '***********************************************************************************************
@@ -86,118 +86,118 @@ Public Class ClassAnzeige
         Get
             ' Stored as Single but exposed as Integer. CInt uses banker's rounding, so 2.5 reads
             ' back as 2.
-            offsetX = CInt(i6)
+            offsetX = CInt(m_offsetX)
         End Get
         Set(ByVal Value As Integer)
-            i6 = Value
+            m_offsetX = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property offsetY() As Integer
         Get
-            offsetY = CInt(i7)
+            offsetY = CInt(m_offsetY)
         End Get
         Set(ByVal Value As Integer)
-            i7 = Value
+            m_offsetY = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property rubber_typ() As Integer
         Get
-            rubber_typ = i8
+            rubber_typ = m_rubber_typ
         End Get
         Set(ByVal Value As Integer)
-            i8 = Value
+            m_rubber_typ = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property rasterX() As Single
         Get
-            rasterX = i9
+            rasterX = m_rasterX
         End Get
         Set(ByVal Value As Single)
-            i9 = Value
+            m_rasterX = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property rasterY() As Single
         Get
-            rasterY = i10
+            rasterY = m_rasterY
         End Get
         Set(ByVal Value As Single)
-            i10 = Value
+            m_rasterY = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property x_mm() As Double
         Get
-            x_mm = i21
+            x_mm = m_x_mm
         End Get
         Set(ByVal Value As Double)
-            i21 = Value
+            m_x_mm = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property y_mm() As Double
         Get
-            y_mm = i22
+            y_mm = m_y_mm
         End Get
         Set(ByVal Value As Double)
-            i22 = Value
+            m_y_mm = Value
         End Set
     End Property
     '************************************************************************************************
     Public Property rubber_rec() As Rectangle
         Get
-            rubber_rec = rect1
+            rubber_rec = m_rubber_rec
         End Get
         Set(ByVal Value As Rectangle)
-            rect1 = Value
+            m_rubber_rec = Value
         End Set
     End Property
     '*************************************************************************************************
     Public Property rubber_recalt() As Rectangle
         Get
-            rubber_recalt = rect2
+            rubber_recalt = m_rubber_recalt
         End Get
         Set(ByVal Value As Rectangle)
-            rect2 = Value
+            m_rubber_recalt = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property Color() As Color
         Get
-            Color = col1
+            Color = m_Color
         End Get
         Set(ByVal Value As Color)
-            col1 = Value
+            m_Color = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property Lineal_Color() As Color
         Get
-            Lineal_Color = col2
+            Lineal_Color = m_Lineal_Color
         End Get
         Set(ByVal Value As Color)
-            col2 = Value
+            m_Lineal_Color = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property Graphics() As Graphics
         Get
-            Graphics = gr1
+            Graphics = m_Graphics
         End Get
         Set(ByVal Value As Graphics)
-            gr1 = Value
+            m_Graphics = Value
         End Set
     End Property
     '***********************************************************************************************
     Public Property MaßeinheitZoll() As Boolean
         Get
-            MaßeinheitZoll = bool1
+            MaßeinheitZoll = m_MaßeinheitZoll
         End Get
         Set(ByVal Value As Boolean)
-            bool1 = Value
+            m_MaßeinheitZoll = Value
         End Set
     End Property
     '***********************************************************************************************
