@@ -5,238 +5,238 @@
 ''' </summary>
 Public Class ClassDokument
 
-    Private i1 As Single
-    Private i2 As Single
+    Private m_breite As Single
+    Private m_höhe As Single
 
-    Private i3 As Integer
+    Private m_seiteAnzahl As Integer
 
-    Private i4 As Integer
-    Private i5 As Single
-    Private i6 As Single
-    Private i7 As Single
-    Private i8 As Single
-    Private i9 As Single
+    Private m_id As Integer
+    Private m_randlinks As Single
+    Private m_randoben As Single
+    Private m_randrechts As Single
+    Private m_randunten As Single
+    Private m_Überlappung As Single
 
-    Private i10 As Integer
-    Private i11 As Integer
-    Private i12 As Single
+    Private m_KarteAnzahlX As Integer
+    Private m_KarteAnzahlY As Integer
+    Private m_KarteRandlins As Single
 
-    Private i13 As Single
+    Private m_KarteRandoben As Single
 
-    Private i14 As Single
-    Private i15 As Single
+    Private m_KarteAbstandX As Single
+    Private m_KarteAbstandY As Single
 
-    Private s1 As String
+    Private m_Key As String
 
-    Private bool1 As Boolean
-    Private bool2 As Boolean
-    Private bool3 As Boolean
-    Private bool4 As Boolean
+    Private m_Inch As Boolean
+    Private m_querformat As Boolean
+    Private m_karteRund As Boolean
+    Private m_benutzeRückseite As Boolean
 
     ''' <summary>
     ''' Shared, so seiteIndex is one value for every document, not one per instance.
     ''' </summary>
-    Private Shared i102 As Integer
-    Private Shared i103 As Integer
-    Private Shared i104 As Integer
+    Private Shared m_seiteIndex As Integer
+    Private Shared m_index As Integer
+    Private Shared m_count As Integer
 
     ''' <summary>
     ''' Slot 0 stays unused. Slots 1 to seiteAnzahl hold the seite ids of this document's pages, in
     ''' page order.
     ''' </summary>
-    Private feld1(0) As Integer
+    Private m_seiteId(0) As Integer
 
     Public Property breite() As Single
         Get
-            Return i1
+            Return m_breite
         End Get
         Set(ByVal Value As Single)
-            i1 = Value
+            m_breite = Value
         End Set
     End Property
 
     Public Property höhe() As Single
         Get
-            Return i2
+            Return m_höhe
         End Get
         Set(ByVal Value As Single)
-            i2 = Value
+            m_höhe = Value
         End Set
     End Property
 
     Public Property seiteAnzahl() As Integer
         Get
-            Return i3
+            Return m_seiteAnzahl
         End Get
         Set(ByVal Value As Integer)
-            i3 = Value
+            m_seiteAnzahl = Value
         End Set
     End Property
 
     Public Property id() As Integer
         Get
-            Return i4
+            Return m_id
         End Get
         Set(ByVal Value As Integer)
-            i4 = Value
+            m_id = Value
         End Set
     End Property
 
     Public Property randlinks() As Single
         Get
-            Return i5
+            Return m_randlinks
         End Get
         Set(ByVal Value As Single)
-            i5 = Value
+            m_randlinks = Value
         End Set
     End Property
 
     Public Property randoben() As Single
         Get
-            Return i6
+            Return m_randoben
         End Get
         Set(ByVal Value As Single)
-            i6 = Value
+            m_randoben = Value
         End Set
     End Property
 
     Public Property randrechts() As Single
         Get
-            Return i7
+            Return m_randrechts
         End Get
         Set(ByVal Value As Single)
-            i7 = Value
+            m_randrechts = Value
         End Set
     End Property
 
     Public Property randunten() As Single
         Get
-            Return i8
+            Return m_randunten
         End Get
         Set(ByVal Value As Single)
-            i8 = Value
+            m_randunten = Value
         End Set
     End Property
 
     Public Property Überlappung() As Single
         Get
-            Return i9
+            Return m_Überlappung
         End Get
         Set(ByVal Value As Single)
-            i9 = Value
+            m_Überlappung = Value
         End Set
     End Property
 
     Public Property KarteAnzahlX() As Integer
         Get
-            Return i10
+            Return m_KarteAnzahlX
         End Get
         Set(ByVal Value As Integer)
-            i10 = Value
+            m_KarteAnzahlX = Value
         End Set
     End Property
 
     Public Property KarteAnzahlY() As Integer
         Get
-            Return i11
+            Return m_KarteAnzahlY
         End Get
         Set(ByVal Value As Integer)
-            i11 = Value
+            m_KarteAnzahlY = Value
         End Set
     End Property
 
     Public Property KarteRandlins() As Single
         Get
-            Return i12
+            Return m_KarteRandlins
         End Get
         Set(ByVal Value As Single)
-            i12 = Value
+            m_KarteRandlins = Value
         End Set
     End Property
 
     Public Property KarteRandoben() As Single
         Get
-            Return i13
+            Return m_KarteRandoben
         End Get
         Set(ByVal Value As Single)
-            i13 = Value
+            m_KarteRandoben = Value
         End Set
     End Property
 
     Public Property KarteAbstandX() As Single
         Get
-            Return i14
+            Return m_KarteAbstandX
         End Get
         Set(ByVal Value As Single)
-            i14 = Value
+            m_KarteAbstandX = Value
         End Set
     End Property
 
     Public Property KarteAbstandY() As Single
         Get
-            Return i15
+            Return m_KarteAbstandY
         End Get
         Set(ByVal Value As Single)
-            i15 = Value
+            m_KarteAbstandY = Value
         End Set
     End Property
 
     Public Property Key() As String
         Get
-            Return s1
+            Return m_Key
         End Get
         Set(ByVal Value As String)
-            s1 = Value
+            m_Key = Value
         End Set
     End Property
 
     Public Property Inch() As Boolean
         Get
-            Return bool1
+            Return m_Inch
         End Get
         Set(ByVal Value As Boolean)
-            bool1 = Value
+            m_Inch = Value
         End Set
     End Property
 
     Public Property querformat() As Boolean
         Get
-            Return bool2
+            Return m_querformat
         End Get
         Set(ByVal Value As Boolean)
-            bool2 = Value
+            m_querformat = Value
         End Set
     End Property
 
     Public Property karteRund() As Boolean
         Get
-            Return bool3
+            Return m_karteRund
         End Get
         Set(ByVal Value As Boolean)
-            bool3 = Value
+            m_karteRund = Value
         End Set
     End Property
 
     Public Property benutzeRückseite() As Boolean
         Get
-            Return bool4
+            Return m_benutzeRückseite
         End Get
         Set(ByVal Value As Boolean)
-            bool4 = Value
+            m_benutzeRückseite = Value
         End Set
     End Property
 
     Public Property seiteIndex() As Integer
         Get
-            Return i102
+            Return m_seiteIndex
         End Get
         Set(ByVal Value As Integer)
             ' Selecting a page also clears every frame selection and resets the tab state, so
             ' assigning this property is never a plain store.
             Dim objektNr As Integer
 
-            i102 = Value
-            ClassSeite.index = i102
+            m_seiteIndex = Value
+            ClassSeite.index = m_seiteIndex
 
             For objektNr = 1 To ClassRahmen.count
                 rahmen(objektNr).selektiert = False
@@ -259,28 +259,28 @@ Public Class ClassDokument
 
     Public Shared Property index() As Integer
         Get
-            Return i103
+            Return m_index
         End Get
         Set(ByVal Value As Integer)
-            i103 = Value
+            m_index = Value
         End Set
     End Property
 
     Public Shared Property count() As Integer
         Get
-            Return i104
+            Return m_count
         End Get
         Set(ByVal Value As Integer)
-            i104 = Value
+            m_count = Value
         End Set
     End Property
 
     Default Public Property seiteId(ByVal nr) As Integer
         Get
-            Return feld1(nr)
+            Return m_seiteId(nr)
         End Get
         Set(ByVal Value As Integer)
-            feld1(nr) = Value
+            m_seiteId(nr) = Value
         End Set
     End Property
     Public Function add() As Integer
@@ -322,12 +322,12 @@ Public Class ClassDokument
         Dim seitenID As Integer
 
         ' The page counter belongs to the current document dokument(index), but the id list grown
-        ' below is this instance's feld1.
+        ' below is this instance's m_seiteId.
         dokument(index).seiteAnzahl = dokument(index).seiteAnzahl + 1
 
-        ' Preserve keeps the ids of earlier pages. Adding a third page grows feld1 to 0..3 and
+        ' Preserve keeps the ids of earlier pages. Adding a third page grows m_seiteId to 0..3 and
         ' fills only slot 3.
-        ReDim Preserve feld1(dokument(index).seiteAnzahl)
+        ReDim Preserve m_seiteId(dokument(index).seiteAnzahl)
 
         ' seite(0) serves as the instance for creating pages; the value returned is the page's
         ' global seite id.
@@ -608,8 +608,8 @@ Public Class ClassDokument
         Input(1, o)
         Input(1, ClassRahmen.idIndex)
 
-        ' feld1 must be sized before the loop, since Input writes through seiteId into feld1(i).
-        ReDim feld1(seiteAnzahl)
+        ' m_seiteId must be sized before the loop, since Input writes through seiteId into m_seiteId(i).
+        ReDim m_seiteId(seiteAnzahl)
 
         For i = 1 To seiteAnzahl
             Input(1, seiteId(i))
