@@ -4,144 +4,144 @@ Public Class ClassGruppe
     '   BOF Klasse Gruppe
     '
 
-    Private i1, i6, i7, i8, i9 As Integer
-    Private i2, i3, i4, i5 As Single
-    Private s1 As Object
+    Private m_id, m_xAnzahl, m_yAnzahl, m_rahmenAnzahl, m_seiteNr As Integer
+    Private m_x, m_y, m_xAbstand, m_yAbstand As Single
+    Private m_Key As Object
     ''' <summary>
     ''' Shared by all groups: count is the highest group id handed out so far, and also the top
     ''' index of gruppe.
     ''' </summary>
-    Private Shared i21, i22 As Integer
-    Private bool1 As Boolean
+    Private Shared m_index, m_count As Integer
+    Private m_selektierbar As Boolean
     ''' <summary>
     ''' Frame ids are stored from slot 1 up and slot 0 stays unused, so rahmenAnzahl is also the
     ''' last used index.
     ''' </summary>
-    Private feld1(0) As Object
+    Private m_rahmenId(0) As Object
 
     Public Property Key() As String
         Get
-            Key = CStr(s1)
+            Key = CStr(m_Key)
         End Get
         Set(ByVal Value As String)
-            s1 = Value
+            m_Key = Value
         End Set
     End Property
 
     Public Property id() As Integer
         Get
-            id = i1
+            id = m_id
         End Get
         Set(ByVal Value As Integer)
-            i1 = Value
+            m_id = Value
         End Set
     End Property
 
     Public Property x() As Single
         Get
-            x = i2
+            x = m_x
         End Get
         Set(ByVal Value As Single)
-            i2 = Value
+            m_x = Value
         End Set
     End Property
 
     Public Property y() As Single
         Get
-            y = i3
+            y = m_y
         End Get
         Set(ByVal Value As Single)
-            i3 = Value
+            m_y = Value
         End Set
     End Property
 
     Public Property xAbstand() As Single
         Get
-            xAbstand = i4
+            xAbstand = m_xAbstand
         End Get
         Set(ByVal Value As Single)
-            i4 = Value
+            m_xAbstand = Value
         End Set
     End Property
 
     Public Property yAbstand() As Single
         Get
-            yAbstand = i5
+            yAbstand = m_yAbstand
         End Get
         Set(ByVal Value As Single)
-            i5 = Value
+            m_yAbstand = Value
         End Set
     End Property
 
     Public Property xAnzahl() As Integer
         Get
-            xAnzahl = i6
+            xAnzahl = m_xAnzahl
         End Get
         Set(ByVal Value As Integer)
-            i6 = Value
+            m_xAnzahl = Value
         End Set
     End Property
 
     Public Property yAnzahl() As Integer
         Get
-            yAnzahl = i7
+            yAnzahl = m_yAnzahl
         End Get
         Set(ByVal Value As Integer)
-            i7 = Value
+            m_yAnzahl = Value
         End Set
     End Property
 
     Public Property rahmenAnzahl() As Integer
         Get
-            rahmenAnzahl = i8
+            rahmenAnzahl = m_rahmenAnzahl
         End Get
         Set(ByVal Value As Integer)
-            i8 = Value
+            m_rahmenAnzahl = Value
         End Set
     End Property
 
     Public Property seiteNr() As Integer
         Get
-            seiteNr = i9
+            seiteNr = m_seiteNr
         End Get
         Set(ByVal Value As Integer)
-            i9 = Value
+            m_seiteNr = Value
         End Set
     End Property
 
     Public Shared Property index() As Integer
         Get
-            index = i21
+            index = m_index
         End Get
         Set(ByVal Value As Integer)
-            i21 = Value
+            m_index = Value
         End Set
     End Property
 
     Public Shared Property count() As Integer
         Get
-            count = i22
+            count = m_count
         End Get
         Set(ByVal Value As Integer)
-            i22 = Value
+            m_count = Value
         End Set
     End Property
 
     Public Property selektierbar() As Boolean
         Get
-            selektierbar = bool1
+            selektierbar = m_selektierbar
         End Get
         Set(ByVal Value As Boolean)
-            bool1 = Value
+            m_selektierbar = Value
         End Set
     End Property
 
     Default Public Property rahmenId(ByVal nr) As Integer
         Get
-            rahmenId = CInt(feld1(nr))
+            rahmenId = CInt(m_rahmenId(nr))
         End Get
         Set(ByVal Value As Integer)
-            feld1(nr) = Value
+            m_rahmenId(nr) = Value
         End Set
     End Property
 
@@ -180,7 +180,7 @@ Public Class ClassGruppe
         rahmenAnzahl = rahmenAnzahl + 1
         ' The count is raised on Me but read back through gruppe(id), so Me must be the object
         ' stored at gruppe(id). The array keeps one spare slot past the new count.
-        ReDim Preserve gruppe(id).feld1(gruppe(id).rahmenAnzahl + 1)
+        ReDim Preserve gruppe(id).m_rahmenId(gruppe(id).rahmenAnzahl + 1)
         i = rahmen(0).add(CInt(p_rahmentyp), seiteNr, id) ' Ids = Seiten Id, Gruppen Id
         gruppe(id).rahmenId(gruppe(id).rahmenAnzahl) = i
 
@@ -224,14 +224,14 @@ Public Class ClassGruppe
         End If
 
         rahmenAnzahl = rahmenAnzahl - 1
-        ReDim Preserve feld1(rahmenAnzahl)
+        ReDim Preserve m_rahmenId(rahmenAnzahl)
     End Sub
 
     Public Sub rahmenBringToFront(ByVal rahmenId As Integer)
         Dim index As Integer
 
         For i As Integer = 1 To Me.rahmenAnzahl
-            If Me.feld1(i) = rahmenId Then
+            If Me.m_rahmenId(i) = rahmenId Then
                 index = i
                 Exit For
             End If
@@ -240,9 +240,9 @@ Public Class ClassGruppe
         ' slot is left alone.
         If index < Me.rahmenAnzahl Then
             For i As Integer = index To Me.rahmenAnzahl - 1
-                Me.feld1(i) = Me.feld1(i + 1)
+                Me.m_rahmenId(i) = Me.m_rahmenId(i + 1)
             Next
-            Me.feld1(Me.rahmenAnzahl) = rahmenId
+            Me.m_rahmenId(Me.rahmenAnzahl) = rahmenId
         End If
     End Sub
 
@@ -250,7 +250,7 @@ Public Class ClassGruppe
         Dim index As Integer
 
         For i As Integer = 1 To Me.rahmenAnzahl
-            If Me.feld1(i) = rahmenId Then
+            If Me.m_rahmenId(i) = rahmenId Then
                 index = i
                 Exit For
             End If
@@ -258,9 +258,9 @@ Public Class ClassGruppe
         ' Example: sending 9 to the back turns [5,7,9] into [9,5,7].
         If index > 1 Then
             For i As Integer = index To 2 Step -1
-                Me.feld1(i) = Me.feld1(i - 1)
+                Me.m_rahmenId(i) = Me.m_rahmenId(i - 1)
             Next
-            Me.feld1(1) = rahmenId
+            Me.m_rahmenId(1) = rahmenId
         End If
     End Sub
 
@@ -268,16 +268,16 @@ Public Class ClassGruppe
         Dim index, i As Integer
 
         For i = 1 To Me.rahmenAnzahl
-            If Me.feld1(i) = rahmenId Then
+            If Me.m_rahmenId(i) = rahmenId Then
                 index = i
                 Exit For
             End If
         Next
         If index < Me.rahmenAnzahl Then
-            ' After Exit For, i still equals index, so feld1(i + 1) is the next entry and the two
+            ' After Exit For, i still equals index, so m_rahmenId(i + 1) is the next entry and the two
             ' trade places.
-            Me.feld1(index) = Me.feld1(i + 1)
-            Me.feld1(index + 1) = rahmenId
+            Me.m_rahmenId(index) = Me.m_rahmenId(i + 1)
+            Me.m_rahmenId(index + 1) = rahmenId
         End If
     End Sub
 
@@ -285,7 +285,7 @@ Public Class ClassGruppe
         Dim index, i As Integer
 
         For i = 1 To Me.rahmenAnzahl
-            If Me.feld1(i) = rahmenId Then
+            If Me.m_rahmenId(i) = rahmenId Then
                 index = i
                 Exit For
             End If
@@ -293,8 +293,8 @@ Public Class ClassGruppe
         If index > 1 Then
             ' This is the same swap with the previous entry, e.g. moving 7 back turns [5,7,9] into
             ' [7,5,9].
-            Me.feld1(index) = Me.feld1(i - 1)
-            Me.feld1(index - 1) = rahmenId
+            Me.m_rahmenId(index) = Me.m_rahmenId(i - 1)
+            Me.m_rahmenId(index - 1) = rahmenId
         End If
     End Sub
     '
