@@ -1,41 +1,41 @@
 Public Class ClassRTF
     '################ VARIABLEN #################################
-    Protected i1, i2 As Integer
-    Private Shared share1, share2 As Integer
+    Protected m_id, m_winkel As Integer
+    Private Shared m_count, m_index As Integer
 
     '################ CLASS'E VARIABLEN #########################
     Property id() As Integer
         Get
-            id = i1
+            id = m_id
         End Get
         Set(ByVal Value As Integer)
-            i1 = Value
+            m_id = Value
         End Set
     End Property
     Property winkel() As Integer
         Get
-            winkel = i2
+            winkel = m_winkel
         End Get
         Set(ByVal Value As Integer)
-            i2 = Value
+            m_winkel = Value
         End Set
     End Property
     '############### FUNKTIONEN DER KLASSE ######################################
 
     Public Shared Property count() As Integer
         Get
-            count = share1
+            count = m_count
         End Get
         Set(ByVal Value As Integer)
-            share1 = Value
+            m_count = Value
         End Set
     End Property
     Public Shared Property index() As Integer
         Get
-            index = share2
+            index = m_index
         End Get
         Set(ByVal Value As Integer)
-            share2 = Value
+            m_index = Value
         End Set
     End Property
     '### Gibt den NumberIndex des FORMS zurück mit id = p_id
