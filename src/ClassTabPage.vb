@@ -24,7 +24,7 @@ Public Class ClassTabPage
     ''' Both fields start as Startinfo, the first enum value, so a first
     ''' TabPageStatusÄndern(Startinfo) call returns at once and changes nothing on the form.
     ''' </summary>
-    Private tab, tab2 As MyTabpage
+    Private tab, m_TabpageLinksStatus As MyTabpage
     Property TabpageRechtsStatus() As MyTabpage
         Get
             Return tab
@@ -35,51 +35,51 @@ Public Class ClassTabPage
     End Property
     Property TabpageLinksStatus() As MyTabpage
         Get
-            Return tab2
+            Return m_TabpageLinksStatus
         End Get
         Set(ByVal Value As MyTabpage)
-            tab2 = Value
+            m_TabpageLinksStatus = Value
         End Set
     End Property
     ''' <summary>
     ''' Both start at 0, which paints as the title and is not a panel number.
     ''' </summary>
-    Private i1, i2 As Integer
+    Private m_TabpageRechtsSelect, m_TabpageLinksSelect As Integer
     Property TabpageRechtsSelect() As Integer
         Get
-            Return i1
+            Return m_TabpageRechtsSelect
         End Get
         Set(ByVal Value As Integer)
-            i1 = Value
+            m_TabpageRechtsSelect = Value
         End Set
     End Property
     Property TabpageLinksSelect() As Integer
         Get
-            Return i2
+            Return m_TabpageLinksSelect
         End Get
         Set(ByVal Value As Integer)
-            i2 = Value
+            m_TabpageLinksSelect = Value
         End Set
     End Property
 
     ''' <summary>
     ''' Shared fields, so there is one count for all instances.
     ''' </summary>
-    Private Shared share1, share2 As Integer
+    Private Shared m_count, m_countLinks As Integer
     Shared Property count() As Integer
         Get
-            Return share1
+            Return m_count
         End Get
         Set(ByVal Value As Integer)
-            share1 = Value
+            m_count = Value
         End Set
     End Property
     Shared Property countLinks() As Integer
         Get
-            Return share2
+            Return m_countLinks
         End Get
         Set(ByVal Value As Integer)
-            share2 = Value
+            m_countLinks = Value
         End Set
     End Property
 
@@ -87,21 +87,21 @@ Public Class ClassTabPage
     ''' Both arrays are Nothing until the first add or addLinks, so text and textLinks must not be
     ''' used before that. Any index past the upper bound throws IndexOutOfRangeException.
     ''' </summary>
-    Private feld1(), feld2() As String
+    Private m_text(), m_textLinks() As String
     Default Property text(ByVal nr As Integer) As String
         Get
-            Return feld1(nr)
+            Return m_text(nr)
         End Get
         Set(ByVal Value As String)
-            feld1(nr) = Value
+            m_text(nr) = Value
         End Set
     End Property
     Property textLinks(ByVal nr As Integer) As String
         Get
-            Return feld2(nr)
+            Return m_textLinks(nr)
         End Get
         Set(ByVal Value As String)
-            feld2(nr) = Value
+            m_textLinks(nr) = Value
         End Set
     End Property
 #End Region
@@ -111,16 +111,16 @@ Public Class ClassTabPage
         ' Incrementing before storing keeps index 0 free for the title text that
         ' TabPageStatusÄndern writes through text(0).
         count += 1
-        ' count is Shared but feld1 belongs to each instance, so count numbers the add calls made
+        ' count is Shared but m_text belongs to each instance, so count numbers the add calls made
         ' across all instances. The array is grown to count + 1, one slot past the last name:
         ' after three calls count is 3, the upper bound is 4 and the names sit at 1 to 3.
-        ReDim Preserve feld1(count + 1)
-        feld1(count) = buttonName
+        ReDim Preserve m_text(count + 1)
+        m_text(count) = buttonName
     End Function
     Function addLinks(ByVal buttonName As String)
         countLinks += 1
-        ReDim Preserve feld2(countLinks + 1)
-        feld2(countLinks) = buttonName
+        ReDim Preserve m_textLinks(countLinks + 1)
+        m_textLinks(countLinks) = buttonName
     End Function
     Sub TabButtonPaint(ByVal gr As Graphics, ByVal größe As Size, ByVal text As String)
         Dim r As New Rectangle
