@@ -457,39 +457,39 @@ Public Class ClassProgramm
         RTFänderung
     End Enum
 #Region " Bilder für Muster, Clipart, Frame, Schrift, Design, Datenfelder "
-    Dim feld1() As Image
+    Dim m_muster() As Image
     ''' <summary>
     ''' Slot 0 is never filled; musterAdd stores patterns from 1 to countMuster. The array is
     ''' created by the first musterAdd, so reading it before that fails.
     ''' </summary>
     Default Property muster(ByVal nr) As Image
         Get
-            Return feld1(nr)
+            Return m_muster(nr)
         End Get
         Set(ByVal Value As Image)
-            feld1(nr) = Value
+            m_muster(nr) = Value
         End Set
     End Property
-    Dim feld2() As Image
+    Dim m_clipart() As Image
     Property clipart(ByVal nr) As Image
         Get
-            Return feld2(nr)
+            Return m_clipart(nr)
         End Get
         Set(ByVal Value As Image)
-            feld2(nr) = Value
+            m_clipart(nr) = Value
         End Set
     End Property
     ''' <summary>
     ''' Holds visibility flags for columns 0 to 50, so the address table may have at most 51
     ''' columns.
     ''' </summary>
-    Dim feld3(50) As Boolean
+    Dim m_dataColumnVisible(50) As Boolean
     Public Property dataColumnVisible(ByVal nr) As Boolean
         Get
-            Return feld3(nr)
+            Return m_dataColumnVisible(nr)
         End Get
         Set(ByVal Value As Boolean)
-            feld3(nr) = Value
+            m_dataColumnVisible(nr) = Value
         End Set
     End Property
 #End Region
@@ -608,7 +608,7 @@ Public Class ClassProgramm
         ' Image.FromFile keeps the file open while the image exists. If loading throws, the slot
         ' stays Nothing but still counts, and createImages skips it.
         countMuster = countMuster + 1
-        ReDim Preserve feld1(countMuster)
+        ReDim Preserve m_muster(countMuster)
         muster(countMuster) = Image.FromFile(file)
     End Sub
     ''' <summary>
@@ -619,7 +619,7 @@ Public Class ClassProgramm
     Public Sub addClipart(ByVal file As String)
         ' Same scheme as musterAdd, with entries from 1 to countCliparts.
         countCliparts = countCliparts + 1
-        ReDim Preserve feld2(countCliparts)
+        ReDim Preserve m_clipart(countCliparts)
         clipart(countCliparts) = Image.FromFile(file)
     End Sub
   
