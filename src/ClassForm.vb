@@ -4,72 +4,72 @@ Imports System.Drawing.Drawing2D
 ''' formen list, and paint looks up the matching rahmen entry by id.
 ''' </summary>
 Public Class ClassForm
-    Protected i1 As Integer
+    Protected m_id As Integer
     Protected i2 As Integer
     Protected i3 As Integer
-    Protected i4 As Integer
-    Protected i5 As Single
-    Protected i6 As Integer
-    Protected i7 As Integer
-    Protected i8 As Integer
-    Protected i9 As Integer
-    Protected i10 As Integer
-    Protected i11 As Integer
-    Protected i12 As Single
-    Protected i13 As Integer
-    Protected i14 As Integer
-    Protected i15 As Integer
-    Protected i16 As Integer
-    Protected i17 As Integer
-    Protected i18 As Single
-    Protected i19 As Integer
-    Protected i20 As Integer
-    Protected i21 As Integer
-    Protected i22 As Integer
-    Protected i23 As Integer
-    Protected i24 As Single
-    Protected i25 As Single
-    Protected i26 As Integer
-    Protected i27 As Integer
-    Protected i28 As Integer
-    Protected i29 As Integer
-    ' i28 ist der Index für DataBind
-    ' i29 ist der Angabe ob das Rahmen Bild um 90 Grad gedreht werden soll um in den weißen Freiraum der AnzeigeTexte zu passen
+    Protected m_formtyp As Integer
+    Protected m_rahmenStärke As Single
+    Protected m_rahmenBrush As Integer
+    Protected m_rahmenFarbart As Integer
+    Protected m_rahmenLinienart As Integer
+    Protected m_rahmenColorWinkel As Integer
+    Protected m_rahmenHatchmuster As Integer
+    Protected m_rahmenBildmuster As Integer
+    Protected m_rahmenBildmusterGamma As Single
+    Protected m_füllungFarbart As Integer
+    Protected m_füllungLinienart As Integer
+    Protected m_füllungColorWinkel As Integer
+    Protected m_füllungHatchmuster As Integer
+    Protected m_füllungBildmuster As Integer
+    Protected m_füllungBildmusterGamma As Single
+    Protected m_schattenFarbart As Integer
+    Protected m_schattenLinienart As Integer
+    Protected m_schattenColorWinkel As Integer
+    Protected m_schattenHatchmuster As Integer
+    Protected m_schattenBildmuster As Integer
+    Protected m_schattenBildmusterGamma As Single
+    Protected m_schattenStärke As Single
+    Protected m_schattenRichtung As Integer
+    Protected m_winkel As Integer
+    Protected m_dataBind As Integer
+    Protected m_drehung90 As Integer
+    ' m_dataBind ist der Index für DataBind
+    ' m_drehung90 ist der Angabe ob das Rahmen Bild um 90 Grad gedreht werden soll um in den weißen Freiraum der AnzeigeTexte zu passen
 
-    Private s1 As String
-    Private s2 As String
-    Private s3 As String
+    Private m_rahmenBildmusterFile As String
+    Private m_füllungBildmusterFile As String
+    Private m_schattenBildmusterFile As String
 
-    Private bool1 As Boolean
-    Private bool2 As Boolean
-    Private bool3 As Boolean
-    Private bool4 As Boolean
-    Private bool5 As Boolean
-    Private bool6 As Boolean
-    Private bool7 As Boolean
-    Private bool8 As Boolean
-    Private bool9 As Boolean
-    Private bool10 As Boolean
-    Private bool11 As Boolean
-    Private bool12 As Boolean
-    Private bool13 As Boolean
+    Private m_Sichtbar As Boolean
+    Private m_rahmenSichtbar As Boolean
+    Private m_füllungSichtbar As Boolean
+    Private m_schattenSichtbar As Boolean
+    Private m_schattenVerlauf As Boolean
+    Private m_Bild As Boolean
+    Private m_transparent As Boolean
+    Private m_stretch As Boolean
+    Private m_rahmenTransparent As Boolean
+    Private m_rahmenStretch As Boolean
+    Private m_schattenTransparent As Boolean
+    Private m_schattenStretch As Boolean
+    Private m_imageCenter As Boolean
 
-    Private col1 As Color
-    Private col2 As Color
-    Private col3 As Color
-    Private col4 As Color
-    Private col5 As Color
-    Private col6 As Color
-    Private col7 As Color
-    Private col8 As Color
-    Private col9 As Color
+    Private m_rahmenColor1 As Color
+    Private m_rahmenColor2 As Color
+    Private m_rahmenColor3 As Color
+    Private m_füllungColor1 As Color
+    Private m_füllungColor2 As Color
+    Private m_füllungColor3 As Color
+    Private m_schattenColor1 As Color
+    Private m_schattenColor2 As Color
+    Private m_schattenColor3 As Color
 
-    Private image1 As Bitmap
-    Private image2 As Bitmap
-    Private image3 As Bitmap
+    Private m_image As Bitmap
+    Private m_imageSchatten As Bitmap
+    Private m_imagerahmen As Bitmap
 
-    Private Shared share1 As Integer
-    Private Shared share2 As Integer
+    Private Shared m_count As Integer
+    Private Shared m_index As Integer
 
     ''' <summary>
     ''' formtyp is the index of the shape in prg.path (ModInit.main builds the list). These are the
@@ -94,82 +94,82 @@ Public Class ClassForm
 
     Public Property id() As Integer
         Get
-            Return i1
+            Return m_id
         End Get
         Set(ByVal Value As Integer)
-            i1 = Value
+            m_id = Value
         End Set
     End Property
 
     Public Property formtyp() As Integer
         Get
-            Return i4
+            Return m_formtyp
         End Get
         Set(ByVal Value As Integer)
-            i4 = Value
+            m_formtyp = Value
         End Set
     End Property
 
     Public Property rahmenStärke() As Single
         Get
-            Return i5
+            Return m_rahmenStärke
         End Get
         Set(ByVal Value As Single)
-            i5 = Value
+            m_rahmenStärke = Value
         End Set
     End Property
     Public Property rahmenBrush() As Integer
         Get
-            Return i6
+            Return m_rahmenBrush
         End Get
         Set(ByVal Value As Integer)
-            i6 = Value
+            m_rahmenBrush = Value
         End Set
     End Property
 
     Public Property rahmenFarbart() As Integer
         Get
-            Return i7
+            Return m_rahmenFarbart
         End Get
         Set(ByVal Value As Integer)
-            i7 = Value
+            m_rahmenFarbart = Value
         End Set
     End Property
 
     Public Property rahmenLinienart() As Integer
         Get
-            Return i8
+            Return m_rahmenLinienart
         End Get
         Set(ByVal Value As Integer)
-            i8 = Value
+            m_rahmenLinienart = Value
         End Set
     End Property
 
     Public Property rahmenColorWinkel() As Integer
         Get
-            Return i9
+            Return m_rahmenColorWinkel
         End Get
         Set(ByVal Value As Integer)
-            i9 = Value
+            m_rahmenColorWinkel = Value
         End Set
     End Property
 
     Public Property rahmenHatchmuster() As Integer
         Get
-            Return i10
+            Return m_rahmenHatchmuster
         End Get
         Set(ByVal Value As Integer)
-            i10 = Value
+            m_rahmenHatchmuster = Value
         End Set
     End Property
 
     Public Property rahmenBildmuster() As Integer
         Get
-            Return i11
+            Return m_rahmenBildmuster
         End Get
         Set(ByVal Value As Integer)
             ' Changing the pattern disposes the cached image, so the next paint loads it again.
-            i11 = Value
+            m_rahmenBildmuster = Value
             If Not IsNothing(imagerahmen) Then
                 imagerahmen.Dispose()
             End If
@@ -179,45 +179,45 @@ Public Class ClassForm
 
     Public Property rahmenBildmusterGamma() As Single
         Get
-            Return i12
+            Return m_rahmenBildmusterGamma
         End Get
         Set(ByVal Value As Single)
-            i12 = Value
+            m_rahmenBildmusterGamma = Value
         End Set
     End Property
 
     Public Property füllungFarbart() As Integer
         Get
-            Return i13
+            Return m_füllungFarbart
         End Get
         Set(ByVal Value As Integer)
-            i13 = Value
+            m_füllungFarbart = Value
         End Set
     End Property
 
     Public Property füllungLinienart() As Integer
         Get
-            Return i14
+            Return m_füllungLinienart
         End Get
         Set(ByVal Value As Integer)
-            i14 = Value
+            m_füllungLinienart = Value
         End Set
     End Property
 
     Public Property füllungColorWinkel() As Integer
         Get
-            Return i15
+            Return m_füllungColorWinkel
         End Get
         Set(ByVal Value As Integer)
-            i15 = Value
+            m_füllungColorWinkel = Value
         End Set
     End Property
     Public Property füllungHatchmuster() As Integer
         Get
-            Return i16
+            Return m_füllungHatchmuster
         End Get
         Set(ByVal Value As Integer)
-            i16 = Value
+            m_füllungHatchmuster = Value
         End Set
     End Property
 
@@ -227,10 +227,10 @@ Public Class ClassForm
     ''' </summary>
     Public Property füllungBildmuster() As Integer
         Get
-            Return i17
+            Return m_füllungBildmuster
         End Get
         Set(ByVal Value As Integer)
-            i17 = Value
+            m_füllungBildmuster = Value
             If Not IsNothing(image) Then
                 image.Dispose()
             End If
@@ -240,19 +240,19 @@ Public Class ClassForm
 
     Public Property füllungBildmusterGamma() As Single
         Get
-            Return i18
+            Return m_füllungBildmusterGamma
         End Get
         Set(ByVal Value As Single)
-            i18 = Value
+            m_füllungBildmusterGamma = Value
         End Set
     End Property
 
     Public Property rahmenBildmusterFile() As String
         Get
-            Return s1
+            Return m_rahmenBildmusterFile
         End Get
         Set(ByVal Value As String)
-            s1 = Value
+            m_rahmenBildmusterFile = Value
             If Not IsNothing(imagerahmen) Then
                 imagerahmen.Dispose()
             End If
@@ -263,10 +263,10 @@ Public Class ClassForm
 
     Public Property füllungBildmusterFile() As String
         Get
-            Return s2
+            Return m_füllungBildmusterFile
         End Get
         Set(ByVal Value As String)
-            s2 = Value
+            m_füllungBildmusterFile = Value
             If Not IsNothing(image) Then
                 image.Dispose()
             End If
@@ -276,45 +276,45 @@ Public Class ClassForm
 
     Public Property schattenFarbart() As Integer
         Get
-            Return i19
+            Return m_schattenFarbart
         End Get
         Set(ByVal Value As Integer)
-            i19 = Value
+            m_schattenFarbart = Value
         End Set
     End Property
 
     Public Property schattenLinienart() As Integer
         Get
-            Return i20
+            Return m_schattenLinienart
         End Get
         Set(ByVal Value As Integer)
-            i20 = Value
+            m_schattenLinienart = Value
         End Set
     End Property
 
     Public Property schattenColorWinkel() As Integer
         Get
-            Return i21
+            Return m_schattenColorWinkel
         End Get
         Set(ByVal Value As Integer)
-            i21 = Value
+            m_schattenColorWinkel = Value
         End Set
     End Property
 
     Public Property schattenHatchmuster() As Integer
         Get
-            Return i22
+            Return m_schattenHatchmuster
         End Get
         Set(ByVal Value As Integer)
-            i22 = Value
+            m_schattenHatchmuster = Value
         End Set
     End Property
     Public Property schattenBildmuster() As Integer
         Get
-            Return i23
+            Return m_schattenBildmuster
         End Get
         Set(ByVal Value As Integer)
-            i23 = Value
+            m_schattenBildmuster = Value
             If Not IsNothing(imageSchatten) Then
                 imageSchatten.Dispose()
             End If
@@ -324,63 +324,63 @@ Public Class ClassForm
 
     Public Property schattenBildmusterGamma() As Single
         Get
-            Return i24
+            Return m_schattenBildmusterGamma
         End Get
         Set(ByVal Value As Single)
-            i24 = Value
+            m_schattenBildmusterGamma = Value
         End Set
     End Property
 
     Public Property schattenStärke() As Single
         Get
-            Return i25
+            Return m_schattenStärke
         End Get
         Set(ByVal Value As Single)
-            i25 = Value
+            m_schattenStärke = Value
         End Set
     End Property
 
     Public Property schattenRichtung() As Integer
         Get
-            Return i26
+            Return m_schattenRichtung
         End Get
         Set(ByVal Value As Integer)
-            i26 = Value
+            m_schattenRichtung = Value
         End Set
     End Property
 
     Public Property winkel() As Integer
         Get
-            Return i27
+            Return m_winkel
         End Get
         Set(ByVal Value As Integer)
-            i27 = Value
+            m_winkel = Value
         End Set
     End Property
-    ' i28
+    ' m_dataBind
     Public Property dataBind() As Integer
         Get
-            Return i28
+            Return m_dataBind
         End Get
         Set(ByVal Value As Integer)
-            i28 = Value
+            m_dataBind = Value
         End Set
     End Property
     Public Property drehung90() As Integer
         Get
-            Return i29
+            Return m_drehung90
         End Get
         Set(ByVal Value As Integer)
-            i29 = Value
+            m_drehung90 = Value
         End Set
     End Property
 
     Public Property schattenBildmusterFile() As String
         Get
-            Return s3
+            Return m_schattenBildmusterFile
         End Get
         Set(ByVal Value As String)
-            s3 = Value
+            m_schattenBildmusterFile = Value
             If Not IsNothing(imageSchatten) Then
                 imageSchatten.Dispose()
             End If
@@ -390,186 +390,186 @@ Public Class ClassForm
 
     Public Property Sichtbar() As Boolean
         Get
-            Return bool1
+            Return m_Sichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool1 = Value
+            m_Sichtbar = Value
         End Set
     End Property
     Public Property rahmenSichtbar() As Boolean
         Get
-            Return bool2
+            Return m_rahmenSichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool2 = Value
+            m_rahmenSichtbar = Value
         End Set
     End Property
     Public Property füllungSichtbar() As Boolean
         Get
-            Return bool3
+            Return m_füllungSichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool3 = Value
+            m_füllungSichtbar = Value
         End Set
     End Property
     Public Property schattenSichtbar() As Boolean
         Get
-            Return bool4
+            Return m_schattenSichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool4 = Value
+            m_schattenSichtbar = Value
         End Set
     End Property
     Public Property schattenVerlauf() As Boolean
         Get
-            Return bool5
+            Return m_schattenVerlauf
         End Get
         Set(ByVal Value As Boolean)
-            bool5 = Value
+            m_schattenVerlauf = Value
         End Set
     End Property
     Public Property Bild() As Boolean
         Get
-            Return Bool6
+            Return m_Bild
         End Get
         Set(ByVal Value As Boolean)
-            Bool6 = Value
+            m_Bild = Value
         End Set
     End Property
 
     Public Property stretch() As Boolean
         Get
-            Return Bool8
+            Return m_stretch
         End Get
         Set(ByVal Value As Boolean)
-            Bool8 = Value
+            m_stretch = Value
         End Set
     End Property
 
     Public Property transparent() As Boolean
         Get
-            Return Bool7
+            Return m_transparent
         End Get
         Set(ByVal Value As Boolean)
-            Bool7 = Value
+            m_transparent = Value
         End Set
     End Property
     Public Property rahmenTransparent() As Boolean
         Get
-            Return Bool9
+            Return m_rahmenTransparent
         End Get
         Set(ByVal Value As Boolean)
-            Bool9 = Value
+            m_rahmenTransparent = Value
         End Set
     End Property
 
     Public Property rahmenStretch() As Boolean
         Get
-            Return Bool10
+            Return m_rahmenStretch
         End Get
         Set(ByVal Value As Boolean)
-            Bool10 = Value
+            m_rahmenStretch = Value
         End Set
     End Property
     Public Property schattenTransparent() As Boolean
         Get
-            Return Bool11
+            Return m_schattenTransparent
         End Get
         Set(ByVal Value As Boolean)
-            Bool11 = Value
+            m_schattenTransparent = Value
         End Set
     End Property
 
     Public Property schattenStretch() As Boolean
         Get
-            Return Bool12
+            Return m_schattenStretch
         End Get
         Set(ByVal Value As Boolean)
-            Bool12 = Value
+            m_schattenStretch = Value
         End Set
     End Property
 
     Public Property imageCenter() As Boolean
         Get
-            Return Bool13
+            Return m_imageCenter
         End Get
         Set(ByVal Value As Boolean)
-            Bool13 = Value
+            m_imageCenter = Value
         End Set
     End Property
     Public Property rahmenColor1() As Color
         Get
-            Return Col1
+            Return m_rahmenColor1
         End Get
         Set(ByVal Value As Color)
-            Col1 = Value
+            m_rahmenColor1 = Value
         End Set
     End Property
     Public Property rahmenColor2() As Color
         Get
-            Return Col2
+            Return m_rahmenColor2
         End Get
         Set(ByVal Value As Color)
-            Col2 = Value
+            m_rahmenColor2 = Value
         End Set
     End Property
 
     Public Property rahmenColor3() As Color
         Get
-            Return Col3
+            Return m_rahmenColor3
         End Get
         Set(ByVal Value As Color)
-            Col3 = Value
+            m_rahmenColor3 = Value
         End Set
     End Property
     Public Property füllungColor1() As Color
         Get
-            Return Col4
+            Return m_füllungColor1
         End Get
         Set(ByVal Value As Color)
-            Col4 = Value
+            m_füllungColor1 = Value
         End Set
     End Property
     Public Property füllungColor2() As Color
         Get
-            Return Col5
+            Return m_füllungColor2
         End Get
         Set(ByVal Value As Color)
-            Col5 = Value
+            m_füllungColor2 = Value
         End Set
     End Property
 
     Public Property füllungColor3() As Color
         Get
-            Return Col6
+            Return m_füllungColor3
         End Get
         Set(ByVal Value As Color)
-            Col6 = Value
+            m_füllungColor3 = Value
         End Set
     End Property
     Public Property schattenColor1() As Color
         Get
-            Return Col7
+            Return m_schattenColor1
         End Get
         Set(ByVal Value As Color)
-            Col7 = Value
+            m_schattenColor1 = Value
         End Set
     End Property
     Public Property schattenColor2() As Color
         Get
-            Return Col8
+            Return m_schattenColor2
         End Get
         Set(ByVal Value As Color)
-            Col8 = Value
+            m_schattenColor2 = Value
         End Set
     End Property
 
     Public Property schattenColor3() As Color
         Get
-            Return Col9
+            Return m_schattenColor3
         End Get
         Set(ByVal Value As Color)
-            Col9 = Value
+            m_schattenColor3 = Value
         End Set
     End Property
     ''' <summary>
@@ -578,42 +578,42 @@ Public Class ClassForm
     ''' </summary>
     Public Shared Property count() As Integer
         Get
-            Return share1
+            Return m_count
         End Get
         Set(ByVal Value As Integer)
-            share1 = Value
+            m_count = Value
         End Set
     End Property
     Public Shared Property index() As Integer
         Get
-            Return share2
+            Return m_index
         End Get
         Set(ByVal Value As Integer)
-            share2 = Value
+            m_index = Value
         End Set
     End Property
     Public Property image() As Image
         Get
-            Return image1
+            Return m_image
         End Get
         Set(ByVal Value As Image)
-            image1 = Value
+            m_image = Value
         End Set
     End Property
     Public Property imageSchatten() As Image
         Get
-            Return image2
+            Return m_imageSchatten
         End Get
         Set(ByVal Value As Image)
-            image2 = Value
+            m_imageSchatten = Value
         End Set
     End Property
     Public Property imagerahmen() As Image
         Get
-            Return image3
+            Return m_imagerahmen
         End Get
         Set(ByVal Value As Image)
-            image3 = Value
+            m_imagerahmen = Value
         End Set
     End Property
 
