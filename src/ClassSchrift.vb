@@ -7,132 +7,132 @@ Imports System.Drawing.Imaging
 ''' </summary>
 Public Class ClassSchrift
 
-    Protected i1 As Integer
+    Protected m_id As Integer
     Protected i2 As Integer
-    Protected i3 As Integer
+    Protected m_Size As Integer
     Protected i4 As Integer
-    Protected i5 As Single
-    Protected i6 As Integer
-    Protected i7 As Integer
-    Protected i8 As Integer
-    Protected i9 As Integer
-    Protected i10 As Integer
-    Protected i11 As Integer
-    Protected i12 As Single
-    Protected i13 As Integer
-    Protected i14 As Integer
-    Protected i15 As Integer
-    Protected i16 As Integer
-    Protected i17 As Integer
-    Protected i18 As Single
-    Protected i19 As Integer
-    Protected i20 As Integer
-    Protected i21 As Integer
-    Protected i22 As Integer
-    Protected i23 As Integer
-    Protected i24 As Single
-    Protected i25 As Single
-    Protected i26 As Integer
-    Protected i27 As Integer
-    Protected i28 As Integer
-    Protected i29 As Integer
-    Protected i30 As Integer
+    Protected m_rahmenStärke As Single
+    Protected m_rahmenBrush As Integer
+    Protected m_rahmenFarbart As Integer
+    Protected m_rahmenLinienart As Integer
+    Protected m_rahmenColorWinkel As Integer
+    Protected m_rahmenHatchmuster As Integer
+    Protected m_rahmenBildmuster As Integer
+    Protected m_rahmenBildmusterGamma As Single
+    Protected m_füllungFarbart As Integer
+    Protected m_füllungLinienart As Integer
+    Protected m_füllungColorWinkel As Integer
+    Protected m_füllungHatchmuster As Integer
+    Protected m_füllungBildmuster As Integer
+    Protected m_füllungBildmusterGamma As Single
+    Protected m_schattenFarbart As Integer
+    Protected m_schattenLinienart As Integer
+    Protected m_schattenColorWinkel As Integer
+    Protected m_schattenHatchmuster As Integer
+    Protected m_schattenBildmuster As Integer
+    Protected m_schattenBildmusterGamma As Single
+    Protected m_schattenStärke As Single
+    Protected m_schattenRichtung As Integer
+    Protected m_winkel As Integer
+    Protected m_dataBind As Integer
+    Protected m_dataTable As Integer
+    Protected m_drehung90 As Integer
 
-    Dim s1, s2, s3, s4, s5 As String
-    Dim bool1, bool2, bool3, bool4, bool5, bool6, bool7, bool8, bool9, bool10, bool11, bool12, bool13, bool14, bool15, bool16, bool17, bool18, bool19 As Boolean
-    Dim col1, col2, col3, col4, col5, col6, col7, col8, col9 As Color
-    Private Shared share1 As Integer
-    Private Shared share2 As Integer
+    Dim m_rahmenBildmusterFile, m_füllungBildmusterFile, m_schattenBildmusterFile, m_fontName, m_text As String
+    Dim m_Sichtbar, m_rahmenSichtbar, m_füllungSichtbar, m_schattenSichtbar, m_Underline, m_Italic, m_Bold, m_Strike, m_schattenVerlauf, m_kreisförmig, m_dreiD, m_gefüllt, m_transparent, m_stretch, m_rahmenTransparent, m_rahmenStretch, m_SchattenTransparent, m_SchattenStretch, m_stretchHeight As Boolean
+    Dim m_rahmenColor1, m_rahmenColor2, m_rahmenColor3, m_füllungColor1, m_füllungColor2, m_füllungColor3, m_schattenColor1, m_schattenColor2, m_schattenColor3 As Color
+    Private Shared m_count As Integer
+    Private Shared m_index As Integer
     Private Shared share3 As Integer
-    Dim alignment1, alignment2 As StringAlignment
-    Dim image1, image2, image3 As Bitmap
+    Dim m_StringformatAlignment, m_StringformatLinealignment As StringAlignment
+    Dim m_image, m_imageSchatten, m_imagerahmen As Bitmap
     Public Property id() As Integer
         Get
-            Return i1
+            Return m_id
         End Get
         Set(ByVal Value As Integer)
-            i1 = Value
+            m_id = Value
         End Set
     End Property
     Public Property Size() As Integer
         Get
-            Return i3
+            Return m_Size
         End Get
         Set(ByVal Value As Integer)
-            i3 = Value
+            m_Size = Value
         End Set
     End Property
     Public Property fontName() As String
         Get
-            Return s4
+            Return m_fontName
         End Get
         Set(ByVal Value As String)
-            s4 = Value
+            m_fontName = Value
         End Set
     End Property
     Public Property text() As String
         Get
-            Return s5
+            Return m_text
         End Get
         Set(ByVal Value As String)
-            s5 = Value
+            m_text = Value
         End Set
     End Property
     Public Property rahmenStärke() As Single
         Get
-            Return i5
+            Return m_rahmenStärke
         End Get
         Set(ByVal Value As Single)
-            i5 = Value
+            m_rahmenStärke = Value
         End Set
     End Property
     Public Property rahmenBrush() As Integer
         Get
-            Return i6
+            Return m_rahmenBrush
         End Get
         Set(ByVal Value As Integer)
-            i6 = Value
+            m_rahmenBrush = Value
         End Set
     End Property
     Public Property rahmenFarbart() As Integer
         Get
-            Return i7
+            Return m_rahmenFarbart
         End Get
         Set(ByVal Value As Integer)
-            i7 = Value
+            m_rahmenFarbart = Value
         End Set
     End Property
     Public Property rahmenLinienart() As Integer
         Get
-            Return i8
+            Return m_rahmenLinienart
         End Get
         Set(ByVal Value As Integer)
-            i8 = Value
+            m_rahmenLinienart = Value
         End Set
     End Property
 
     Public Property rahmenColorWinkel() As Integer
         Get
-            Return i9
+            Return m_rahmenColorWinkel
         End Get
         Set(ByVal Value As Integer)
-            i9 = Value
+            m_rahmenColorWinkel = Value
         End Set
     End Property
     Public Property rahmenHatchmuster() As Integer
         Get
-            Return i10
+            Return m_rahmenHatchmuster
         End Get
         Set(ByVal Value As Integer)
-            i10 = Value
+            m_rahmenHatchmuster = Value
         End Set
     End Property
     Public Property rahmenBildmuster() As Integer
         Get
-            Return i11
+            Return m_rahmenBildmuster
         End Get
         Set(ByVal Value As Integer)
-            i11 = Value
+            m_rahmenBildmuster = Value
             ' Changing the border pattern drops the cached border image, as for fill and shadow.
             If Not IsNothing(imagerahmen) Then
                 imagerahmen.Dispose()
@@ -142,50 +142,50 @@ Public Class ClassSchrift
     End Property
     Public Property rahmenBildmusterGamma() As Single
         Get
-            Return i12
+            Return m_rahmenBildmusterGamma
         End Get
         Set(ByVal Value As Single)
-            i12 = Value
+            m_rahmenBildmusterGamma = Value
         End Set
     End Property
     Public Property füllungFarbart() As Integer
         Get
-            Return i13
+            Return m_füllungFarbart
         End Get
         Set(ByVal Value As Integer)
-            i13 = Value
+            m_füllungFarbart = Value
         End Set
     End Property
     Public Property füllungLinienart() As Integer
         Get
-            Return i14
+            Return m_füllungLinienart
         End Get
         Set(ByVal Value As Integer)
-            i14 = Value
+            m_füllungLinienart = Value
         End Set
     End Property
     Public Property füllungColorWinkel() As Integer
         Get
-            Return i15
+            Return m_füllungColorWinkel
         End Get
         Set(ByVal Value As Integer)
-            i15 = Value
+            m_füllungColorWinkel = Value
         End Set
     End Property
     Public Property füllungHatchmuster() As Integer
         Get
-            Return i16
+            Return m_füllungHatchmuster
         End Get
         Set(ByVal Value As Integer)
-            i16 = Value
+            m_füllungHatchmuster = Value
         End Set
     End Property
     Public Property füllungBildmuster() As Integer
         Get
-            Return i17
+            Return m_füllungBildmuster
         End Get
         Set(ByVal Value As Integer)
-            i17 = Value
+            m_füllungBildmuster = Value
             ' Changing the pattern number drops the cached fill image so the next paint loads the
             ' new pattern.
             If Not IsNothing(image) Then
@@ -197,18 +197,18 @@ Public Class ClassSchrift
     End Property
     Public Property füllungBildmusterGamma() As Single
         Get
-            Return i18
+            Return m_füllungBildmusterGamma
         End Get
         Set(ByVal Value As Single)
-            i18 = Value
+            m_füllungBildmusterGamma = Value
         End Set
     End Property
     Public Property rahmenBildmusterFile() As String
         Get
-            Return s1
+            Return m_rahmenBildmusterFile
         End Get
         Set(ByVal Value As String)
-            s1 = Value
+            m_rahmenBildmusterFile = Value
             ' A new border pattern file likewise drops the cached border image.
             If Not IsNothing(imagerahmen) Then
                 imagerahmen.Dispose()
@@ -218,10 +218,10 @@ Public Class ClassSchrift
     End Property
     Public Property füllungBildmusterFile() As String
         Get
-            Return s2
+            Return m_füllungBildmusterFile
         End Get
         Set(ByVal Value As String)
-            s2 = Value
+            m_füllungBildmusterFile = Value
             ' A new pattern file likewise drops the cached fill image.
             If Not IsNothing(image) Then
                 image.Dispose()
@@ -232,42 +232,42 @@ Public Class ClassSchrift
     End Property
     Public Property schattenFarbart() As Integer
         Get
-            Return i19
+            Return m_schattenFarbart
         End Get
         Set(ByVal Value As Integer)
-            i19 = Value
+            m_schattenFarbart = Value
         End Set
     End Property
     Public Property schattenLinienart() As Integer
         Get
-            Return i20
+            Return m_schattenLinienart
         End Get
         Set(ByVal Value As Integer)
-            i20 = Value
+            m_schattenLinienart = Value
         End Set
     End Property
     Public Property schattenColorWinkel() As Integer
         Get
-            Return i21
+            Return m_schattenColorWinkel
         End Get
         Set(ByVal Value As Integer)
-            i21 = Value
+            m_schattenColorWinkel = Value
         End Set
     End Property
     Public Property schattenHatchmuster() As Integer
         Get
-            Return i22
+            Return m_schattenHatchmuster
         End Get
         Set(ByVal Value As Integer)
-            i22 = Value
+            m_schattenHatchmuster = Value
         End Set
     End Property
     Public Property schattenBildmuster() As Integer
         Get
-            Return i23
+            Return m_schattenBildmuster
         End Get
         Set(ByVal Value As Integer)
-            i23 = Value
+            m_schattenBildmuster = Value
             ' Changing the shadow pattern number drops the cached shadow image.
             If Not IsNothing(imageSchatten) Then
                 imageSchatten.Dispose()
@@ -278,66 +278,66 @@ Public Class ClassSchrift
     End Property
     Public Property schattenBildmusterGamma() As Single
         Get
-            Return i24
+            Return m_schattenBildmusterGamma
         End Get
         Set(ByVal Value As Single)
-            i24 = Value
+            m_schattenBildmusterGamma = Value
         End Set
     End Property
     Public Property schattenStärke() As Single
         Get
-            Return i25
+            Return m_schattenStärke
         End Get
         Set(ByVal Value As Single)
-            i25 = Value
+            m_schattenStärke = Value
         End Set
     End Property
     Public Property schattenRichtung() As Integer
         Get
-            Return i26
+            Return m_schattenRichtung
         End Get
         Set(ByVal Value As Integer)
-            i26 = Value
+            m_schattenRichtung = Value
         End Set
     End Property
     Public Property winkel() As Integer
         Get
-            Return i27
+            Return m_winkel
         End Get
         Set(ByVal Value As Integer)
-            i27 = Value
+            m_winkel = Value
         End Set
     End Property
     Public Property dataBind() As Integer
         Get
-            Return i28
+            Return m_dataBind
         End Get
         Set(ByVal Value As Integer)
-            i28 = Value
+            m_dataBind = Value
         End Set
     End Property
     Public Property dataTable() As Integer
         Get
-            Return i29
+            Return m_dataTable
         End Get
         Set(ByVal Value As Integer)
-            i29 = Value
+            m_dataTable = Value
         End Set
     End Property
     Public Property drehung90() As Integer
         Get
-            Return i30
+            Return m_drehung90
         End Get
         Set(ByVal Value As Integer)
-            i30 = Value
+            m_drehung90 = Value
         End Set
     End Property
     Public Property schattenBildmusterFile() As String
         Get
-            Return s3
+            Return m_schattenBildmusterFile
         End Get
         Set(ByVal Value As String)
-            s3 = Value
+            m_schattenBildmusterFile = Value
             ' A new shadow pattern file likewise drops the cached shadow image.
             If Not IsNothing(imageSchatten) Then
                 imageSchatten.Dispose()
@@ -348,282 +348,282 @@ Public Class ClassSchrift
     End Property
     Public Property rahmenColor1() As Color
         Get
-            Return col1
+            Return m_rahmenColor1
         End Get
         Set(ByVal Value As Color)
-            col1 = Value
+            m_rahmenColor1 = Value
         End Set
     End Property
     Public Property rahmenColor2() As Color
         Get
-            Return col2
+            Return m_rahmenColor2
         End Get
         Set(ByVal Value As Color)
-            col2 = Value
+            m_rahmenColor2 = Value
         End Set
     End Property
     Public Property rahmenColor3() As Color
         Get
-            Return col3
+            Return m_rahmenColor3
         End Get
         Set(ByVal Value As Color)
-            col3 = Value
+            m_rahmenColor3 = Value
         End Set
     End Property
     Public Property füllungColor1() As Color
         Get
-            Return col4
+            Return m_füllungColor1
         End Get
         Set(ByVal Value As Color)
-            col4 = Value
+            m_füllungColor1 = Value
         End Set
     End Property
     Public Property füllungColor2() As Color
         Get
-            Return col5
+            Return m_füllungColor2
         End Get
         Set(ByVal Value As Color)
-            col5 = Value
+            m_füllungColor2 = Value
         End Set
     End Property
     Public Property füllungColor3() As Color
         Get
-            Return col6
+            Return m_füllungColor3
         End Get
         Set(ByVal Value As Color)
-            col6 = Value
+            m_füllungColor3 = Value
         End Set
     End Property
     Public Property schattenColor1() As Color
         Get
-            Return col7
+            Return m_schattenColor1
         End Get
         Set(ByVal Value As Color)
-            col7 = Value
+            m_schattenColor1 = Value
         End Set
     End Property
     Public Property schattenColor2() As Color
         Get
-            Return col8
+            Return m_schattenColor2
         End Get
         Set(ByVal Value As Color)
-            col8 = Value
+            m_schattenColor2 = Value
         End Set
     End Property
     Public Property schattenColor3() As Color
         Get
-            Return col9
+            Return m_schattenColor3
         End Get
         Set(ByVal Value As Color)
-            col9 = Value
+            m_schattenColor3 = Value
         End Set
     End Property
     Public Property Sichtbar() As Boolean
         Get
-            Return bool1
+            Return m_Sichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool1 = Value
+            m_Sichtbar = Value
         End Set
     End Property
     Public Property rahmenSichtbar() As Boolean
         Get
-            Return bool2
+            Return m_rahmenSichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool2 = Value
+            m_rahmenSichtbar = Value
         End Set
     End Property
     Public Property füllungSichtbar() As Boolean
         Get
-            Return bool3
+            Return m_füllungSichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool3 = Value
+            m_füllungSichtbar = Value
         End Set
     End Property
     Public Property schattenSichtbar() As Boolean
         Get
-            Return bool4
+            Return m_schattenSichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool4 = Value
+            m_schattenSichtbar = Value
         End Set
     End Property
     Public Property Underline() As Boolean
         Get
-            Return bool5
+            Return m_Underline
         End Get
         Set(ByVal Value As Boolean)
-            bool5 = Value
+            m_Underline = Value
         End Set
     End Property
     Public Property Italic() As Boolean
         Get
-            Return bool6
+            Return m_Italic
         End Get
         Set(ByVal Value As Boolean)
-            bool6 = Value
+            m_Italic = Value
         End Set
     End Property
     Public Property Bold() As Boolean
         Get
-            Return bool7
+            Return m_Bold
         End Get
         Set(ByVal Value As Boolean)
-            bool7 = Value
+            m_Bold = Value
         End Set
     End Property
     Public Property Strike() As Boolean
         Get
-            Return bool8
+            Return m_Strike
         End Get
         Set(ByVal Value As Boolean)
-            bool8 = Value
+            m_Strike = Value
         End Set
     End Property
     Public Property schattenVerlauf() As Boolean
         Get
-            Return bool9
+            Return m_schattenVerlauf
         End Get
         Set(ByVal Value As Boolean)
-            bool9 = Value
+            m_schattenVerlauf = Value
         End Set
     End Property
     Public Property kreisförmig() As Boolean
         Get
-            Return bool10
+            Return m_kreisförmig
         End Get
         Set(ByVal Value As Boolean)
-            bool10 = Value
+            m_kreisförmig = Value
         End Set
     End Property
     Public Property dreiD() As Boolean
         Get
-            Return bool11
+            Return m_dreiD
         End Get
         Set(ByVal Value As Boolean)
-            bool11 = Value
+            m_dreiD = Value
         End Set
     End Property
     Public Property gefüllt() As Boolean
         Get
-            Return bool12
+            Return m_gefüllt
         End Get
         Set(ByVal Value As Boolean)
-            bool12 = Value
+            m_gefüllt = Value
         End Set
     End Property
     Public Property transparent() As Boolean
         Get
-            Return bool13
+            Return m_transparent
         End Get
         Set(ByVal Value As Boolean)
-            bool13 = Value
+            m_transparent = Value
         End Set
     End Property
     Public Property [stretch]() As Boolean
         Get
-            Return bool14
+            Return m_stretch
         End Get
         Set(ByVal Value As Boolean)
-            bool14 = Value
+            m_stretch = Value
         End Set
     End Property
     Public Property rahmenTransparent() As Boolean
         Get
-            Return bool15
+            Return m_rahmenTransparent
         End Get
         Set(ByVal Value As Boolean)
-            bool15 = Value
+            m_rahmenTransparent = Value
         End Set
     End Property
     Public Property rahmenStretch() As Boolean
         Get
-            Return bool16
+            Return m_rahmenStretch
         End Get
         Set(ByVal Value As Boolean)
-            bool16 = Value
+            m_rahmenStretch = Value
         End Set
     End Property
     Public Property SchattenTransparent() As Boolean
         Get
-            Return bool17
+            Return m_SchattenTransparent
         End Get
         Set(ByVal Value As Boolean)
-            bool17 = Value
+            m_SchattenTransparent = Value
         End Set
     End Property
     Public Property SchattenStretch() As Boolean
         Get
-            Return bool18
+            Return m_SchattenStretch
         End Get
         Set(ByVal Value As Boolean)
-            bool18 = Value
+            m_SchattenStretch = Value
         End Set
     End Property
     Public Property stretchHeight() As Boolean
         Get
-            Return bool19
+            Return m_stretchHeight
         End Get
         Set(ByVal Value As Boolean)
-            bool19 = Value
+            m_stretchHeight = Value
         End Set
     End Property
     Public Property StringformatAlignment() As StringAlignment
         Get
-            Return alignment1
+            Return m_StringformatAlignment
         End Get
         Set(ByVal Value As StringAlignment)
-            alignment1 = Value
+            m_StringformatAlignment = Value
         End Set
     End Property
     Public Property StringformatLinealignment() As StringAlignment
         Get
-            Return alignment2
+            Return m_StringformatLinealignment
         End Get
         Set(ByVal Value As StringAlignment)
-            alignment2 = Value
+            m_StringformatLinealignment = Value
         End Set
     End Property
     Public Property image() As Image
         Get
-            Return image1
+            Return m_image
         End Get
         Set(ByVal Value As Image)
-            image1 = Value
+            m_image = Value
         End Set
     End Property
     Public Property imageSchatten() As Image
         Get
-            Return image2
+            Return m_imageSchatten
         End Get
         Set(ByVal Value As Image)
-            image2 = Value
+            m_imageSchatten = Value
         End Set
     End Property
     Public Property imagerahmen() As Image
         Get
-            Return image3
+            Return m_imagerahmen
         End Get
         Set(ByVal Value As Image)
-            image3 = Value
+            m_imagerahmen = Value
         End Set
     End Property
     Public Shared Property count() As Integer
         Get
-            Return share1
+            Return m_count
         End Get
         Set(ByVal Value As Integer)
-            share1 = Value
+            m_count = Value
         End Set
     End Property
     Public Shared Property index() As Integer
         Get
-            Return share2
+            Return m_index
         End Get
         Set(ByVal Value As Integer)
-            share2 = Value
+            m_index = Value
         End Set
     End Property
     ''' <summary>
