@@ -9,27 +9,27 @@ Public Class ClassRahmen
 #Region "Variable"
     'Integer
     Dim i1, i2 As Double
-    Dim i3, i4, i5, i6 As Integer
-    Dim i7, i8, i9 As Single
-    Dim i10, i11, i12, i13, i14, i15, i16, i17 As Integer
+    Dim i3, m_id, m_idGruppenRahmen, i6 As Integer
+    Dim m_proportion, m_verformungStärke, m_rahmen_stärke As Single
+    Dim m_idSeite, m_transparenz, m_dataZeile, m_dataSpalte, m_dataTabelle, m_clipPath, m_clipProzente, m_clipPosition As Integer
     'String
-    Dim s1, s2 As String
+    Dim m_key, m_dataDatenbankfile As String
     'Color
-    Dim col1, col2 As Color
+    Dim m_color_back, m_color_rahmen As Color
     'Rectangle
     Dim rect1 As RectangleF
     'Boolean
-    Dim bool1, bool2, bool3, bool4, bool5, bool6, bool7, bool8, bool9, bool10, bool11, bool12 As Boolean
+    Dim m_sichtbar, m_vergrößerbar, m_proportional, m_verschiebbar, m_selektiert, m_löschbar, m_sichtbar_rahmen, m_gezeichnet, m_clip, m_multiSelect, m_seleketierbar, m_effekteSichtbar As Boolean
     'Shared
-    Shared share1, share2, share3, share4 As Integer
+    Shared m_count, m_index, m_suche, m_idIndex As Integer
     ''' <summary>
     ''' Shared by all frames. The selektiert setter keeps it True while at least one frame is
     ''' selected.
     ''' </summary>
-    Shared share5 As Boolean
+    Shared m_selektiertRahmen As Boolean
     'Enum
-    Dim typ1 As MyRahmentyp
-    Dim typ2 As MyVerformung
+    Dim m_typ As MyRahmentyp
+    Dim m_verformung As MyVerformung
 #End Region
 
     '******************************************************************
@@ -107,55 +107,55 @@ Public Class ClassRahmen
 
     Property typ() As MyRahmentyp
         Get
-            Return typ1
+            Return m_typ
         End Get
         Set(ByVal Value As MyRahmentyp)
-            typ1 = Value
+            m_typ = Value
         End Set
     End Property
 
     Property verformung() As MyVerformung
         Get
-            Return typ2
+            Return m_verformung
         End Get
         Set(ByVal Value As MyVerformung)
-            typ2 = Value
+            m_verformung = Value
         End Set
     End Property
 
     Property key() As String
         Get
-            Return s1
+            Return m_key
         End Get
         Set(ByVal Value As String)
-            s1 = Value
+            m_key = Value
         End Set
     End Property
 
     Property dataDatenbankfile() As String
         Get
-            Return s2
+            Return m_dataDatenbankfile
         End Get
         Set(ByVal Value As String)
-            s2 = Value
+            m_dataDatenbankfile = Value
         End Set
     End Property
 
     Property id() As Integer
         Get
-            Return i4
+            Return m_id
         End Get
         Set(ByVal Value As Integer)
-            i4 = Value
+            m_id = Value
         End Set
     End Property
 
     Property idGruppenRahmen() As Integer
         Get
-            Return i5
+            Return m_idGruppenRahmen
         End Get
         Set(ByVal Value As Integer)
-            i5 = Value
+            m_idGruppenRahmen = Value
         End Set
     End Property
 
@@ -165,10 +165,10 @@ Public Class ClassRahmen
     ''' </summary>
     Property proportion() As Single
         Get
-            Return i7
+            Return m_proportion
         End Get
         Set(ByVal Value As Single)
-            i7 = Value
+            m_proportion = Value
         End Set
     End Property
 
@@ -192,91 +192,91 @@ Public Class ClassRahmen
 
     Property verformungStärke() As Single
         Get
-            Return i8
+            Return m_verformungStärke
         End Get
         Set(ByVal Value As Single)
-            i8 = Value
+            m_verformungStärke = Value
         End Set
     End Property
 
     Property rahmen_stärke() As Single
         Get
-            Return i9
+            Return m_rahmen_stärke
         End Get
         Set(ByVal Value As Single)
-            i9 = Value
+            m_rahmen_stärke = Value
         End Set
     End Property
 
     Property idSeite() As Integer
         Get
-            Return i10
+            Return m_idSeite
         End Get
         Set(ByVal Value As Integer)
-            i10 = Value
+            m_idSeite = Value
         End Set
     End Property
 
     Property transparenz() As Integer
         Get
-            Return i11
+            Return m_transparenz
         End Get
         Set(ByVal Value As Integer)
-            i11 = Value
+            m_transparenz = Value
         End Set
     End Property
 
     Property dataZeile() As Integer
         Get
-            Return i12
+            Return m_dataZeile
         End Get
         Set(ByVal Value As Integer)
-            i12 = Value
+            m_dataZeile = Value
         End Set
     End Property
 
     Property dataSpalte() As Integer
         Get
-            Return i13
+            Return m_dataSpalte
         End Get
         Set(ByVal Value As Integer)
-            i13 = Value
+            m_dataSpalte = Value
         End Set
     End Property
 
     Property dataTabelle() As Integer
         Get
-            Return i14
+            Return m_dataTabelle
         End Get
         Set(ByVal Value As Integer)
-            i14 = Value
+            m_dataTabelle = Value
         End Set
     End Property
 
     Property clipPath() As Integer
         Get
-            Return i15
+            Return m_clipPath
         End Get
         Set(ByVal Value As Integer)
-            i15 = Value
+            m_clipPath = Value
         End Set
     End Property
 
     Property clipProzente() As Integer
         Get
-            Return i16
+            Return m_clipProzente
         End Get
         Set(ByVal Value As Integer)
-            i16 = Value
+            m_clipProzente = Value
         End Set
     End Property
 
     Property clipPosition() As Integer
         Get
-            Return i17
+            Return m_clipPosition
         End Get
         Set(ByVal Value As Integer)
-            i17 = Value
+            m_clipPosition = Value
         End Set
     End Property
 
@@ -310,19 +310,19 @@ Public Class ClassRahmen
 
     Property color_rahmen() As Color
         Get
-            Return col2
+            Return m_color_rahmen
         End Get
         Set(ByVal Value As Color)
-            col2 = Value
+            m_color_rahmen = Value
         End Set
     End Property
 
     Property sichtbar() As Boolean
         Get
-            Return bool1
+            Return m_sichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool1 = Value
+            m_sichtbar = Value
             ' A calendar draws its parts into its cached picture, so showing or hiding one rebuilds it.
             If Not IsNothing(kalender(0)) Then kalender(0).imageNeuzeichnen()
         End Set
@@ -330,28 +330,28 @@ Public Class ClassRahmen
 
     Property vergrößerbar() As Boolean
         Get
-            Return bool2
+            Return m_vergrößerbar
         End Get
         Set(ByVal Value As Boolean)
-            bool2 = Value
+            m_vergrößerbar = Value
         End Set
     End Property
 
     Property proportional() As Boolean
         Get
-            Return bool3
+            Return m_proportional
         End Get
         Set(ByVal Value As Boolean)
-            bool3 = Value
+            m_proportional = Value
         End Set
     End Property
 
     Property verschiebbar() As Boolean
         Get
-            Return bool4
+            Return m_verschiebbar
         End Get
         Set(ByVal Value As Boolean)
-            bool4 = Value
+            m_verschiebbar = Value
         End Set
     End Property
 
@@ -363,10 +363,10 @@ Public Class ClassRahmen
     ''' </summary>
     Property selektiert() As Boolean
         Get
-            Return bool5
+            Return m_selektiert
         End Get
         Set(ByVal Value As Boolean)
-            bool5 = Value
+            m_selektiert = Value
             multiSelect = False 'war mal multiSelect = Value Wozu ? deshalb wieder abgeändert
             ' count2 counts selected frames. The scan stops as soon as a second one is found,
             ' because that is enough to enable grouping.
@@ -399,73 +399,73 @@ Public Class ClassRahmen
 
     Property löschbar() As Boolean
         Get
-            Return bool6
+            Return m_löschbar
         End Get
         Set(ByVal Value As Boolean)
-            bool6 = Value
+            m_löschbar = Value
         End Set
     End Property
 
     Property sichtbar_rahmen() As Boolean
         Get
-            Return bool7
+            Return m_sichtbar_rahmen
         End Get
         Set(ByVal Value As Boolean)
-            bool7 = Value
+            m_sichtbar_rahmen = Value
         End Set
     End Property
 
     Property gezeichnet() As Boolean
         Get
-            Return bool8
+            Return m_gezeichnet
         End Get
         Set(ByVal Value As Boolean)
-            bool8 = Value
+            m_gezeichnet = Value
         End Set
     End Property
 
     Property clip() As Boolean
         Get
-            Return bool9
+            Return m_clip
         End Get
         Set(ByVal Value As Boolean)
-            bool9 = Value
+            m_clip = Value
         End Set
     End Property
 
     Property multiSelect() As Boolean
         Get
-            Return bool10
+            Return m_multiSelect
         End Get
         Set(ByVal Value As Boolean)
-            bool10 = Value
+            m_multiSelect = Value
         End Set
     End Property
 
     Property seleketierbar() As Boolean
         Get
-            Return bool11
+            Return m_seleketierbar
         End Get
         Set(ByVal Value As Boolean)
-            bool11 = Value
+            m_seleketierbar = Value
         End Set
     End Property
 
     Property effekteSichtbar() As Boolean
         Get
-            Return bool12
+            Return m_effekteSichtbar
         End Get
         Set(ByVal Value As Boolean)
-            bool12 = Value
+            m_effekteSichtbar = Value
         End Set
     End Property
 
     Property color_back() As Color
         Get
-            Return col1
+            Return m_color_back
         End Get
         Set(ByVal Value As Color)
-            col1 = Value
+            m_color_back = Value
         End Set
     End Property
 
@@ -480,12 +480,12 @@ Public Class ClassRahmen
     ''' Highest used slot in rahmen. The array bounds are 0 to count and slot 0 is not a frame, so
     ''' count = 0 means no frames.
     ''' </summary>
-    Shared Property count() As Integer 'Share1
+    Shared Property count() As Integer 'm_count
         Get
-            Return share1
+            Return m_count
         End Get
         Set(ByVal Value As Integer)
-            share1 = Value
+            m_count = Value
         End Set
     End Property
 
@@ -494,23 +494,23 @@ Public Class ClassRahmen
     ''' text or shape object and rahmen_select in step. Callers rely on that instead of setting them
     ''' themselves.
     ''' </summary>
-    Shared Property index() As Integer 'Share2
+    Shared Property index() As Integer 'm_index
         Get
-            Return share2
+            Return m_index
         End Get
         Set(ByVal Value As Integer)
-            share2 = Value
+            m_index = Value
             ' Clearing the current frame also clears the current shape and text index.
-            If share2 = 0 Then
+            If m_index = 0 Then
                 ClassForm.index = 0
                 ClassSchrift.index = 0
             Else
                 ' Only shape and text frames have such an index here. For calendar, RTF and group
                 ' frames, ClassForm.index and ClassSchrift.index keep their previous values.
-                If rahmen(share2).typ = MyRahmentyp.Form Then
-                    ClassForm.index = formen(0).getIndex(rahmen(share2).id)
-                ElseIf rahmen(share2).typ = MyRahmentyp.Schrift Then
-                    ClassSchrift.index = schrift(0).getIndex(rahmen(share2).id)
+                If rahmen(m_index).typ = MyRahmentyp.Form Then
+                    ClassForm.index = formen(0).getIndex(rahmen(m_index).id)
+                ElseIf rahmen(m_index).typ = MyRahmentyp.Schrift Then
+                    ClassSchrift.index = schrift(0).getIndex(rahmen(m_index).id)
                 End If
 
                 rahmen_select = rahmen(index)
@@ -523,12 +523,12 @@ Public Class ClassRahmen
     ''' among overlapping frames the one hit last is found first. save also writes it, and load
     ''' overwrites it from each frame read.
     ''' </summary>
-    Shared Property suche() As Integer 'Share3
+    Shared Property suche() As Integer 'm_suche
         Get
-            Return share3
+            Return m_suche
         End Get
         Set(ByVal Value As Integer)
-            share3 = Value
+            m_suche = Value
         End Set
     End Property
 
@@ -537,19 +537,19 @@ Public Class ClassRahmen
     ''' </summary>
     Shared Property idIndex() As Integer
         Get
-            Return share4
+            Return m_idIndex
         End Get
         Set(ByVal Value As Integer)
-            share4 = Value
+            m_idIndex = Value
         End Set
     End Property
 
     Shared Property selektiertRahmen() As Boolean
         Get
-            Return share5
+            Return m_selektiertRahmen
         End Get
         Set(ByVal Value As Boolean)
-            share5 = Value
+            m_selektiertRahmen = Value
         End Set
     End Property
 
