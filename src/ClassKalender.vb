@@ -19,160 +19,160 @@ Public Class ClassKalender
 		Halbjahr
 		Jahr
 	End Enum
-	Protected i1 As Integer
-	Protected i2 As Integer
-	Protected i3 As Integer
-	Protected i4 As Integer
-	Protected i5 As Integer
-	Protected i6 As Integer
-	Protected i7 As Integer
-	Protected i8 As Integer
-	Protected i9 As Integer
-	Protected i10 As Integer
-	Protected i11 As Integer
-	Protected i12 As Integer
-	Protected i13 As Integer
+	Protected m_id As Integer
+	Protected m_winkel As Integer
+	Protected m_IdRahmenHintergrund As Integer
+	Protected m_IdRahmenTitel As Integer
+	Protected m_IDRahmenMonat As Integer
+	Protected m_IdSchriftMonat As Integer
+	Protected m_IdRahmenKalender As Integer
+	Protected m_IdRahmenTerminMontag As Integer
+	Protected m_IdRahmenDatumMontag As Integer
+	Protected m_IdSchriftDatumMontag As Integer
+	Protected m_IdSchriftTitel As Integer
+	Protected m_prozentSchriftWoche As Integer
+	Protected m_prozentSchriftAusgleichWoche As Integer
 	Protected i14 As Integer
-	Protected i15 As Integer
-	Protected i16 As Integer
-	Protected i17 As Integer
-	Protected i18 As Integer
-	Protected i19 As Integer
-	Protected i20 As Integer
-	Protected i21 As Integer
-	Protected i22 As Integer
-	Protected i23 As Integer
-	Protected i24 As Integer
-	Protected i25 As Integer
-	Protected i26 As Integer
+	Protected m_IdSchriftWochentagMontag As Integer
+	Protected m_prozentSchriftMonat As Integer
+	Protected m_prozentSchriftDatum As Integer
+	Protected m_prozentSchriftWochentag As Integer
+	Protected m_ProzentSchriftAusgleichMonat As Integer
+	Protected m_IdRahmenBild As Integer
+	Protected m_IdRahmenTermin As Integer
+	Protected m_IdSchriftTermin As Integer
+	Protected m_ProzentRahmenHöheZahl As Integer
+	Protected m_ProzentRahmenHöheWochentag As Integer
+	Protected m_ProzentSchriftTermin As Integer
+	Protected m_ProzentSchriftAusgleichZahl As Integer
 	Protected i27 As Integer
-	Protected i28 As Integer
-	Protected i29 As Integer
-	Protected i30 As Integer
-	Protected i31 As Integer
-	Protected i32 As Integer
-	Protected i33 As Integer
-	Protected i34 As Integer
-	Protected i35 As Integer
-	Protected i36 As Integer
-	Protected i37 As Integer
-	Protected i38 As Integer
-	Protected i39 As Integer
-	Protected i40 As Integer
-	Protected i41 As Integer
-	Protected i42 As Integer
-	Protected i43 As Single
-	Protected i44 As Integer
-	Protected i45 As Integer
-	Protected i46 As Integer
-	Protected i47 As Integer
-	Protected i48 As Integer
-	Protected i49 As Integer
-	Protected i50 As Integer
-	Protected i51 As Integer
-	Protected i52 As Integer
-	Protected i53 As Integer
-	Protected i54 As Integer
-	Protected i55 As Integer
-	Protected i56 As Integer
-	Protected i57 As Integer
-	Protected i58 As Integer
-	Protected i59 As Integer
-	Protected i60 As Integer
-	Protected i61 As Integer
+	Protected m_IdSchriftWoche As Integer
+	Protected m_ProzentSchriftAusgleichWochentag As Integer
+	Protected m_ProzentSchriftAusgleichTermin As Integer
+	Protected m_ProzentSchriftAusgleichFeiertag As Integer
+	Protected m_monat As Integer
+	Protected m_prozentSchriftFeiertag As Integer
+	Protected m_tag As Integer
+	Protected m_prozentRahmenMonat As Integer
+	Protected m_prozentRahmenDatum As Integer
+	Protected m_prozentRahmenWochentag As Integer
+	Protected m_spalten As Integer
+	Protected m_prozentRandKalender As Integer
+	Protected m_wochentagTextlänge As Integer
+	Protected m_AnzahlMonatX As Integer
+	Protected m_AnzahlMonatY As Integer
+	Protected m_Textabstand As Single
+	Protected m_terminZeilen As Integer
+	Protected m_IdRahmenTerminSamstag As Integer
+	Protected m_IdRahmenTerminSonntag As Integer
+	Protected m_IdRahmenDatumSamstag As Integer
+	Protected m_IdRahmenDatumSonntag As Integer
+	Protected m_IdSchriftDatumSamstag As Integer
+	Protected m_IdSchriftDatumSonntag As Integer
+	Protected m_IdSchriftWochentagSamstag As Integer
+	Protected m_IdSchriftWochentagSonntag As Integer
+	Protected m_IdRahmenTagMontag As Integer
+	Protected m_IdRahmenTagSamstag As Integer
+	Protected m_IdRahmenTagSonntag As Integer
+	Protected m_IdSchriftFeiertag As Integer
+	Protected m_prozentRahmenTitel As Integer
+	Protected m_prozentRahmenBild As Integer
+	Protected m_prozentSchriftTitel As Integer
+	Protected m_prozentRandBild As Integer
+	Protected m_drehung90 As Integer
 	Private s1, s2, s3 As String
-	Private bool1, bool2, bool3, bool4, bool5, bool6, bool7, bool8, bool9, bool10, bool11, bool12, bool13, bool14, bool15 As Boolean
+	Private m_obenNachUnten, m_montagStart, m_wochentageEinmalig, m_monatTextMitJahr, m_alleKalenderRahmen, m_ausgleichRahmen, m_punktNachZahl, m_wochentagUnterZahl, m_terminUnterWochentag, m_monatNachDatum, m_jahrNachMonat, m_terminOderFeiertag, m_neuaufbau, bool14, bool15 As Boolean
 
 	Private col1, col2, col3, col4, col5, col6, col7, col8, col9 As Color
 
 	Public Property id() As Integer
 		Get
-			Return i1
+			Return m_id
 		End Get
 		Set(ByVal Value As Integer)
-			i1 = Value
+			m_id = Value
 		End Set
 	End Property
 
 #Region "Rahmen"
 	Public Property winkel() As Integer
 		Get
-			Return i2
+			Return m_winkel
 		End Get
 		Set(ByVal Value As Integer)
-			i2 = Value
+			m_winkel = Value
 		End Set
 	End Property
 	Public Property IdRahmenHintergrund() As Integer
 		Get
-			Return i3
+			Return m_IdRahmenHintergrund
 		End Get
 		Set(ByVal Value As Integer)
-			i3 = Value
+			m_IdRahmenHintergrund = Value
 		End Set
 	End Property
 	Public Property IdRahmenTitel() As Integer
 		Get
-			Return i4
+			Return m_IdRahmenTitel
 		End Get
 		Set(ByVal Value As Integer)
-			i4 = Value
+			m_IdRahmenTitel = Value
 		End Set
 	End Property
 	Public Property IDRahmenMonat() As Integer
 		Get
-			Return i5
+			Return m_IDRahmenMonat
 		End Get
 		Set(ByVal Value As Integer)
-			i5 = Value
+			m_IDRahmenMonat = Value
 		End Set
 	End Property
 	Public Property IdSchriftMonat() As Integer
 		Get
-			Return i6
+			Return m_IdSchriftMonat
 		End Get
 		Set(ByVal Value As Integer)
-			i6 = Value
+			m_IdSchriftMonat = Value
 		End Set
 	End Property
 	Public Property IdRahmenKalender() As Integer
 		Get
-			Return i7
+			Return m_IdRahmenKalender
 		End Get
 		Set(ByVal Value As Integer)
-			i7 = Value
+			m_IdRahmenKalender = Value
 		End Set
 	End Property
 	Public Property IdRahmenTerminMontag() As Integer
 		Get
-			Return i8
+			Return m_IdRahmenTerminMontag
 		End Get
 		Set(ByVal Value As Integer)
-			i8 = Value
+			m_IdRahmenTerminMontag = Value
 		End Set
 	End Property
 	Public Property IdRahmenDatumMontag() As Integer
 		Get
-			Return i9
+			Return m_IdRahmenDatumMontag
 		End Get
 		Set(ByVal Value As Integer)
-			i9 = Value
+			m_IdRahmenDatumMontag = Value
 		End Set
 	End Property
 	Public Property IdSchriftDatumMontag() As Integer
 		Get
-			Return i10
+			Return m_IdSchriftDatumMontag
 		End Get
 		Set(ByVal Value As Integer)
-			i10 = Value
+			m_IdSchriftDatumMontag = Value
 		End Set
 	End Property
 	Public Property IdSchriftTitel() As Integer
 		Get
-			Return i11
+			Return m_IdSchriftTitel
 		End Get
 		Set(ByVal Value As Integer)
-			i11 = Value
+			m_IdSchriftTitel = Value
 		End Set
 	End Property
 	''' <summary>
@@ -180,159 +180,159 @@ Public Class ClassKalender
 	''' </summary>
 	Public Property prozentSchriftWoche() As Integer
 		Get
-			Return i12
+			Return m_prozentSchriftWoche
 		End Get
 		Set(ByVal Value As Integer)
-			i12 = Value
+			m_prozentSchriftWoche = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentSchriftAusgleichWoche() As Integer
 		Get
-			Return i13
+			Return m_prozentSchriftAusgleichWoche
 		End Get
 		Set(ByVal Value As Integer)
-			i13 = Value
+			m_prozentSchriftAusgleichWoche = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property IdSchriftWochentagMontag() As Integer
 		Get
-			Return i15
+			Return m_IdSchriftWochentagMontag
 		End Get
 		Set(ByVal Value As Integer)
-			i15 = Value
+			m_IdSchriftWochentagMontag = Value
 		End Set
 	End Property
 	Public Property prozentSchriftMonat() As Integer
 		Get
-			Return i16
+			Return m_prozentSchriftMonat
 		End Get
 		Set(ByVal Value As Integer)
-			i16 = Value
+			m_prozentSchriftMonat = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentSchriftDatum() As Integer
 		Get
-			Return i17
+			Return m_prozentSchriftDatum
 		End Get
 		Set(ByVal Value As Integer)
-			i17 = Value
+			m_prozentSchriftDatum = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentSchriftWochentag() As Integer
 		Get
-			Return i18
+			Return m_prozentSchriftWochentag
 		End Get
 		Set(ByVal Value As Integer)
-			i18 = Value
+			m_prozentSchriftWochentag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property ProzentSchriftAusgleichMonat() As Integer
 		Get
-			Return i19
+			Return m_ProzentSchriftAusgleichMonat
 		End Get
 		Set(ByVal Value As Integer)
-			i19 = Value
+			m_ProzentSchriftAusgleichMonat = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property IdRahmenBild() As Integer
 		Get
-			Return i20
+			Return m_IdRahmenBild
 		End Get
 		Set(ByVal Value As Integer)
-			i20 = Value
+			m_IdRahmenBild = Value
 		End Set
 	End Property
 	Public Property IdRahmenTermin() As Integer
 		Get
-			Return i21
+			Return m_IdRahmenTermin
 		End Get
 		Set(ByVal Value As Integer)
-			i21 = Value
+			m_IdRahmenTermin = Value
 		End Set
 	End Property
 	Public Property IdSchriftTermin() As Integer
 		Get
-			Return i22
+			Return m_IdSchriftTermin
 		End Get
 		Set(ByVal Value As Integer)
-			i22 = Value
+			m_IdSchriftTermin = Value
 		End Set
 	End Property
 	Public Property ProzentRahmenHöheZahl() As Integer
 		Get
-			Return i23
+			Return m_ProzentRahmenHöheZahl
 		End Get
 		Set(ByVal Value As Integer)
-			i23 = Value
+			m_ProzentRahmenHöheZahl = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property ProzentRahmenHöheWochentag() As Integer
 		Get
-			Return i24
+			Return m_ProzentRahmenHöheWochentag
 		End Get
 		Set(ByVal Value As Integer)
-			i24 = Value
+			m_ProzentRahmenHöheWochentag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property ProzentSchriftTermin() As Integer
 		Get
-			Return i25
+			Return m_ProzentSchriftTermin
 		End Get
 		Set(ByVal Value As Integer)
-			i25 = Value
+			m_ProzentSchriftTermin = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property ProzentSchriftAusgleichZahl() As Integer
 		Get
-			Return i26
+			Return m_ProzentSchriftAusgleichZahl
 		End Get
 		Set(ByVal Value As Integer)
-			i26 = Value
+			m_ProzentSchriftAusgleichZahl = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property IdSchriftWoche() As Integer
 		Get
-			Return i28
+			Return m_IdSchriftWoche
 		End Get
 		Set(ByVal Value As Integer)
-			i28 = Value
+			m_IdSchriftWoche = Value
 		End Set
 	End Property
 	Public Property ProzentSchriftAusgleichWochentag() As Integer
 		Get
-			Return i29
+			Return m_ProzentSchriftAusgleichWochentag
 		End Get
 		Set(ByVal Value As Integer)
-			i29 = Value
+			m_ProzentSchriftAusgleichWochentag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 
 	Public Property ProzentSchriftAusgleichTermin() As Integer
 		Get
-			Return i30
+			Return m_ProzentSchriftAusgleichTermin
 		End Get
 		Set(ByVal Value As Integer)
-			i30 = Value
+			m_ProzentSchriftAusgleichTermin = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property ProzentSchriftAusgleichFeiertag() As Integer
 		Get
-			Return i31
+			Return m_ProzentSchriftAusgleichFeiertag
 		End Get
 		Set(ByVal Value As Integer)
-			i31 = Value
+			m_ProzentSchriftAusgleichFeiertag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
@@ -346,55 +346,55 @@ Public Class ClassKalender
 	''' </summary>
 	Public Property monat() As Integer
 		Get
-			Return i32
+			Return m_monat
 		End Get
 		Set(ByVal Value As Integer)
-			i32 = Value
+			m_monat = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentSchriftFeiertag() As Integer
 		Get
-			Return i33
+			Return m_prozentSchriftFeiertag
 		End Get
 		Set(ByVal Value As Integer)
-			i33 = Value
+			m_prozentSchriftFeiertag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property tag() As Integer
 		Get
-			Return i34
+			Return m_tag
 		End Get
 		Set(ByVal Value As Integer)
-			i34 = Value
+			m_tag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentRahmenMonat() As Integer
 		Get
-			Return i35
+			Return m_prozentRahmenMonat
 		End Get
 		Set(ByVal Value As Integer)
-			i35 = Value
+			m_prozentRahmenMonat = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentRahmenDatum() As Integer
 		Get
-			Return i36
+			Return m_prozentRahmenDatum
 		End Get
 		Set(ByVal Value As Integer)
-			i36 = Value
+			m_prozentRahmenDatum = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentRahmenWochentag() As Integer
 		Get
-			Return i37
+			Return m_prozentRahmenWochentag
 		End Get
 		Set(ByVal Value As Integer)
-			i37 = Value
+			m_prozentRahmenWochentag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
@@ -403,312 +403,312 @@ Public Class ClassKalender
 	''' </summary>
 	Public Property spalten() As Integer
 		Get
-			Return i38
+			Return m_spalten
 		End Get
 		Set(ByVal Value As Integer)
-			i38 = Value
+			m_spalten = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentRandKalender() As Integer
 		Get
-			Return i39
+			Return m_prozentRandKalender
 		End Get
 		Set(ByVal Value As Integer)
-			i39 = Value
+			m_prozentRandKalender = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property wochentagTextlänge() As Integer
 		Get
-			Return i40
+			Return m_wochentagTextlänge
 		End Get
 		Set(ByVal Value As Integer)
-			i40 = Value
+			m_wochentagTextlänge = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property AnzahlMonatX() As Integer
 		Get
-			Return i41
+			Return m_AnzahlMonatX
 		End Get
 		Set(ByVal Value As Integer)
-			i41 = Value
+			m_AnzahlMonatX = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property AnzahlMonatY() As Integer
 		Get
-			Return i42
+			Return m_AnzahlMonatY
 		End Get
 		Set(ByVal Value As Integer)
-			i42 = Value
+			m_AnzahlMonatY = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property Textabstand() As Single
 		Get
-			Return i43
+			Return m_Textabstand
 		End Get
 		Set(ByVal Value As Single)
-			i43 = Value
+			m_Textabstand = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property terminZeilen() As Integer
 		Get
-			Return i44
+			Return m_terminZeilen
 		End Get
 		Set(ByVal Value As Integer)
-			i44 = Value
+			m_terminZeilen = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property IdRahmenTerminSamstag() As Integer
 		Get
-			Return i45
+			Return m_IdRahmenTerminSamstag
 		End Get
 		Set(ByVal Value As Integer)
-			i45 = Value
+			m_IdRahmenTerminSamstag = Value
 		End Set
 	End Property
 	Public Property IdRahmenTerminSonntag() As Integer
 		Get
-			Return i46
+			Return m_IdRahmenTerminSonntag
 		End Get
 		Set(ByVal Value As Integer)
-			i46 = Value
+			m_IdRahmenTerminSonntag = Value
 		End Set
 	End Property
 	Public Property IdRahmenDatumSamstag() As Integer
 		Get
-			Return i47
+			Return m_IdRahmenDatumSamstag
 		End Get
 		Set(ByVal Value As Integer)
-			i47 = Value
+			m_IdRahmenDatumSamstag = Value
 		End Set
 	End Property
 	Public Property IdRahmenDatumSonntag() As Integer
 		Get
-			Return i48
+			Return m_IdRahmenDatumSonntag
 		End Get
 		Set(ByVal Value As Integer)
-			i48 = Value
+			m_IdRahmenDatumSonntag = Value
 		End Set
 	End Property
 	Public Property IdSchriftDatumSamstag() As Integer
 		Get
-			Return i49
+			Return m_IdSchriftDatumSamstag
 		End Get
 		Set(ByVal Value As Integer)
-			i49 = Value
+			m_IdSchriftDatumSamstag = Value
 		End Set
 	End Property
 	Public Property IdSchriftDatumSonntag() As Integer
 		Get
-			Return i50
+			Return m_IdSchriftDatumSonntag
 		End Get
 		Set(ByVal Value As Integer)
-			i50 = Value
+			m_IdSchriftDatumSonntag = Value
 		End Set
 	End Property
 	Public Property IdSchriftWochentagSamstag() As Integer
 		Get
-			Return i51
+			Return m_IdSchriftWochentagSamstag
 		End Get
 		Set(ByVal Value As Integer)
-			i51 = Value
+			m_IdSchriftWochentagSamstag = Value
 		End Set
 	End Property
 	Public Property IdSchriftWochentagSonntag() As Integer
 		Get
-			Return i52
+			Return m_IdSchriftWochentagSonntag
 		End Get
 		Set(ByVal Value As Integer)
-			i52 = Value
+			m_IdSchriftWochentagSonntag = Value
 		End Set
 	End Property
 	Public Property IdRahmenTagMontag() As Integer
 		Get
-			Return i53
+			Return m_IdRahmenTagMontag
 		End Get
 		Set(ByVal Value As Integer)
-			i53 = Value
+			m_IdRahmenTagMontag = Value
 		End Set
 	End Property
 	Public Property IdRahmenTagSamstag() As Integer
 		Get
-			Return i54
+			Return m_IdRahmenTagSamstag
 		End Get
 		Set(ByVal Value As Integer)
-			i54 = Value
+			m_IdRahmenTagSamstag = Value
 		End Set
 	End Property
 	Public Property IdRahmenTagSonntag() As Integer
 		Get
-			Return i55
+			Return m_IdRahmenTagSonntag
 		End Get
 		Set(ByVal Value As Integer)
-			i55 = Value
+			m_IdRahmenTagSonntag = Value
 		End Set
 	End Property
 	Public Property IdSchriftFeiertag() As Integer
 		Get
-			Return i56
+			Return m_IdSchriftFeiertag
 		End Get
 		Set(ByVal Value As Integer)
-			i56 = Value
+			m_IdSchriftFeiertag = Value
 		End Set
 	End Property
 	Public Property prozentRahmenTitel() As Integer
 		Get
-			Return i57
+			Return m_prozentRahmenTitel
 		End Get
 		Set(ByVal Value As Integer)
-			i57 = Value
+			m_prozentRahmenTitel = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentRahmenBild() As Integer
 		Get
-			Return i58
+			Return m_prozentRahmenBild
 		End Get
 		Set(ByVal Value As Integer)
-			i58 = Value
+			m_prozentRahmenBild = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentSchriftTitel() As Integer
 		Get
-			Return i59
+			Return m_prozentSchriftTitel
 		End Get
 		Set(ByVal Value As Integer)
-			i59 = Value
+			m_prozentSchriftTitel = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property prozentRandBild() As Integer
 		Get
-			Return i60
+			Return m_prozentRandBild
 		End Get
 		Set(ByVal Value As Integer)
-			i60 = Value
+			m_prozentRandBild = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property drehung90() As Integer
 		Get
-			Return i61
+			Return m_drehung90
 		End Get
 		Set(ByVal Value As Integer)
-			i61 = Value
+			m_drehung90 = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 
 	Public Property obenNachUnten() As Boolean
 		Get
-			Return bool1
+			Return m_obenNachUnten
 		End Get
 		Set(ByVal Value As Boolean)
-			bool1 = Value
+			m_obenNachUnten = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property montagStart() As Boolean
 		Get
-			Return bool2
+			Return m_montagStart
 		End Get
 		Set(ByVal Value As Boolean)
-			bool2 = Value
+			m_montagStart = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property wochentageEinmalig() As Boolean
 		Get
-			Return bool3
+			Return m_wochentageEinmalig
 		End Get
 		Set(ByVal Value As Boolean)
-			bool3 = Value
+			m_wochentageEinmalig = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property monatTextMitJahr() As Boolean
 		Get
-			Return bool4
+			Return m_monatTextMitJahr
 		End Get
 		Set(ByVal Value As Boolean)
-			bool4 = Value
+			m_monatTextMitJahr = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property alleKalenderRahmen() As Boolean
 		Get
-			Return bool5
+			Return m_alleKalenderRahmen
 		End Get
 		Set(ByVal Value As Boolean)
-			bool5 = Value
+			m_alleKalenderRahmen = Value
 		End Set
 	End Property
 	Public Property ausgleichRahmen() As Boolean
 		Get
-			Return bool6
+			Return m_ausgleichRahmen
 		End Get
 		Set(ByVal Value As Boolean)
-			bool6 = Value
+			m_ausgleichRahmen = Value
 		End Set
 	End Property
 	Public Property punktNachZahl() As Boolean
 		Get
-			Return bool7
+			Return m_punktNachZahl
 		End Get
 		Set(ByVal Value As Boolean)
-			bool7 = Value
+			m_punktNachZahl = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property wochentagUnterZahl() As Boolean
 		Get
-			Return bool8
+			Return m_wochentagUnterZahl
 		End Get
 		Set(ByVal Value As Boolean)
-			bool8 = Value
+			m_wochentagUnterZahl = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property terminUnterWochentag() As Boolean
 		Get
-			Return bool9
+			Return m_terminUnterWochentag
 		End Get
 		Set(ByVal Value As Boolean)
-			bool9 = Value
+			m_terminUnterWochentag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property monatNachDatum() As Boolean
 		Get
-			Return bool10
+			Return m_monatNachDatum
 		End Get
 		Set(ByVal Value As Boolean)
-			bool10 = Value
+			m_monatNachDatum = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property jahrNachMonat() As Boolean
 		Get
-			Return bool11
+			Return m_jahrNachMonat
 		End Get
 		Set(ByVal Value As Boolean)
-			bool11 = Value
+			m_jahrNachMonat = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
 	Public Property terminOderFeiertag() As Boolean
 		Get
-			Return bool12
+			Return m_terminOderFeiertag
 		End Get
 		Set(ByVal Value As Boolean)
-			bool12 = Value
+			m_terminOderFeiertag = Value
 			Me.neuaufbau = True
 		End Set
 	End Property
@@ -718,10 +718,10 @@ Public Class ClassKalender
 	''' </summary>
 	Public Property neuaufbau() As Boolean
 		Get
-			Return bool13
+			Return m_neuaufbau
 		End Get
 		Set(ByVal Value As Boolean)
-			bool13 = Value
+			m_neuaufbau = Value
 		End Set
 	End Property
 
@@ -734,24 +734,24 @@ Public Class ClassKalender
 	''' cells, so the second bound is 50 although months have at most 31 days. One table serves all
 	''' calendar instances.
 	''' </summary>
-	Private Shared feld1(12, 50) As String
-	Private Shared feld2(12, 50) As String
-	Private Shared feld3(12, 50) As String
+	Private Shared m_wochentag(12, 50) As String
+	Private Shared m_termin(12, 50) As String
+	Private Shared m_feiertag(12, 50) As String
 	''' <summary>
 	''' Days per month for the shared year, filled by berechne. Index 0 is unused.
 	''' </summary>
-	Private Shared feld4(12) As Integer
+	Private Shared m_tageImMonat(12) As Integer
 	''' <summary>
 	''' Background colour per appointment day. Transparent means no colour of its own.
 	''' </summary>
-	Private Shared feld5(12, 50) As Color
+	Private Shared m_terminFarbeHintergrund(12, 50) As Color
 
 	Public Shared Property wochentag(ByVal monat, ByVal tag) As String
 		Get
-			Return feld1(monat, tag)
+			Return m_wochentag(monat, tag)
 		End Get
 		Set(ByVal Value As String)
-			feld1(monat, tag) = Value
+			m_wochentag(monat, tag) = Value
 		End Set
 	End Property
 	''' <summary>
@@ -760,10 +760,10 @@ Public Class ClassKalender
 	''' </summary>
 	Public Shared Property termin(ByVal monat, ByVal tag) As String
 		Get
-			Return feld2(monat, tag)
+			Return m_termin(monat, tag)
 		End Get
 		Set(ByVal Value As String)
-			feld2(monat, tag) = Value
+			m_termin(monat, tag) = Value
 			' kalender(0) is the always-present slot made by clear. Here it only serves to reach
 			' imageNeuzeichnen, which flags slots 1 to count.
 			kalender(0).imageNeuzeichnen()
@@ -771,26 +771,26 @@ Public Class ClassKalender
 	End Property
 	Public Shared Property feiertag(ByVal monat, ByVal tag) As String
 		Get
-			Return feld3(monat, tag)
+			Return m_feiertag(monat, tag)
 		End Get
 		Set(ByVal Value As String)
-			feld3(monat, tag) = Value
+			m_feiertag(monat, tag) = Value
 		End Set
 	End Property
 	Public Shared Property tageImMonat(ByVal monat) As Integer
 		Get
-			Return feld4(monat)
+			Return m_tageImMonat(monat)
 		End Get
 		Set(ByVal Value As Integer)
-			feld4(monat) = Value
+			m_tageImMonat(monat) = Value
 		End Set
 	End Property
 	Public Shared Property terminFarbeHintergrund(ByVal monat, ByVal tag) As Color
 		Get
-			Return feld5(monat, tag)
+			Return m_terminFarbeHintergrund(monat, tag)
 		End Get
 		Set(ByVal Value As Color)
-			feld5(monat, tag) = Value
+			m_terminFarbeHintergrund(monat, tag) = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
@@ -809,25 +809,25 @@ Public Class ClassKalender
 	''' </summary>
 	Public Shared pictureMonat(12) As String
 
-	Private Shared share1, share2, share3 As Integer
+	Private Shared m_count, m_index, m_jahr As Integer
 	''' <summary>
 	''' Highest used index of the kalender array. Slot 0 is a default object created by clear; real
 	''' calendars sit in slots 1 to count.
 	''' </summary>
 	Public Shared Property count() As Integer
 		Get
-			Return share1
+			Return m_count
 		End Get
 		Set(ByVal Value As Integer)
-			share1 = Value
+			m_count = Value
 		End Set
 	End Property
 	Public Shared Property index() As Integer
 		Get
-			Return share2
+			Return m_index
 		End Get
 		Set(ByVal Value As Integer)
-			share2 = Value
+			m_index = Value
 		End Set
 	End Property
 	''' <summary>
@@ -835,24 +835,24 @@ Public Class ClassKalender
 	''' </summary>
 	Public Shared Property jahr() As Integer
 		Get
-			Return share3
+			Return m_jahr
 		End Get
 		Set(ByVal Value As Integer)
-			share3 = Value
+			m_jahr = Value
 		End Set
 	End Property
 
-	Private Shared sShare1, sShare2, sShare3, sShare4, sShare5, sShare6, sShare7, sShare8, sShare9, sShare10 As String
-	Private Shared dShare1, dShare2, dShare3, dShare4, dShare5, dShare6, dShare7, dShare8, dShare9, dShare10 As Date
+	Private Shared m_feiertagOwn1Text, m_feiertagOwn2Text, m_feiertagOwn3Text, m_feiertagOwn4Text, m_feiertagOwn5Text, m_feiertagOwn6Text, m_feiertagOwn7Text, m_feiertagOwn8Text, m_feiertagOwn9Text, m_feiertagOwn10Text As String
+	Private Shared m_feiertagOwn1Date, m_feiertagOwn2Date, m_feiertagOwn3Date, m_feiertagOwn4Date, m_feiertagOwn5Date, m_feiertagOwn6Date, m_feiertagOwn7Date, m_feiertagOwn8Date, m_feiertagOwn9Date, m_feiertagOwn10Date As Date
 	''' <summary>
 	''' Shared by all calendars, so setting it marks all of them for rebuilding.
 	''' </summary>
 	Public Shared Property titel() As String
 		Get
-			Return shareString1
+			Return m_titel
 		End Get
 		Set(ByVal Value As String)
-			shareString1 = Value
+			m_titel = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
@@ -862,559 +862,559 @@ Public Class ClassKalender
 	''' </summary>
 	Public Shared Property feiertageAn() As Boolean
 		Get
-			Return boolShare1
+			Return m_feiertageAn
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare1 = Value
+			m_feiertageAn = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagNeujahr() As Boolean
 		Get
-			Return boolShare2
+			Return m_feiertagNeujahr
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare2 = Value
+			m_feiertagNeujahr = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagHeiligeDreiKönige() As Boolean
 		Get
-			Return boolShare3
+			Return m_feiertagHeiligeDreiKönige
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare3 = Value
+			m_feiertagHeiligeDreiKönige = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagValentinstag() As Boolean
 		Get
-			Return boolShare4
+			Return m_feiertagValentinstag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare4 = Value
+			m_feiertagValentinstag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagMaifeiertag() As Boolean
 		Get
-			Return boolShare5
+			Return m_feiertagMaifeiertag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare5 = Value
+			m_feiertagMaifeiertag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagMariaHimmelfahrt() As Boolean
 		Get
-			Return boolShare6
+			Return m_feiertagMariaHimmelfahrt
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare6 = Value
+			m_feiertagMariaHimmelfahrt = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagTagDerDeutschenEinheit() As Boolean
 		Get
-			Return boolShare7
+			Return m_feiertagTagDerDeutschenEinheit
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare7 = Value
+			m_feiertagTagDerDeutschenEinheit = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagReformationstag() As Boolean
 		Get
-			Return boolShare8
+			Return m_feiertagReformationstag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare8 = Value
+			m_feiertagReformationstag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagAllerheiligen() As Boolean
 		Get
-			Return boolShare9
+			Return m_feiertagAllerheiligen
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare9 = Value
+			m_feiertagAllerheiligen = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagHeiligabend() As Boolean
 		Get
-			Return boolShare10
+			Return m_feiertagHeiligabend
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare10 = Value
+			m_feiertagHeiligabend = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagWeihnachtsfeiertag1() As Boolean
 		Get
-			Return boolShare11
+			Return m_feiertagWeihnachtsfeiertag1
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare11 = Value
+			m_feiertagWeihnachtsfeiertag1 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagWeihnachtsfeiertag2() As Boolean
 		Get
-			Return boolShare12
+			Return m_feiertagWeihnachtsfeiertag2
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare12 = Value
+			m_feiertagWeihnachtsfeiertag2 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagSilvester() As Boolean
 		Get
-			Return boolShare13
+			Return m_feiertagSilvester
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare13 = Value
+			m_feiertagSilvester = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagAschermittwoch() As Boolean
 		Get
-			Return boolShare14
+			Return m_feiertagAschermittwoch
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare14 = Value
+			m_feiertagAschermittwoch = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagKarfreitag() As Boolean
 		Get
-			Return boolShare15
+			Return m_feiertagKarfreitag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare15 = Value
+			m_feiertagKarfreitag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOstersonntag() As Boolean
 		Get
-			Return boolShare16
+			Return m_feiertagOstersonntag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare16 = Value
+			m_feiertagOstersonntag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOstermontag() As Boolean
 		Get
-			Return boolShare17
+			Return m_feiertagOstermontag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare17 = Value
+			m_feiertagOstermontag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagWeißerSonntag() As Boolean
 		Get
-			Return boolShare18
+			Return m_feiertagWeißerSonntag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare18 = Value
+			m_feiertagWeißerSonntag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagChristiHimmelfahrt() As Boolean
 		Get
-			Return boolShare19
+			Return m_feiertagChristiHimmelfahrt
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare19 = Value
+			m_feiertagChristiHimmelfahrt = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagPfingstsonntag() As Boolean
 		Get
-			Return boolShare20
+			Return m_feiertagPfingstsonntag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare20 = Value
+			m_feiertagPfingstsonntag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagPfingstmontag() As Boolean
 		Get
-			Return boolShare21
+			Return m_feiertagPfingstmontag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare21 = Value
+			m_feiertagPfingstmontag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagMuttertag() As Boolean
 		Get
-			Return boolShare22
+			Return m_feiertagMuttertag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare22 = Value
+			m_feiertagMuttertag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagFronleichnam() As Boolean
 		Get
-			Return boolShare23
+			Return m_feiertagFronleichnam
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare23 = Value
+			m_feiertagFronleichnam = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagBußUndBettag() As Boolean
 		Get
-			Return boolShare24
+			Return m_feiertagBußUndBettag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare24 = Value
+			m_feiertagBußUndBettag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagAdvent1() As Boolean
 		Get
-			Return boolShare25
+			Return m_feiertagAdvent1
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare25 = Value
+			m_feiertagAdvent1 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagAdvent2() As Boolean
 		Get
-			Return boolShare26
+			Return m_feiertagAdvent2
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare26 = Value
+			m_feiertagAdvent2 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagAdvent3() As Boolean
 		Get
-			Return boolShare27
+			Return m_feiertagAdvent3
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare27 = Value
+			m_feiertagAdvent3 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagAdvent4() As Boolean
 		Get
-			Return boolShare28
+			Return m_feiertagAdvent4
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare28 = Value
+			m_feiertagAdvent4 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagRosenmontag() As Boolean
 		Get
-			Return boolShare29
+			Return m_feiertagRosenmontag
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare29 = Value
+			m_feiertagRosenmontag = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn1() As Boolean
 		Get
-			Return boolShare30
+			Return m_feiertagOwn1
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare30 = Value
+			m_feiertagOwn1 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn2() As Boolean
 		Get
-			Return boolShare31
+			Return m_feiertagOwn2
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare31 = Value
+			m_feiertagOwn2 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn3() As Boolean
 		Get
-			Return boolShare32
+			Return m_feiertagOwn3
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare32 = Value
+			m_feiertagOwn3 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn4() As Boolean
 		Get
-			Return boolShare33
+			Return m_feiertagOwn4
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare33 = Value
+			m_feiertagOwn4 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn5() As Boolean
 		Get
-			Return boolShare34
+			Return m_feiertagOwn5
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare34 = Value
+			m_feiertagOwn5 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn6() As Boolean
 		Get
-			Return boolShare35
+			Return m_feiertagOwn6
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare35 = Value
+			m_feiertagOwn6 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn7() As Boolean
 		Get
-			Return boolShare36
+			Return m_feiertagOwn7
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare36 = Value
+			m_feiertagOwn7 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn8() As Boolean
 		Get
-			Return boolShare37
+			Return m_feiertagOwn8
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare37 = Value
+			m_feiertagOwn8 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn9() As Boolean
 		Get
-			Return boolShare38
+			Return m_feiertagOwn9
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare38 = Value
+			m_feiertagOwn9 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn10() As Boolean
 		Get
-			Return boolShare39
+			Return m_feiertagOwn10
 		End Get
 		Set(ByVal Value As Boolean)
-			boolShare39 = Value
+			m_feiertagOwn10 = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 
 	Public Shared Property feiertagOwn1Text() As String
 		Get
-			Return sShare1
+			Return m_feiertagOwn1Text
 		End Get
 		Set(ByVal Value As String)
-			sShare1 = Value
+			m_feiertagOwn1Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn2Text() As String
 		Get
-			Return sShare2
+			Return m_feiertagOwn2Text
 		End Get
 		Set(ByVal Value As String)
-			sShare2 = Value
+			m_feiertagOwn2Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn3Text() As String
 		Get
-			Return sShare3
+			Return m_feiertagOwn3Text
 		End Get
 		Set(ByVal Value As String)
-			sShare3 = Value
+			m_feiertagOwn3Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn4Text() As String
 		Get
-			Return sShare4
+			Return m_feiertagOwn4Text
 		End Get
 		Set(ByVal Value As String)
-			sShare4 = Value
+			m_feiertagOwn4Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn5Text() As String
 		Get
-			Return sShare5
+			Return m_feiertagOwn5Text
 		End Get
 		Set(ByVal Value As String)
-			sShare5 = Value
+			m_feiertagOwn5Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn6Text() As String
 		Get
-			Return sShare6
+			Return m_feiertagOwn6Text
 		End Get
 		Set(ByVal Value As String)
-			sShare6 = Value
+			m_feiertagOwn6Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn7Text() As String
 		Get
-			Return sShare7
+			Return m_feiertagOwn7Text
 		End Get
 		Set(ByVal Value As String)
-			sShare7 = Value
+			m_feiertagOwn7Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn8Text() As String
 		Get
-			Return sShare8
+			Return m_feiertagOwn8Text
 		End Get
 		Set(ByVal Value As String)
-			sShare8 = Value
+			m_feiertagOwn8Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn9Text() As String
 		Get
-			Return sShare9
+			Return m_feiertagOwn9Text
 		End Get
 		Set(ByVal Value As String)
-			sShare9 = Value
+			m_feiertagOwn9Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn10Text() As String
 		Get
-			Return sShare10
+			Return m_feiertagOwn10Text
 		End Get
 		Set(ByVal Value As String)
-			sShare10 = Value
+			m_feiertagOwn10Text = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn1Date() As Date
 		Get
-			Return dShare1
+			Return m_feiertagOwn1Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare1 = Value
+			m_feiertagOwn1Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn2Date() As Date
 		Get
-			Return dShare2
+			Return m_feiertagOwn2Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare2 = Value
+			m_feiertagOwn2Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn3Date() As Date
 		Get
-			Return dShare3
+			Return m_feiertagOwn3Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare3 = Value
+			m_feiertagOwn3Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn4Date() As Date
 		Get
-			Return dShare4
+			Return m_feiertagOwn4Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare4 = Value
+			m_feiertagOwn4Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn5Date() As Date
 		Get
-			Return dShare5
+			Return m_feiertagOwn5Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare5 = Value
+			m_feiertagOwn5Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn6Date() As Date
 		Get
-			Return dShare6
+			Return m_feiertagOwn6Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare6 = Value
+			m_feiertagOwn6Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn7Date() As Date
 		Get
-			Return dShare7
+			Return m_feiertagOwn7Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare7 = Value
+			m_feiertagOwn7Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn8Date() As Date
 		Get
-			Return dShare8
+			Return m_feiertagOwn8Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare8 = Value
+			m_feiertagOwn8Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn9Date() As Date
 		Get
-			Return dShare9
+			Return m_feiertagOwn9Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare9 = Value
+			m_feiertagOwn9Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 	Public Shared Property feiertagOwn10Date() As Date
 		Get
-			Return dShare10
+			Return m_feiertagOwn10Date
 		End Get
 		Set(ByVal Value As Date)
-			dShare10 = Value
+			m_feiertagOwn10Date = Value
 			kalender(0).imageNeuzeichnen()
 		End Set
 	End Property
 
 #End Region
-	Private Shared boolShare1, boolShare2, boolShare3, boolShare4, boolShare5, boolShare6, boolShare7, boolShare8, boolShare9, boolShare10 As Boolean
-	Private Shared boolShare11, boolShare12, boolShare13, boolShare14, boolShare15, boolShare16, boolShare17, boolShare18, boolShare19, boolShare20 As Boolean
-	Private Shared boolShare21, boolShare22, boolShare23, boolShare24, boolShare25, boolShare26, boolShare27, boolShare28, boolShare29, boolShare30 As Boolean
-	Private Shared boolShare31, boolShare32, boolShare33, boolShare34, boolShare35, boolShare36, boolShare37, boolShare38, boolShare39, boolShare40 As Boolean
+	Private Shared m_feiertageAn, m_feiertagNeujahr, m_feiertagHeiligeDreiKönige, m_feiertagValentinstag, m_feiertagMaifeiertag, m_feiertagMariaHimmelfahrt, m_feiertagTagDerDeutschenEinheit, m_feiertagReformationstag, m_feiertagAllerheiligen, m_feiertagHeiligabend As Boolean
+	Private Shared m_feiertagWeihnachtsfeiertag1, m_feiertagWeihnachtsfeiertag2, m_feiertagSilvester, m_feiertagAschermittwoch, m_feiertagKarfreitag, m_feiertagOstersonntag, m_feiertagOstermontag, m_feiertagWeißerSonntag, m_feiertagChristiHimmelfahrt, m_feiertagPfingstsonntag As Boolean
+	Private Shared m_feiertagPfingstmontag, m_feiertagMuttertag, m_feiertagFronleichnam, m_feiertagBußUndBettag, m_feiertagAdvent1, m_feiertagAdvent2, m_feiertagAdvent3, m_feiertagAdvent4, m_feiertagRosenmontag, m_feiertagOwn1 As Boolean
+	Private Shared m_feiertagOwn2, m_feiertagOwn3, m_feiertagOwn4, m_feiertagOwn5, m_feiertagOwn6, m_feiertagOwn7, m_feiertagOwn8, m_feiertagOwn9, m_feiertagOwn10, boolShare40 As Boolean
 
 
-	Private Shared shareString1 As String
+	Private Shared m_titel As String
 
 
 	Public Property typ() As MyKalendertyp
 		Get
-			Return Me.typ1
+			Return Me.m_typ
 		End Get
 		Set(ByVal value As MyKalendertyp)
-			Me.typ1 = value
+			Me.m_typ = value
 			Me.neuaufbau = True
 		End Set
 	End Property
 
 	Private kalenderBild As System.Drawing.Bitmap
-	Private typ1 As MyKalendertyp
+	Private m_typ As MyKalendertyp
 
 #Region "Methoden"
 
