@@ -151,13 +151,13 @@ Partial Public Class FrmEinstRahmen
     Private Sub PictureBoxRahmenFarbe2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBoxRahmenFarbe2.Click
         ' BorderStyle 2 (Fixed3D) marks which of the two border colors the next pick goes to; 0
         ' (None) marks the inactive one.
-        PictureBoxRahmenFarbe1.BorderStyle = 0
-        PictureBoxRahmenFarbe2.BorderStyle = 2
+        PictureBoxRahmenFarbe1.BorderStyle = BorderStyle.None
+        PictureBoxRahmenFarbe2.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
     Private Sub PictureBoxRahmenFarbe1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBoxRahmenFarbe1.Click
-        PictureBoxRahmenFarbe2.BorderStyle = 0
-        PictureBoxRahmenFarbe1.BorderStyle = 2
+        PictureBoxRahmenFarbe2.BorderStyle = BorderStyle.None
+        PictureBoxRahmenFarbe1.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
 
@@ -173,7 +173,7 @@ Partial Public Class FrmEinstRahmen
             ' value.
             For for_schleife As Integer = 1 To ClassRahmen.count
                 If rahmen(for_schleife).selektiert = True Then
-                    If PictureBoxRahmenFarbe1.BorderStyle = 2 Then
+                    If PictureBoxRahmenFarbe1.BorderStyle = BorderStyle.Fixed3D Then
                         If rahmen(for_schleife).typ = ClassRahmen.MyRahmentyp.Form Then
                             ' undoAdd runs before the value is written, once per selected object.
                             prg.undoAdd(ClassProgramm.MyUndotyp.Formenänderung, rahmen(for_schleife).id, 0, 0)
@@ -188,7 +188,7 @@ Partial Public Class FrmEinstRahmen
                             schrift(schrift(0).getIndex(rahmen(for_schleife).id)).rahmenColor1 = farbcode
                             PictureBoxRahmenFarbe1.BackColor = schrift(schrift(0).getIndex(rahmen(for_schleife).id)).rahmenColor1
                         End If
-                    ElseIf PictureBoxRahmenFarbe2.BorderStyle = 2 Then
+                    ElseIf PictureBoxRahmenFarbe2.BorderStyle = BorderStyle.Fixed3D Then
                         If rahmen(for_schleife).typ = ClassRahmen.MyRahmentyp.Form Then
                             prg.undoAdd(ClassProgramm.MyUndotyp.Formenänderung, rahmen(for_schleife).id, 0, 0)
                             formen(formen(0).getIndex(rahmen(for_schleife).id)).rahmenColor2 = farbcode
@@ -213,7 +213,7 @@ Partial Public Class FrmEinstRahmen
     ''' </summary>
     Private Sub ButtonRahmenColorMehr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRahmenColorMehr.Click
         formmain.ColorDialog1.FullOpen = True
-        If PictureBoxRahmenFarbe1.BorderStyle = 2 Then
+        If PictureBoxRahmenFarbe1.BorderStyle = BorderStyle.Fixed3D Then
             ' The dialog opens with the color of the active slot.
             formmain.ColorDialog1.Color = PictureBoxRahmenFarbe1.BackColor
         Else
@@ -224,7 +224,7 @@ Partial Public Class FrmEinstRahmen
         If formmain.ColorDialog1.ShowDialog() = DialogResult.OK Then
             For for_schleife As Integer = 1 To ClassRahmen.count
                 If rahmen(for_schleife).selektiert = True Then
-                    If PictureBoxRahmenFarbe1.BorderStyle = 2 Then
+                    If PictureBoxRahmenFarbe1.BorderStyle = BorderStyle.Fixed3D Then
                         If rahmen(for_schleife).typ = ClassRahmen.MyRahmentyp.Form Then
                             prg.undoAdd(ClassProgramm.MyUndotyp.Formenänderung, rahmen(for_schleife).id, 0, 0)
                             formen(formen(0).getIndex(rahmen(for_schleife).id)).rahmenColor1 = formmain.ColorDialog1.Color
@@ -234,7 +234,7 @@ Partial Public Class FrmEinstRahmen
                             schrift(schrift(0).getIndex(rahmen(for_schleife).id)).rahmenColor1 = formmain.ColorDialog1.Color
                             PictureBoxRahmenFarbe1.BackColor = schrift(schrift(0).getIndex(rahmen(for_schleife).id)).rahmenColor1
                         End If
-                    ElseIf PictureBoxRahmenFarbe2.BorderStyle = 2 Then
+                    ElseIf PictureBoxRahmenFarbe2.BorderStyle = BorderStyle.Fixed3D Then
                         If rahmen(for_schleife).typ = ClassRahmen.MyRahmentyp.Form Then
                             prg.undoAdd(ClassProgramm.MyUndotyp.Formenänderung, rahmen(for_schleife).id, 0, 0)
                             formen(formen(0).getIndex(rahmen(for_schleife).id)).rahmenColor2 = formmain.ColorDialog1.Color

@@ -7,7 +7,7 @@ Partial Public Class FrmEinstSchatten
     ''' </summary>
     Private Sub ButtonSchattenMehr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSchattenMehr.Click
         formmain.ColorDialog1.FullOpen = True
-        If PictureBoxSchattenFarbe1.BorderStyle = 2 Then
+        If PictureBoxSchattenFarbe1.BorderStyle = BorderStyle.Fixed3D Then
             formmain.ColorDialog1.Color = PictureBoxSchattenFarbe1.BackColor
         Else
             formmain.ColorDialog1.Color = PictureBoxSchattenFarbe2.BackColor
@@ -17,7 +17,7 @@ Partial Public Class FrmEinstSchatten
             ' frames are changed; other types are skipped.
             For i As Integer = 1 To ClassRahmen.count
                 If rahmen(i).selektiert Then
-                    If PictureBoxSchattenFarbe1.BorderStyle = 2 Then
+                    If PictureBoxSchattenFarbe1.BorderStyle = BorderStyle.Fixed3D Then
                         If rahmen(i).typ = ClassRahmen.MyRahmentyp.Form Then 'Hintergrundfarbe setzen
                             ' Each selected object gets its own undo entry, added before its value
                             ' is written.
@@ -31,7 +31,7 @@ Partial Public Class FrmEinstSchatten
                             schrift(schrift(0).getIndex(rahmen(i).id)).schattenColor1 = formmain.ColorDialog1.Color
                             PictureBoxSchattenFarbe1.BackColor = schrift(schrift(0).getIndex(rahmen(i).id)).schattenColor1
                         End If
-                    ElseIf PictureBoxSchattenFarbe2.BorderStyle = 2 Then
+                    ElseIf PictureBoxSchattenFarbe2.BorderStyle = BorderStyle.Fixed3D Then
                         If rahmen(i).typ = ClassRahmen.MyRahmentyp.Form Then 'Hintergrundfarbe setzen
                             prg.undoAdd(ClassProgramm.MyUndotyp.Formenänderung, rahmen(i).id, 0, 0)
                             formen(formen(0).getIndex(rahmen(i).id)).schattenColor2 = formmain.ColorDialog1.Color

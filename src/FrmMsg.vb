@@ -45,7 +45,7 @@ Public Class FrmMsg
     ''' <summary>
     ''' Handles ButtonAbbruch; it returns DialogResult.Cancel, and callers read this text.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbbruch.Click
+    Private Sub ButtonAbbruch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAbbruch.Click
         Me.TextBoxEingabe.Text = "abbruch"
         Me.Close()
     End Sub
