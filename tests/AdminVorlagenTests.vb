@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' J18: Shift+F12 then Shift+F11 shows the hidden admin menu; it saves the selected frame as a
+''' Shift+F12 then Shift+F11 shows the hidden admin menu; it saves the selected frame as a
 ''' template into Vorlagen.dat beside the program, and the next start offers it in its gallery.
 ''' </summary>
 Public Class AdminVorlagenTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' J2: the new-document wizards of each variant, driven through their own controls and OK
+''' The new-document wizards of each variant, driven through their own controls and OK
 ''' handlers the way File > Neu opens them, create their documents with the expected pages.
 ''' </summary>
 Public Class AssistentTests

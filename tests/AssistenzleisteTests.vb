@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' J9: the left assistant tabs change the document and what the page draws: the Bild und Text
+''' The left assistant tabs change the document and what the page draws: the Bild und Text
 ''' galleries (templates from Vorlagen.dat, cliparts), data entry, page settings and the calendar
 ''' panel, each through its control's own handler.
 ''' </summary>

@@ -2,8 +2,8 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' J4: frames inserted by dragging on the page, selected and moved by mouse and keys, a picture
-''' dropped; J6: stacking order, alignment and rotation; J7: zoom, grid snapping and the pages. All
+''' Frames inserted by dragging on the page, selected and moved by mouse and keys, a picture
+''' dropped; stacking order, alignment and rotation; zoom, grid snapping and the pages. All
 ''' through the page's own mouse, key and paint handlers in a new business card (SF-Visitenkarte).
 ''' </summary>
 Public Class BearbeitenTests

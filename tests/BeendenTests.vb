@@ -1,5 +1,5 @@
 ''' <summary>
-''' J1: closing the main window asks whether to save, then for an opinion; the settings go to
+''' Closing the main window asks whether to save, then for an opinion; the settings go to
 ''' config.xml and come back at the next start.
 ''' </summary>
 Public Class BeendenTests

@@ -1,7 +1,7 @@
 Imports System.IO
 
 ''' <summary>
-''' J17: ordering (Hilfe > Bestellen: FrmOrder1, then FrmOrder2 and its shop link), activation in
+''' Ordering (Hilfe > Bestellen: FrmOrder1, then FrmOrder2 and its shop link), activation in
 ''' FrmFreischalten, which refuses what the licence check does not accept, and the web links,
 ''' which open no browser here (Process.Start of an address throws under Mono).
 ''' </summary>

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Xml.Linq
 
 ''' <summary>
-''' J11: the address database dialog FrmDatabase on prg.dataset's table "Adressen", whose records
+''' The address database dialog FrmDatabase on prg.dataset's table "Adressen", whose records
 ''' the card's data frames and the left panel show: typed into the grid, saved as .DBAdr, cleared,
 ''' loaded, exported as XML, imported from text files and documents through FrmDateImport. The
 ''' file dialogs are answered as a user does (name typed, Open/Save clicked).

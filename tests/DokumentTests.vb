@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' J3: documents saved and opened again (File > Save, Save as, Open, recent files, default file)
-''' and the file format under them. J5: cut, copy, paste, duplicate, delete, undo and redo of the
+''' Documents saved and opened again (File > Save, Save as, Open, recent files, default file)
+''' and the file format under them. Cut, copy, paste, duplicate, delete, undo and redo of the
 ''' frames on a page.
 ''' </summary>
 Public Class DokumentTests

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Threading
 
 ''' <summary>
-''' J13: printing through FrmDruck as the user does it (menu Drucken, options set, Drucken, the
+''' Printing through FrmDruck as the user does it (menu Drucken, options set, Drucken, the
 ''' print dialog answered with OK) to the CUPS-PDF printer that .ci/run sets up; the pages are read
 ''' back from the PDF files with pdfinfo and pdftoppm. Coloured squares on the pages show which
 ''' page, card or record landed where.
@@ -652,7 +652,7 @@ Public Class DruckTests
 
 #Region " Vorschau "
     ''' <summary>
-    ''' J14: the pages the open preview dialog shows (Mono's PrintPreviewControl keeps the pages of
+    ''' The pages the open preview dialog shows (Mono's PrintPreviewControl keeps the pages of
     ''' its PreviewPrintController in page_infos).
     ''' </summary>
     Private Shared Function Vorschauseiten() As Printing.PreviewPageInfo()

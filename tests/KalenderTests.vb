@@ -1,5 +1,5 @@
 ''' <summary>
-''' J10: the holidays, weekdays and calendar weeks that ClassKalender.berechne and GetCalendarWeek
+''' The holidays, weekdays and calendar weeks that ClassKalender.berechne and GetCalendarWeek
 ''' give the calendar pages, and a page drawn by ClassKalender.paint, in the running SF-Kalender
 ''' with its German holiday settings.
 ''' </summary>

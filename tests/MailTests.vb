@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net.Sockets
 
 ''' <summary>
-''' J16: the pages of a new card sent by e-mail from FrmMailversand (menu E-Mail), through an SMTP
+''' The pages of a new card sent by e-mail from FrmMailversand (menu E-Mail), through an SMTP
 ''' server and through the Outlook stand-in (stubs/Outlook), and what the dialog does when the
 ''' recipient or the server is missing or the server cannot be reached.
 ''' The SMTP server is Debian's aiosmtpd on 127.0.0.1:25: System.Web.Mail takes the server's name

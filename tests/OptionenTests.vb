@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' J12: the options window (Extras > Optionen) in the running SF-Kalender: holidays switched off
+''' The options window (Extras > Optionen) in the running SF-Kalender: holidays switched off
 ''' or added leave the calendar page, country presets, column captions and the language that
 ''' config.xml carries to the next start.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J1/J2: each variant starts as its user starts it (shareware start screen answered with
+''' Each variant starts as its user starts it (shareware start screen answered with
 ''' "Weiter"), shows its main window, and its new-document wizard opens from the start panel.
 ''' </summary>
 Public Class StartTests

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' J8: the right tool tabs change the selected frames through their own handlers and the page
+''' The right tool tabs change the selected frames through their own handlers and the page
 ''' shows it; selecting a frame shows its values in the tabs (ClassRahmen.optionen). Runs in
 ''' SF-Kalender, the variant with all tabs, on a new own-layout document; frames are made the way
 ''' the insert path makes them.
