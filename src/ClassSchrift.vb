@@ -1164,7 +1164,9 @@ Public Class ClassSchrift
                                 Else
                                     ' Imagestream verkleinern
 
-                                    imageSchatten = sf.bildVerkleinern(Bitmap.FromFile(schattenBildmusterFile), r1)
+                                    Dim original As Image = Bitmap.FromFile(schattenBildmusterFile)
+                                    imageSchatten = sf.bildVerkleinern(original, r1)
+                                    original.Dispose()
                                 End If
                             ElseIf IsNothing(imageSchatten) Then
                                 ' A missing or out-of-range pattern number falls back to 1 and is
@@ -1184,7 +1186,9 @@ Public Class ClassSchrift
                                     Else
                                         ' Imagestream verkleinern
 
-                                        imageSchatten = sf.bildVerkleinern(Bitmap.FromFile(prg.pfadMuster & s2), r1)
+                                        Dim original As Image = Bitmap.FromFile(prg.pfadMuster & s2)
+                                        imageSchatten = sf.bildVerkleinern(original, r1)
+                                        original.Dispose()
                                     End If
                                 End If
                             End If
@@ -1380,7 +1384,9 @@ Public Class ClassSchrift
                                 Else
                                     ' Imagestream verkleinern
 
-                                    image = sf.bildVerkleinern(Bitmap.FromFile(füllungBildmusterFile), r1)
+                                    Dim original As Image = Bitmap.FromFile(füllungBildmusterFile)
+                                    image = sf.bildVerkleinern(original, r1)
+                                    original.Dispose()
                                 End If
                             ElseIf IsNothing(image) Then
                                 If füllungBildmuster = 0 Or füllungBildmuster > prg.countMuster Then füllungBildmuster = 1
@@ -1396,7 +1402,9 @@ Public Class ClassSchrift
                                     Else
                                         ' Imagestream verkleinern
 
-                                        image = sf.bildVerkleinern(Bitmap.FromFile(prg.pfadMuster & s3), r1)
+                                        Dim original As Image = Bitmap.FromFile(prg.pfadMuster & s3)
+                                        image = sf.bildVerkleinern(original, r1)
+                                        original.Dispose()
                                     End If
                                 End If
                             End If
@@ -1497,7 +1505,9 @@ Public Class ClassSchrift
                             Else
                                 ' Imagestream verkleinern
 
-                                imagerahmen = sf.bildVerkleinern(Bitmap.FromFile(rahmenBildmusterFile), r1)
+                                Dim original As Image = Bitmap.FromFile(rahmenBildmusterFile)
+                                imagerahmen = sf.bildVerkleinern(original, r1)
+                                original.Dispose()
                             End If
                         ElseIf IsNothing(imagerahmen) Then
                             If rahmenBildmuster = 0 Or rahmenBildmuster > prg.countMuster Then rahmenBildmuster = 1
@@ -1513,7 +1523,9 @@ Public Class ClassSchrift
                                 Else
                                     ' Imagestream verkleinern
 
-                                    imagerahmen = sf.bildVerkleinern(Bitmap.FromFile(prg.pfadMuster & s4), r1)
+                                    Dim original As Image = Bitmap.FromFile(prg.pfadMuster & s4)
+                                    imagerahmen = sf.bildVerkleinern(original, r1)
+                                    original.Dispose()
                                 End If
                             End If
                         End If
