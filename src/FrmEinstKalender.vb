@@ -164,11 +164,9 @@ Public Class FrmEinstKalender
                     ' Each frame stored as month type gets its start value limited below to at
                     ' most 12.
                     kalender(kalender(0).getIndex(rahmen(i).id)).typ = ClassKalender.MyKalendertyp.Monat
-                    If RadioButton1.Checked Then
-                        ' A frame left in week mode can hold a start value above 12. For example,
-                        ' start 40 becomes month 12, and start 5 stays 5.
-                        kalender(kalender(0).getIndex(rahmen(i).id)).monat = Math.Min(kalender(kalender(0).getIndex(rahmen(i).id)).monat, 12)
-                    End If
+                    ' A frame left in week mode can hold a start value above 12. For example,
+                    ' start 40 becomes month 12, and start 5 stays 5.
+                    kalender(kalender(0).getIndex(rahmen(i).id)).monat = Math.Min(kalender(kalender(0).getIndex(rahmen(i).id)).monat, 12)
                 End If
             Next
             anzeige.paint()
