@@ -920,6 +920,7 @@ Public Class ClassForm
         Dim neueH As Single
         Dim strahl As Single
         Dim hypothenuse As Single
+        Dim winkelUrsprung As PointF
 
         ' Only a positive winkel rotates the shape. The offsets keep the centre of the rect in
         ' place while the graphics turns by -winkel. Example: winkel 90 on a 100 x 50 rect gives
@@ -943,6 +944,7 @@ Public Class ClassForm
             p_gr.TranslateTransform(Winkelx, Winkely)
             p_gr.RotateTransform(-winkel)
 
+            winkelUrsprung = rectNormal.Location
             rectNormal.X = 0
             rectNormal.Y = 0
 
@@ -1132,13 +1134,14 @@ Public Class ClassForm
                         ' Transparent automat aber nur wenn Effekte sichtbar und transparent kleiner 255 automatisieren
 
                         If rahmen(rahmen(0).getIndex(id)).effekteSichtbar = True And rahmen(rahmen(0).getIndex(id)).transparenz < 255 Then
-                            ' Matrix33 is the alpha scale of the colour matrix. It is set to 255
-                            ' minus the alpha read from transparenz. This is done only when
-                            ' effects are visible and transparenz is below 255, so a transparenz
-                            ' of 255 leaves the image alpha as loaded.
+                            ' Matrix33 is the alpha scale of the colour matrix. It is set to the
+                            ' alpha read from transparenz divided by 255, so 128 draws the image
+                            ' half see-through. This is done only when effects are visible and
+                            ' transparenz is below 255, so a transparenz of 255 leaves the image
+                            ' alpha as loaded.
                             Dim colorMatrix As New Imaging.ColorMatrix
-                            ' Transparent kehren transparenz
-                            colorMatrix.Matrix33 = (255 - auto)
+                            ' Transparenz als Alphafaktor von 0 bis 1
+                            colorMatrix.Matrix33 = auto / 255
                             attributes.SetColorMatrix(colorMatrix)
                         End If
 
@@ -1395,8 +1398,8 @@ Public Class ClassForm
 
                         If rahmen(rahmen(0).getIndex(id)).effekteSichtbar = True And rahmen(rahmen(0).getIndex(id)).transparenz < 255 Then
                             Dim colorMatrix As New Imaging.ColorMatrix
-                            ' Transparent kehren transparenz
-                            colorMatrix.Matrix33 = (255 - auto)
+                            ' Transparenz als Alphafaktor von 0 bis 1
+                            colorMatrix.Matrix33 = auto / 255
                             attributes.SetColorMatrix(colorMatrix)
                         End If
 
@@ -1538,8 +1541,8 @@ Public Class ClassForm
 
                         If rahmen(rahmen(0).getIndex(id)).effekteSichtbar = True And rahmen(rahmen(0).getIndex(id)).transparenz < 255 Then
                             Dim colorMatrix As New Imaging.ColorMatrix
-                            ' Transparent kehren transparenz
-                            colorMatrix.Matrix33 = (255 - auto)
+                            ' Transparenz als Alphafaktor von 0 bis 1
+                            colorMatrix.Matrix33 = auto / 255
                             attributes.SetColorMatrix(colorMatrix)
                         End If
 
@@ -1592,10 +1595,10 @@ Public Class ClassForm
             p_gr.Restore(einheit)
         End If
         ' This undoes the rotation before the translations, the reverse of the setup. It uses the
-        ' rahmen rect because rectNormal.X and Y were set to 0 when rotating.
+        ' origin kept before rectNormal.X and Y were set to 0 when rotating, centred for imageCenter.
         If winkel > 0 Then
             p_gr.RotateTransform(winkel)
-            p_gr.TranslateTransform(-rahmen(rahmen(0).getIndex(id)).rect.X, -rahmen(rahmen(0).getIndex(id)).rect.Y)
+            p_gr.TranslateTransform(-winkelUrsprung.X, -winkelUrsprung.Y)
             p_gr.TranslateTransform(-Winkelx, -Winkely)
 
         End If
@@ -1726,7 +1729,7 @@ Public Class ClassForm
 
         Dim leerBool As Boolean
         Dim col As Color
-        Dim wert As Single
+        Dim wert As Integer
         Dim leerText As String
         INPUT(1, Me.Bild)
         INPUT(1, Me.count)

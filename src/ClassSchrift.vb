@@ -1208,7 +1208,7 @@ Public Class ClassSchrift
                         End If
                         If rahmen(rahmen(0).getIndex(id)).effekteSichtbar = True And rahmen(rahmen(0).getIndex(id)).transparenz < 255 Then
                             Dim cm As New Imaging.ColorMatrix
-                            cm.Matrix33 = 255 - f2
+                            cm.Matrix33 = f2 / 255
                             e1.SetColorMatrix(cm)
                         End If
                         ' The shadow image uses the same gamma, colour key and transparency steps
@@ -1422,7 +1422,7 @@ Public Class ClassSchrift
                             End If
                             If rahmen(rahmen(0).getIndex(id)).effekteSichtbar = True And rahmen(rahmen(0).getIndex(id)).transparenz < 255 Then
                                 Dim cm As New Imaging.ColorMatrix
-                                cm.Matrix33 = 255 - f2
+                                cm.Matrix33 = f2 / 255
                                 g2.SetColorMatrix(cm)
                             End If
 
@@ -1543,7 +1543,7 @@ Public Class ClassSchrift
 
                     If rahmen(rahmen(0).getIndex(id)).effekteSichtbar = True And rahmen(rahmen(0).getIndex(id)).transparenz < 255 Then
                         Dim cm As New Imaging.ColorMatrix
-                        cm.Matrix33 = 255 - f2
+                        cm.Matrix33 = f2 / 255
                         g1.SetColorMatrix(cm)
                     End If
 

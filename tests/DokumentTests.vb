@@ -137,6 +137,10 @@ Public Class DokumentTests
         schrift(schrift(0).getIndex(t)).text = "Familienkalender"
         Dim f = seite(1).addRahmen(ClassRahmen.MyRahmentyp.Form)
         formen(formen(0).getIndex(f)).füllungColor1 = Color.Red
+        ' Half transparent: paint writes the alpha into the colour, and the file keeps all its bits.
+        Dim h = seite(1).addRahmen(ClassRahmen.MyRahmentyp.Form)
+        rahmen(rahmen(0).getIndex(h)).transparenz = 128
+        formen(formen(0).getIndex(h)).füllungColor1 = Color.FromArgb(18, 52, 86)
         Dim r = seite(1).addRahmen(ClassRahmen.MyRahmentyp.RTF)
         Dim k = seite(1).addRahmen(ClassRahmen.MyRahmentyp.Kalender)
         kalender(kalender(0).getIndex(k)).monat = 3

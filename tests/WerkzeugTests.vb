@@ -131,6 +131,15 @@ Public Class WerkzeugTests
         Register(5)
         formColor.CheckBoxTransparent.Checked = True
         Assert.True(Nah(Farbe(5.6, 26), Color.DarkOrange))
+        ' The picture centred and turned: a shape drawn after it keeps its place.
+        formColor.CheckBoxImageCenter.Checked = True
+        Register(1)
+        formmain.NumericUpDownWinkelSchrift.Focus()
+        Application.DoEvents()
+        formmain.NumericUpDownWinkelSchrift.Value = 30
+        NeuerRahmen(ClassRahmen.MyRahmentyp.Form, 40, 60, 20, 10)
+        anzeige.paint()
+        Assert.True(Nah(Farbe(42, 65), Color.DarkOrange))
 
         ' Calendar frame: Monday first and May as the first month through the Kalender tab.
         k = NeuerRahmen(ClassRahmen.MyRahmentyp.Kalender, 5, 45, 60, 45)
