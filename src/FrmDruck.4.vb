@@ -453,8 +453,8 @@ Partial Public Class FrmDruck
             End If
         End While
 
+        ' The loop has already chosen the record for the next card, so the next sheet starts with it.
         If nochzudrucken > 0 Then
-            setDataIndex()
             e.HasMorePages = True
         ElseIf ClassSeite.count > 1 Then
             If seite(2).rahmenAnzahl > 0 Then

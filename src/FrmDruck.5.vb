@@ -84,6 +84,8 @@ Partial Public Class FrmDruck
         Select Case dokument(1).Key
 
             Case "CD-Standard"
+                ' The margin correction, scaling and calibration set above also hold for part 2.
+                Dim grundlage As Drawing2D.GraphicsState = pr.Save()
                 'Drucke Komponente 1
                 pr.TranslateTransform(CSng(PrintDocumentHülle.DefaultPageSettings.PaperSize.Width * 0.254 / 2 - seite(1).breite / 2), 20)
                 If seite(1).rahmenAnzahl > 0 Then
@@ -106,7 +108,7 @@ Partial Public Class FrmDruck
 
                 End If
 
-                pr.ResetTransform()
+                pr.Restore(grundlage)
 
                 'Drucke Komponente 2
                 pr.TranslateTransform(CSng(PrintDocumentHülle.DefaultPageSettings.PaperSize.Width * 0.254 / 2 - seite(2).breite / 2), 150)

@@ -237,6 +237,9 @@ Public Class DruckTests
         ' All records one card each from field 3 on: fields 3, 4, 5 in table order.
         Drucken(p, AddressOf AlleAbFeldDrei)
         p.Ausführen(AddressOf AlleAbFeldDreiPrüfen)
+        ' From the last field on: the next sheet goes on with the second record.
+        Drucken(p, AddressOf AlleAbFeldZehn)
+        p.Ausführen(AddressOf AlleAbFeldZehnPrüfen)
         ' Records 2 to 3, six copies each: twelve cards, ten on the first sheet.
         Drucken(p, AddressOf ZweiBisDreiSechsmal)
         p.Ausführen(AddressOf ZweiBisDreiSechsmalPrüfen)
@@ -310,6 +313,22 @@ Public Class DruckTests
         Dim pdf = LetztePdfs(1).Single()
         Assert.Equal(1, Seitenzahl(pdf))
         Assert.Equal("--abc-----", Felder(Seitenbild(pdf, 1)))
+    End Sub
+
+    Private Shared Sub AlleAbFeldZehn()
+        With Druck()
+            .RadioButtonCard.Checked = True
+            .NumericUpDownAnzahl.Value = 1
+            .NumericUpDownFirstCard.Value = 10
+            .RadioButtonDataAll.Checked = True
+            .ButtonDrucken.PerformClick()
+        End With
+    End Sub
+
+    Private Shared Sub AlleAbFeldZehnPrüfen()
+        Dim pdf = LetztePdfs(1).Single()
+        Assert.Equal("---------a", Felder(Seitenbild(pdf, 1)))
+        Assert.Equal("bc--------", Felder(Seitenbild(pdf, 2)))
     End Sub
 
     Private Shared Sub ZweiBisDreiSechsmal()
@@ -647,6 +666,41 @@ Public Class DruckTests
         Dim reiter = 124 / 11 * 2
         Assert.True(Tinte(bild, 40 + reiter + 2, 22, reiter - 4, 5))
         Assert.False(Tinte(bild, 40 + 2, 22, reiter - 4, 5))
+    End Sub
+
+    <Fact>
+    Public Sub StandardhülleMitKalibrierung()
+        Dim p = Starten("SF-CDHülle")
+        p.Titel("FrmNeueCD")
+        p.Ausführen(AddressOf StandardhülleAnlegen)
+        Try
+            Drucken(p, AddressOf StandardhülleDrucken)
+            p.Ausführen(AddressOf StandardhüllePrüfen)
+        Finally
+            p.Ausführen(AddressOf KalibrierungZurück)
+        End Try
+    End Sub
+
+    Private Shared Sub StandardhülleAnlegen()
+        CType(Offen("FrmNeueCD"), FrmNeueCD).ButtonOk.PerformClick()
+        Quadrat(1, 20, 20, Color.Red)
+        Quadrat(2, 20, 20, Color.Blue)
+    End Sub
+
+    Private Shared Sub StandardhülleDrucken()
+        With Druck()
+            Eintippen(.NumericUpDownPosx, 30)
+            .ButtonDrucken.PerformClick()
+        End With
+    End Sub
+
+    Private Shared Sub StandardhüllePrüfen()
+        ' Cover (121.5 mm) centred at the top, inlay (150 mm) centred 150 mm down, both moved 30 mm
+        ' right by the calibration.
+        Dim bild = Seitenbild(LetztePdfs(1).Single(), 1)
+        Assert.Equal("r"c, Farbe(bild, 105 - 60.75 + 30 + 30, 20 + 30))
+        Assert.Equal("b"c, Farbe(bild, 105 - 75 + 30 + 30, 150 + 30))
+        Assert.Equal("w"c, Farbe(bild, 105 - 75 + 30, 150 + 30))
     End Sub
 #End Region
 
