@@ -122,7 +122,14 @@ Partial Public Class FrmMain
                         OpenFileDialog1.DefaultExt = "*.jpg;*.bmp"
 
                         If OpenFileDialog1.ShowDialog() = DialogResult.OK And System.IO.File.Exists(OpenFileDialog1.FileName) Then
-                            bild = Image.FromFile(OpenFileDialog1.FileName)
+                            ' An unreadable picture adds no frame, as a cancelled dialog.
+                            Try
+                                bild = Image.FromFile(OpenFileDialog1.FileName)
+                            Catch ex As Exception
+                                bild = Nothing
+                            End Try
+                        End If
+                        If Not IsNothing(bild) Then
                             r = seite(ClassSeite.index).addRahmen(ClassRahmen.MyRahmentyp.Form)
                             rahmen = ModInit.rahmen(ModInit.rahmen(0).getIndex(r))
                             rahmen.proportional = True
@@ -224,10 +231,12 @@ Partial Public Class FrmMain
                         rahmen = Nothing
                     End If
 
-                    ' This runs after whichever branch was taken, using the id r from that branch.
-                    ' The undo entry records the insertion by frame id and page index.
-                    ModInit.rahmen(ModInit.rahmen(0).getIndex(r)).raster()
-                    prg.undoAdd(ClassProgramm.MyUndotyp.Einfügen, r, ClassSeite.index, 0)
+                    ' This runs after whichever branch added a frame, using the id r from that
+                    ' branch. The undo entry records the insertion by frame id and page index.
+                    If r > 0 Then
+                        ModInit.rahmen(ModInit.rahmen(0).getIndex(r)).raster()
+                        prg.undoAdd(ClassProgramm.MyUndotyp.Einfügen, r, ClassSeite.index, 0)
+                    End If
                 End If
 
                 ToolBarButtonInsPfeil.Pushed = True

@@ -184,6 +184,15 @@ Partial Public Class FrmMain
 
                     If LCase(Microsoft.VisualBasic.Right(myfile, 3)) = "jpg" Or LCase(Microsoft.VisualBasic.Right(myfile, 3)) = "bmp" Then
 
+                        ' The file is opened only to read its size, before any frame is added. An
+                        ' unreadable file adds nothing.
+                        Dim image As System.Drawing.Image
+                        Try
+                            image = System.Drawing.Image.FromFile(myfile)
+                        Catch ex As Exception
+                            Exit Sub
+                        End Try
+
                         ' Clear every selection so that only the new frame ends up selected.
                         rahmen(0).selektierenAlleAus()
 
@@ -213,10 +222,6 @@ Partial Public Class FrmMain
                             formen(formen(0).getIndex(j)).stretch = True
                             formen(formen(0).getIndex(j)).transparent = False
 
-                            Dim image As System.Drawing.Image
-                            ' The file is opened only to read its size. An unreadable file raises
-                            ' here, after the frame and shape have already been added.
-                            image = System.Drawing.Image.FromFile(formen(formen(0).getIndex(j)).füllungBildmusterFile)
                             ' Width-to-height ratio of the image: 800 x 600 gives 1.333.
                             .proportion = CType(image.Width / image.Height, Single)
 

@@ -11,6 +11,32 @@ Public Class BearbeitenTests
     Public Sub RahmenEinfügenAuswählenUndVerschieben()
         Dim p = NeueVisitenkarte()
         p.Ausführen(AddressOf EinfügenUndVerschieben)
+        ' The picture button and a drag, its file dialog cancelled: nothing to undo is added.
+        p.Anstoßen(AddressOf BildAufziehen)
+        p.Titel("DialogForm")
+        p.Ausführen(AddressOf BildwahlAbbrechen)
+        p.Warten(AddressOf EinfügenBeendet)
+        p.Ausführen(AddressOf NichtsRückgängigZuMachen)
+    End Sub
+
+    Private Shared undoEinträge As Integer
+
+    Private Shared Sub BildAufziehen()
+        undoEinträge = prg.listUndo.Count
+        Knopf(2)
+        Ziehen(10.5, 30.5, 50.5, 40.5)
+    End Sub
+
+    Private Shared Sub BildwahlAbbrechen()
+        CType(GetType(FileDialog).GetField("cancelButton", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(formmain.OpenFileDialog1), Button).PerformClick()
+    End Sub
+
+    Private Shared Function EinfügenBeendet() As Boolean
+        Return formmain.ToolBarButtonInsPfeil.Pushed
+    End Function
+
+    Private Shared Sub NichtsRückgängigZuMachen()
+        Assert.Equal(undoEinträge, prg.listUndo.Count)
     End Sub
 
     Private Shared Sub EinfügenUndVerschieben()
@@ -106,6 +132,10 @@ Public Class BearbeitenTests
         Assert.Equal(2.0F, bild.proportion)
         Assert.Equal(New RectangleF(10, 10, 50, 25), bild.rect)
         Assert.Equal(Color.Blue.ToArgb() And &HF0F0F0, Pixel(2, 35, 22) And &HF0F0F0)
+        ' A damaged JPG adds no frame.
+        File.WriteAllText(datei, "kein Bild")
+        Aufrufen(formmain.PictureBoxAnzeige, "OnDragDrop", fallen)
+        Assert.Equal(vorher + 1, ClassRahmen.count)
         File.Delete(datei)
     End Sub
 
