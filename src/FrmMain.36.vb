@@ -180,8 +180,8 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Writes the text once more and rebuilds the date list only here, not on every keystroke, so
-    ''' list entries update when editing ends.
+    ''' Writes typed text once more and rebuilds the date list only here, not on every keystroke, so
+    ''' list entries update when editing ends. Left without typing, the days keep their texts.
     ''' </summary>
     Private Sub TextBoxTerminText_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxTerminText.LostFocus
         prg.textEingabeAktiv = False
@@ -189,10 +189,11 @@ Partial Public Class FrmMain
             Dim auswahl As Integer
             For auswahl = 0 To ListBoxTerminDatum.SelectedItems.Count - 1
                 Dim index As Integer = ListBoxTerminDatum.Items.IndexOf(ListBoxTerminDatum.SelectedItems.Item(auswahl))
-                termin(datesJahr(index).Month, datesJahr(index).Day) = TextBoxTerminText.Text
+                If TextBoxTerminText.Modified Then termin(datesJahr(index).Month, datesJahr(index).Day) = TextBoxTerminText.Text
             Next
             kalender(0).terminrefreshListbox()
         End If
+        TextBoxTerminText.Modified = False
     End Sub
 
     Private Sub PictureBoxTerminfarbe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBoxTerminfarbe.Click
@@ -421,6 +422,7 @@ Partial Public Class FrmMain
                 Next
                 FileClose(1)
             Catch ex As Exception
+                sf.MSG(sprache.GetString("Fehlermeldung"), sprache.GetString("Fehler beim Speichern der Datei!") & vbCr & vbLf & ex.Message, ClassSFTool.MyMessageBox.Ok)
                 FileClose(1)
             End Try
         End If

@@ -259,6 +259,11 @@ Public Class AssistenzleisteTests
         Verlassen(formmain.TextBoxTerminText)
         Assert.Equal("Omas Geburtstag", ClassKalender.termin(1, 2))
         Assert.Equal("2.1" & vbTab & "Omas Geburtstag", formmain.ListBoxTerminDatum.Items(1))
+        ' Two days selected and the empty text box left without typing: both keep their texts.
+        formmain.ListBoxTerminDatum.SetSelected(0, True)
+        formmain.ListBoxTerminDatum.SetSelected(1, True)
+        Verlassen(formmain.TextBoxTerminText)
+        Assert.Equal("Omas Geburtstag", ClassKalender.termin(1, 2))
 
         ' A month picture makes the calendar draw again, and its picture frame takes the file.
         rahmen(rahmen(0).getIndex(k.IdRahmenBild)).sichtbar = True
