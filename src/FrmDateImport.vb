@@ -192,7 +192,8 @@ Public Class FrmDateImport
         ' MouseUp is used because the programmatic selection set in
         ' ListBoxImport_SelectedIndexChanged does not raise it, so only user clicks change the
         ' mapping.
-        bind(ListBoxImport.SelectedIndex) = ListBoxDatabase.SelectedIndex
+        ' Without a file column to map (no records read) there is nothing to bind.
+        If ListBoxImport.SelectedIndex >= 0 Then bind(ListBoxImport.SelectedIndex) = ListBoxDatabase.SelectedIndex
         ButtonOk.Enabled = True
     End Sub
 

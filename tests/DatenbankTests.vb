@@ -240,6 +240,9 @@ Public Class DatenbankTests
         p.Ausführen(AddressOf TextdateienSchreiben)
         Menü(p, AddressOf ImportKlicken, "DialogForm", AddressOf DateiWählen)
         p.Warten(AddressOf ImportGeladen)
+        p.Ausführen(AddressOf LeereDateiZuordnen)
+        Menü(p, AddressOf ImportKlicken, "DialogForm", AddressOf DateiWählen)
+        p.Warten(AddressOf ImportGeladen)
         p.Ausführen(AddressOf OhneKopfzeileImportieren)
         Menü(p, AddressOf ImportKlicken, "DialogForm", AddressOf DateiWählen)
         p.Warten(AddressOf ImportGeladen)
@@ -252,6 +255,16 @@ Public Class DatenbankTests
         Dim lang = String.Join(vbTab, Enumerable.Range(1, 40).Select(Function(i) "k" & i))
         File.WriteAllText(Path.Combine(ordner, "ohne Kopf.txt"), lang & vbCrLf & "Kunde" & vbTab & "Meier, Schulz & Co" & vbTab & "Frau" & vbCrLf)
         File.WriteAllText(Path.Combine(ordner, "mit Kopf.txt"), "Name" & vbTab & "Stadt" & vbTab & "Notiz" & vbLf & "Weiß" & vbTab & "Görlitz" & vbTab & "x" & vbLf)
+        File.WriteAllText(Path.Combine(ordner, "leer.txt"), "")
+        datei = Path.Combine(ordner, "leer.txt")
+    End Sub
+
+    Private Shared Sub LeereDateiZuordnen()
+        ' A file without records: a click into the table columns maps nothing.
+        Dim f = Import()
+        Assert.Empty(f.ListBoxImport.Items)
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.ListBoxDatabase, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+        f.ButtonAbbruch.PerformClick()
         datei = Path.Combine(ordner, "ohne Kopf.txt")
     End Sub
 
