@@ -300,10 +300,17 @@ Public Class DruckTests
     End Function
 
     Private Shared Sub AlleAbFeldDrei()
+        AlleAbFeld(3)
+    End Sub
+
+    ''' <summary>
+    ''' All records one card each, the first on field feld of the sheet.
+    ''' </summary>
+    Private Shared Sub AlleAbFeld(ByVal feld As Integer)
         With Druck()
             .RadioButtonCard.Checked = True
             .NumericUpDownAnzahl.Value = 1
-            .NumericUpDownFirstCard.Value = 3
+            .NumericUpDownFirstCard.Value = feld
             .RadioButtonDataAll.Checked = True
             .ButtonDrucken.PerformClick()
         End With
@@ -316,13 +323,7 @@ Public Class DruckTests
     End Sub
 
     Private Shared Sub AlleAbFeldZehn()
-        With Druck()
-            .RadioButtonCard.Checked = True
-            .NumericUpDownAnzahl.Value = 1
-            .NumericUpDownFirstCard.Value = 10
-            .RadioButtonDataAll.Checked = True
-            .ButtonDrucken.PerformClick()
-        End With
+        AlleAbFeld(10)
     End Sub
 
     Private Shared Sub AlleAbFeldZehnPrüfen()
