@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 
 ''' <summary>
 ''' Documents saved and opened again (File > Save, Save as, Open, recent files, default file)
@@ -80,8 +80,14 @@ Public Class DokumentTests
         p.Anstoßen(AddressOf FremdeDateiÖffnen)
         p.Titel("FrmMsg")
         p.Ausführen(AddressOf MeldungBestätigen)
+        ' laden ends after its message: the refused file leaves the page repainting.
+        p.Warten(AddressOf Zeichnet)
         p.Ausführen(AddressOf UnverändertPrüfen)
     End Sub
+
+    Private Shared Function Zeichnet() As Boolean
+        Return Not prg.optionenSetzen
+    End Function
 
     Private Shared Sub ZuletztBenutzte()
         Dim a = Path.Combine(sf.PfadEigeneDateien, "A." & sf.ProgrammExtension)
@@ -122,8 +128,6 @@ Public Class DokumentTests
     Private Shared Sub UnverändertPrüfen()
         Assert.Equal(gespeichert, Inhalt())
         Assert.NotEqual(datei, sf.FileSelect)
-        ' The refused file leaves the page repainting.
-        Assert.False(prg.optionenSetzen)
     End Sub
 
     <Fact>

@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports System.Threading
@@ -156,9 +156,13 @@ Public Class Programm
     End Sub
 
     Private Shared Function Offen(ByVal klasse As String) As Form
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-            If f.GetType().Name = klasse And f.Visible Then Return f
-        Next
+        Try
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                If f.GetType().Name = klasse And f.Visible Then Return f
+            Next
+        Catch ex As InvalidOperationException
+            ' The UI thread opened or closed a window meanwhile; the callers ask again.
+        End Try
         Return Nothing
     End Function
 End Class

@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
@@ -9,7 +9,8 @@ Imports System.Reflection
 ''' </summary>
 Public Class WerkzeugTests
     Private Shared ReadOnly Bildfarbe As Color = Color.FromArgb(0, 128, 1)
-    Private Shared ReadOnly Bilddatei As String = Bild("werkzeug")
+    ' The picture that the file dialogs pick lies alone in its folder, which they show again.
+    Private Shared ReadOnly Bilddatei As String = Bild(Path.Combine("Dialog", "werkzeug"))
     ' Frames and the open file dialog of the running test, kept inside the program's domain.
     Private Shared t, t2, f, g, k As ClassRahmen
     Private Shared dialog As FileDialog
@@ -474,6 +475,7 @@ Public Class WerkzeugTests
     ''' </summary>
     Private Shared Function Bild(ByVal name As String) As String
         Dim datei = Path.Combine(Path.GetTempPath(), name & ".bmp")
+        Directory.CreateDirectory(Path.GetDirectoryName(datei))
         Using b As New Bitmap(20, 20, Imaging.PixelFormat.Format24bppRgb), g = Graphics.FromImage(b)
             g.Clear(Bildfarbe)
             b.Save(datei, Imaging.ImageFormat.Bmp)
@@ -483,11 +485,14 @@ Public Class WerkzeugTests
 
     ''' <summary>
     ''' A picture link clicked, its file dialog answered with the test picture, and the link
-    ''' handler past the dialog.
+    ''' handler past the dialog. Mono's dialog draws the thumbnails of the pictures in its folder
+    ''' on a thread that waits for the UI thread while it holds a lock, which closing the dialog
+    ''' takes: so the dialog is answered once that picture's thumbnail is drawn, as a user does.
     ''' </summary>
     Private Shared Sub BildVerknüpfen(ByVal p As Programm, ByVal verknüpfen As CrossAppDomainDelegate)
         p.Anstoßen(verknüpfen)
         p.Titel("DialogForm")
+        Threading.Thread.Sleep(1000)
         p.Ausführen(AddressOf BilddateiWählen)
         NachDemDialog(p)
     End Sub
