@@ -197,8 +197,7 @@ Public Class AssistenzleisteTests
         ' back after it was cleared.
         File.Delete(termindatei)
         p.Anstoßen(AddressOf TermineExportieren)
-        p.Titel("DialogForm")
-        Threading.Thread.Sleep(1000)
+        p.Dateidialog()
         p.Ausführen(AddressOf DialogBeantworten)
         ' The export writes once its dialog has closed.
         Dim bis = Date.Now.AddSeconds(10)
@@ -206,8 +205,7 @@ Public Class AssistenzleisteTests
             Threading.Thread.Sleep(100)
         End While
         p.Anstoßen(AddressOf TermineImportieren)
-        p.Titel("DialogForm")
-        Threading.Thread.Sleep(1000)
+        p.Dateidialog()
         p.Ausführen(AddressOf DialogBeantworten)
         ' The import reads once its dialog has closed.
         Threading.Thread.Sleep(1000)

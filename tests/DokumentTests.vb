@@ -1,4 +1,4 @@
-﻿Imports System.IO
+Imports System.IO
 
 ''' <summary>
 ''' Documents saved and opened again (File > Save, Save as, Open, recent files, default file)

@@ -1,4 +1,4 @@
-﻿Imports System.IO
+Imports System.IO
 Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports System.Threading
@@ -141,6 +141,17 @@ Public Class Programm
         Loop While Date.Now < bis
         Throw New TimeoutException(klasse & " erscheint nicht")
     End Function
+
+    ''' <summary>
+    ''' Waits until a file dialog (Mono's DialogForm) is shown and has drawn the thumbnails of the
+    ''' pictures in its folder, as a user does before answering it. Mono draws them on a thread
+    ''' that waits for the UI thread while it holds a lock that closing the dialog takes, so a
+    ''' dialog answered at once can deadlock.
+    ''' </summary>
+    Public Sub Dateidialog()
+        Titel("DialogForm")
+        Thread.Sleep(1000)
+    End Sub
 
     ''' <summary>
     ''' The title of the shown window of that class (waits for it), for tests outside the domain.

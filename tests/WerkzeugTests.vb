@@ -1,4 +1,4 @@
-﻿Imports System.IO
+Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
@@ -485,14 +485,11 @@ Public Class WerkzeugTests
 
     ''' <summary>
     ''' A picture link clicked, its file dialog answered with the test picture, and the link
-    ''' handler past the dialog. Mono's dialog draws the thumbnails of the pictures in its folder
-    ''' on a thread that waits for the UI thread while it holds a lock, which closing the dialog
-    ''' takes: so the dialog is answered once that picture's thumbnail is drawn, as a user does.
+    ''' handler past the dialog.
     ''' </summary>
     Private Shared Sub BildVerknüpfen(ByVal p As Programm, ByVal verknüpfen As CrossAppDomainDelegate)
         p.Anstoßen(verknüpfen)
-        p.Titel("DialogForm")
-        Threading.Thread.Sleep(1000)
+        p.Dateidialog()
         p.Ausführen(AddressOf BilddateiWählen)
         NachDemDialog(p)
     End Sub
